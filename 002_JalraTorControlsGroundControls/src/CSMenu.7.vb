@@ -1,0 +1,148 @@
+Imports System.ComponentModel
+Imports System.Drawing
+Imports System.Windows.Forms
+Imports JalraTor.Shared.SharedStructure
+
+Partial Public Class CSMenu
+    Inherits ToolStripMenuItem
+
+#Region " Properties "
+
+#Region "MenuArt"
+    <Category("Elementeigenschaften")>
+    Public Property MenuArt As MenuArt_Enum
+
+#End Region
+
+#Region "MenuItemArt"
+    <Category("Elementeigenschaften")>
+    Public Property MenuItemType As MenuItemType_Enum
+
+#End Region
+
+
+#End Region
+
+#Region " Methods "
+
+    ''' <summary>
+    ''' Gibt mit einem übergebenen Type den zugehörigen Key zurück
+    ''' </summary>
+    Public Shared Function GetMainReportKeyByMenuType(MenuType As MenuItemType_Enum, Optional ByVal IsCollectiveBillPrint As Boolean = False) As CSStructure.enumMainReportKey
+        Select Case MenuType
+            Case MenuItemType_Enum.Report_Main
+                Return CSStructure.enumMainReportKey.Report_Main
+            Case MenuItemType_Enum.Report_LabelMain
+                Return CSStructure.enumMainReportKey.Report_LabelMain
+            Case MenuItemType_Enum.Report_Constant
+                Return CSStructure.enumMainReportKey.Report_Constant
+            Case MenuItemType_Enum.Report_LabelConstant
+                Return CSStructure.enumMainReportKey.Report_LabelConstant
+            Case MenuItemType_Enum.Report_Action
+                Return CSStructure.enumMainReportKey.Report_Action
+            Case MenuItemType_Enum.Report_DocumentReport
+                Return CSStructure.enumMainReportKey.Report_DocumentReport
+            Case MenuItemType_Enum.Report_Document
+                ' The collective bill flag is only read for Report_Document and has no effect
+                ' on any other type.
+                If IsCollectiveBillPrint Then
+                    Return CSStructure.enumMainReportKey.LS_CollectiveBill
+                Else
+                    Return CSStructure.enumMainReportKey.Report_Document
+                End If
+            Case MenuItemType_Enum.Report_LabelDocument
+                Return CSStructure.enumMainReportKey.Report_LabelDocument
+            Case MenuItemType_Enum.Report_CashRegisterReport
+                Return CSStructure.enumMainReportKey.Report_CashRegisterReport
+            Case MenuItemType_Enum.Report_CashRegister
+                Return CSStructure.enumMainReportKey.Report_CashRegister
+            Case MenuItemType_Enum.Report_DunningLetter
+                Return CSStructure.enumMainReportKey.Report_DunningLetter
+            Case MenuItemType_Enum.Report_ProvisionReport
+                Return CSStructure.enumMainReportKey.Report_ProvisionReport
+            Case MenuItemType_Enum.Report_MainAgreement
+                Return CSStructure.enumMainReportKey.Report_MainAgreement
+            Case MenuItemType_Enum.Report_Meeting
+                Return CSStructure.enumMainReportKey.Report_Meeting
+            Case MenuItemType_Enum.Report_ArticleBooking
+                Return CSStructure.enumMainReportKey.Report_ArticleBooking
+
+            Case MenuItemType_Enum.TextProcessing_Main
+                Return CSStructure.enumMainReportKey.TP_Reporting
+
+            Case MenuItemType_Enum.Newsletter_Main
+                Return CSStructure.enumMainReportKey.NL_Gather
+            Case MenuItemType_Enum.Newsletter_Protocol
+                Return CSStructure.enumMainReportKey.NL_Protocol
+
+            Case MenuItemType_Enum.System_RunningChanges_Marking
+                Return CSStructure.enumMainReportKey.System_RunningChanges
+            Case MenuItemType_Enum.System_RunningChanges_Newsletter
+                ' This maps to the same key as Newsletter_Main.
+                Return CSStructure.enumMainReportKey.NL_Gather
+            Case Else
+                ' For an unmapped type, an attached debugger stops here. The function then
+                ' ends without a Return, so it gives the default value of enumMainReportKey.
+                If Debugger.IsAttached Then Debugger.Break()
+        End Select
+    End Function
+
+    ''' <summary>
+    ''' Builds a CSMenu from a clsMenuItem and recursively adds its sub items, returning Nothing
+    ''' when Item is Nothing.
+    ''' </summary>
+    Public Shared Function GetCSMenuItemByClsMenuItem(ByVal Item As clsMenuItem, ByVal MenuArt As MenuArt_Enum, ByVal AcClickMenu As Action(Of Object, EventArgs, MenuItemType_Enum)) As CSMenu
+        Dim NewItem As CSMenu = Nothing 'Menüeintrag der untergeordneten Ribbongruppe erzeugen
+
+        If Item IsNot Nothing Then
+            NewItem = New Controls.GroundControls.CSMenu() With {.MenuArt = MenuArt,
+                                                                 .MenuItemType = Item.MenuItemArt}
+            NewItem.Enabled = Item.IsEnabled
+
+            'Ist der übergebene Menüpunkt zu öffnen und die Aktion nicht NOTHING, dann diesen dem Click-Ereignis zuweisen
+            If Item.CanOpen AndAlso AcClickMenu IsNot Nothing Then
+                AddHandler NewItem.Click, Sub(s, e)
+                                              ' The lambda captures Item, so each click passes
+                                              ' that item's own MenuItemArt, with the clicked
+                                              ' CSMenu as sender.
+                                              AcClickMenu.Invoke(s, e, Item.MenuItemArt)
+                                          End Sub
+            End If
+
+            'War eine Unterpunkt-Auflistung dieses Menüs hinterlegt, dann die Unterpunkte als Rückgabewert des übergebenen Menüpunktes auswerten
+            If Item.SubItems IsNot Nothing AndAlso Item.SubItems.Any Then
+                'Anhand des Gruppen-Indexes die  EOrderGroupen identifizieren und als Gruppen-Index im Submenü-Eintrag als Trenner hinzufügen.
+                Dim ItemGroups = Item.SubItems.GroupBy(Function(i As clsMenuItem) i.GroupIndex)
+
+                ' GroupBy keeps groups in the order each GroupIndex first appears, not sorted.
+                ' For example, indexes 2, 2, 1 give the group [2, 2], then a separator, then
+                ' [1].
+                For i As Int32 = 0 To ItemGroups.Count - 1 Step 1
+                    Dim GroupIndexItem = ItemGroups.ElementAtOrDefault(i)
+
+                    ' A separator goes only between groups, never before the first or after
+                    ' the last.
+                    If i > 0 Then
+                        'Trennungmarke dem Submenü des CSMenu's zufügen, um den neuen Gruppenwechsel zu symbolisieren
+                        NewItem.DropDownItems.Add(New ToolStripSeparator With {.BackColor = Color.Black,
+                                                                               .ForeColor = Color.White})
+                    End If
+
+                    For Each Values As clsMenuItem In GroupIndexItem
+                        ' Sub items always get MenuArt NORMAL, whatever MenuArt the parent was
+                        ' given.
+                        Dim SubNewItem As CSMenu = GetCSMenuItemByClsMenuItem(Values, CSMenu.MenuArt_Enum.NORMAL, AcClickMenu)
+                        ' Nothing entries in SubItems are skipped. A group holding only such
+                        ' entries still gets a separator before it.
+                        If SubNewItem IsNot Nothing Then NewItem.DropDownItems.Add(SubNewItem)
+                    Next
+                Next
+            End If
+        End If
+
+        Return NewItem
+    End Function
+
+#End Region
+
+End Class
