@@ -165,12 +165,12 @@ Public Module mdlFunctions_Convert
 				' The parameterless MimePart uses application/octet-stream.
 				ReturnValue = New MimeKit.MimePart()
 			End If
+			ReturnValue.ContentDisposition = New MimeKit.ContentDisposition("attachment")
 			ReturnValue.FileName = Item.DisplayName
 
 			If Not String.IsNullOrWhiteSpace(Item.ContentID) Then
 				ReturnValue.ContentId = Item.ContentID
 			End If
-			ReturnValue.ContentDisposition = New MimeKit.ContentDisposition("attachment")
 			' The content is Base64-encoded when written. The ContentEncoding.Default below
 			' marks the source bytes as not yet encoded.
 			ReturnValue.ContentTransferEncoding = MimeKit.ContentEncoding.Base64

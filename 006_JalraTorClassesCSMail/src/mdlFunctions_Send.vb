@@ -35,7 +35,7 @@ Public Module mdlFunctions_Send
         If retEx Is Nothing Then
 
             Dim tmpEx As Exception = Nothing
-            If CheckClient(Client, tmpEx) AndAlso CheckMessage(Message, Nothing) Then
+            If CheckClient(Client, tmpEx) AndAlso CheckMessage(Message, tmpEx) Then
 
                 Try
                     Using Smtp = New MailKit.Net.Smtp.SmtpClient
@@ -165,7 +165,7 @@ Public Module mdlFunctions_Send
 
                         ' A delivery status notification request also sets Return-Path to the
                         ' sender address.
-                        If Smtp.DeliveryStatusNotificationType <> MailKit.DeliveryStatusNotificationType.Unspecified Then
+                        If Smtp.DeliveryStatusNotificationType <> MailKit.Net.Smtp.DeliveryStatusNotificationType.Unspecified Then
                             ' https://stackoverflow.com/questions/63709187/email-stuck-into-sent-items-folder-of-sender
                             mMsg.Headers(MimeKit.HeaderId.ReturnPath) = Client.FromAddress.MailAddress
                         End If
@@ -203,13 +203,16 @@ Public Module mdlFunctions_Send
 
             Else
 
-                ' Only a missing Client or Message produces an exception in this branch.
+                ' A missing Client or Message gets an ArgumentNullException, any other refused
+                ' check returns the reason the check gave.
                 If Client Is Nothing And Message Is Nothing Then
                     retEx = New ArgumentNullException("Client und Message darf nicht ""Nichts"" sein.")
                 ElseIf Client Is Nothing And Message IsNot Nothing Then
                     retEx = New ArgumentNullException("Client")
                 ElseIf Client IsNot Nothing And Message Is Nothing Then
                     retEx = New ArgumentNullException("Message")
+                Else
+                    retEx = tmpEx
                 End If
 
             End If
@@ -295,6 +298,12 @@ Public Module mdlFunctions_Send
             nMessage = New classes.clsSmtpMessage(Message.Subject, Message.Body)
             nMessage.IsHtml = Message.IsBodyHtml
             If Message.Attachments IsNot Nothing Then
+                For Each Item In Message.Attachments
+                    Using tmpStream As New IO.MemoryStream
+                        Item.ContentStream.CopyTo(tmpStream)
+                        nMessage.Attachment.Add(CreateSmtpMailAttachment(tmpStream.ToArray, Item.Name, Item.ContentType.MediaType))
+                    End Using
+                Next
             End If
             nMessage.MessagePriority = GetMessagePriority(Message.Priority)
             If Message.To IsNot Nothing AndAlso Message.To.Any Then

@@ -4,12 +4,8 @@ Namespace Classes
 ''' </summary>
 Public Interface iBaseServerInfo
     ''' <summary>
-    ''' The serverPort to connect to.
+    ''' Defines, if the revocation of the server certificate is checked when connecting.
     ''' </summary>
-    Property Port As Integer
-    ''' <summary>
-    ''' Defines, if pop3 oder imap has to be used to connect.
-    ''' </summary>
-    ReadOnly Property Mode As enumClientMode
+    Property CheckCertificateRevocation As Boolean
 End Interface
 End Namespace

@@ -3,6 +3,32 @@ Namespace Classes
 ''' Represent the basicinformations to connect to a Server to send emails.
 ''' </summary>
 Public Interface iSmtpServer
+    Inherits iBaseServerInfo
+
+    ''' <summary>
+    ''' The server to connect to.
+    ''' </summary>
+    Property Server As String
+
+    ''' <summary>
+    ''' The serverPort to connect to.
+    ''' </summary>
+    Property Port As Integer
+
+    ''' <summary>
+    ''' The user name to log in with. Blank means no login.
+    ''' </summary>
+    Property UserName As String
+
+    ''' <summary>
+    ''' The password to log in with.
+    ''' </summary>
+    Property UserPassword As String
+
+    ''' <summary>
+    ''' Defines, if the connection is secured (implicit SSL or STARTTLS as the server offers).
+    ''' </summary>
+    Property WithSSL As Boolean
 
     ''' <summary>
     ''' The address from which the messages seems to be send as default.
