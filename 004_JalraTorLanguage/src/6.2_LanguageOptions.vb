@@ -3,171 +3,172 @@ Imports System.IO
 Imports System.ComponentModel
 
 Partial Class LanguageOptions
+    ' No language class overrides these properties, so they are not Overridable: Mono gives a class at most 32,768 virtual slots.
     Implements iLanguage_KanBan
 
 #Region "Messages"
     <CategoryAttribute("Messages"), _
     DescriptionAttribute("Hier geben Sie die Nachricht ein für das Deaktivieren einer Stammsatz-Type, bei denen bereits Datensätze bei Kunden hinterlegt wurden.")> _
-    Overridable Property Message_CheckChangeForRecordAssociatedWithCustomer As String
+    Property Message_CheckChangeForRecordAssociatedWithCustomer As String
 
     <CategoryAttribute("Messages"), _
     DescriptionAttribute("Hier geben Sie die Nachricht ein für das Deaktivieren einer Stammsatz-Type, bei denen bereits Datensätze bei Lieferanten hinterlegt wurden.")> _
-    Overridable Property Message_CheckChangeForRecordAssociatedWithDistributor As String
+    Property Message_CheckChangeForRecordAssociatedWithDistributor As String
 
     <CategoryAttribute("Messages"), _
     DescriptionAttribute("Hier geben Sie die Nachricht ein für das Deaktivieren einer Stammsatz-Type, bei denen bereits Datensätze bei Vertretern hinterlegt wurden.")> _
-    Overridable Property Message_CheckChangeForRecordAssociatedWithAgent As String
+    Property Message_CheckChangeForRecordAssociatedWithAgent As String
 
     <CategoryAttribute("Messages"), _
     DescriptionAttribute("Hier geben Sie die Nachricht ein für das Deaktivieren einer Stammsatz-Type, bei denen bereits Datensätze bei Verbänden hinterlegt wurden.")> _
-    Overridable Property Message_CheckChangeForRecordAssociatedWithAssociation As String
+    Property Message_CheckChangeForRecordAssociatedWithAssociation As String
 
   <CategoryAttribute("Messages"), _
   DescriptionAttribute("Hier geben Sie die Nachricht ein für das Deaktivieren einer Stammsatz-Type, bei denen bereits Datensätze bei Mitarbeiter hinterlegt wurden.")> _
-  Overridable Property Message_CheckChangeForRecordAssociatedWithUser As String
+  Property Message_CheckChangeForRecordAssociatedWithUser As String
 
   <CategoryAttribute("Messages"), _
   DescriptionAttribute("Hier geben Sie die Nachricht ein für das Deaktivieren einer Stammsatz-Type, bei denen bereits Datensätze bei Herstellern hinterlegt wurden.")> _
-  Overridable Property Message_CheckChangeForRecordAssociatedWithProducer As String
+  Property Message_CheckChangeForRecordAssociatedWithProducer As String
 
   <CategoryAttribute("Messages"), _
   DescriptionAttribute("Hier geben Sie die Nachricht ein für das Deaktivieren einer Stammsatz-Type, bei denen bereits Datensätze bei Objekten hinterlegt wurden.")> _
-  Overridable Property Message_CheckChangeForRecordAssociatedWithObject As String
+  Property Message_CheckChangeForRecordAssociatedWithObject As String
 
   <CategoryAttribute("Messages"), _
   DescriptionAttribute("Hier geben Sie die Nachricht ein für das Deaktivieren einer Stammsatz-Type, bei denen bereits Datensätze bei Artikeln hinterlegt wurden.")> _
-  Overridable Property Message_CheckChangeForRecordAssociatedWithArticle As String
+  Property Message_CheckChangeForRecordAssociatedWithArticle As String
 
     <CategoryAttribute("Messages"), _
       DescriptionAttribute("Hier geben Sie die Nachricht einer Message-Box für die 'Dokument-Verknüpfung - bestehendes Dokument entfernen oder ein anderes hinterlegen' an.")> _
-      Overridable Property MessageBox_DocumentLinking_EditDeleteCancel As String
+      Property MessageBox_DocumentLinking_EditDeleteCancel As String
 
     <CategoryAttribute("Messages"), _
      DescriptionAttribute("Hier geben Sie die Nachricht einer Message-Box für die Abfrage zum Setzen eines Druckdatums ein. (#return# für Umbruch, #MatchCod#e für Kunde Matchcode, #BelegNummer# für Belegnummer, #BelegSumme# für Beleg-Summe, #DruckDatum# für bisheriges Druckdatum)")> _
-   Overridable Property MessageBoxReport_SetImPrintDate_Single As String
+   Property MessageBoxReport_SetImPrintDate_Single As String
 
     <CategoryAttribute("Messages"), _
      DescriptionAttribute("Hier geben Sie die Nachricht einer Message-Box für die Abfrage zum Setzen eines Druckdatums ein. (#return# für Umbruch, #AnzahlDs#e für Anzahl der gedruckten Belege)")> _
-  Overridable Property MessageBoxReport_SetImPrintDate_Cumulative As String
+  Property MessageBoxReport_SetImPrintDate_Cumulative As String
 
   <CategoryAttribute("Messages"), _
      DescriptionAttribute("Hier geben Sie die Nachricht einer Message-Box für die Abfrage zum Setzen eines Kennzeichnungsdatums ein. (#return# für Umbruch, #AnzahlDs#e für Anzahl der ausgegebenen Datensätze)")> _
-  Overridable Property MessageBoxReport_SetLabeledDate_Cumulative As String
+  Property MessageBoxReport_SetLabeledDate_Cumulative As String
 
   <CategoryAttribute("Messages"), _
      DescriptionAttribute("Hier geben Sie die Nachricht einer Message-Box für die Eingabe einer Ausbuchungssumme welche höher als die Restsumme ist ein. (#return# für Umbruch)")> _
-  Overridable Property MessageBox_InvalidAdjustSum As String
+  Property MessageBox_InvalidAdjustSum As String
 
   <CategoryAttribute("Messages"), _
      DescriptionAttribute("Hier geben Sie die Nachricht einer Message-Box für die Eingabe eines ungültigen Datums ein. (#return# für Umbruch)")> _
-  Overridable Property MessageBox_InvalidDate As String
+  Property MessageBox_InvalidDate As String
 
     <CategoryAttribute("Messages"), _
   DescriptionAttribute("Hier geben Sie die Nachricht einer Message-Box für einen Mailversuch ohne gültige hinterlegte Mailadresse")> _
-  Overridable Property msg_NoMailAddress As String
+  Property msg_NoMailAddress As String
 
   <CategoryAttribute("Messages"), _
      DescriptionAttribute("Hier geben Sie die Nachricht einer Message-Box für die Abfrage zum Setzen eines Mahnstatus ein. (#return# für Umbruch, #AnzahlDs#e für Anzahl der gemahnten Belege)")> _
- Overridable Property MessageBoxReport_SetDunningState As String
+ Property MessageBoxReport_SetDunningState As String
 
   <CategoryAttribute("Messages"), _
     DescriptionAttribute("Hier geben Sie die Nachricht einer Message-Box für die Information, dass der ausgewählte Programmpunkt nur für Nutzer mit Administrationsrechten zur Verfügung steht")> _
-    Overridable Property msg_OnlyForAdmin As String
+    Property msg_OnlyForAdmin As String
 #End Region
 
 #Region "MessagesData"
     <CategoryAttribute("MessagesData"), _
          DescriptionAttribute("Hier geben Sie die Nachricht für 'suche und hole Daten' ein.")> _
-     Overridable Property Message_Searching As String
+     Property Message_Searching As String
 
     <CategoryAttribute("MessagesData"), _
          DescriptionAttribute("Hier geben Sie die Nachricht für 'lade aktuellen Datensatz' ein.")> _
-        Overridable Property Message_SearchingActiveRecord As String
+        Property Message_SearchingActiveRecord As String
 
     <CategoryAttribute("MessagesData"), _
          DescriptionAttribute("Hier geben Sie die Nachricht für 'lade Daten' ein.")> _
-        Overridable Property Message_Loading As String
+        Property Message_Loading As String
 
     <CategoryAttribute("MessagesData"), _
          DescriptionAttribute("Hier geben Sie die Nachricht für 'speicher Datensatz' ein.")> _
-        Overridable Property Message_Saving As String
+        Property Message_Saving As String
 
     <CategoryAttribute("MessagesData"), _
          DescriptionAttribute("Hier geben Sie die Nachricht für 'warten' ein.")> _
-        Overridable Property Message_Waiting As String
+        Property Message_Waiting As String
 
     <CategoryAttribute("MessagesData"), _
          DescriptionAttribute("Hier geben Sie die Nachricht für 'lösche Datensatz' ein.")> _
-        Overridable Property Message_Delete As String
+        Property Message_Delete As String
 
     <CategoryAttribute("MessagesData"), _
          DescriptionAttribute("Hier geben Sie die Nachricht für 'prüfe auf gleiche Datensätze' ein.")> _
-        Overridable Property Message_CheckIfRecordExist As String
+        Property Message_CheckIfRecordExist As String
 
     <CategoryAttribute("MessagesData"), _
          DescriptionAttribute("Hier geben Sie die Nachricht für 'prüfe auf parallele Löschung' ein.")> _
-        Overridable Property Message_CheckIfRecordDelete As String
+        Property Message_CheckIfRecordDelete As String
 
     <CategoryAttribute("Messages"), _
          DescriptionAttribute("Hier geben Sie die Nachricht für 'Passwort-Wiederholung stimmt nicht überein' ein." & ControlChars.NewLine & _
                               "Platzhalter #return# - für Umbruch"), _
          DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)> _
-        Overridable Property msg_checkPasswordRepeat_Unlike As String
+        Property msg_checkPasswordRepeat_Unlike As String
 #End Region
 
 #Region "UserName"
     <CategoryAttribute("UserName"), DescriptionAttribute("Hier geben Sie die Bezeichnung für 'Unbekannter Benutzer' ein.")> _
-    Overridable Property Username_UnknownUserName As String
+    Property Username_UnknownUserName As String
 #End Region
 
 #Region "DbSyncStatus"
     <CategoryAttribute("DbSyncStatus"), _
      DescriptionAttribute("Hier geben Sie den Status 'Prüfe Tabelle' ein.")> _
-        Overridable Property DbSyncStat_CheckingTable As String
+        Property DbSyncStat_CheckingTable As String
 
     <CategoryAttribute("DbSyncStatus"), _
          DescriptionAttribute("Hier geben Sie den Status 'Tabelle geprüft' ein.")> _
-        Overridable Property DbSyncStat_TableChecked As String
+        Property DbSyncStat_TableChecked As String
 
     <CategoryAttribute("DbSyncStatus"), _
          DescriptionAttribute("Hier geben Sie den Status 'Erstelle Index' ein.")> _
-        Overridable Property DbSyncStat_CreatingIndex As String
+        Property DbSyncStat_CreatingIndex As String
 
     <CategoryAttribute("DbSyncStatus"), _
          DescriptionAttribute("Hier geben Sie den Status 'Index erstellt' ein.")> _
-        Overridable Property DbSyncStat_IndexCreated As String
+        Property DbSyncStat_IndexCreated As String
 
     <CategoryAttribute("DbSyncStatus"), _
          DescriptionAttribute("Hier geben Sie den Status 'Gleiche Tabelle ab' ein.")> _
-        Overridable Property DbSyncStat_SyncingTable As String
+        Property DbSyncStat_SyncingTable As String
 
     <CategoryAttribute("DbSyncStatus"), _
          DescriptionAttribute("Hier geben Sie den Status 'Tabelle abgeglichen' ein.")> _
-        Overridable Property DbSyncStat_TableSynced As String
+        Property DbSyncStat_TableSynced As String
 
     <CategoryAttribute("DbSyncStatus"), _
          DescriptionAttribute("Hier geben Sie den Status 'Lösche Index' ein.")> _
-        Overridable Property DbSyncStat_DeletingIndex As String
+        Property DbSyncStat_DeletingIndex As String
 
     <CategoryAttribute("DbSyncStatus"), _
          DescriptionAttribute("Hier geben Sie den Status 'Index gelöscht' ein.")> _
-        Overridable Property DbSyncStat_IndexDeleted As String
+        Property DbSyncStat_IndexDeleted As String
 
     <CategoryAttribute("DbSyncStatus"), _
          DescriptionAttribute("Hier geben Sie den Status 'Erstelle Prozedur' ein.")> _
-        Overridable Property DbSyncStat_CreatingProcedure As String
+        Property DbSyncStat_CreatingProcedure As String
 
     <CategoryAttribute("DbSyncStatus"), _
          DescriptionAttribute("Hier geben Sie den Status 'Prozedur erstellt' ein.")> _
-        Overridable Property DbSyncStat_ProcedureCreated As String
+        Property DbSyncStat_ProcedureCreated As String
 
     <CategoryAttribute("DbSyncStatus"), _
          DescriptionAttribute("Hier geben Sie den Status 'Lösche Prozedur' ein.")> _
-        Overridable Property DbSyncStat_DeletingProcedure As String
+        Property DbSyncStat_DeletingProcedure As String
 
     <CategoryAttribute("DbSyncStatus"), _
          DescriptionAttribute("Hier geben Sie den Status 'Prozedur gelöscht' ein.")> _
-        Overridable Property DbSyncStat_ProcedureDeleted As String
+        Property DbSyncStat_ProcedureDeleted As String
 #End Region
 
     Public Shared Function Load(ByVal LanguagePfad As String) As LanguageOptions
@@ -184,7 +185,7 @@ Partial Class LanguageOptions
 #Region "CheckBox"
     <CategoryAttribute("CheckBox"), _
          DescriptionAttribute("Hier geben Sie die Beschriftung für Check-Boxen im Bereich 'Report - Nachselektion der Datensätze' an.")> _
-     Overridable Property CheckBox_AdditionalSelection_1Normal As String
+     Property CheckBox_AdditionalSelection_1Normal As String
         Get
             Return CheckBox_AdditionalSelection_1Normal_Private
         End Get
@@ -195,7 +196,7 @@ Partial Class LanguageOptions
     Dim CheckBox_AdditionalSelection_1Normal_Private As String
     <CategoryAttribute("CheckBox"), _
          DescriptionAttribute("Hier geben Sie die ToolTip Beschriftung für Check-Boxen im Bereich 'Report - Nachselektion der Datensätze' an.")> _
-     Overridable Property CheckBox_AdditionalSelection_3ToolTipNormal As String
+     Property CheckBox_AdditionalSelection_3ToolTipNormal As String
         Get
             Return CheckBox_AdditionalSelection_3ToolTipNormal_Private
         End Get
@@ -208,7 +209,7 @@ Partial Class LanguageOptions
 
     <CategoryAttribute("CheckBox"), _
      DescriptionAttribute("Hier geben Sie die Beschriftung für Check-Boxen im Bereich 'Standard-Adresse' an.")> _
-     Overridable Property CheckBoxStandardAddress_1Normal As String
+     Property CheckBoxStandardAddress_1Normal As String
         Get
             Return CheckBoxStandardAddress_1Normal_Private
         End Get
@@ -219,7 +220,7 @@ Partial Class LanguageOptions
     Dim CheckBoxStandardAddress_1Normal_Private As String
     <CategoryAttribute("CheckBox"), _
          DescriptionAttribute("Hier geben Sie die ToolTip Beschriftung für Check-Boxen im Bereich 'Standard-Adresse' an.")> _
-     Overridable Property CheckBoxStandardAddress_3ToolTipNormal As String
+     Property CheckBoxStandardAddress_3ToolTipNormal As String
         Get
             Return CheckBoxStandardAddress_3ToolTipNormal_Private
         End Get
@@ -232,7 +233,7 @@ Partial Class LanguageOptions
 
     <CategoryAttribute("CheckBox"), _
      DescriptionAttribute("Hier geben Sie die Beschriftung für Check-Boxen im Bereich 'Mehrwertsteuer-Berechnung' an.")> _
-     Overridable Property CheckBoxSalesTaxCalculate_1Normal As String
+     Property CheckBoxSalesTaxCalculate_1Normal As String
         Get
             Return CheckBoxSalesTaxCalculate_1Normal_Private
         End Get
@@ -243,7 +244,7 @@ Partial Class LanguageOptions
     Dim CheckBoxSalesTaxCalculate_1Normal_Private As String
     <CategoryAttribute("CheckBox"), _
          DescriptionAttribute("Hier geben Sie die ToolTip Beschriftung für Check-Boxen im Bereich 'Mehrwertsteuer-Berechnung' an.")> _
-     Overridable Property CheckBoxSalesTaxCalculate_3ToolTipNormal As String
+     Property CheckBoxSalesTaxCalculate_3ToolTipNormal As String
         Get
             Return CheckBoxSalesTaxCalculate_3ToolTipNormal_Private
         End Get
@@ -256,7 +257,7 @@ Partial Class LanguageOptions
 
     <CategoryAttribute("CheckBox"), _
      DescriptionAttribute("Hier geben Sie die Beschriftung für Check-Boxen im Bereich 'Mahnen' an.")> _
-     Overridable Property CheckBoxDunningLetter_1Normal As String
+     Property CheckBoxDunningLetter_1Normal As String
         Get
             Return CheckBoxDunningLetter_1Normal_Private
         End Get
@@ -267,7 +268,7 @@ Partial Class LanguageOptions
     Dim CheckBoxDunningLetter_1Normal_Private As String
     <CategoryAttribute("CheckBox"), _
          DescriptionAttribute("Hier geben Sie die ToolTip Beschriftung für Check-Boxen im Bereich 'Mahnen' an.")> _
-     Overridable Property CheckBoxDunningLetter_3ToolTipNormal As String
+     Property CheckBoxDunningLetter_3ToolTipNormal As String
         Get
             Return CheckBoxDunningLetter_3ToolTipNormal_Private
         End Get
@@ -279,7 +280,7 @@ Partial Class LanguageOptions
 
     <CategoryAttribute("CheckBox"), _
      DescriptionAttribute("Hier geben Sie die Beschriftung für Check-Boxen im Bereich 'Produktlistung' an.")> _
-     Overridable Property CheckBoxProductListing_1Normal As String
+     Property CheckBoxProductListing_1Normal As String
         Get
             Return CheckBoxProductListing_1Normal_Private
         End Get
@@ -290,7 +291,7 @@ Partial Class LanguageOptions
     Dim CheckBoxProductListing_1Normal_Private As String
     <CategoryAttribute("CheckBox"), _
          DescriptionAttribute("Hier geben Sie die ToolTip Beschriftung für Check-Boxen im Bereich 'Produktlistung' an.")> _
-     Overridable Property CheckBoxProductListing_3ToolTipNormal As String
+     Property CheckBoxProductListing_3ToolTipNormal As String
         Get
             Return CheckBoxProductListing_3ToolTipNormal_Private
         End Get
@@ -302,7 +303,7 @@ Partial Class LanguageOptions
 
     <CategoryAttribute("CheckBox"), _
      DescriptionAttribute("Hier geben Sie die Beschriftung für Check-Boxen im Bereich 'Kunde gesperrt' an.")> _
-     Overridable Property CheckBoxCustomerLock_1Normal As String
+     Property CheckBoxCustomerLock_1Normal As String
         Get
             Return CheckBoxCustomerLock_1Normal_Private
         End Get
@@ -313,7 +314,7 @@ Partial Class LanguageOptions
     Dim CheckBoxCustomerLock_1Normal_Private As String
     <CategoryAttribute("CheckBox"), _
          DescriptionAttribute("Hier geben Sie die ToolTip Beschriftung für Check-Boxen im Bereich 'Kunden-Sperre' an.")> _
-     Overridable Property CheckBoxCustomerLock_3ToolTipNormal As String
+     Property CheckBoxCustomerLock_3ToolTipNormal As String
         Get
             Return CheckBoxCustomerLock_3ToolTipNormal_Private
         End Get
@@ -325,7 +326,7 @@ Partial Class LanguageOptions
 
     <CategoryAttribute("CheckBox"), _
      DescriptionAttribute("Hier geben Sie die Beschriftung für Check-Boxen im Bereich 'Lieferant gesperrt' an.")> _
-     Overridable Property CheckBoxDistributorLock_1Normal As String
+     Property CheckBoxDistributorLock_1Normal As String
         Get
             Return CheckBoxDistributorLock_1Normal_Private
         End Get
@@ -336,7 +337,7 @@ Partial Class LanguageOptions
     Dim CheckBoxDistributorLock_1Normal_Private As String
     <CategoryAttribute("CheckBox"), _
          DescriptionAttribute("Hier geben Sie die ToolTip Beschriftung für Check-Boxen im Bereich 'Lieferant-Sperre' an.")> _
-     Overridable Property CheckBoxDistributorLock_3ToolTipNormal As String
+     Property CheckBoxDistributorLock_3ToolTipNormal As String
         Get
             Return CheckBoxDistributorLock_3ToolTipNormal_Private
         End Get
@@ -348,7 +349,7 @@ Partial Class LanguageOptions
 
     <CategoryAttribute("CheckBox"), _
      DescriptionAttribute("Hier geben Sie die Beschriftung für Check-Boxen im Bereich 'Negierung' an.")> _
-     Overridable Property CheckBoxNegatived_1Normal As String
+     Property CheckBoxNegatived_1Normal As String
         Get
             Return CheckBoxNegatived_1Normal_Private
         End Get
@@ -359,7 +360,7 @@ Partial Class LanguageOptions
     Dim CheckBoxNegatived_1Normal_Private As String
     <CategoryAttribute("CheckBox"), _
          DescriptionAttribute("Hier geben Sie die ToolTip Beschriftung für Check-Boxen im Bereich 'Negierung' an.")> _
-     Overridable Property CheckBoxNegatived_3ToolTipNormal As String
+     Property CheckBoxNegatived_3ToolTipNormal As String
         Get
             Return CheckBoxNegatived_3ToolTipNormal_Private
         End Get
@@ -372,7 +373,7 @@ Partial Class LanguageOptions
 
     <CategoryAttribute("CheckBox"), _
      DescriptionAttribute("Hier geben Sie die Beschriftung für Check-Boxen im Bereich 'Suche nach Haupt-Id' an.")> _
-     Overridable Property CheckBoxSearchIdKey_1Normal As String
+     Property CheckBoxSearchIdKey_1Normal As String
         Get
             Return CheckBoxSearchIdKey_1Normal_Private
         End Get
@@ -383,7 +384,7 @@ Partial Class LanguageOptions
     Dim CheckBoxSearchIdKey_1Normal_Private As String
     <CategoryAttribute("CheckBox"), _
          DescriptionAttribute("Hier geben Sie die ToolTip Beschriftung für Check-Boxen im Bereich 'Suche nach Haupt-Id' an.")> _
-     Overridable Property CheckBoxSearchIdKey_3ToolTipNormal As String
+     Property CheckBoxSearchIdKey_3ToolTipNormal As String
         Get
             Return CheckBoxSearchIdKey_3ToolTipNormal_Private
         End Get
@@ -396,7 +397,7 @@ Partial Class LanguageOptions
 
     <CategoryAttribute("CheckBox"), _
      DescriptionAttribute("Hier geben Sie die Beschriftung für Check-Boxen im Bereich 'Suche nach Matchcode' an.")> _
-     Overridable Property CheckBoxSearchMatchCode_1Normal As String
+     Property CheckBoxSearchMatchCode_1Normal As String
         Get
             Return CheckBoxSearchMatchCode_1Normal_Private
         End Get
@@ -407,7 +408,7 @@ Partial Class LanguageOptions
     Dim CheckBoxSearchMatchCode_1Normal_Private As String
     <CategoryAttribute("CheckBox"), _
          DescriptionAttribute("Hier geben Sie die ToolTip Beschriftung für Check-Boxen im Bereich 'Suche nach Matchcode' an.")> _
-     Overridable Property CheckBoxSearchMatchCode_3ToolTipNormal As String
+     Property CheckBoxSearchMatchCode_3ToolTipNormal As String
         Get
             Return CheckBoxSearchMatchCode_3ToolTipNormal_Private
         End Get
@@ -420,7 +421,7 @@ Partial Class LanguageOptions
 
     <CategoryAttribute("CheckBox"), _
      DescriptionAttribute("Hier geben Sie die Beschriftung für Check-Boxen im Bereich 'Suche nach Bezeichnung 1' an.")> _
-     Overridable Property CheckBoxSearchCompany1_1Normal As String
+     Property CheckBoxSearchCompany1_1Normal As String
         Get
             Return CheckBoxSearchCompany1_1Normal_Private
         End Get
@@ -431,7 +432,7 @@ Partial Class LanguageOptions
     Dim CheckBoxSearchCompany1_1Normal_Private As String
     <CategoryAttribute("CheckBox"), _
          DescriptionAttribute("Hier geben Sie die ToolTip Beschriftung für Check-Boxen im Bereich 'Suche nach Bezeichnung 1' an.")> _
-     Overridable Property CheckBoxSearchCompany1_3ToolTipNormal As String
+     Property CheckBoxSearchCompany1_3ToolTipNormal As String
         Get
             Return CheckBoxSearchCompany1_3ToolTipNormal_Private
         End Get
@@ -443,7 +444,7 @@ Partial Class LanguageOptions
 
     <CategoryAttribute("CheckBox"), _
      DescriptionAttribute("Hier geben Sie die Beschriftung für Check-Boxen im Bereich 'Suche nach Bezeichnung 2' an.")> _
-     Overridable Property CheckBoxSearchCompany2_1Normal As String
+     Property CheckBoxSearchCompany2_1Normal As String
         Get
             Return CheckBoxSearchCompany2_1Normal_Private
         End Get
@@ -454,7 +455,7 @@ Partial Class LanguageOptions
     Dim CheckBoxSearchCompany2_1Normal_Private As String
     <CategoryAttribute("CheckBox"), _
          DescriptionAttribute("Hier geben Sie die ToolTip Beschriftung für Check-Boxen im Bereich 'Suche nach Bezeichnung 2' an.")> _
-     Overridable Property CheckBoxSearchCompany2_3ToolTipNormal As String
+     Property CheckBoxSearchCompany2_3ToolTipNormal As String
         Get
             Return CheckBoxSearchCompany2_3ToolTipNormal_Private
         End Get
@@ -466,7 +467,7 @@ Partial Class LanguageOptions
 
     <CategoryAttribute("CheckBox"), _
     DescriptionAttribute("Hier geben Sie die Beschriftung für Check-Boxen im Bereich 'Suche nach Bezeichnung 3' an.")> _
-    Overridable Property CheckBoxSearchCompany3_1Normal As String
+    Property CheckBoxSearchCompany3_1Normal As String
         Get
             Return CheckBoxSearchCompany3_1Normal_Private
         End Get

@@ -7,6 +7,20 @@ Public Module ZenbeTixInit
     Public ZenbeTix As New LanguageOptions
 End Module
 
+''' <summary>
+''' The name the other parts read the shared instance under; it is the same object as ZenbeTixInit.ZenbeTix.
+''' </summary>
+Public Module CSLanguageInit
+    Public Property CSlanguage As LanguageOptions
+        Get
+            Return ZenbeTix
+        End Get
+        Set(value As LanguageOptions)
+            ZenbeTix = value
+        End Set
+    End Property
+End Module
+
 
 ''' <summary>
 ''' The expandable converter lets the property grid open Normal and Alternative as sub-entries.

@@ -1,5 +1,5 @@
 Partial Public Class LanguageOptions
-    Implements CSKernel.iLanguage_KanBan
+    Implements iLanguage_KanBan
 
 #Region "Global_Menu"
 
@@ -717,7 +717,7 @@ Partial Public Class LanguageOptions
     ''' <summary>
     ''' This property has no Implements clause, and Visual Basic binds interface members only
     ''' through such clauses, so it does not by itself satisfy any member of
-    ''' CSKernel.iLanguage_KanBan, even one with the same name.
+    ''' iLanguage_KanBan, even one with the same name.
     ''' </summary>
     Private _mnu_KanBan As String
     ''' <summary>

@@ -10,7 +10,7 @@ Partial Public Class LanguageOptions
     ''' </summary>
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung für die Schaltfläche 'Schnittstelle - Import - Datei-Auswahl' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property btn_Interface_Import_FileSelection As TextType
         Get
             ' The getter returns the stored object itself. DesignerSerializationVisibility.Content
@@ -30,7 +30,7 @@ Partial Public Class LanguageOptions
 
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung für die Schaltfläche 'Schnittstelle - Beenden' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property btn_Interface_End As TextType
         Get
             Return _btn_Interface_End
@@ -47,7 +47,7 @@ Partial Public Class LanguageOptions
     ''' </summary>
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung für die Schaltfläche 'Schnittstelle - Information - Bericht speichern' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property btn_Interface_ReportSave As TextType
         Get
             Return _btn_Interface_ReportSave
@@ -65,7 +65,7 @@ Partial Public Class LanguageOptions
     ''' </summary>
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Schnittstelle - Nur Änderungen' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property lbl_Interface_OnlyChanges_Info As Text
         Get
             Return _lbl_Interface_OnlyChanges_Info
@@ -78,7 +78,7 @@ Partial Public Class LanguageOptions
 
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Schnittstelle - Existenzkontrolle' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property lbl_Interface_ExistControl As Text
         Get
             Return _lbl_Interface_ExistControl
@@ -91,7 +91,7 @@ Partial Public Class LanguageOptions
 
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Schnittstelle - Abgleich-Datei' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property lbl_Interface_Replication_File As Text
         Get
             Return _lbl_Interface_Replication_File
@@ -104,7 +104,7 @@ Partial Public Class LanguageOptions
 
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Schnittstelle - Import-Datei' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property lbl_Interface_Import_File As Text
         Get
             Return _lbl_Interface_Import_File
@@ -117,7 +117,7 @@ Partial Public Class LanguageOptions
 
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Schnittstelle - Export-Datei' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property lbl_Interface_Export_File As Text
         Get
             Return _lbl_Interface_Export_File
@@ -130,7 +130,7 @@ Partial Public Class LanguageOptions
 
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Schnittstelle - Export-Pfad' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property lbl_Interface_Export_Path As Text
         Get
             Return _lbl_Interface_Export_Path
@@ -143,7 +143,7 @@ Partial Public Class LanguageOptions
 
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Schnittstelle - Abgleich - Info zu neuen Daten' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property lbl_Interface_ReplicationInfo_New As Text
         Get
             Return _lbl_Interface_ReplicationInfo_New
@@ -156,7 +156,7 @@ Partial Public Class LanguageOptions
 
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Schnittstelle - Abgleich - Info zu unveränderten Daten' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property lbl_Interface_ReplicationInfo_Unchanged As Text
         Get
             Return _lbl_Interface_ReplicationInfo_Unchanged
@@ -169,7 +169,7 @@ Partial Public Class LanguageOptions
 
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Schnittstelle - Abgleich - Info zu veränderten Daten' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property lbl_Interface_ReplicationInfo_Changed As Text
         Get
             Return _lbl_Interface_ReplicationInfo_Changed
@@ -182,7 +182,7 @@ Partial Public Class LanguageOptions
 
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Schnittstelle - Abgleich - Info zu Löschungen' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property lbl_Interface_ReplicationInfo_Delete As Text
         Get
             Return _lbl_Interface_ReplicationInfo_Delete
@@ -195,7 +195,7 @@ Partial Public Class LanguageOptions
 
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Schnittstelle - Abgleich - Auswahl des Lieferanten' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property lbl_Interface_Replication_Distributor As Text
         Get
             Return _lbl_Interface_Replication_Distributor
@@ -208,7 +208,7 @@ Partial Public Class LanguageOptions
 
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Schnittstelle - Abgleich - Auswahl des Vertreters' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property lbl_Interface_Replication_Agent As Text
         Get
             Return _lbl_Interface_Replication_Agent
@@ -221,7 +221,7 @@ Partial Public Class LanguageOptions
 
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Schnittstelle - Abgleich - Auswahl des Hersteller' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property lbl_Interface_Replication_Producer As Text
         Get
             Return _lbl_Interface_Replication_Producer
@@ -234,7 +234,7 @@ Partial Public Class LanguageOptions
 
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Schnittstelle - Abgleich - Auswahl der Artikel-Art' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property lbl_Interface_Replication_ArticleType As Text
         Get
             Return _lbl_Interface_Replication_ArticleType
@@ -247,7 +247,7 @@ Partial Public Class LanguageOptions
 
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Schnittstelle - Abgleich - Auswahl der Waren-Art' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property lbl_Interface_Replication_ProductType As Text
         Get
             Return _lbl_Interface_Replication_ProductType
@@ -260,7 +260,7 @@ Partial Public Class LanguageOptions
 
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Schnittstelle - Abgleich - Auswahl der Ereignis-Art' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property lbl_Interface_Replication_EventType As Text
         Get
             Return _lbl_Interface_Replication_EventType
@@ -273,7 +273,7 @@ Partial Public Class LanguageOptions
 
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Schnittstelle - Abgleich - Einlesedatum' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property lbl_Interface_Replication_Date As Text
         Get
             Return _lbl_Interface_Replication_Date
@@ -286,7 +286,7 @@ Partial Public Class LanguageOptions
 
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Schnittstelle - Überschrift - Artikel-Bilder Export' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property lbl_Interface_Export_ArticleImage_Headline As Text
         Get
             Return _lbl_Interface_Export_ArticleImage_Headline
@@ -299,7 +299,7 @@ Partial Public Class LanguageOptions
 
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Schnittstelle - Überschrift - Verkaufshilfen Bilder Export' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property lbl_Interface_Export_HelpForSaleImage_Headline As Text
         Get
             Return _lbl_Interface_Export_HelpForSaleImage_Headline
@@ -312,7 +312,7 @@ Partial Public Class LanguageOptions
 
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Schnittstelle - Export - Info - Export' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property lbl_Interface_Export_Info_New As Text
         Get
             Return _lbl_Interface_Export_Info_New
@@ -325,7 +325,7 @@ Partial Public Class LanguageOptions
 
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Schnittstelle - Export - Info - Übergangen' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property lbl_Interface_Export_Info_Unchanged As Text
         Get
             Return _lbl_Interface_Export_Info_Unchanged
@@ -338,7 +338,7 @@ Partial Public Class LanguageOptions
 
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Schnittstelle - Export - Artikelbilder nach Artikel-Id, Artikelnummer, Code o.a.' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property lbl_Interface_Export_ArticleImage_IdentitySelection As Text
         Get
             Return _lbl_Interface_Export_ArticleImage_IdentitySelection
@@ -351,7 +351,7 @@ Partial Public Class LanguageOptions
 
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Schnittstelle - Überschrift - Artikel-Daten Import 1' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property lbl_Interface_Import_ArticleData1_Headline As Text
         Get
             Return _lbl_Interface_Import_ArticleData1_Headline
@@ -364,7 +364,7 @@ Partial Public Class LanguageOptions
 
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Schnittstelle - Überschrift - Artikel-Daten Import 2' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property lbl_Interface_Import_ArticleData2_Headline As Text
         Get
             Return _lbl_Interface_Import_ArticleData2_Headline
@@ -377,7 +377,7 @@ Partial Public Class LanguageOptions
 
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Schnittstelle - Überschrift - Artikel-Daten Import 3' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property lbl_Interface_Import_ArticleData3_Headline As Text
         Get
             Return _lbl_Interface_Import_ArticleData3_Headline
@@ -390,7 +390,7 @@ Partial Public Class LanguageOptions
 
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Schnittstelle - Überschrift - Artikel-Daten Datanorm' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property lbl_Interface_Import_ArticleDatanorm_Headline As Text
         Get
             Return _lbl_Interface_Import_ArticleDatanorm_Headline
@@ -403,7 +403,7 @@ Partial Public Class LanguageOptions
 
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Schnittstelle - Abgleich alle Datensätze' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property lbl_Interface_AllRecords As Text
         Get
             Return _lbl_Interface_AllRecords
@@ -416,7 +416,7 @@ Partial Public Class LanguageOptions
 
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Schnittstelle - Abgleich aktive Datensätze' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property lbl_Interface_ActiveRecords As Text
         Get
             Return _lbl_Interface_ActiveRecords
@@ -434,7 +434,7 @@ Partial Public Class LanguageOptions
     ''' </summary>
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Schnittstelle - Abgleich - Daten Abgleich-Datei' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property txt_Interface_Replication_File As Text
         Get
             Return _txt_Interface_Replication_File
@@ -447,7 +447,7 @@ Partial Public Class LanguageOptions
 
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Schnittstelle - Import - Daten Import-Datei' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property txt_Interface_Import_File As Text
         Get
             Return _txt_Interface_Import_File
@@ -460,7 +460,7 @@ Partial Public Class LanguageOptions
 
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Schnittstelle - Export - Daten Export-Datei' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property txt_Interface_Export_File As Text
         Get
             Return _txt_Interface_Export_File
@@ -473,7 +473,7 @@ Partial Public Class LanguageOptions
 
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Schnittstelle - Export - Pfad' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property txt_Interface_Export_Path As Text
         Get
             Return _txt_Interface_Export_Path
@@ -490,7 +490,7 @@ Partial Public Class LanguageOptions
     ''' </summary>
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung der Checkbox für 'Schnittstelle - Import - Löschprüfung unterdrücken' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property chk_Interface_CheckNotRecordsForDelete As Text
         Get
             Return _chk_Interface_CheckNotRecordsForDelete
@@ -503,7 +503,7 @@ Partial Public Class LanguageOptions
 
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung der Checkbox für 'Schnittstelle - Import - Existenzprüfung unterdrücken' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property chk_Interface_CheckNotIfRecordsExist As Text
         Get
             Return _chk_Interface_CheckNotIfRecordsExist
@@ -516,7 +516,7 @@ Partial Public Class LanguageOptions
 
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung eines RadioButton für 'Schnittstelle - alle Datensätze markieren' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property rad_Interface_SelectAll As Text
         Get
             Return _rad_Interface_SelectAll
@@ -529,7 +529,7 @@ Partial Public Class LanguageOptions
 
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung eines RadioButton für 'Schnittstelle - alle Datensätze entmarkieren' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property rad_Interface_UnSelectAll As Text
         Get
             Return _rad_Interface_UnSelectAll
@@ -542,7 +542,7 @@ Partial Public Class LanguageOptions
 
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung eines RadioButton für 'Schnittstelle - Löschprüfung unterdrücken' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property rad_Interface_CheckRecordsForDelete As Text
         Get
             Return _rad_Interface_CheckRecordsForDelete
@@ -555,7 +555,7 @@ Partial Public Class LanguageOptions
 
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung eines RadioButton für 'Schnittstelle - Artikelbilder identifizieren nach Artikel-Id' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property rad_Interface_Export_ArticleImage_IdentitySelection_ArticleId As Text
         Get
             Return _rad_Interface_Export_ArticleImage_IdentitySelection_ArticleId
@@ -568,7 +568,7 @@ Partial Public Class LanguageOptions
 
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung eines RadioButton für 'Schnittstelle - Artikelbilder identifizieren nach Artikel-Nummmer' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property rad_Interface_Export_ArticleImage_IdentitySelection_ArticleNumber As Text
         Get
             Return _rad_Interface_Export_ArticleImage_IdentitySelection_ArticleNumber
@@ -585,7 +585,7 @@ Partial Public Class LanguageOptions
     ''' </summary>
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung eines RadioButton für 'Schnittstelle - Artikelbilder identifizieren nach Artikel-Nummmer' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property rad_Interface_Export_ArticleImage_IdentitySelection_ArticleNumberDistributor As Text
         Get
             Return _rad_Interface_Export_ArticleImage_IdentitySelection_ArticleNumberDistributor
@@ -598,7 +598,7 @@ Partial Public Class LanguageOptions
 
     <ComponentModel.Category("Interface")> _
     <ComponentModel.Description("Hier geben Sie die Beschriftung eines RadioButton für 'Schnittstelle - Artikelbilder identifizieren nach Artikel-Code' ein.")> _
-    <ComponentModel.DesignerSerialization.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)> _
     Public Overridable Property rad_Interface_Export_ArticleImage_IdentitySelection_ArticleCode As Text
         Get
             Return _rad_Interface_Export_ArticleImage_IdentitySelection_ArticleCode

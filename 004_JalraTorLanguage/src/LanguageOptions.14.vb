@@ -9,7 +9,7 @@ Partial Public Class LanguageOptions
     ''' fulfils a member of iLanguage_KanBan. Each is Overridable, so a derived options class
     ''' can replace its getter or setter.
     ''' </summary>
-    <CategoryAttribute(NameOf(EventTemplate)),
+    <CategoryAttribute("EventTemplate"),
      DescriptionAttribute("Hier geben Sie die Nachricht für 'Ereignis-Vorlage - Löschen' ein." &
                           vbNewLine &
                           "Platzhalter #return# - für Umbruch"),
@@ -32,7 +32,7 @@ Partial Public Class LanguageOptions
     ''' joined with the vbNewLine constant. This message's description also names #Zeit# and
     ''' #Benutzer# besides #return#, so a new placeholder means editing this constant text too.
     ''' </summary>
-    <CategoryAttribute(NameOf(EventTemplate)),
+    <CategoryAttribute("EventTemplate"),
      DescriptionAttribute("Hier geben Sie die Nachricht für 'Ereignis-Vorlage - Bereits Gelöscht' ein." &
                           vbNewLine &
                           "Platzhalter #return# - für Umbruch, " &
@@ -53,11 +53,9 @@ Partial Public Class LanguageOptions
     End Property
 
     ''' <summary>
-    ''' NameOf turns the member name into the category string at compile time, so the property
-    ''' grid groups these entries under exactly "EventTemplate". Renaming that member renames
-    ''' the category, and removing it stops this attribute from compiling.
+    ''' The property grid groups these entries under exactly "EventTemplate".
     ''' </summary>
-    <CategoryAttribute(NameOf(EventTemplate)),
+    <CategoryAttribute("EventTemplate"),
      DescriptionAttribute("Hier geben Sie die Nachricht für 'Ereignis-Vorlage - Bereits Vorhanden' ein." &
                           vbNewLine &
                           "Platzhalter #return# - für Umbruch"),
@@ -79,7 +77,7 @@ Partial Public Class LanguageOptions
     ''' members of the object the getter returns rather than assign a new object to the
     ''' property. The instance handed out by this getter is therefore what gets serialized.
     ''' </summary>
-    <CategoryAttribute(NameOf(Main_ArticleCommissionList)),
+    <CategoryAttribute("Main_ArticleCommissionList"),
      DescriptionAttribute("Hier geben Sie die Beschriftung des Labels für 'Haupt - Artikel im Kommissionslager - Überschrift' ein."),
      DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_Main_ArticleCommissionList_Headline_Register As Text
@@ -93,7 +91,7 @@ Partial Public Class LanguageOptions
         End Set
     End Property
 
-    <CategoryAttribute(NameOf(Main_ArticleCommissionList)),
+    <CategoryAttribute("Main_ArticleCommissionList"),
      DescriptionAttribute("Hier geben Sie die Beschriftung des Labels für 'Haupt - Artikel im Kommissionslager - Bearbeitungsstatus Suche Daten' ein."),
      DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_Main_ArticleCommissionList_Status_Search As Text
@@ -105,7 +103,7 @@ Partial Public Class LanguageOptions
         End Set
     End Property
 
-    <CategoryAttribute(NameOf(Main_ArticleCommissionList)),
+    <CategoryAttribute("Main_ArticleCommissionList"),
      DescriptionAttribute("Hier geben Sie die Beschriftung des Labels für 'Haupt - Artikel im Kommissionslager - Bearbeitungsstatus Auswahl' ein."),
      DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_Main_ArticleCommissionList_Status_Select As Text
@@ -122,7 +120,7 @@ Partial Public Class LanguageOptions
     ''' messages plain String. The attributes are identical across kinds, so the property type
     ''' alone tells the entries apart.
     ''' </summary>
-    <CategoryAttribute(NameOf(Main_ArticleCommissionList)),
+    <CategoryAttribute("Main_ArticleCommissionList"),
      DescriptionAttribute("Hier geben Sie die Beschriftung für die Schaltfläche 'Haupt - Artikel im Kommissionslager' ein."),
      DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)>
     Public Overridable Property btn_Main_ArticleCommissionList As TextType
@@ -136,7 +134,7 @@ Partial Public Class LanguageOptions
         End Set
     End Property
 
-    <CategoryAttribute(NameOf(Main_ArticleCommissionList)),
+    <CategoryAttribute("Main_ArticleCommissionList"),
      DescriptionAttribute("Hier geben Sie die Beschriftung für die Schaltfläche 'Haupt - Artikel im Kommissionslager - Aktualisierung der Anzeige' ein."),
      DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)>
     Public Overridable Property btn_Main_ArticleCommissionList_Refresh As TextType
@@ -150,7 +148,7 @@ Partial Public Class LanguageOptions
         End Set
     End Property
 
-    <CategoryAttribute(NameOf(Main_ArticleCommissionList)),
+    <CategoryAttribute("Main_ArticleCommissionList"),
      DescriptionAttribute("Hier geben Sie die Beschriftung für die Schaltfläche 'Haupt - Artikel im Kommissionslager - Abbruch der Datenzusammenstellung' ein."),
      DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)>
     Public Overridable Property btn_Main_ArticleCommissionList_Cancel As TextType
@@ -168,7 +166,7 @@ Partial Public Class LanguageOptions
     ''' Column captions are plain strings, so a caption is always replaced as a whole rather
     ''' than edited member by member like the Text and TextType entries.
     ''' </summary>
-    <CategoryAttribute(NameOf(Main_ArticleCommissionList)),
+    <CategoryAttribute("Main_ArticleCommissionList"),
      DescriptionAttribute("Hier geben Sie die Beschriftung des List-View-Columns für 'Haupt - Artikel im Kommissionslager - Artikelnummer' ein."),
      DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)>
     Public Overridable Property lsv_clm_Main_ArticleCommissionList_ArticleNumber As String
@@ -182,7 +180,7 @@ Partial Public Class LanguageOptions
         End Set
     End Property
 
-    <CategoryAttribute(NameOf(Main_ArticleCommissionList)),
+    <CategoryAttribute("Main_ArticleCommissionList"),
      DescriptionAttribute("Hier geben Sie die Beschriftung des List-View-Columns für 'Haupt - Artikel im Kommissionslager - Lieferant-Artikelnummer' ein."),
      DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)>
     Public Overridable Property lsv_clm_Main_ArticleCommissionList_DistributorArticleNumber As String
@@ -194,7 +192,7 @@ Partial Public Class LanguageOptions
         End Set
     End Property
 
-    <CategoryAttribute(NameOf(Main_ArticleCommissionList)),
+    <CategoryAttribute("Main_ArticleCommissionList"),
      DescriptionAttribute("Hier geben Sie die Beschriftung des List-View-Columns für 'Haupt - Artikel im Kommissionslager - Artikel-Code' ein."),
      DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)>
     Public Overridable Property lsv_clm_Main_ArticleCommissionList_ArticleCode As String
@@ -206,7 +204,7 @@ Partial Public Class LanguageOptions
         End Set
     End Property
 
-    <CategoryAttribute(NameOf(Main_ArticleCommissionList)),
+    <CategoryAttribute("Main_ArticleCommissionList"),
      DescriptionAttribute("Hier geben Sie die Beschriftung des List-View-Columns für 'Haupt - Artikel im Kommissionslager - Matchcode' ein."),
      DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)>
     Public Overridable Property lsv_clm_Main_ArticleCommissionList_MatchCode As String
@@ -218,7 +216,7 @@ Partial Public Class LanguageOptions
         End Set
     End Property
 
-    <CategoryAttribute(NameOf(Main_ArticleCommissionList)),
+    <CategoryAttribute("Main_ArticleCommissionList"),
      DescriptionAttribute("Hier geben Sie die Beschriftung des List-View-Columns für 'Haupt - Artikel im Kommissionslager - Artikelbezeichnung 1' ein."),
      DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)>
     Public Overridable Property lsv_clm_Main_ArticleCommissionList_ArticleDescription1 As String
@@ -230,7 +228,7 @@ Partial Public Class LanguageOptions
         End Set
     End Property
 
-    <CategoryAttribute(NameOf(Main_ArticleCommissionList)),
+    <CategoryAttribute("Main_ArticleCommissionList"),
      DescriptionAttribute("Hier geben Sie die Beschriftung des List-View-Columns für 'Haupt - Artikel im Kommissionslager - Artikelbezeichnung 2' ein."),
      DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)>
     Public Overridable Property lsv_clm_Main_ArticleCommissionList_ArticleDescription2 As String
@@ -242,7 +240,7 @@ Partial Public Class LanguageOptions
         End Set
     End Property
 
-    <CategoryAttribute(NameOf(Main_ArticleCommissionList)),
+    <CategoryAttribute("Main_ArticleCommissionList"),
      DescriptionAttribute("Hier geben Sie die Beschriftung des List-View-Columns für 'Haupt - Artikel im Kommissionslager - Artikelbezeichnung 3' ein."),
      DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)>
     Public Overridable Property lsv_clm_Main_ArticleCommissionList_ArticleDescription3 As String
@@ -254,7 +252,7 @@ Partial Public Class LanguageOptions
         End Set
     End Property
 
-    <CategoryAttribute(NameOf(Main_ArticleCommissionList)),
+    <CategoryAttribute("Main_ArticleCommissionList"),
      DescriptionAttribute("Hier geben Sie die Beschriftung des List-View-Columns für 'Haupt - Artikel im Kommissionslager - Artikelbezeichnung 4' ein."),
      DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)>
     Public Overridable Property lsv_clm_Main_ArticleCommissionList_ArticleDescription4 As String
@@ -266,7 +264,7 @@ Partial Public Class LanguageOptions
         End Set
     End Property
 
-    <CategoryAttribute(NameOf(Main_ArticleCommissionList)),
+    <CategoryAttribute("Main_ArticleCommissionList"),
      DescriptionAttribute("Hier geben Sie die Beschriftung des List-View-Columns für 'Haupt - Artikel im Kommissionslager - Artikelbezeichnung 5' ein."),
      DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)>
     Public Overridable Property lsv_clm_Main_ArticleCommissionList_ArticleDescription5 As String
@@ -278,7 +276,7 @@ Partial Public Class LanguageOptions
         End Set
     End Property
 
-    <CategoryAttribute(NameOf(Main_ArticleCommissionList)),
+    <CategoryAttribute("Main_ArticleCommissionList"),
      DescriptionAttribute("Hier geben Sie die Beschriftung des List-View-Columns für 'Haupt - Artikel im Kommissionslager - Lieferant' ein."),
      DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)>
     Public Overridable Property lsv_clm_Main_ArticleCommissionList_Distributor As String
@@ -294,7 +292,7 @@ Partial Public Class LanguageOptions
     ''' Holds just the caption for the quantity column; the values shown under it come from
     ''' elsewhere.
     ''' </summary>
-    <CategoryAttribute(NameOf(Main_ArticleCommissionList)),
+    <CategoryAttribute("Main_ArticleCommissionList"),
      DescriptionAttribute("Hier geben Sie die Beschriftung des List-View-Columns für 'Haupt - Artikel im Kommissionslager - Menge' ein."),
      DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)>
     Public Overridable Property lsv_clm_Main_ArticleCommissionList_Lot As String
@@ -310,7 +308,7 @@ Partial Public Class LanguageOptions
     ''' Only the column caption lives here; no price and no average is computed by this
     ''' property.
     ''' </summary>
-    <CategoryAttribute(NameOf(Main_ArticleCommissionList)),
+    <CategoryAttribute("Main_ArticleCommissionList"),
      DescriptionAttribute("Hier geben Sie die Beschriftung des List-View-Columns für 'Haupt - Artikel im Kommissionslager - Preis (Durchschnitt)' ein."),
      DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)>
     Public Overridable Property lsv_clm_Main_ArticleCommissionList_Price As String
@@ -322,7 +320,7 @@ Partial Public Class LanguageOptions
         End Set
     End Property
 
-    <CategoryAttribute(NameOf(Main_ArticleCommissionList)),
+    <CategoryAttribute("Main_ArticleCommissionList"),
      DescriptionAttribute("Hier geben Sie die Beschriftung des List-View-Columns für 'Haupt - Artikel im Kommissionslager - Summe' ein."),
      DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)>
     Public Overridable Property lsv_clm_Main_ArticleCommissionList_Sum As String
@@ -338,7 +336,7 @@ Partial Public Class LanguageOptions
     ''' The two allowance-sum captions have separate backing fields, so setting one never
     ''' changes the other.
     ''' </summary>
-    <CategoryAttribute(NameOf(Main_ArticleCommissionList)),
+    <CategoryAttribute("Main_ArticleCommissionList"),
      DescriptionAttribute("Hier geben Sie die Beschriftung des List-View-Columns für 'Haupt - Artikel im Kommissionslager - Rabatt-Summe' ein."),
      DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)>
     Public Overridable Property lsv_clm_Main_ArticleCommissionList_AllowanceSum As String
@@ -353,7 +351,7 @@ Partial Public Class LanguageOptions
     ''' <summary>
     ''' Independent of the first allowance-sum caption; a translation must fill both entries.
     ''' </summary>
-    <CategoryAttribute(NameOf(Main_ArticleCommissionList)),
+    <CategoryAttribute("Main_ArticleCommissionList"),
      DescriptionAttribute("Hier geben Sie die Beschriftung des List-View-Columns für 'Haupt - Artikel im Kommissionslager - Rabatt-Summe 2' ein."),
      DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)>
     Public Overridable Property lsv_clm_Main_ArticleCommissionList_Allowance2Sum As String
@@ -365,7 +363,7 @@ Partial Public Class LanguageOptions
         End Set
     End Property
 
-    <CategoryAttribute(NameOf(Main_ArticleCommissionList)),
+    <CategoryAttribute("Main_ArticleCommissionList"),
      DescriptionAttribute("Hier geben Sie die Beschriftung des List-View-Columns für 'Haupt - Artikel im Kommissionslager - Netto-Summe' ein."),
      DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)>
     Public Overridable Property lsv_clm_Main_ArticleCommissionList_Net As String
@@ -380,7 +378,7 @@ Partial Public Class LanguageOptions
     ''' <summary>
     ''' Caption only; the date value and its format are not handled by this property.
     ''' </summary>
-    <CategoryAttribute(NameOf(Main_ArticleCommissionList)),
+    <CategoryAttribute("Main_ArticleCommissionList"),
      DescriptionAttribute("Hier geben Sie die Beschriftung des List-View-Columns für 'Haupt - Artikel im Kommissionslager - Datum letzter Bewegung' ein."),
      DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)>
     Public Overridable Property lsv_clm_Main_ArticleCommissionList_LastDocumentDate As String
@@ -396,10 +394,10 @@ Partial Public Class LanguageOptions
 
 #Region "Main_GeneralPriceInformation"
     ''' <summary>
-    ''' The category text comes from NameOf(Main_GeneralPriceInformation), not from the
+    ''' The category text comes from "Main_GeneralPriceInformation", not from the
     ''' description, so the "Stammsatz" wording in the description does not affect grouping.
     ''' </summary>
-    <CategoryAttribute(NameOf(Main_GeneralPriceInformation)),
+    <CategoryAttribute("Main_GeneralPriceInformation"),
     DescriptionAttribute("Hier geben Sie die Beschriftung für die Schaltfläche 'Stammsatz - Allgemeine Preisinformation' ein."),
     DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)>
     Public Overridable Property btn_Main_GeneralPriceInformation As TextType
@@ -413,7 +411,7 @@ Partial Public Class LanguageOptions
         End Set
     End Property
 
-    <CategoryAttribute(NameOf(Main_GeneralPriceInformation)),
+    <CategoryAttribute("Main_GeneralPriceInformation"),
     DescriptionAttribute("Hier geben Sie die Beschriftung des Labels für 'Stammsatz - Allgemeine Preisinformation - Überschrift' ein."),
     DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_Main_GeneralPriceInformation_Headline As Text
@@ -425,7 +423,7 @@ Partial Public Class LanguageOptions
         End Set
     End Property
 
-    <CategoryAttribute(NameOf(Main_GeneralPriceInformation)),
+    <CategoryAttribute("Main_GeneralPriceInformation"),
     DescriptionAttribute("Hier geben Sie die Beschriftung des Labels für 'Stammsatz - Allgemeine Preisinformation - Text' ein."),
     DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_Main_GeneralPriceInformation_Text As Text
@@ -441,7 +439,7 @@ Partial Public Class LanguageOptions
     ''' This text-box entry and the label entry above it share the same description subject but
     ''' have separate backing fields; setting one leaves the other unchanged.
     ''' </summary>
-    <CategoryAttribute(NameOf(Main_GeneralPriceInformation)),
+    <CategoryAttribute("Main_GeneralPriceInformation"),
     DescriptionAttribute("Hier geben Sie die Beschriftung des Textfeldes für 'Stammsatz - Allgemeine Preisinformation - Text' ein."),
     DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)>
     Public Overridable Property txt_Main_GeneralPriceInformation_Text As Text
@@ -457,7 +455,7 @@ Partial Public Class LanguageOptions
     ''' The delete message is a plain String while the other entries in this region are Text,
     ''' and its description offers only the #return# placeholder.
     ''' </summary>
-    <CategoryAttribute(NameOf(Main_GeneralPriceInformation)),
+    <CategoryAttribute("Main_GeneralPriceInformation"),
      DescriptionAttribute("Hier geben Sie die Nachricht für 'Stammsatz - Allgemeine Preisinformation - Löschen' ein." &
                           vbNewLine &
                           "Platzhalter #return# - für Umbruch"),
@@ -476,10 +474,9 @@ Partial Public Class LanguageOptions
 
 #Region "Main_Reliability"
     ''' <summary>
-    ''' Grouped under the Main_Reliability category through NameOf, so the category follows any
-    ''' rename of that member.
+    ''' Grouped under the Main_Reliability category.
     ''' </summary>
-    <CategoryAttribute(NameOf(Main_Reliability)),
+    <CategoryAttribute("Main_Reliability"),
      DescriptionAttribute("Hier geben Sie die Beschriftung für die Schaltfläche 'Stammsatz - Information zur Zuverlässigkeit' ein."),
      DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)>
     Public Overridable Property btn_Main_Reliability As TextType
@@ -491,7 +488,7 @@ Partial Public Class LanguageOptions
         End Set
     End Property
 
-    <CategoryAttribute(NameOf(Main_Reliability)),
+    <CategoryAttribute("Main_Reliability"),
      DescriptionAttribute("Hier geben Sie die Beschriftung des Labels für 'Stammsatz - Information zur Zuverlässigkeit - Überschrift' ein."),
      DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_Main_Reliability_Headline As Text
@@ -503,7 +500,7 @@ Partial Public Class LanguageOptions
         End Set
     End Property
 
-    <CategoryAttribute(NameOf(Main_Reliability)),
+    <CategoryAttribute("Main_Reliability"),
      DescriptionAttribute("Hier geben Sie die Beschriftung des Labels für 'Stammsatz - Information zur Zuverlässigkeit - Text' ein."),
      DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_Main_Reliability_Text As Text
@@ -519,7 +516,7 @@ Partial Public Class LanguageOptions
     ''' Separate from the label entry above despite the matching description subject; both must
     ''' be set for a full translation.
     ''' </summary>
-    <CategoryAttribute(NameOf(Main_Reliability)),
+    <CategoryAttribute("Main_Reliability"),
      DescriptionAttribute("Hier geben Sie die Beschriftung des Textfeldes für 'Stammsatz - Information zur Zuverlässigkeit - Text' ein."),
      DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)>
     Public Overridable Property txt_Main_Reliability_Text As Text
@@ -534,7 +531,7 @@ Partial Public Class LanguageOptions
     ''' <summary>
     ''' Like the other delete messages, a plain String whose description names only #return#.
     ''' </summary>
-    <CategoryAttribute(NameOf(Main_Reliability)),
+    <CategoryAttribute("Main_Reliability"),
      DescriptionAttribute("Hier geben Sie die Nachricht für 'Stammsatz - Information zur Zuverlässigkeit - Löschen' ein." &
                           vbNewLine &
                           "Platzhalter #return# - für Umbruch"),
@@ -552,9 +549,9 @@ Partial Public Class LanguageOptions
 
 #Region "Main_User_EmploymentInfo"
     ''' <summary>
-    ''' Category text is resolved by NameOf(Main_User_EmploymentInfo) at compile time.
+    ''' Category text is resolved by "Main_User_EmploymentInfo" at compile time.
     ''' </summary>
-    <CategoryAttribute(NameOf(Main_User_EmploymentInfo)),
+    <CategoryAttribute("Main_User_EmploymentInfo"),
     DescriptionAttribute("Hier geben Sie die Beschriftung für die Schaltfläche 'Mitarbeiter - Beschäftigungsinfo' ein."),
     DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)>
     Public Overridable Property btn_Main_User_EmploymentInfo As TextType
@@ -567,7 +564,7 @@ Partial Public Class LanguageOptions
             _btn_Main_User_EmploymentInfo = value
         End Set
     End Property
-    <CategoryAttribute(NameOf(Main_User_EmploymentInfo)),
+    <CategoryAttribute("Main_User_EmploymentInfo"),
     DescriptionAttribute("Hier geben Sie die Beschriftung des Labels für 'Mitarbeiter - Beschäftigungsinfo - Überschrift' ein."),
     DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_Main_User_EmploymentInfo_Headline As Text
@@ -582,7 +579,7 @@ Partial Public Class LanguageOptions
     ''' The list headline has its own backing field, distinct from the main headline entry, so
     ''' the two captions can differ.
     ''' </summary>
-    <CategoryAttribute(NameOf(Main_User_EmploymentInfo)),
+    <CategoryAttribute("Main_User_EmploymentInfo"),
     DescriptionAttribute("Hier geben Sie die Beschriftung des Labels für 'Mitarbeiter - Beschäftigungsinfo - Überschrift - Auflistung' ein."),
     DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_Main_User_EmploymentInfo_Register_Headline As Text
@@ -596,7 +593,7 @@ Partial Public Class LanguageOptions
     ''' <summary>
     ''' Holds only the label caption; no day count is computed or checked here.
     ''' </summary>
-    <CategoryAttribute(NameOf(Main_User_EmploymentInfo)),
+    <CategoryAttribute("Main_User_EmploymentInfo"),
     DescriptionAttribute("Hier geben Sie die Beschriftung des Labels für 'Mitarbeiter - Beschäftigungsinfo - Beschäftigungsinfo (Tage)' ein."),
     DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_Main_User_EmploymentInfo_Holidays As Text
@@ -607,7 +604,7 @@ Partial Public Class LanguageOptions
             _lbl_Main_User_EmploymentInfo_Holidays = value
         End Set
     End Property
-    <CategoryAttribute(NameOf(Main_User_EmploymentInfo)),
+    <CategoryAttribute("Main_User_EmploymentInfo"),
     DescriptionAttribute("Hier geben Sie die Beschriftung des Labels für 'Mitarbeiter - Beschäftigungsinfo - Zeitraum des Beschäftigungsinfos' ein."),
     DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_Main_User_EmploymentInfo_Period As Text
@@ -620,7 +617,7 @@ Partial Public Class LanguageOptions
             _lbl_Main_User_EmploymentInfo_Period = value
         End Set
     End Property
-    <CategoryAttribute(NameOf(Main_User_EmploymentInfo)),
+    <CategoryAttribute("Main_User_EmploymentInfo"),
     DescriptionAttribute("Hier geben Sie die Beschriftung des Labels für 'Mitarbeiter - Beschäftigungsinfo - Arbeitstage' ein."),
     DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_Main_User_EmploymentInfo_Workday As Text
@@ -631,7 +628,7 @@ Partial Public Class LanguageOptions
             _lbl_Main_User_EmploymentInfo_Workday = value
         End Set
     End Property
-    <CategoryAttribute(NameOf(Main_User_EmploymentInfo)),
+    <CategoryAttribute("Main_User_EmploymentInfo"),
     DescriptionAttribute("Hier geben Sie die Beschriftung des Labels für 'Mitarbeiter - Beschäftigungsinfo - Bemerkung' ein."),
     DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_Main_User_EmploymentInfo_Info As Text

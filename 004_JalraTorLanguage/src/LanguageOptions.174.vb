@@ -1,5 +1,6 @@
 
 Partial Public Class LanguageOptions
+    ' No language class overrides these properties, so they are not Overridable: Mono gives a class at most 32,768 virtual slots.
     Implements Language.iLanguage_KanBan
 
 
@@ -13,7 +14,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)>
     <System.ComponentModel.Category("Reminder")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Wiedervorlage - Bearbeiter' ein.")>
-    Overridable Property lbl_Reminder_Editor As Text
+    Property lbl_Reminder_Editor As Text
         Get
             Return _lbl_Reminder_Editor
         End Get
@@ -27,7 +28,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)>
     <System.ComponentModel.Category("Reminder")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Wiedervorlage - Priorität' ein.")>
-    Overridable Property lbl_Reminder_Priority As Text
+    Property lbl_Reminder_Priority As Text
         Get
             Return _lbl_Reminder_Priority
         End Get
@@ -39,7 +40,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)>
     <System.ComponentModel.Category("Reminder")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Wiedervorlage - Ereignis-Art' ein.")>
-    Overridable Property lbl_Reminder_EventType As Text
+    Property lbl_Reminder_EventType As Text
         Get
             Return _lbl_Reminder_EventType
         End Get
@@ -51,7 +52,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)>
     <System.ComponentModel.Category("Reminder")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Wiedervorlage - Titel' ein.")>
-    Overridable Property lbl_Reminder_Title As Text
+    Property lbl_Reminder_Title As Text
         Get
             Return _lbl_Reminder_Title
         End Get
@@ -63,7 +64,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)>
     <System.ComponentModel.Category("Reminder")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Wiedervorlage - Text' ein.")>
-    Overridable Property lbl_Reminder_Text As Text
+    Property lbl_Reminder_Text As Text
         Get
             Return _lbl_Reminder_Text
         End Get
@@ -75,7 +76,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)>
     <System.ComponentModel.Category("Reminder")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Wiedervorlage - erledigt' ein.")>
-    Overridable Property lbl_Reminder_Done As Text
+    Property lbl_Reminder_Done As Text
         Get
             Return _lbl_Reminder_Done
         End Get
@@ -92,7 +93,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)>
     <System.ComponentModel.Category("Reminder")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung der Textbox für 'Wiedervorlage - Datum' ein.")>
-    Overridable Property txt_Reminder_Date As Text
+    Property txt_Reminder_Date As Text
         Get
             Return _txt_Reminder_Date
         End Get
@@ -104,7 +105,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)>
     <System.ComponentModel.Category("Reminder")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung der Textbox für 'Wiedervorlage - Uhrzeit' ein.")>
-    Overridable Property txt_Reminder_Time As Text
+    Property txt_Reminder_Time As Text
         Get
             Return _txt_Reminder_Time
         End Get
@@ -116,7 +117,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)>
     <System.ComponentModel.Category("Reminder")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung der Textbox für 'Wiedervorlage - Bearbeiter' ein.")>
-    Overridable Property txt_Reminder_Editor As Text
+    Property txt_Reminder_Editor As Text
         Get
             Return _txt_Reminder_Editor
         End Get
@@ -128,7 +129,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)>
     <System.ComponentModel.Category("Reminder")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung der Textbox für 'Wiedervorlage - Priorität' ein.")>
-    Overridable Property txt_Reminder_Priority As Text
+    Property txt_Reminder_Priority As Text
         Get
             Return _txt_Reminder_Priority
         End Get
@@ -140,7 +141,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)>
     <System.ComponentModel.Category("Reminder")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung der Textbox für 'Wiedervorlage - Ereignis-Art' ein.")>
-    Overridable Property txt_Reminder_EventType As Text
+    Property txt_Reminder_EventType As Text
         Get
             Return _txt_Reminder_EventType
         End Get
@@ -152,7 +153,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)>
     <System.ComponentModel.Category("Reminder")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung der Textbox für 'Wiedervorlage - Titel' ein.")>
-    Overridable Property txt_Reminder_Title As Text
+    Property txt_Reminder_Title As Text
         Get
             Return _txt_Reminder_Title
         End Get
@@ -164,7 +165,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)>
     <System.ComponentModel.Category("Reminder")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung der Textbox für 'Wiedervorlage - Text' ein.")>
-    Overridable Property txt_Reminder_Text As Text
+    Property txt_Reminder_Text As Text
         Get
             Return _txt_Reminder_Text
         End Get
@@ -180,7 +181,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)>
     <System.ComponentModel.Category("Reminder")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung einer CheckBox für 'Wiedervorlage - Suchfilter - Offene Wiedervorlagen' ein.")>
-    Overridable Property chk_Reminder_Search_Open As Text
+    Property chk_Reminder_Search_Open As Text
         Get
             Return _chk_Reminder_Search_Open
         End Get
@@ -192,7 +193,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)>
     <System.ComponentModel.Category("Reminder")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung einer CheckBox für 'Wiedervorlage - Suchfilter - Erledigte Wiedervorlagen' ein.")>
-    Overridable Property chk_Reminder_Search_Complete As Text
+    Property chk_Reminder_Search_Complete As Text
         Get
             Return _chk_Reminder_Search_Complete
         End Get
@@ -208,7 +209,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)>
     <System.ComponentModel.Category("Reminder")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung für das Menü 'Wiedervorlage - gehe zu - Ereignis' an.")>
-    Overridable Property mnu_Reminder_Goto_Event As Menu
+    Property mnu_Reminder_Goto_Event As Menu
         Get
             Return _mnu_Reminder_Goto_Event
         End Get
@@ -220,7 +221,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)>
     <System.ComponentModel.Category("Reminder")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung für das Menü 'Wiedervorlage - gehe zu - Beleg' an.")>
-    Overridable Property mnu_Reminder_Goto_Document As Menu
+    Property mnu_Reminder_Goto_Document As Menu
         Get
             Return _mnu_Reminder_Goto_Document
         End Get
@@ -237,7 +238,7 @@ Partial Public Class LanguageOptions
     ''' </summary>
     <System.ComponentModel.Category("Reminder")>
     <System.ComponentModel.Description("Hier geben Sie die Nachricht einer Message-Box für das Löschen von Kommentar(en) ein.")>
-    Overridable Property Message_ReminderDelete() As String
+    Property Message_ReminderDelete() As String
         Get
             Return Message_ReminderDelete_Private
         End Get
@@ -253,7 +254,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Reminder")>
     <System.ComponentModel.Description("Hier geben Sie die Nachricht ein, das der Datensatz bereits von einem anderen Benutzer gelöscht wurde." & vbNewLine &
                                        "Platzhalter #return# - für Umbruch, #Zeit# - für Löschdatum und Zeit, #Benutzer# für den Benutzer, der den Datensatz gelöscht hat.")>
-    Overridable Property Message_ReminderRecordKilled() As String
+    Property Message_ReminderRecordKilled() As String
         Get
             Return Message_ReminderRecordKilled_Private
         End Get
@@ -270,7 +271,7 @@ Partial Public Class LanguageOptions
     ''' </summary>
     <System.ComponentModel.Category("Report")>
     <System.ComponentModel.Description("Hier geben Sie den Zusatz-Text eines Itmes zur für einen nicht änderbaren Zustand des Items an.")>
-    Overridable Property itm_Report_Design_NoneChangeable() As String
+    Property itm_Report_Design_NoneChangeable() As String
         Get
             Return _itm_Report_Design_NoneChangeable
         End Get
@@ -286,7 +287,7 @@ Partial Public Class LanguageOptions
     ''' </summary>
     <System.ComponentModel.Category("Report")>
     <System.ComponentModel.Description("Hier geben Sie den Text eines Itmes zur Auswahl von Haupt-Datensätzen an.")>
-    Overridable Property itm_Report_Design_Main() As String
+    Property itm_Report_Design_Main() As String
         Get
             Return _itm_Report_Design_Main
         End Get
@@ -297,7 +298,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report")>
     <System.ComponentModel.Description("Hier geben Sie den Text eines Itmes zur Auswahl von Adress-Datensätzen an.")>
-    Overridable Property itm_Report_Design_Main_Address() As String
+    Property itm_Report_Design_Main_Address() As String
         Get
             Return _itm_Report_Design_Main_Address
         End Get
@@ -308,7 +309,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report")>
     <System.ComponentModel.Description("Hier geben Sie den Text eines Itmes zur Auswahl von Ansprechpartner-Datensätzen an.")>
-    Overridable Property itm_Report_Design_Main_ContactPerson() As String
+    Property itm_Report_Design_Main_ContactPerson() As String
         Get
             Return _itm_Report_Design_Main_ContactPerson
         End Get
@@ -319,7 +320,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report")>
     <System.ComponentModel.Description("Hier geben Sie den Text eines Itmes zur Auswahl von BankDaten an.")>
-    Overridable Property itm_Report_Design_Main_Bank() As String
+    Property itm_Report_Design_Main_Bank() As String
         Get
             Return _itm_Report_Design_Main_Bank
         End Get
@@ -330,7 +331,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report")>
     <System.ComponentModel.Description("Hier geben Sie den Text eines Itmes zur Auswahl von Kunden an.")>
-    Overridable Property itm_Report_Design_Main_Customer() As String
+    Property itm_Report_Design_Main_Customer() As String
         Get
             Return _itm_Report_Design_Main_Customer
         End Get
@@ -341,7 +342,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report")>
     <System.ComponentModel.Description("Hier geben Sie den Text eines Itmes zur Auswahl von Lieferanten an.")>
-    Overridable Property itm_Report_Design_Main_Distributor() As String
+    Property itm_Report_Design_Main_Distributor() As String
         Get
             Return _itm_Report_Design_Main_Distributor
         End Get
@@ -352,7 +353,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report")>
     <System.ComponentModel.Description("Hier geben Sie den Text eines Itmes zur Auswahl von Vertreter an.")>
-    Overridable Property itm_Report_Design_Main_Agent() As String
+    Property itm_Report_Design_Main_Agent() As String
         Get
             Return _itm_Report_Design_Main_Agent
         End Get
@@ -363,7 +364,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report")>
     <System.ComponentModel.Description("Hier geben Sie den Text eines Itmes zur Auswahl von Verband an.")>
-    Overridable Property itm_Report_Design_Main_Association() As String
+    Property itm_Report_Design_Main_Association() As String
         Get
             Return _itm_Report_Design_Main_Association
         End Get
@@ -374,7 +375,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report")>
     <System.ComponentModel.Description("Hier geben Sie den Text eines Itmes zur Auswahl von Mitarbeiter an.")>
-    Overridable Property itm_Report_Design_Main_User() As String
+    Property itm_Report_Design_Main_User() As String
         Get
             Return _itm_Report_Design_Main_User
         End Get
@@ -386,7 +387,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report")>
     <System.ComponentModel.Description("Hier geben Sie den Text eines Itmes zur Auswahl von Hersteller an.")>
-    Overridable Property itm_Report_Design_Main_Producer() As String
+    Property itm_Report_Design_Main_Producer() As String
         Get
             Return _itm_Report_Design_Main_Producer
         End Get
@@ -397,7 +398,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report")>
     <System.ComponentModel.Description("Hier geben Sie den Text eines Itmes zur Auswahl von Objekt an.")>
-    Overridable Property itm_Report_Design_Main_Object() As String
+    Property itm_Report_Design_Main_Object() As String
         Get
             Return _itm_Report_Design_Main_Object
         End Get
@@ -409,7 +410,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report")>
     <System.ComponentModel.Description("Hier geben Sie den Text eines Itmes zur Auswahl von Kunden-Lieferantinfo an.")>
-    Overridable Property itm_Report_Design_Main_CustomerDistributorInfo() As String
+    Property itm_Report_Design_Main_CustomerDistributorInfo() As String
         Get
             Return _itm_Report_Design_Main_CustomerDistributorInfo
         End Get
@@ -420,7 +421,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report")>
     <System.ComponentModel.Description("Hier geben Sie den Text eines Itmes zur Auswahl von Kunden-Vertreterinfo an.")>
-    Overridable Property itm_Report_Design_Main_CustomerAgentInfo() As String
+    Property itm_Report_Design_Main_CustomerAgentInfo() As String
         Get
             Return _itm_Report_Design_Main_CustomerAgentInfo
         End Get
@@ -431,7 +432,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report")>
     <System.ComponentModel.Description("Hier geben Sie den Text eines Itmes zur Auswahl von Kunden-Verbandinfo an.")>
-    Overridable Property itm_Report_Design_Main_CustomerAssociationInfo() As String
+    Property itm_Report_Design_Main_CustomerAssociationInfo() As String
         Get
             Return _itm_Report_Design_Main_CustomerAssociationInfo
         End Get
@@ -442,7 +443,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report")>
     <System.ComponentModel.Description("Hier geben Sie den Text eines Itmes zur Auswahl von Kunden-Objekte an.")>
-    Overridable Property itm_Report_Design_Main_CustomerObject() As String
+    Property itm_Report_Design_Main_CustomerObject() As String
         Get
             Return _itm_Report_Design_Main_CustomerObject
         End Get
@@ -453,7 +454,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report")>
     <System.ComponentModel.Description("Hier geben Sie den Text eines Itmes zur Auswahl von Kunden-VertragsDaten an.")>
-    Overridable Property itm_Report_Design_Main_CustomerAgreement() As String
+    Property itm_Report_Design_Main_CustomerAgreement() As String
         Get
             Return _itm_Report_Design_Main_CustomerAgreement
         End Get
@@ -464,7 +465,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report")>
     <System.ComponentModel.Description("Hier geben Sie den Text eines Itmes zur Auswahl von Ereignisse an.")>
-    Overridable Property itm_Report_Design_Main_Event() As String
+    Property itm_Report_Design_Main_Event() As String
         Get
             Return _itm_Report_Design_Main_Event
         End Get
@@ -475,7 +476,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report")>
     <System.ComponentModel.Description("Hier geben Sie den Text eines Itmes zur Auswahl von Kunden-Sonderkondition an.")>
-    Overridable Property itm_Report_Design_Main_CustomerSpecialCondition() As String
+    Property itm_Report_Design_Main_CustomerSpecialCondition() As String
         Get
             Return _itm_Report_Design_Main_CustomerSpecialCondition
         End Get
@@ -487,7 +488,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report")>
     <System.ComponentModel.Description("Hier geben Sie den Text eines Itmes zur Auswahl von Kommunikation-Datensätzen an.")>
-    Overridable Property itm_Report_Design_Main_Communication() As String
+    Property itm_Report_Design_Main_Communication() As String
         Get
             Return _itm_Report_Design_Main_Communication
         End Get
@@ -498,7 +499,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report")>
     <System.ComponentModel.Description("Hier geben Sie den Text eines Itmes zur Auswahl von Selektion-Datensätzen an.")>
-    Overridable Property itm_Report_Design_Main_Selection() As String
+    Property itm_Report_Design_Main_Selection() As String
         Get
             Return _itm_Report_Design_Main_Selection
         End Get
@@ -515,7 +516,7 @@ Partial Public Class LanguageOptions
     ''' </summary>
     <System.ComponentModel.Category("Report")>
     <System.ComponentModel.Description("Hier geben Sie den Text eines Itmes zur Auswahl von Statistik-Datensätzen an.")>
-    Overridable Property itm_Report_Design_Main_Statistic() As String
+    Property itm_Report_Design_Main_Statistic() As String
         Get
             Return _itm_Report_Design_Main_Statistic
         End Get
@@ -526,7 +527,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report")>
     <System.ComponentModel.Description("Hier geben Sie den Text eines Itmes zur Auswahl von Statistik-Datensätzen Handelsvertretung an.")>
-    Overridable Property itm_Report_Design_Main_Statistic_CA() As String
+    Property itm_Report_Design_Main_Statistic_CA() As String
         Get
             Return _itm_Report_Design_Main_Statistic_CA
         End Get
@@ -537,7 +538,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report")>
     <System.ComponentModel.Description("Hier geben Sie den Text eines Itmes zur Auswahl von Statistik-Datensätzen Fakturation an.")>
-    Overridable Property itm_Report_Design_Main_Statistic_B() As String
+    Property itm_Report_Design_Main_Statistic_B() As String
         Get
             Return _itm_Report_Design_Main_Statistic_B
         End Get
@@ -552,7 +553,7 @@ Partial Public Class LanguageOptions
     ''' </summary>
     <System.ComponentModel.Category("Report")>
     <System.ComponentModel.Description("Hier geben Sie den Text eines Itmes zur Auswahl von Statistik-Datensätzen Angebot-Werte an.")>
-    Overridable Property itm_Report_Design_Main_Statistic_Offering() As String
+    Property itm_Report_Design_Main_Statistic_Offering() As String
         Get
             Return _itm_Report_Design_Main_Statistic_Offering
         End Get
@@ -563,7 +564,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report")>
     <System.ComponentModel.Description("Hier geben Sie den Text eines Itmes zur Auswahl von Statistik-Datensätzen Auftrag-Werte an.")>
-    Overridable Property itm_Report_Design_Main_Statistic_Order() As String
+    Property itm_Report_Design_Main_Statistic_Order() As String
         Get
             Return _itm_Report_Design_Main_Statistic_Order
         End Get
@@ -574,7 +575,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report")>
     <System.ComponentModel.Description("Hier geben Sie den Text eines Itmes zur Auswahl von Statistik-Datensätzen Lieferschein-Werte an.")>
-    Overridable Property itm_Report_Design_Main_Statistic_Delivery() As String
+    Property itm_Report_Design_Main_Statistic_Delivery() As String
         Get
             Return _itm_Report_Design_Main_Statistic_Delivery
         End Get
@@ -585,7 +586,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report")>
     <System.ComponentModel.Description("Hier geben Sie den Text eines Itmes zur Auswahl von Statistik-Datensätzen Rechnung-Werte an.")>
-    Overridable Property itm_Report_Design_Main_Statistic_Billing() As String
+    Property itm_Report_Design_Main_Statistic_Billing() As String
         Get
             Return _itm_Report_Design_Main_Statistic_Billing
         End Get
@@ -596,7 +597,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report")>
     <System.ComponentModel.Description("Hier geben Sie den Text eines Itmes zur Auswahl von Statistik-Datensätzen Gutschrift-Werte an.")>
-    Overridable Property itm_Report_Design_Main_Statistic_Credit() As String
+    Property itm_Report_Design_Main_Statistic_Credit() As String
         Get
             Return _itm_Report_Design_Main_Statistic_Credit
         End Get
@@ -615,7 +616,7 @@ Partial Public Class LanguageOptions
     ''' </summary>
     <System.ComponentModel.Category("LabelHeadline")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung eines Überschrift Label-Feldes für 'Stammdaten-Listen' an.")>
-    Public Overridable Property LabelHeadline_ReportMain_1Normal() As String
+    Public Property LabelHeadline_ReportMain_1Normal() As String
         Get
             Return LabelHeadline_ReportMain_1Normal_Private
         End Get
@@ -626,7 +627,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("LabelHeadline")>
     <System.ComponentModel.Description("Hier geben Sie die ToolTip Beschriftung eines Überschrift Label-Feldes für 'Stammdaten-Listen' an.")>
-    Public Overridable Property LabelHeadline_ReportMain_3ToolTipNormal() As String
+    Public Property LabelHeadline_ReportMain_3ToolTipNormal() As String
         Get
             Return LabelHeadline_ReportMain_3ToolTipNormal_Private
         End Get
@@ -637,7 +638,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("LabelHeadline")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung eines Überschrift Label-Feldes für 'Stammdaten-Etiketten' an.")>
-    Public Overridable Property LabelHeadline_ReportLabelMain_1Normal() As String
+    Public Property LabelHeadline_ReportLabelMain_1Normal() As String
         Get
             Return LabelHeadline_ReportLabelMain_1Normal_Private
         End Get
@@ -648,7 +649,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("LabelHeadline")>
     <System.ComponentModel.Description("Hier geben Sie die ToolTip Beschriftung eines Überschrift Label-Feldes für 'Stammdaten-Etiketten' an.")>
-    Public Overridable Property LabelHeadline_ReportLabelMain_3ToolTipNormal() As String
+    Public Property LabelHeadline_ReportLabelMain_3ToolTipNormal() As String
         Get
             Return LabelHeadline_ReportLabelMain_3ToolTipNormal_Private
         End Get
@@ -664,7 +665,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)>
     <System.ComponentModel.Category("LabelHeadline")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Beleg-Etiketten - Überschrift' ein.")>
-    Overridable Property lbl_ReportLabelDocument_Headline As Text
+    Property lbl_ReportLabelDocument_Headline As Text
         Get
             Return _lbl_ReportLabelDocument_Headline
         End Get
@@ -675,7 +676,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("LabelHeadline")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung eines Überschrift Label-Feldes für 'Stammdaten-Listen' an.")>
-    Public Overridable Property LabelHeadline_ReportConstant_1Normal() As String
+    Public Property LabelHeadline_ReportConstant_1Normal() As String
         Get
             Return LabelHeadline_ReportConstant_1Normal_Private
         End Get
@@ -686,7 +687,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("LabelHeadline")>
     <System.ComponentModel.Description("Hier geben Sie die ToolTip Beschriftung eines Überschrift Label-Feldes für 'Konstanten-Listen' an.")>
-    Public Overridable Property LabelHeadline_ReportConstant_3ToolTipNormal() As String
+    Public Property LabelHeadline_ReportConstant_3ToolTipNormal() As String
         Get
             Return LabelHeadline_ReportConstant_3ToolTipNormal_Private
         End Get
@@ -697,7 +698,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("LabelHeadline")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung eines Überschrift Label-Feldes für 'Konstanten-Etiketten' an.")>
-    Public Overridable Property LabelHeadline_ReportLabelConstant_1Normal() As String
+    Public Property LabelHeadline_ReportLabelConstant_1Normal() As String
         Get
             Return LabelHeadline_ReportLabelConstant_1Normal_Private
         End Get
@@ -708,7 +709,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("LabelHeadline")>
     <System.ComponentModel.Description("Hier geben Sie die ToolTip Beschriftung eines Überschrift Label-Feldes für 'Konstanten-Etiketten' an.")>
-    Public Overridable Property LabelHeadline_ReportLabelConstant_3ToolTipNormal() As String
+    Public Property LabelHeadline_ReportLabelConstant_3ToolTipNormal() As String
         Get
             Return LabelHeadline_ReportLabelConstant_3ToolTipNormal_Private
         End Get
@@ -719,7 +720,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("LabelHeadline")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung eines Überschrift Label-Feldes für 'Angelegte Stammdaten-Listen (Artikel)' an.")>
-    Public Overridable Property LabelHeadline_ReportArticleRegister_1Normal() As String
+    Public Property LabelHeadline_ReportArticleRegister_1Normal() As String
         Get
             Return LabelHeadline_ReportArticleRegister_1Normal_Private
         End Get
@@ -730,7 +731,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("LabelHeadline")>
     <System.ComponentModel.Description("Hier geben Sie die ToolTip Beschriftung eines Überschrift Label-Feldes für 'Stammdaten-Listen (Artikel)' an.")>
-    Public Overridable Property LabelHeadline_ReportArticleRegister_3ToolTipNormal() As String
+    Public Property LabelHeadline_ReportArticleRegister_3ToolTipNormal() As String
         Get
             Return LabelHeadline_ReportArticleRegister_3ToolTipNormal_Private
         End Get
@@ -741,7 +742,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("LabelHeadline")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung eines Überschrift Label-Feldes für 'Angelegte Stammdaten-Listen (Artikel-Seriennummer)' an.")>
-    Public Overridable Property LabelHeadline_ReportArticleSerialNumberRegister_1Normal() As String
+    Public Property LabelHeadline_ReportArticleSerialNumberRegister_1Normal() As String
         Get
             Return LabelHeadline_ReportArticleSerialNumberRegister_1Normal_Private
         End Get

@@ -9,7 +9,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Article_Inventory"),
     System.ComponentModel.Description("Hier geben Sie die Beschriftung eines RadioButton für 'Workflow-Programm - Shop - Kundenaktivität - als Anfrage' ein."),
     System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property rad_Workflow_Program_Shop_DocumentType_Request As New Text("rad_Workflow_Program_Shop_DocumentType_Request", "Anfrage")
+    Public Overridable Property rad_Workflow_Program_Shop_DocumentType_Request As New Text("Anfrage")
 
     ''' <summary>
     ''' Bezeichnung für Checkbox 'Nur für freigeschaltet Kunden' in Shop - Shop-Kundenart'
@@ -18,7 +18,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Article_Inventory"),
     System.ComponentModel.Description("Hier geben Sie die Beschriftung einer Checkbox für 'Workflow-Programm - Shop - Shop-Kundenart  - Nur für freigeschaltet Kunden' ein."),
     System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property chk_Workflow_Program_Shop_ShopCustomerType_SetFree As New Text("chk_Workflow_Program_Shop_ShopCustomerType_SetFree", "Nur für freigeschaltet Kunden")
+    Public Overridable Property chk_Workflow_Program_Shop_ShopCustomerType_SetFree As New Text("Nur für freigeschaltet Kunden")
 
     '#Tabpage Content Shop
 
@@ -131,19 +131,18 @@ Partial Public Class LanguageOptions
         End Get
         Set(value As TextType)
             ' A Nothing value is ignored, so neither the property grid nor a deserializer can
-            ' leave this property empty. The previous TextType, with its key and German defaults,
+            ' leave this property empty. The previous TextType, with its German defaults,
             ' stays in place. The String properties in this class have no such guard and accept
             ' Nothing.
             If value IsNot Nothing Then _btn_Workflow_User = value
         End Set
     End Property
     ''' <summary>
-    ''' The first argument repeats the property name, as every Text and TextType in this class does,
-    ''' so keep the two in step when renaming. The third argument is the default tooltip. It is
+    ''' The Normal caption holds the German default and its tooltip. The tooltip is
     ''' stored separately from LabelHeadline_WorkflowUser_3ToolTipNormal, so editing one leaves the
     ''' other unchanged.
     ''' </summary>
-    Private _btn_Workflow_User As New TextType("btn_Workflow_User", "Mitarbeiter-Workflow", "Hier stellen Sie die Profil-Teilnahme ein.")
+    Private _btn_Workflow_User As New TextType With {.Normal = New Text("Mitarbeiter-Workflow", "Hier stellen Sie die Profil-Teilnahme ein.")}
 
     '|| Mitarbeiter-Workflow"
 
@@ -527,7 +526,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Workflow_User"),
     System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Konstanten - Benutzer - Abfragen - Abfragen bei Adressänderung - Überschrift' ein."),
     System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_Workflow_User_Request_AddressChange_Headline As New Text("lbl_Workflow_User_Request_AddressChange_Headline", "Abfragen bei Adressänderung")
+    Public Overridable Property lbl_Workflow_User_Request_AddressChange_Headline As New Text("Abfragen bei Adressänderung")
 
     ''' <summary>
     ''' Bezeichnung des Labels für 'Konstanten - Benutzer - Abfragen  Abfragen bei Adressänderung - Aktualisierung'
@@ -536,7 +535,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Workflow_User"),
     System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Konstanten - Benutzer - Abfragen - Abfragen bei Adressänderung - Aktualisierung' ein."),
     System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_Workflow_User_Request_AddressChange_Change As New Text("lbl_Workflow_User_Request_AddressChange_Change", "Aktualisierung")
+    Public Overridable Property lbl_Workflow_User_Request_AddressChange_Change As New Text("Aktualisierung")
 
     ''' <summary>
     ''' Bezeichnung des Labels für 'Konstanten - Benutzer - Abfragen  Abfragen bei Adressänderung - Neuanlage'
@@ -545,7 +544,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Workflow_User"),
     System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Konstanten - Benutzer - Abfragen - Abfragen bei Adressänderung - Neuanlage' ein."),
     System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_Workflow_User_Request_AddressChange_New As New Text("lbl_Workflow_User_Request_AddressChange_New", "Neuanlage")
+    Public Overridable Property lbl_Workflow_User_Request_AddressChange_New As New Text("Neuanlage")
 
     ''' <summary>
     ''' Bezeichnung des Labels für 'Konstanten - Benutzer - Verhalten - Einfärben der Beleg-Auflistung - Überschrift'
@@ -554,7 +553,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Workflow_User"),
     System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Konstanten - Benutzer - Verhalten - Einfärben der Beleg-Auflistung - Überschrift' ein."),
     System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_Workflow_User_DocumentTypeColoring_Headline As New Text("lbl_Workflow_User_DocumentTypeColoring_Headline", "Einfärben der Beleg-Auflistung")
+    Public Overridable Property lbl_Workflow_User_DocumentTypeColoring_Headline As New Text("Einfärben der Beleg-Auflistung")
 
     ''' <summary>
     ''' Bezeichnung des Labels für 'Konstanten - Benutzer - Verhalten - Einfärben der Beleg-Auflistung - Anfrage'
@@ -563,7 +562,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Workflow_User"),
     System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Konstanten - Benutzer - Verhalten - Einfärben der Beleg-Auflistung - Anfrage' ein."),
     System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_Workflow_User_DocumentTypeColoring_Request As New Text("lbl_Workflow_User_DocumentTypeColoring_Request", "Anfrage")
+    Public Overridable Property lbl_Workflow_User_DocumentTypeColoring_Request As New Text("Anfrage")
 
     ''' <summary>
     ''' Bezeichnung des Labels für 'Konstanten - Benutzer - Verhalten - Einfärben der Beleg-Auflistung - Bestellung'
@@ -572,7 +571,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Workflow_User"),
     System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Konstanten - Benutzer - Verhalten - Einfärben der Beleg-Auflistung - Bestellung' ein."),
     System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_Workflow_User_DocumentTypeColoring_Booking As New Text("lbl_Workflow_User_DocumentTypeColoring_Booking", "Bestellung")
+    Public Overridable Property lbl_Workflow_User_DocumentTypeColoring_Booking As New Text("Bestellung")
 
     ''' <summary>
     ''' Bezeichnung des Labels für 'Konstanten - Benutzer - Verhalten - Einfärben der Beleg-Auflistung - Angebot'
@@ -581,7 +580,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Workflow_User"),
     System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Konstanten - Benutzer - Verhalten - Einfärben der Beleg-Auflistung - Angebot' ein."),
     System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_Workflow_User_DocumentTypeColoring_Offering As New Text("lbl_Workflow_User_DocumentTypeColoring_Offering", "Angebot")
+    Public Overridable Property lbl_Workflow_User_DocumentTypeColoring_Offering As New Text("Angebot")
 
     ''' <summary>
     ''' Bezeichnung des Labels für 'Konstanten - Benutzer - Verhalten - Einfärben der Beleg-Auflistung - Auftrag'
@@ -590,7 +589,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Workflow_User"),
     System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Konstanten - Benutzer - Verhalten - Einfärben der Beleg-Auflistung - Auftrag' ein."),
     System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_Workflow_User_DocumentTypeColoring_Order As New Text("lbl_Workflow_User_DocumentTypeColoring_Order", "Auftrag")
+    Public Overridable Property lbl_Workflow_User_DocumentTypeColoring_Order As New Text("Auftrag")
 
     ''' <summary>
     ''' Bezeichnung des Labels für 'Konstanten - Benutzer - Verhalten - Einfärben der Beleg-Auflistung - Lieferschein'
@@ -599,7 +598,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Workflow_User"),
     System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Konstanten - Benutzer - Verhalten - Einfärben der Beleg-Auflistung - Lieferschein' ein."),
     System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_Workflow_User_DocumentTypeColoring_Delivery As New Text("lbl_Workflow_User_DocumentTypeColoring_Delivery", "Lieferschein")
+    Public Overridable Property lbl_Workflow_User_DocumentTypeColoring_Delivery As New Text("Lieferschein")
 
     ''' <summary>
     ''' Bezeichnung des Labels für 'Konstanten - Benutzer - Verhalten - Einfärben der Beleg-Auflistung - Rechnung'
@@ -608,7 +607,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Workflow_User"),
     System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Konstanten - Benutzer - Verhalten - Einfärben der Beleg-Auflistung - Rechnung' ein."),
     System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_Workflow_User_DocumentTypeColoring_Bill As New Text("lbl_Workflow_User_DocumentTypeColoring_Bill", "Rechnung")
+    Public Overridable Property lbl_Workflow_User_DocumentTypeColoring_Bill As New Text("Rechnung")
 
     ''' <summary>
     ''' Bezeichnung des Labels für 'Konstanten - Benutzer - Verhalten - Einfärben der Beleg-Auflistung - A-Konto-Rechnung'
@@ -617,7 +616,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Workflow_User"),
     System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Konstanten - Benutzer - Verhalten - Einfärben der Beleg-Auflistung - A-Konto Rechnung' ein."),
     System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_Workflow_User_DocumentTypeColoring_AAccountBill As New Text("lbl_Workflow_User_DocumentTypeColoring_AAccountBill", "A-Konto Rechnung")
+    Public Overridable Property lbl_Workflow_User_DocumentTypeColoring_AAccountBill As New Text("A-Konto Rechnung")
 
     ''' <summary>
     ''' Bezeichnung des Labels für 'Konstanten - Benutzer - Verhalten - Einfärben der Beleg-Auflistung - Gutschrift'
@@ -626,7 +625,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Workflow_User"),
     System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Konstanten - Benutzer - Verhalten - Einfärben der Beleg-Auflistung - Gutschrift' ein."),
     System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_Workflow_User_DocumentTypeColoring_Credit As New Text("lbl_Workflow_User_DocumentTypeColoring_Credit", "Gutschrift")
+    Public Overridable Property lbl_Workflow_User_DocumentTypeColoring_Credit As New Text("Gutschrift")
 
     ''' <summary>
     ''' Bezeichnung des Labels für 'Konstanten - Benutzer - Verhalten - Einfärben der Beleg-Auflistung - Retoure'
@@ -635,7 +634,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Workflow_User"),
     System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Konstanten - Benutzer - Verhalten - Einfärben der Beleg-Auflistung - Retoure' ein."),
     System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_Workflow_User_DocumentTypeColoring_Retoure As New Text("lbl_Workflow_User_DocumentTypeColoring_Retoure", "Retoure")
+    Public Overridable Property lbl_Workflow_User_DocumentTypeColoring_Retoure As New Text("Retoure")
 
     ''' <summary>
     ''' Bezeichnung des Labels für 'Konstanten - Benutzer - Verhalten - Einfärben der Beleg-Auflistung - Kassenbeleg'
@@ -644,7 +643,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Workflow_User"),
     System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Konstanten - Benutzer - Verhalten - Einfärben der Beleg-Auflistung - Kassenbeleg' ein."),
     System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_Workflow_User_DocumentTypeColoring_Cash As New Text("lbl_Workflow_User_DocumentTypeColoring_Cash", "Kassenbeleg")
+    Public Overridable Property lbl_Workflow_User_DocumentTypeColoring_Cash As New Text("Kassenbeleg")
 
     ''' <summary>
     ''' Bezeichnung des Labels für 'Konstanten - Benutzer - Verhalten - Einfärben der Beleg-Auflistung - Kassenbeleg-Retoure'
@@ -653,7 +652,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Workflow_User"),
     System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Konstanten - Benutzer - Verhalten - Einfärben der Beleg-Auflistung - Kassenbeleg-Retoure' ein."),
     System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_Workflow_User_DocumentTypeColoring_CashCancellation As New Text("lbl_Workflow_User_DocumentTypeColoring_CashCancellation", "Kassenbeleg-Retoure")
+    Public Overridable Property lbl_Workflow_User_DocumentTypeColoring_CashCancellation As New Text("Kassenbeleg-Retoure")
 
     ''' <summary>
     ''' Bezeichnung des Labels für 'Konstanten - Benutzer - Verhalten - Einfärben der Artikel-Bewegung - Überschrift'
@@ -662,7 +661,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Workflow_User"),
     System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Konstanten - Benutzer - Verhalten - Einfärben der Artikel-Bewegung - Überschrift' ein."),
     System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_Workflow_User_StockMovementTypeColoring_Headline As New Text("lbl_Workflow_User_StockMovementTypeColoring_Headline", "Einfärben der Artikel-Bewegung")
+    Public Overridable Property lbl_Workflow_User_StockMovementTypeColoring_Headline As New Text("Einfärben der Artikel-Bewegung")
 
     ''' <summary>
     ''' Bezeichnung des Labels für 'Konstanten - Benutzer - Verhalten - Einfärben der Artikel-Bewegung - Anfangsbestand'
@@ -671,7 +670,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Workflow_User"),
     System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Konstanten - Benutzer - Verhalten - Einfärben der Artikel-Bewegung - Anfangsbestand' ein."),
     System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_Workflow_User_StockMovementTypeColoring_OpeningStock As New Text("lbl_Workflow_User_StockMovementTypeColoring_OpeningStock", "Anfangsbestand")
+    Public Overridable Property lbl_Workflow_User_StockMovementTypeColoring_OpeningStock As New Text("Anfangsbestand")
 
     ''' <summary>
     ''' Bezeichnung des Labels für 'Konstanten - Benutzer - Verhalten - Einfärben der Artikel-Bewegung - Warenzugang'
@@ -680,7 +679,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Workflow_User"),
     System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Konstanten - Benutzer - Verhalten - Einfärben der Artikel-Bewegung - Warenzugang' ein."),
     System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_Workflow_User_StockMovementTypeColoring_InwardGoodsMovement As New Text("lbl_Workflow_User_StockMovementTypeColoring_InwardGoodsMovement", "Warenzugang")
+    Public Overridable Property lbl_Workflow_User_StockMovementTypeColoring_InwardGoodsMovement As New Text("Warenzugang")
 
     ''' <summary>
     ''' Bezeichnung des Labels für 'Konstanten - Benutzer - Verhalten - Einfärben der Artikel-Bewegung - Buchung neutral'
@@ -689,7 +688,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Workflow_User"),
     System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Konstanten - Benutzer - Verhalten - Einfärben der Artikel-Bewegung - Buchung neutral' ein."),
     System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_Workflow_User_StockMovementTypeColoring_DifferenceNeutral As New Text("lbl_Workflow_User_StockMovementTypeColoring_DifferenceNeutral", "Buchung neutral")
+    Public Overridable Property lbl_Workflow_User_StockMovementTypeColoring_DifferenceNeutral As New Text("Buchung neutral")
 
     ''' <summary>
     ''' Bezeichnung des Labels für 'Konstanten - Benutzer - Verhalten - Einfärben der Artikel-Bewegung - Buchung negativ'
@@ -698,7 +697,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Workflow_User"),
     System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Konstanten - Benutzer - Verhalten - Einfärben der Artikel-Bewegung - Buchung negativ' ein."),
     System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_Workflow_User_StockMovementTypeColoring_DifferenceNegative As New Text("lbl_Workflow_User_StockMovementTypeColoring_DifferenceNegative", "Buchung negativ")
+    Public Overridable Property lbl_Workflow_User_StockMovementTypeColoring_DifferenceNegative As New Text("Buchung negativ")
 
     ''' <summary>
     ''' Bezeichnung des Labels für 'Konstanten - Benutzer - Verhalten - Einfärben der Artikel-Bewegung - Buchung positiv'
@@ -707,7 +706,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Workflow_User"),
     System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Konstanten - Benutzer - Verhalten - Einfärben der Artikel-Bewegung - Buchung positiv' ein."),
     System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_Workflow_User_StockMovementTypeColoring_DifferencePositive As New Text("lbl_Workflow_User_StockMovementTypeColoring_DifferencePositive", "Buchung positiv")
+    Public Overridable Property lbl_Workflow_User_StockMovementTypeColoring_DifferencePositive As New Text("Buchung positiv")
 
     ''' <summary>
     ''' Bezeichnung des Labels für 'Konstanten - Benutzer - Verhalten - Einfärben der Artikel-Bewegung - Fertigung'
@@ -716,7 +715,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Workflow_User"),
     System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Konstanten - Benutzer - Verhalten - Einfärben der Artikel-Bewegung - Fertigung' ein."),
     System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_Workflow_User_StockMovementTypeColoring_DifferenceProduce As New Text("lbl_Workflow_User_StockMovementTypeColoring_DifferenceProduce", "Fertigung")
+    Public Overridable Property lbl_Workflow_User_StockMovementTypeColoring_DifferenceProduce As New Text("Fertigung")
 
     ''' <summary>
     ''' Bezeichnung des Labels für 'Konstanten - Benutzer - Verhalten - Sucheinstellung'
@@ -725,7 +724,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Workflow_User"),
     System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Konstanten - Benutzer - Verhalten - Sucheinstellung' ein."),
     System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_Workflow_User_Default_SearchAdjust_Headline As New Text("lbl_Workflow_User_Default_SearchAdjust_Headline", "Sucheinstellung")
+    Public Overridable Property lbl_Workflow_User_Default_SearchAdjust_Headline As New Text("Sucheinstellung")
 
 #End Region
 

@@ -2,6 +2,7 @@ Option Explicit On
 Option Strict On
 
 Partial Public Class LanguageOptions
+    ' No language class overrides these properties, so they are not Overridable: Mono gives a class at most 32,768 virtual slots.
     Implements iLanguage_KanBan
 
 #Region " Telehony "
@@ -13,63 +14,63 @@ Partial Public Class LanguageOptions
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung der RadioButton für 'Telefonie - Gruppe - Vermittlung - Keine Reaktion' ein."), System.ComponentModel.Category("Telephony_Group")>
     <System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property rad_Telephony_Redirection_NoReaction As Text
+    Public Property rad_Telephony_Redirection_NoReaction As Text
 
     ''' <summary>Liefert oder setzt die Beschriftung eines Vermittlungs-RadioButtons.</summary>
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung der RadioButton für 'Telefonie - Gruppe - Vermittlung - Ansage ohne Aufnahme' ein."), System.ComponentModel.Category("Telephony_Group")>
     <System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property rad_Telephony_Redirection_MailboxWithoutRecording As Text
+    Public Property rad_Telephony_Redirection_MailboxWithoutRecording As Text
 
     ''' <summary>Liefert oder setzt die Beschriftung eines Vermittlungs-RadioButtons.</summary>
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung der RadioButton für 'Telefonie - Gruppe - Vermittlung - Ansage mit Aufnahme' ein."), System.ComponentModel.Category("Telephony_Group")>
     <System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property rad_Telephony_Redirection_MailboxWithRecording As Text
+    Public Property rad_Telephony_Redirection_MailboxWithRecording As Text
 
     ''' <summary>Liefert oder setzt die Beschriftung eines Vermittlungs-RadioButtons.</summary>
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung der RadioButton für 'Telefonie - Gruppe - Vermittlung - Vermitteln' ein."), System.ComponentModel.Category("Telephony_Group")>
     <System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property rad_Telephony_Redirection_Redirection As Text
+    Public Property rad_Telephony_Redirection_Redirection As Text
 
     ''' <summary>Liefert oder setzt die Beschriftung eines Vermittlungs-RadioButtons.</summary>
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung der RadioButton für 'Telefonie - Gruppe - Vermittlung - Trennen' ein."), System.ComponentModel.Category("Telephony_Group")>
     <System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property rad_Telephony_Redirection_Disconnect As Text
+    Public Property rad_Telephony_Redirection_Disconnect As Text
 
     ''' <summary>Liefert oder setzt die Beschriftung eines Vermittlungs-RadioButtons.</summary>
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung der RadioButton für 'Telefonie - Gruppe - Vermittlung - Warteschlange' ein."), System.ComponentModel.Category("Telephony_Group")>
     <System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property rad_Telephony_Redirection_WaitingQueue As Text
+    Public Property rad_Telephony_Redirection_WaitingQueue As Text
 
     ''' <summary>Liefert oder setzt die Beschriftung eines Warteschlangen RadioButtons.</summary>
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung der RadioButton für 'Telefonie - Gruppe - Warteschlange - mit Timeout' ein."), System.ComponentModel.Category("Telephony_Group")>
     <System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property rad_Telephony_WaitingQueue_WithTimeout As Text
+    Public Property rad_Telephony_WaitingQueue_WithTimeout As Text
 
     ''' <summary>Liefert oder setzt die Beschriftung eines Warteschlangen RadioButtons.</summary>
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung der RadioButton für 'Telefonie - Gruppe - Warteschlange - ohne Timeout' ein."), System.ComponentModel.Category("Telephony_Group")>
     <System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property rad_Telephony_WaitingQueue_WithoutTimeout As Text
+    Public Property rad_Telephony_WaitingQueue_WithoutTimeout As Text
 
     ''' <summary>Liefert oder setzt die Beschriftung eines Warteschlangen RadioButtons.</summary>
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung der RadioButton für 'Telefonie - Gruppe - Warteschlange - mit Timeout nach Vermittlungsversuchen' ein."), System.ComponentModel.Category("Telephony_Group")>
     <System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property rad_Telephony_WaitingQueue_RedirectionExperiment As Text
+    Public Property rad_Telephony_WaitingQueue_RedirectionExperiment As Text
 
 #End Region
 
@@ -83,7 +84,7 @@ Partial Public Class LanguageOptions
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie den Hilfetext für List-View Elemente im Bereich 'Telefonie-Gruppe' an."), System.ComponentModel.Category("Telefony_Group")>
-    Public Overridable Property ListView_Cti_Group_1Normal As String
+    Public Property ListView_Cti_Group_1Normal As String
         Get
             ' The stored value is returned unchanged. That is Nothing if the field was never set.
             Return Me.ListView_Cti_Group_1Normal_Private
@@ -99,7 +100,7 @@ Partial Public Class LanguageOptions
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die ToolTip Beschriftung für List-View Elemente im Bereich 'Telefonie-Gruppe' an."), System.ComponentModel.Category("Telefony_Group")>
-    Public Overridable Property ListView_Cti_Group_3ToolTipNormal As String
+    Public Property ListView_Cti_Group_3ToolTipNormal As String
         Get
             Return Me.ListView_Cti_Group_3ToolTipNormal_Private
         End Get
@@ -118,7 +119,7 @@ Partial Public Class LanguageOptions
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Überschrift für List-View Elemente im Bereich 'Suchoption - Telefonie-Gruppe Matchcode' an."), System.ComponentModel.Category("Telefony_Group")>
-    Public Overridable Property ListViewHeadline_Cti_GroupMatchcode_1Normal As String
+    Public Property ListViewHeadline_Cti_GroupMatchcode_1Normal As String
         Get
             Return Me.ListViewHeadline_Cti_GroupMatchcode_1Normal_Private
         End Get
@@ -136,7 +137,7 @@ Partial Public Class LanguageOptions
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Überschrift für List-View Elemente im Bereich 'Suchoption - Telefonie-Gruppe-Art' an."), System.ComponentModel.Category("Telefony_Group")>
-    Public Overridable Property ListViewHeadline_Cti_GroupCharacter_1Normal As String
+    Public Property ListViewHeadline_Cti_GroupCharacter_1Normal As String
         Get
             Return Me.ListViewHeadline_Cti_GroupCharacter_1Normal_Private
         End Get
@@ -154,7 +155,7 @@ Partial Public Class LanguageOptions
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Überschrift für List-View Elemente im Bereich 'Telefonie-Gruppe - Anzeige-Agents - Matchcode' an."), System.ComponentModel.Category("Telefony_Group")>
-    Public Overridable Property ListViewHeadline_Cti_GroupAgentsMatchcode_1Normal As String
+    Public Property ListViewHeadline_Cti_GroupAgentsMatchcode_1Normal As String
         Get
             Return Me.ListViewHeadline_Cti_GroupAgentsMatchcode_1Normal_Private
         End Get
@@ -172,7 +173,7 @@ Partial Public Class LanguageOptions
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Überschrift für List-View Elemente im Bereich 'Telefonie-Gruppe - Anzeige-Agents - Priorität' an."), System.ComponentModel.Category("Telefony_Group")>
-    Public Overridable Property ListViewHeadline_Cti_GroupAgentsPriority_1Normal As String
+    Public Property ListViewHeadline_Cti_GroupAgentsPriority_1Normal As String
         Get
             Return Me.ListViewHeadline_Cti_GroupAgentsPriority_1Normal_Private
         End Get
@@ -190,7 +191,7 @@ Partial Public Class LanguageOptions
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Überschrift für List-View Elemente im Bereich 'Telefonie-Gruppe - Anzeige-Sondertag - Matchcode' an."), System.ComponentModel.Category("Telefony_Group")>
-    Public Overridable Property ListViewHeadline_Cti_GroupHolidayMatchcode_1Normal As String
+    Public Property ListViewHeadline_Cti_GroupHolidayMatchcode_1Normal As String
         Get
             Return Me.ListViewHeadline_Cti_GroupHolidayMatchcode_1Normal_Private
         End Get
@@ -208,7 +209,7 @@ Partial Public Class LanguageOptions
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Überschrift für List-View Elemente im Bereich 'Telefonie-Gruppe - Anzeige-Sondertag - Aktion' an."), System.ComponentModel.Category("Telefony_Group")>
-    Public Overridable Property ListViewHeadline_Cti_GroupHolidayAction_1Normal As String
+    Public Property ListViewHeadline_Cti_GroupHolidayAction_1Normal As String
         Get
             Return Me.ListViewHeadline_Cti_GroupHolidayAction_1Normal_Private
         End Get
@@ -230,7 +231,7 @@ Partial Public Class LanguageOptions
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Nachricht einer Message-Box für das Löschen von Telefonie-Gruppe(en) ein."), System.ComponentModel.Category("Telefony_Group")>
-    Public Overridable Property Message_Cti_GroupDelete As String
+    Public Property Message_Cti_GroupDelete As String
         Get
             Return Me.Message_Cti_GroupDelete_Private
         End Get
@@ -249,7 +250,7 @@ Partial Public Class LanguageOptions
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Nachricht ein, das der Datensatz bereits von einem anderen Benutzer gelöscht wurde." & vbCrLf & "Platzhalter #return# - für Umbruch, #Zeit# - für Löschdatum und Zeit, #Benutzer# für den Benutzer, der den Datensatz gelöscht hat."), System.ComponentModel.Category("Telefony_Group")>
-    Public Overridable Property Message_Cti_GroupRecordKilled As String
+    Public Property Message_Cti_GroupRecordKilled As String
         Get
             ' The raw template is returned. The line break, the deletion time and the deleting
             ' user are only filled in where the placeholders are replaced before display. A
@@ -271,7 +272,7 @@ Partial Public Class LanguageOptions
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Nachricht ein, dass die Telefonie-Gruppe bereits im System vorhanden ist."), System.ComponentModel.Category("Telefony_Group")>
-    Public Overridable Property Message_Cti_GroupDoubleRecord As String
+    Public Property Message_Cti_GroupDoubleRecord As String
         Get
             Return Me.Message_Cti_GroupDoubleRecord_Private
         End Get
@@ -291,7 +292,7 @@ Partial Public Class LanguageOptions
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Nachricht ein, für das Fehlen einer Ansage." & vbCrLf & "Platzhalter #return# - für Umbruch"), System.ComponentModel.Category("Telefony_Group")> _
-    Public Overridable Property Message_Cti_GroupMissingSoundfile As String
+    Public Property Message_Cti_GroupMissingSoundfile As String
         Get
             ' The template is returned unchanged, with #return# not yet turned into a line break.
             Return Me.Message_Cti_GroupMissingSoundfile_Private
@@ -311,7 +312,7 @@ Partial Public Class LanguageOptions
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Nachricht ein, für das Fehlen einer Vermittlung." & vbCrLf & "Platzhalter #return# - für Umbruch"), System.ComponentModel.Category("Telefony_Group")> _
-    Public Overridable Property Message_Cti_GroupMissingRedirection As String
+    Public Property Message_Cti_GroupMissingRedirection As String
         Get
             ' The template is returned unchanged, with #return# still in it.
             Return Me.Message_Cti_GroupMissingRedirection_Private
@@ -333,7 +334,7 @@ Partial Public Class LanguageOptions
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Nachricht ein, dass der Agent bereits im System hinterlegt wurde."), System.ComponentModel.Category("Telefony_Group")>
-    Public Overridable Property Message_Cti_GroupCallAgentDoubleRecord As String
+    Public Property Message_Cti_GroupCallAgentDoubleRecord As String
         Get
             Return Me.Message_Cti_GroupCallAgentDoubleRecord_Private
         End Get
@@ -351,7 +352,7 @@ Partial Public Class LanguageOptions
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Nachricht ein, dass der Sondertag bereits im System hinterlegt wurde."), System.ComponentModel.Category("Telefony_Group")>
-    Public Overridable Property Message_Cti_GroupHolidayDoubleRecord As String
+    Public Property Message_Cti_GroupHolidayDoubleRecord As String
         Get
             Return Me.Message_Cti_GroupHolidayDoubleRecord_Private
         End Get
@@ -375,7 +376,7 @@ Partial Public Class LanguageOptions
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung für das Popup-Menü 'Agent - bearbeiten' an."), System.ComponentModel.Category("ContextMenu")>
-    Public Overridable Property ContextMenuCallAgentEdit_1Normal As String
+    Public Property ContextMenuCallAgentEdit_1Normal As String
         Get
             Return Me.ContextMenuCallAgentEdit_1Normal_Private
         End Get
@@ -390,7 +391,7 @@ Partial Public Class LanguageOptions
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die ToolTip Beschriftung für das Popup-Menü 'Agent - bearbeiten' an."), System.ComponentModel.Category("ContextMenu")>
-    Public Overridable Property ContextMenuCallAgentEdit_3ToolTipNormal As String
+    Public Property ContextMenuCallAgentEdit_3ToolTipNormal As String
         Get
             Return Me.ContextMenuCallAgentEdit_3ToolTipNormal_Private
         End Get
@@ -408,7 +409,7 @@ Partial Public Class LanguageOptions
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung für das Popup-Menü 'Agent - entfernen' an."), System.ComponentModel.Category("ContextMenu")>
-    Public Overridable Property ContextMenuCallAgentRemove_1Normal As String
+    Public Property ContextMenuCallAgentRemove_1Normal As String
         Get
             Return Me.ContextMenuCallAgentRemove_1Normal_Private
         End Get
@@ -422,7 +423,7 @@ Partial Public Class LanguageOptions
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die ToolTip Beschriftung für das Popup-Menü 'Agent - entfernen' an."), System.ComponentModel.Category("ContextMenu")>
-    Public Overridable Property ContextMenuCallAgentRemove_3ToolTipNormal As String
+    Public Property ContextMenuCallAgentRemove_3ToolTipNormal As String
         Get
             Return Me.ContextMenuCallAgentRemove_3ToolTipNormal_Private
         End Get
@@ -447,7 +448,7 @@ Partial Public Class LanguageOptions
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung für die Schaltfläche 'Konstanten - Telefonie - Vermittlung' ein."), System.ComponentModel.Category("Telephony_Redirection")>
     <System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property btn_Constant_Telephony_Redirection As TextType
+    Public Property btn_Constant_Telephony_Redirection As TextType
 #End Region
 
 #End Region
@@ -468,7 +469,7 @@ Partial Public Class LanguageOptions
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung eines Überschrift Label-Feldes für 'C.T.I.-Vermittlung' an."), System.ComponentModel.Category("Cti_Redirection")>
-    Public Overridable Property LabelHeadline_Cti_Redirection_1Normal As String
+    Public Property LabelHeadline_Cti_Redirection_1Normal As String
         Get
             Return Me.LabelHeadline_Cti_Redirection_1Normal_Private
         End Get
@@ -482,7 +483,7 @@ Partial Public Class LanguageOptions
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die ToolTip Beschriftung eines Überschrift Label-Feldes für 'C.T.I.-Vermittlung' an."), System.ComponentModel.Category("Cti_Redirection")>
-    Public Overridable Property LabelHeadline_Cti_Redirection_3ToolTipNormal As String
+    Public Property LabelHeadline_Cti_Redirection_3ToolTipNormal As String
         Get
             Return Me.LabelHeadline_Cti_Redirection_3ToolTipNormal_Private
         End Get
@@ -500,7 +501,7 @@ Partial Public Class LanguageOptions
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung eines Überschrift Label-Feldes für 'Angelegte Vermittlungen' an."), System.ComponentModel.Category("Cti_Redirection")>
-    Public Overridable Property LabelHeadline_Cti_RedirectionRegister_1Normal As String
+    Public Property LabelHeadline_Cti_RedirectionRegister_1Normal As String
         Get
             Return Me.LabelHeadline_Cti_RedirectionRegister_1Normal_Private
         End Get
@@ -514,7 +515,7 @@ Partial Public Class LanguageOptions
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die ToolTip Beschriftung eines Überschrift Label-Feldes für 'Angelegte Vermittlungen' an."), System.ComponentModel.Category("Cti_Redirection")>
-    Public Overridable Property LabelHeadline_Cti_RedirectionRegister_3ToolTipNormal As String
+    Public Property LabelHeadline_Cti_RedirectionRegister_3ToolTipNormal As String
         Get
             Return Me.LabelHeadline_Cti_RedirectionRegister_3ToolTipNormal_Private
         End Get
@@ -532,7 +533,7 @@ Partial Public Class LanguageOptions
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung eines Überschrift Label-Feldes für 'Suche nach Vermittlungen' an."), System.ComponentModel.Category("Cti_Redirection")>
-    Public Overridable Property LabelHeadline_Cti_RedirectionSearch_1Normal As String
+    Public Property LabelHeadline_Cti_RedirectionSearch_1Normal As String
         Get
             Return Me.LabelHeadline_Cti_RedirectionSearch_1Normal_Private
         End Get
@@ -546,7 +547,7 @@ Partial Public Class LanguageOptions
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die ToolTip Beschriftung eines Überschrift Label-Feldes für 'Suche nach Vermittlungen' an."), System.ComponentModel.Category("Cti_Redirection")>
-    Public Overridable Property LabelHeadline_Cti_RedirectionSearch_3ToolTipNormal As String
+    Public Property LabelHeadline_Cti_RedirectionSearch_3ToolTipNormal As String
         Get
             Return Me.LabelHeadline_Cti_RedirectionSearch_3ToolTipNormal_Private
         End Get
@@ -567,42 +568,42 @@ Partial Public Class LanguageOptions
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Konstanten - Telefonie - Vermittlung - Überschrift' ein."), System.ComponentModel.Category("Telephony_Redirection")>
     <System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_Telephony_Redirection_Headline As Text
+    Public Property lbl_Telephony_Redirection_Headline As Text
 
     ''' <summary>Liefert oder setzt die Beschriftung des Labels</summary>
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Konstanten - Telefonie - Vermittlung - Auflistung - Überschrift' ein."), System.ComponentModel.Category("Telephony_Redirection")>
     <System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_Telephony_Redirection_Register_Headline As Text
+    Public Property lbl_Telephony_Redirection_Register_Headline As Text
 
     ''' <summary>Liefert oder setzt die Beschriftung des Labels</summary>
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Konstanten - Telefonie - Vermittlung - Suche - Überschrift' ein."), System.ComponentModel.Category("Telephony_Redirection")>
     <System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_Telephony_Redirection_Search_Headline As Text
+    Public Property lbl_Telephony_Redirection_Search_Headline As Text
 
     ''' <summary>Liefert oder setzt die Beschriftung des Labels</summary>
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Konstanten - Telefonie - Vermittlung - Matchcode' ein."), System.ComponentModel.Category("Telephony_Redirection")>
     <System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_Telephony_Redirection_Matchcode As Text
+    Public Property lbl_Telephony_Redirection_Matchcode As Text
 
     ''' <summary>Liefert oder setzt die Beschriftung des Labels</summary>
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Konstanten - Telefonie - Vermittlung - Art der Vermittlung' ein."), System.ComponentModel.Category("Telephony_Redirection")>
     <System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_Telephony_Redirection_Type As Text
+    Public Property lbl_Telephony_Redirection_Type As Text
 
     ''' <summary>Liefert oder setzt die Beschriftung eines Label-Feldes.</summary>
     ''' <value>The text.</value>
     ''' <returns>The text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Konstanten - Telefonie - Vermittlung - Anschluss-Nummer' ein."), System.ComponentModel.Category("Telephony_Redirection")>
     <System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_Telephony_Redirection_Number As Text
+    Public Property lbl_Telephony_Redirection_Number As Text
 
 #End Region
 
@@ -615,7 +616,7 @@ Partial Public Class LanguageOptions
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'C.T.I. Weiterleitung - Name' ein."), System.ComponentModel.Category("Cti_Redirection")>
     <System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property txt_Cti_Redirection_Name As Text
+    Public Property txt_Cti_Redirection_Name As Text
         Get
             ' This returns Nothing only while no Text has ever been assigned, because the setter
             ' below never clears the field.
@@ -642,7 +643,7 @@ Partial Public Class LanguageOptions
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'C.T.I. Weiterleitung - Nummer' ein."), System.ComponentModel.Category("Cti_Redirection")>
     <System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property txt_Cti_Redirection_Number As Text
+    Public Property txt_Cti_Redirection_Number As Text
         Get
             ' This returns Nothing only if no Text was ever assigned, because the setter refuses
             ' Nothing.
@@ -669,7 +670,7 @@ Partial Public Class LanguageOptions
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung für Radio-Buttons im Bereich 'C.T.I. Weiterleitung-Art Extern' an."), System.ComponentModel.Category("WorkflowProgram")>
-    Public Overridable Property RadioButton_Cti_RedirectionCharacterExtern_1Normal As String
+    Public Property RadioButton_Cti_RedirectionCharacterExtern_1Normal As String
         Get
             Return Me.RadioButton_Cti_RedirectionCharacterExtern_1Normal_Private
         End Get
@@ -683,7 +684,7 @@ Partial Public Class LanguageOptions
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die ToolTip Beschriftung für Radio-Buttons im Bereich 'C.T.I. Weiterleitung-Art Extern' an."), System.ComponentModel.Category("WorkflowProgram")>
-    Public Overridable Property RadioButton_Cti_RedirectionCharacterExtern_3ToolTipNormal As String
+    Public Property RadioButton_Cti_RedirectionCharacterExtern_3ToolTipNormal As String
         Get
             Return Me.RadioButton_Cti_RedirectionCharacterExtern_3ToolTipNormal_Private
         End Get
@@ -697,7 +698,7 @@ Partial Public Class LanguageOptions
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung für Radio-Buttons im Bereich 'C.T.I. Weiterleitung-Art Intern' an."), System.ComponentModel.Category("WorkflowProgram")>
-    Public Overridable Property RadioButton_Cti_RedirectionCharacterIntern_1Normal As String
+    Public Property RadioButton_Cti_RedirectionCharacterIntern_1Normal As String
         Get
             Return Me.RadioButton_Cti_RedirectionCharacterIntern_1Normal_Private
         End Get
@@ -711,7 +712,7 @@ Partial Public Class LanguageOptions
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die ToolTip Beschriftung für Radio-Buttons im Bereich 'C.T.I. Weiterleitung-Art Intern' an."), System.ComponentModel.Category("WorkflowProgram")>
-    Public Overridable Property RadioButton_Cti_RedirectionCharacterIntern_3ToolTipNormal As String
+    Public Property RadioButton_Cti_RedirectionCharacterIntern_3ToolTipNormal As String
         Get
             Return Me.RadioButton_Cti_RedirectionCharacterIntern_3ToolTipNormal_Private
         End Get
@@ -731,7 +732,7 @@ Partial Public Class LanguageOptions
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie den Hilfetext für List-View Elemente im Bereich 'C.T.I. Weiterleitung' an."), System.ComponentModel.Category("Cti_Redirection")>
-    Public Overridable Property ListView_Cti_Redirection_1Normal As String
+    Public Property ListView_Cti_Redirection_1Normal As String
         Get
             Return Me.ListView_Cti_Redirection_1Normal_Private
         End Get
@@ -745,7 +746,7 @@ Partial Public Class LanguageOptions
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die ToolTip Beschriftung für List-View Elemente im Bereich 'C.T.I. Weiterleitung' an."), System.ComponentModel.Category("Cti_Redirection")>
-    Public Overridable Property ListView_Cti_Redirection_3ToolTipNormal As String
+    Public Property ListView_Cti_Redirection_3ToolTipNormal As String
         Get
             Return Me.ListView_Cti_Redirection_3ToolTipNormal_Private
         End Get
@@ -766,7 +767,7 @@ Partial Public Class LanguageOptions
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des List-View-Columns für 'Telefonie - Vermittlung - Matchcode' ein."), System.ComponentModel.Category("Telephony_Redirection")>
     <System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lsv_clm_Telephony_Redirection_Matchcode As String
+    Public Property lsv_clm_Telephony_Redirection_Matchcode As String
 
 #End Region
 
@@ -777,7 +778,7 @@ Partial Public Class LanguageOptions
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des List-View-Columns für 'Telefonie - Vermittlung - Weiterleitung-Art' ein."), System.ComponentModel.Category("Telephony_Redirection")>
     <System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lsv_clm_Telephony_Redirection_Type As String
+    Public Property lsv_clm_Telephony_Redirection_Type As String
 
 #End Region
 
@@ -788,7 +789,7 @@ Partial Public Class LanguageOptions
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des List-View-Columns für 'Telefonie - Vermittlung - Anschluss-Nummer' ein."), System.ComponentModel.Category("Telephony_Redirection")>
     <System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lsv_clm_Telephony_Redirection_Number As String
+    Public Property lsv_clm_Telephony_Redirection_Number As String
 
 #End Region
 
@@ -804,7 +805,7 @@ Partial Public Class LanguageOptions
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Nachricht einer Message-Box für das Löschen von Vermittlung(en) ein."), System.ComponentModel.Category("Cti_Redirection")>
-    Public Overridable Property Message_Cti_RedirectionDelete As String
+    Public Property Message_Cti_RedirectionDelete As String
         Get
             Return Me.Message_Cti_RedirectionDelete_Private
         End Get
@@ -822,7 +823,7 @@ Partial Public Class LanguageOptions
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Nachricht ein, das der Datensatz bereits von einem anderen Benutzer gelöscht wurde." & vbCrLf & "Platzhalter #return# - für Umbruch, #Zeit# - für Löschdatum und Zeit, #Benutzer# für den Benutzer, der den Datensatz gelöscht hat."), System.ComponentModel.Category("Cti_Redirection")>
-    Public Overridable Property Message_Cti_RedirectionRecordKilled As String
+    Public Property Message_Cti_RedirectionRecordKilled As String
         Get
             ' The text is returned with #return#, #Zeit# and #Benutzer# still in it. Replacing
             ' them is left to the code that shows the message.
@@ -843,7 +844,7 @@ Partial Public Class LanguageOptions
     ''' <value>Der Text.</value>
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Nachricht ein, dass die Vermittlung bereits im System vorhanden ist."), System.ComponentModel.Category("Cti_Redirection")>
-    Public Overridable Property Message_Cti_RedirectionDoubleRecord As String
+    Public Property Message_Cti_RedirectionDoubleRecord As String
         Get
             Return Me.Message_Cti_RedirectionDoubleRecord_Private
         End Get
@@ -872,7 +873,7 @@ Partial Public Class LanguageOptions
     ''' <returns>Der Text.</returns>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung für die Schaltfläche 'Konstanten - Telefonie - Audio-Datei' ein."), System.ComponentModel.Category("Telephony_AudioFile")>
     <System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property btn_Constant_Telephony_AudioFile As TextType
+    Public Property btn_Constant_Telephony_AudioFile As TextType
 
 #End Region
 

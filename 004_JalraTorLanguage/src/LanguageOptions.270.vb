@@ -20,7 +20,7 @@ Partial Public Class LanguageOptions
         Set(value As Text)
             ' There is no Nothing check here. The value is stored as given, so after assigning
             ' Nothing the getter returns Nothing and Content serialization has no object whose
-            ' members it can write. The same holds for every Text and Classes.TextType setter
+            ' members it can write. The same holds for every Text and TextType setter
             ' in this file except the two report text fields.
             _lsv_itm_MailTemplate_Variable_Shop_ArticleDescription = value
         End Set
@@ -452,18 +452,18 @@ Partial Public Class LanguageOptions
 #Region "Language_Main_Customer_SpecialMainTypeDiscount"
 #Region "Buttons"
     ''' <summary>
-    ''' The two buttons use Classes.TextType rather than Text, but are Content-serialized like
+    ''' The two buttons use TextType rather than Text, but are Content-serialized like
     ''' the labels. The "_BaseInfo" button has its own Category, so it appears in a separate
     ''' grid group from the rest of the special-discount screen.
     ''' </summary>
     <System.ComponentModel.Category("Main_Customer_SpecialMainTypeArticleDiscount")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung für die Schaltfläche 'Haupt - Kunde - Sonderrabatt' ein.")>
     <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property btn_Main_Customer_SpecialMainTypeArticleDiscount As Classes.TextType
+    Public Overridable Property btn_Main_Customer_SpecialMainTypeArticleDiscount As TextType
         Get
             Return _btn_Main_Customer_SpecialMainTypeArticleDiscount
         End Get
-        Set(value As Classes.TextType)
+        Set(value As TextType)
             _btn_Main_Customer_SpecialMainTypeArticleDiscount = value
         End Set
     End Property
@@ -475,11 +475,11 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Main_Customer_SpecialMainTypeArticleDiscount_BaseInfo")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung für die Schaltfläche 'Haupt - Kunde - Sonderrabatt - E.K. Information des ausgewählten Artikels' ein.")>
     <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property btn_Main_Customer_SpecialMainTypeArticleDiscount_BaseInfo As Classes.TextType
+    Public Overridable Property btn_Main_Customer_SpecialMainTypeArticleDiscount_BaseInfo As TextType
         Get
             Return _btn_Main_Customer_SpecialMainTypeArticleDiscount_BaseInfo
         End Get
-        Set(value As Classes.TextType)
+        Set(value As TextType)
             _btn_Main_Customer_SpecialMainTypeArticleDiscount_BaseInfo = value
         End Set
     End Property

@@ -16,52 +16,52 @@ Partial Public Class LanguageOptions
   ''' object instead of assigning a new instance. The property is Overridable, so a derived language
   ''' class can replace it. Renaming it breaks those overrides and every caller that reads it.
   ''' </summary>
-  <System.ComponentModel.Category(Category:="Main_Customer_SpecialMainTypeArticleProvision"),
+  <System.ComponentModel.Category("Main_Customer_SpecialMainTypeArticleProvision"),
       System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Haupt - Kunde - " & 
                                         "Sonderprovision Vertreter - Staffel-Provision Vertreter 1' ein."),
-      System.ComponentModel.DesignerSerializationVisibilityAttribute(visibility:=ComponentModel.DesignerSerializationVisibility.Content)>
+      System.ComponentModel.DesignerSerializationVisibilityAttribute(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overridable Property lbl_Main_Customer_SpecialMainTypeArticleProvision_Agent1_MainScaleProvision() As Text
 
-  <System.ComponentModel.Category(Category:="Main_Customer_SpecialMainTypeArticleProvision"),
+  <System.ComponentModel.Category("Main_Customer_SpecialMainTypeArticleProvision"),
       System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Haupt - Kunde - " & 
                                         "Sonderprovision Vertreter - Staffel-Provision Vertreter 2' ein."),
-      System.ComponentModel.DesignerSerializationVisibilityAttribute(visibility:=ComponentModel.DesignerSerializationVisibility.Content)>
+      System.ComponentModel.DesignerSerializationVisibilityAttribute(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overridable Property lbl_Main_Customer_SpecialMainTypeArticleProvision_Agent2_MainScaleProvision() As Text
 
-  <System.ComponentModel.Category(Category:="Main_Customer_SpecialMainTypeArticleProvision"),
+  <System.ComponentModel.Category("Main_Customer_SpecialMainTypeArticleProvision"),
       System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Haupt - Kunde - " & 
                                         "Sonderprovision Agentur - Artikel-Type' ein."),
-      System.ComponentModel.DesignerSerializationVisibilityAttribute(visibility:=ComponentModel.DesignerSerializationVisibility.Content)>
+      System.ComponentModel.DesignerSerializationVisibilityAttribute(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overridable Property txt_Main_Customer_SpecialMainTypeArticleProvision_Agency_MainType() As Text
 
-  <System.ComponentModel.Category(Category:="Main_Customer_SpecialMainTypeArticleProvision"),
+  <System.ComponentModel.Category("Main_Customer_SpecialMainTypeArticleProvision"),
       System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Haupt - Kunde - " & 
                                         "Sonderprovision Agentur - Provisioninformation' ein."),
-      System.ComponentModel.DesignerSerializationVisibilityAttribute(visibility:=ComponentModel.DesignerSerializationVisibility.Content)>
+      System.ComponentModel.DesignerSerializationVisibilityAttribute(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overridable Property txt_Main_Customer_SpecialMainTypeArticleProvision_Agency_Info() As Text
 
-  <System.ComponentModel.Category(Category:="Main_Customer_SpecialMainTypeArticleProvision"),
+  <System.ComponentModel.Category("Main_Customer_SpecialMainTypeArticleProvision"),
       System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Haupt - Kunde - " & 
                                         "Sonderprovision Agentur - Beleg-Merkmal' ein."),
-      System.ComponentModel.DesignerSerializationVisibilityAttribute(visibility:=ComponentModel.DesignerSerializationVisibility.Content)>
+      System.ComponentModel.DesignerSerializationVisibilityAttribute(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overridable Property txt_Main_Customer_SpecialMainTypeArticleProvision_Agency_DocumentNote() As Text
 
-  <System.ComponentModel.Category(Category:="Main_Customer_SpecialMainTypeArticleProvision"),
+  <System.ComponentModel.Category("Main_Customer_SpecialMainTypeArticleProvision"),
       System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Haupt - Kunde - " & 
                                         "Sonderprovision Agentur - Provision Agentur' ein."),
-      System.ComponentModel.DesignerSerializationVisibilityAttribute(visibility:=ComponentModel.DesignerSerializationVisibility.Content)>
+      System.ComponentModel.DesignerSerializationVisibilityAttribute(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overridable Property txt_Main_Customer_SpecialMainTypeArticleProvision_Agency_Provision() As Text
 
-  <System.ComponentModel.Category(Category:="Main_Customer_SpecialMainTypeArticleProvision"),
+  <System.ComponentModel.Category("Main_Customer_SpecialMainTypeArticleProvision"),
       System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Haupt - Kunde - " & 
                                         "Sonderprovision Vertreter - Provision Vertreter 1' ein."),
-      System.ComponentModel.DesignerSerializationVisibilityAttribute(visibility:=ComponentModel.DesignerSerializationVisibility.Content)>
+      System.ComponentModel.DesignerSerializationVisibilityAttribute(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overridable Property txt_Main_Customer_SpecialMainTypeArticleProvision_Agent1_Provision() As Text
 
-  <System.ComponentModel.Category(Category:="Main_Customer_SpecialMainTypeArticleProvision"),
+  <System.ComponentModel.Category("Main_Customer_SpecialMainTypeArticleProvision"),
       System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Haupt - Kunde - " & 
                                         "Sonderprovision Vertreter - Provision Vertreter 2' ein."),
-      System.ComponentModel.DesignerSerializationVisibilityAttribute(visibility:=ComponentModel.DesignerSerializationVisibility.Content)>
+      System.ComponentModel.DesignerSerializationVisibilityAttribute(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overridable Property txt_Main_Customer_SpecialMainTypeArticleProvision_Agent2_Provision() As Text
 
   ''' <summary>
@@ -69,22 +69,22 @@ Partial Public Class LanguageOptions
   ''' A column title therefore holds only its caption string. Code that fills the columns reads it
   ''' as a String, not through Text members.
   ''' </summary>
-  <System.ComponentModel.Category(Category:="Main_Customer_SpecialMainTypeArticleProvision"),
+  <System.ComponentModel.Category("Main_Customer_SpecialMainTypeArticleProvision"),
       System.ComponentModel.Description("Hier geben Sie die Beschriftung des List-View-Columns für 'Haupt - " & 
                                         "Kunde - Sonderprovision Agentur - Artikel-Type' ein."),
-      System.ComponentModel.DesignerSerializationVisibilityAttribute(visibility:=ComponentModel.DesignerSerializationVisibility.Content)>
+      System.ComponentModel.DesignerSerializationVisibilityAttribute(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overridable Property lsv_clm_Main_Customer_SpecialMainTypeArticleProvision_Agency_MainType() As String
 
-  <System.ComponentModel.Category(Category:="Main_Customer_SpecialMainTypeArticleProvision"),
+  <System.ComponentModel.Category("Main_Customer_SpecialMainTypeArticleProvision"),
       System.ComponentModel.Description("Hier geben Sie die Beschriftung des List-View-Columns für 'Haupt - " & 
                                         "Kunde - Sonderprovision Agentur - Beleg-Merkmal' ein."),
-      System.ComponentModel.DesignerSerializationVisibilityAttribute(visibility:=ComponentModel.DesignerSerializationVisibility.Content)>
+      System.ComponentModel.DesignerSerializationVisibilityAttribute(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overridable Property lsv_clm_Main_Customer_SpecialMainTypeArticleProvision_Agency_DocumentNote() As String
 
-  <System.ComponentModel.Category(Category:="Main_Customer_SpecialMainTypeArticleProvision"),
+  <System.ComponentModel.Category("Main_Customer_SpecialMainTypeArticleProvision"),
       System.ComponentModel.Description("Hier geben Sie die Beschriftung des List-View-Columns für 'Haupt - " & 
                                         "Kunde - Sonderprovision Agentur - Information der Sonderprovision Agentur' ein."),
-      System.ComponentModel.DesignerSerializationVisibilityAttribute(visibility:=ComponentModel.DesignerSerializationVisibility.Content)>
+      System.ComponentModel.DesignerSerializationVisibilityAttribute(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overridable Property lsv_clm_Main_Customer_SpecialMainTypeArticleProvision_Agency_ProvisionInfo() As String
 
   ''' <summary>
@@ -93,11 +93,11 @@ Partial Public Class LanguageOptions
   ''' the placeholder hint on its own line in the designer's description pane. A translation must
   ''' keep #return# wherever a break is wanted.
   ''' </summary>
-  <System.ComponentModel.Category(Category:="Main_Customer_SpecialMainTypeArticleProvision"),
+  <System.ComponentModel.Category("Main_Customer_SpecialMainTypeArticleProvision"),
       System.ComponentModel.Description("Hier geben Sie die Nachricht für 'Haupt - Kunde - Sonderprovision " & 
                                         "Agentur - Löschen' ein." & vbNewLine &
                                         "Platzhalter #return# - für Umbruch"),
-      System.ComponentModel.DesignerSerializationVisibilityAttribute(visibility:=ComponentModel.DesignerSerializationVisibility.Content)>
+      System.ComponentModel.DesignerSerializationVisibilityAttribute(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overridable Property msg_Main_Customer_SpecialMainTypeArticleProvision_Agency_Delete() As String
 
 #End Region
@@ -110,28 +110,28 @@ Partial Public Class LanguageOptions
   ''' below. Translate the two as a pair so the question and the result report describe the same
   ''' action.
   ''' </summary>
-  <System.ComponentModel.Category(Category:="Main_Customer_SpecialMainTypeArticleProvision"),
+  <System.ComponentModel.Category("Main_Customer_SpecialMainTypeArticleProvision"),
       System.ComponentModel.Description("Hier geben Sie die Nachricht für 'Haupt - Kunde - Sonderprovision - " & 
                                         "alle markierten Datensätze auf alle Kunden mit gleicher Debitor-Nummer übertragen' ein." & vbNewLine &
                                         "Platzhalter #return# - für Umbruch"),
-      System.ComponentModel.DesignerSerializationVisibilityAttribute(visibility:=ComponentModel.DesignerSerializationVisibility.Content)>
+      System.ComponentModel.DesignerSerializationVisibilityAttribute(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overridable Property msg_Main_Customer_SpecialMainTypeArticleProvision_SetBySameDebitor() As String
 
   ''' <summary>
   ''' This is the report shown after the copy to customers with the same debtor number. It pairs
   ''' with SetBySameDebitor above, and #return# marks line breaks here as well.
   ''' </summary>
-  <System.ComponentModel.Category(Category:="Main_Customer_SpecialMainTypeArticleProvision"),
+  <System.ComponentModel.Category("Main_Customer_SpecialMainTypeArticleProvision"),
       System.ComponentModel.Description("Hier geben Sie die Nachricht für 'Haupt - Kunde - Sonderprovision - " & 
                                         "Es wurden alle markierten Datensätze auf alle Kunden mit gleicher Debitor-Nummer übertragen' ein." & vbNewLine &
                                         "Platzhalter #return# - für Umbruch"),
-      System.ComponentModel.DesignerSerializationVisibilityAttribute(visibility:=ComponentModel.DesignerSerializationVisibility.Content)>
+      System.ComponentModel.DesignerSerializationVisibilityAttribute(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overridable Property msg_Main_Customer_SpecialMainTypeArticleProvision_SetBySameDebitorOk() As String
 
-  <System.ComponentModel.Category(Category:="Charting"),
+  <System.ComponentModel.Category("Charting"),
       System.ComponentModel.Description("Hier geben Sie die Beschriftung des Kontextmenüs 'Haupt - Kunde - " & 
                                         "Sonderprovision - alle markierten Datensätze auf alle Kunden mit gleicher Debitor-Nummer übertragen' ein."),
-      System.ComponentModel.DesignerSerializationVisibilityAttribute(visibility:=ComponentModel.DesignerSerializationVisibility.Content)>
+      System.ComponentModel.DesignerSerializationVisibilityAttribute(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overridable Property cmnu_Main_Customer_SpecialMainTypeArticleProvision_SetBySameDebitor() As Text
 
 
@@ -144,98 +144,98 @@ Partial Public Class LanguageOptions
   ''' boxes are typed Text. Code that sets or reads it must use TextType members, and changing its
   ''' type affects every caller.
   ''' </summary>
-  <System.ComponentModel.Category(Category:="GoogleShopCategory"),
+  <System.ComponentModel.Category("GoogleShopCategory"),
       System.ComponentModel.Description("Hier geben Sie die Beschriftung für die Schaltfläche " & 
                                         "'Google Shop-Kategorie' ein."),
-      System.ComponentModel.DesignerSerializationVisibilityAttribute(visibility:=ComponentModel.DesignerSerializationVisibility.Content)>
+      System.ComponentModel.DesignerSerializationVisibilityAttribute(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overridable Property btn_GoogleShopCategory() As TextType
 
-  <System.ComponentModel.Category(Category:="GoogleShopCategory"),
+  <System.ComponentModel.Category("GoogleShopCategory"),
       System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Google " & 
                                         "Shop-Kategorie - Überschrift' ein."),
-      System.ComponentModel.DesignerSerializationVisibilityAttribute(visibility:=ComponentModel.DesignerSerializationVisibility.Content)>
+      System.ComponentModel.DesignerSerializationVisibilityAttribute(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overridable Property lbl_GoogleShopCategory_Headline() As Text
 
-  <System.ComponentModel.Category(Category:="GoogleShopCategory"),
+  <System.ComponentModel.Category("GoogleShopCategory"),
       System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Google " & 
                                         "Shop-Kategorie - Überschrift der Auflistung' ein."),
-      System.ComponentModel.DesignerSerializationVisibilityAttribute(visibility:=ComponentModel.DesignerSerializationVisibility.Content)>
+      System.ComponentModel.DesignerSerializationVisibilityAttribute(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overridable Property lbl_GoogleShopCategory_Headline_Register() As Text
 
-  <System.ComponentModel.Category(Category:="GoogleShopCategory"),
+  <System.ComponentModel.Category("GoogleShopCategory"),
       System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Google " & 
                                         "Shop-Kategorie - Überschrift der Auflistung' ein."),
-      System.ComponentModel.DesignerSerializationVisibilityAttribute(visibility:=ComponentModel.DesignerSerializationVisibility.Content)>
+      System.ComponentModel.DesignerSerializationVisibilityAttribute(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overridable Property lbl_GoogleShopCategory_Headline_Search() As Text
 
-  <System.ComponentModel.Category(Category:="GoogleShopCategory"),
+  <System.ComponentModel.Category("GoogleShopCategory"),
       System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Google " & 
                                         "Shop-Kategorie - Überschrift der Auflistung' ein."),
-      System.ComponentModel.DesignerSerializationVisibilityAttribute(visibility:=ComponentModel.DesignerSerializationVisibility.Content)>
+      System.ComponentModel.DesignerSerializationVisibilityAttribute(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overridable Property lbl_GoogleShopCategory_Headline_Selection() As Text
 
-  <System.ComponentModel.Category(Category:="GoogleShopCategory"),
+  <System.ComponentModel.Category("GoogleShopCategory"),
       System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Google " & 
                                         "Shop-Kategorie - Name' ein."),
-      System.ComponentModel.DesignerSerializationVisibilityAttribute(visibility:=ComponentModel.DesignerSerializationVisibility.Content)>
+      System.ComponentModel.DesignerSerializationVisibilityAttribute(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overridable Property lbl_GoogleShopCategory_Name() As Text
 
-  <System.ComponentModel.Category(Category:="GoogleShopCategory"),
+  <System.ComponentModel.Category("GoogleShopCategory"),
       System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Google " & 
                                         "Shop-Kategorie - Land' ein."),
-      System.ComponentModel.DesignerSerializationVisibilityAttribute(visibility:=ComponentModel.DesignerSerializationVisibility.Content)>
+      System.ComponentModel.DesignerSerializationVisibilityAttribute(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overridable Property lbl_GoogleShopCategory_State() As Text
 
-  <System.ComponentModel.Category(Category:="GoogleShopCategory"),
+  <System.ComponentModel.Category("GoogleShopCategory"),
       System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Google " & 
                                         "Shop-Kategorie - Interface - Überschrift' ein."),
-      System.ComponentModel.DesignerSerializationVisibilityAttribute(visibility:=ComponentModel.DesignerSerializationVisibility.Content)>
+      System.ComponentModel.DesignerSerializationVisibilityAttribute(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overridable Property lbl_GoogleShopCategory_Interface_Headline() As Text
 
-  <System.ComponentModel.Category(Category:="GoogleShopCategory"),
+  <System.ComponentModel.Category("GoogleShopCategory"),
       System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Google " & 
                                         "Shop-Kategorie - Interface - Info' ein."),
-      System.ComponentModel.DesignerSerializationVisibilityAttribute(visibility:=ComponentModel.DesignerSerializationVisibility.Content)>
+      System.ComponentModel.DesignerSerializationVisibilityAttribute(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overridable Property lbl_GoogleShopCategory_Interface_ReplicationInfo() As Text
 
-  <System.ComponentModel.Category(Category:="GoogleShopCategory"),
+  <System.ComponentModel.Category("GoogleShopCategory"),
       System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Google " & 
                                         "Shop-Kategorie - Kategorie-Name' ein."),
-      System.ComponentModel.DesignerSerializationVisibilityAttribute(visibility:=ComponentModel.DesignerSerializationVisibility.Content)>
+      System.ComponentModel.DesignerSerializationVisibilityAttribute(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overridable Property txt_GoogleShopCategory_Name() As Text
 
-  <System.ComponentModel.Category(Category:="GoogleShopCategory"),
+  <System.ComponentModel.Category("GoogleShopCategory"),
       System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Google " & 
                                         "Shop-Kategorie - Land der Google-Shop Kategorie' ein."),
-      System.ComponentModel.DesignerSerializationVisibilityAttribute(visibility:=ComponentModel.DesignerSerializationVisibility.Content)>
+      System.ComponentModel.DesignerSerializationVisibilityAttribute(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overridable Property txt_GoogleShopCategory_State() As Text
 
-  <System.ComponentModel.Category(Category:="GoogleShopCategory"),
+  <System.ComponentModel.Category("GoogleShopCategory"),
       System.ComponentModel.Description("Hier geben Sie die Beschriftung des List-View für 'Google " & 
                                         "Shop-Kategorie - Auflistung' ein."),
-      System.ComponentModel.DesignerSerializationVisibilityAttribute(visibility:=ComponentModel.DesignerSerializationVisibility.Content)>
+      System.ComponentModel.DesignerSerializationVisibilityAttribute(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overridable Property lsv_GoogleShopCategory() As Text
 
-  <System.ComponentModel.Category(Category:="GoogleShopCategory"),
+  <System.ComponentModel.Category("GoogleShopCategory"),
       System.ComponentModel.Description("Hier geben Sie die Beschriftung des List-View-Columns für 'Google " & 
                                         "Shop-Kategorie - Name' ein."),
-      System.ComponentModel.DesignerSerializationVisibilityAttribute(visibility:=ComponentModel.DesignerSerializationVisibility.Content)>
+      System.ComponentModel.DesignerSerializationVisibilityAttribute(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overridable Property lsv_clm_GoogleShopCategory_Name() As String
 
-  <System.ComponentModel.Category(Category:="GoogleShopCategory"),
+  <System.ComponentModel.Category("GoogleShopCategory"),
       System.ComponentModel.Description("Hier geben Sie die Beschriftung des List-View-Columns für 'Google " & 
                                         "Shop-Kategorie - Interface' ein."),
-      System.ComponentModel.DesignerSerializationVisibilityAttribute(visibility:=ComponentModel.DesignerSerializationVisibility.Content)>
+      System.ComponentModel.DesignerSerializationVisibilityAttribute(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overridable Property lsv_clm_GoogleShopCategory_Interface_Import() As String
 
   ''' <summary>
   ''' This is the delete prompt for a Google shop category. Only the #return# placeholder is named
   ''' for it.
   ''' </summary>
-  <System.ComponentModel.Category(Category:="GoogleShopCategory"),
+  <System.ComponentModel.Category("GoogleShopCategory"),
       System.ComponentModel.Description("Hier geben Sie die Nachricht für 'Google Shop-Kategorie - Löschen' ein." & vbNewLine &
                                         "Platzhalter #return# - für Umbruch"),
-      System.ComponentModel.DesignerSerializationVisibilityAttribute(visibility:=ComponentModel.DesignerSerializationVisibility.Content)>
+      System.ComponentModel.DesignerSerializationVisibilityAttribute(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overridable Property msg_GoogleShopCategory_Delete() As String
 
   ''' <summary>
@@ -245,45 +245,45 @@ Partial Public Class LanguageOptions
   ''' token such as #Time# no longer matches what the description tells the editor to use. For
   ''' example, "Deleted on #Zeit##return#by #Benutzer#." keeps all three tokens.
   ''' </summary>
-  <System.ComponentModel.Category(Category:="GoogleShopCategory"),
+  <System.ComponentModel.Category("GoogleShopCategory"),
       System.ComponentModel.Description("Hier geben Sie die Nachricht für 'Google Shop-Kategorie - Bereits " & 
                                         "Gelöscht' ein." & vbNewLine & 
                                         "Platzhalter #return# - für Umbruch, " & 
                                         "#Zeit# - für Löschdatum und Zeit, " & 
                                         "#Benutzer# für den Benutzer, der den Datensatz gelöscht hat."),
-      System.ComponentModel.DesignerSerializationVisibilityAttribute(visibility:=ComponentModel.DesignerSerializationVisibility.Content)>
+      System.ComponentModel.DesignerSerializationVisibilityAttribute(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overridable Property msg_GoogleShopCategory_Killed() As String
 
   ''' <summary>
   ''' This message is for a category that already exists. Only #return# is named as a placeholder,
   ''' so the text cannot name the duplicate through a token.
   ''' </summary>
-  <System.ComponentModel.Category(Category:="GoogleShopCategory"),
+  <System.ComponentModel.Category("GoogleShopCategory"),
       System.ComponentModel.Description("Hier geben Sie die Nachricht für 'Google Shop-Kategorie - Bereits " & 
                                         "Vorhanden' ein." & vbNewLine &
                                         "Platzhalter #return# - für Umbruch"),
-      System.ComponentModel.DesignerSerializationVisibilityAttribute(visibility:=ComponentModel.DesignerSerializationVisibility.Content)>
+      System.ComponentModel.DesignerSerializationVisibilityAttribute(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overridable Property msg_GoogleShopCategory_DoubleRecord() As String
 
   ''' <summary>
   ''' This message is for a category whose country cannot be identified. Only #return# is named as a
   ''' placeholder.
   ''' </summary>
-  <System.ComponentModel.Category(Category:="GoogleShopCategory"),
+  <System.ComponentModel.Category("GoogleShopCategory"),
       System.ComponentModel.Description("Hier geben Sie die Nachricht für 'Google Shop-Kategorie - Kein " & 
                                         "Land zu identifizieren' ein." & vbNewLine &
                                         "Platzhalter #return# - für Umbruch"),
-      System.ComponentModel.DesignerSerializationVisibilityAttribute(visibility:=ComponentModel.DesignerSerializationVisibility.Content)>
+      System.ComponentModel.DesignerSerializationVisibilityAttribute(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overridable Property msg_GoogleShopCategory_Interface_StateError() As String
 
   ''' <summary>
   ''' This form text is a plain String, unlike the Text-typed labels in the same category. It holds
   ''' only the caption string.
   ''' </summary>
-  <System.ComponentModel.Category(Category:="GoogleShopCategory"),
+  <System.ComponentModel.Category("GoogleShopCategory"),
       System.ComponentModel.Description("Hier geben Sie die Beschreibung eines Forms für 'Google " & 
                                         "Shop-Kategorie - Abgleich' ein."),
-      System.ComponentModel.DesignerSerializationVisibilityAttribute(visibility:=ComponentModel.DesignerSerializationVisibility.Content)>
+      System.ComponentModel.DesignerSerializationVisibilityAttribute(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overridable Property frm_GoogleShopCategory_Interface() As String
 
 #End Region
@@ -301,7 +301,7 @@ Partial Public Class LanguageOptions
   ''' an empty string is kept as given. An override that does not call MyBase leaves the backing
   ''' field untouched.
   ''' </summary>
-  <System.ComponentModel.Category(Category:="Workflow_Program_ShopMore"),
+  <System.ComponentModel.Category("Workflow_Program_ShopMore"),
       System.ComponentModel.Description("Hier geben Sie die Beschriftung für das TabPage 'Workflow Shop 1 - weitere Einstellung' an.")>
   Public Overridable Property TabPage_WorkflowProgramShopMore1_1Normal As String
     Get
@@ -316,7 +316,7 @@ Partial Public Class LanguageOptions
   ''' writes. When copying a block for another shop, change both names. A leftover number would make
   ''' two tab captions share one field, and setting one would silently overwrite the other.
   ''' </summary>
-  <System.ComponentModel.Category(Category:="Workflow_Program_ShopMore"),
+  <System.ComponentModel.Category("Workflow_Program_ShopMore"),
       System.ComponentModel.Description("Hier geben Sie die Beschriftung für das TabPage 'Workflow Shop 2 - weitere Einstellung' an.")>
   Public Overridable Property TabPage_WorkflowProgramShopMore2_1Normal As String
     Get
@@ -329,7 +329,7 @@ Partial Public Class LanguageOptions
   ''' <summary>
   ''' Same pattern as the other shop tabs. Property and backing field both carry the number 3.
   ''' </summary>
-  <System.ComponentModel.Category(Category:="Workflow_Program_ShopMore"),
+  <System.ComponentModel.Category("Workflow_Program_ShopMore"),
       System.ComponentModel.Description("Hier geben Sie die Beschriftung für das TabPage 'Workflow Shop 3 - weitere Einstellung' an.")>
   Public Overridable Property TabPage_WorkflowProgramShopMore3_1Normal As String
     Get
@@ -342,7 +342,7 @@ Partial Public Class LanguageOptions
   ''' <summary>
   ''' Same pattern as the other shop tabs. Property and backing field both carry the number 4.
   ''' </summary>
-  <System.ComponentModel.Category(Category:="Workflow_Program_ShopMore"),
+  <System.ComponentModel.Category("Workflow_Program_ShopMore"),
       System.ComponentModel.Description("Hier geben Sie die Beschriftung für das TabPage 'Workflow Shop 4 - weitere Einstellung' an.")>
   Public Overridable Property TabPage_WorkflowProgramShopMore4_1Normal As String
     Get
@@ -355,7 +355,7 @@ Partial Public Class LanguageOptions
   ''' <summary>
   ''' Same pattern as the other shop tabs. Property and backing field both carry the number 5.
   ''' </summary>
-  <System.ComponentModel.Category(Category:="Workflow_Program_ShopMore"),
+  <System.ComponentModel.Category("Workflow_Program_ShopMore"),
       System.ComponentModel.Description("Hier geben Sie die Beschriftung für das TabPage 'Workflow Shop 5 - weitere Einstellung' an.")>
   Public Overridable Property TabPage_WorkflowProgramShopMore5_1Normal As String
     Get
@@ -375,38 +375,38 @@ Partial Public Class LanguageOptions
   ''' "Workflow_Program_ShopMore" above. The designer therefore lists them in a separate group.
   ''' Merging the two strings would merge the groups.
   ''' </summary>
-  <System.ComponentModel.Category(Category:="Workflow_Program_Shop"),
+  <System.ComponentModel.Category("Workflow_Program_Shop"),
       System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Workflow-Programm - " & 
                                         "Shop - Google' ein."),
-      System.ComponentModel.DesignerSerializationVisibilityAttribute(visibility:=ComponentModel.DesignerSerializationVisibility.Content)>
+      System.ComponentModel.DesignerSerializationVisibilityAttribute(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overridable Property lbl_Workflow_Program_ShopGoogle() As Text
 
   ''' <summary>
   ''' This holds only the caption of the label beside the e-mail address field, not the address
   ''' itself.
   ''' </summary>
-  <System.ComponentModel.Category(Category:="Workflow_Program_Shop"),
+  <System.ComponentModel.Category("Workflow_Program_Shop"),
       System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Workflow-Programm - " & 
                                         "Shop - Google - E-Mail Adresse' ein."),
-      System.ComponentModel.DesignerSerializationVisibilityAttribute(visibility:=ComponentModel.DesignerSerializationVisibility.Content)>
+      System.ComponentModel.DesignerSerializationVisibilityAttribute(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overridable Property lbl_Workflow_Program_ShopGoogle_EMail() As Text
 
   ''' <summary>
   ''' This holds only the caption of the label beside the password field. It contains no password.
   ''' </summary>
-  <System.ComponentModel.Category(Category:="Workflow_Program_Shop"),
+  <System.ComponentModel.Category("Workflow_Program_Shop"),
       System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Workflow-Programm - " & 
                                         "Shop - Google - Passwort' ein."),
-      System.ComponentModel.DesignerSerializationVisibilityAttribute(visibility:=ComponentModel.DesignerSerializationVisibility.Content)>
+      System.ComponentModel.DesignerSerializationVisibilityAttribute(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overridable Property lbl_Workflow_Program_ShopGoogle_Password() As Text
 
   ''' <summary>
   ''' This holds only the caption of the label beside the shop name field, not the shop name itself.
   ''' </summary>
-  <System.ComponentModel.Category(Category:="Workflow_Program_Shop"),
+  <System.ComponentModel.Category("Workflow_Program_Shop"),
       System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Workflow-Programm - " & 
                                         "Shop - Google - Shop-Name' ein."),
-      System.ComponentModel.DesignerSerializationVisibilityAttribute(visibility:=ComponentModel.DesignerSerializationVisibility.Content)>
+      System.ComponentModel.DesignerSerializationVisibilityAttribute(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overridable Property lbl_Workflow_Program_ShopGoogle_ShopName() As Text
 
 #End Region

@@ -2,7 +2,7 @@ Imports CSDB
 Imports CSDB.clsGlobal
 
 Partial Public Class LanguageOptions
-	Implements CSInterfaces.iLanguage_KanBan
+	Implements iLanguage_KanBan
 
 
 #Region " Language_Main_Object_AdditionalInfo "

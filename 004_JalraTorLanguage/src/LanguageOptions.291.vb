@@ -13,17 +13,17 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("RunningChanges_Tour"),
       System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Änderung fortlaufend - Änderung der Tour nach Voreinstellung - Info ohne Auswahl' ein."),
       System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_RunningChanges_Tour_InfoNone() As LanguageOptions.Text
+    Public Overridable Property lbl_RunningChanges_Tour_InfoNone() As Text
 
     <System.ComponentModel.Category("RunningChanges_Tour"),
       System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Änderung fortlaufend - Änderung der Tour nach Voreinstellung - Info' ein."),
       System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_RunningChanges_Tour_Info() As LanguageOptions.Text
+    Public Overridable Property lbl_RunningChanges_Tour_Info() As Text
 
     <System.ComponentModel.Category("RunningChanges_Tour"),
       System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Änderung fortlaufend - Änderung der Tour nach Voreinstellung - Tour Voreinstellung' ein."),
       System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_RunningChanges_Tour_Tour() As LanguageOptions.Text
+    Public Overridable Property lbl_RunningChanges_Tour_Tour() As Text
 
 #End Region
 
@@ -39,17 +39,17 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("NewsletterBlackList"),
   System.ComponentModel.Description("Hier geben Sie die Beschriftung für die Schaltfläche 'Newsletter aktualisieren' ein."),
   System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property btn_NewsletterProtocol_Refresh() As LanguageOptions.TextType
+    Public Overridable Property btn_NewsletterProtocol_Refresh() As TextType
 
     ''' <summary>
-    ''' Like the other buttons here, this uses LanguageOptions.TextType rather than
-    ''' LanguageOptions.Text. A caption cannot be moved between the two groups of properties without
+    ''' Like the other buttons here, this uses TextType rather than
+    ''' Text. A caption cannot be moved between the two groups of properties without
     ''' changing its type.
     ''' </summary>
     <System.ComponentModel.Category("NewsletterBlackList"),
   System.ComponentModel.Description("Hier geben Sie die Beschriftung für die Schaltfläche 'Newsletter - ausgewählten Vorgang starten' ein."),
   System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property btn_NewsletterProtocol_Start() As LanguageOptions.TextType
+    Public Overridable Property btn_NewsletterProtocol_Start() As TextType
 
 
 #End Region
@@ -59,7 +59,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("NewsletterProtocol"),
      System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Newsletter Protokoll - Überschrift' ein."),
      System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_NewsletterProtocol_Headline() As LanguageOptions.Text
+    Public Overridable Property lbl_NewsletterProtocol_Headline() As Text
 
     ''' <summary>
     ''' The date filter uses three separate captions: DateRange for the group, DateRangeStart for
@@ -68,22 +68,22 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("NewsletterProtocol"),
        System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Newsletter Protokoll - Filter - Zeitraum' ein."),
        System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_NewsletterProtocol_Selection_DateRange() As LanguageOptions.Text
+    Public Overridable Property lbl_NewsletterProtocol_Selection_DateRange() As Text
 
     <System.ComponentModel.Category("NewsletterProtocol"),
        System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Newsletter Protokoll - Filter - Zeitraum Von' ein."),
        System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_NewsletterProtocol_Selection_DateRangeStart() As LanguageOptions.Text
+    Public Overridable Property lbl_NewsletterProtocol_Selection_DateRangeStart() As Text
 
     <System.ComponentModel.Category("NewsletterProtocol"),
    System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Newsletter Protokoll - Filter - Zeitraum Bis' ein."),
    System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_NewsletterProtocol_Selection_DateRangeEnd() As LanguageOptions.Text
+    Public Overridable Property lbl_NewsletterProtocol_Selection_DateRangeEnd() As Text
 
     <System.ComponentModel.Category("NewsletterProtocol"),
    System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Newsletter Protokoll - Info' ein."),
    System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_NewsletterProtocol_Info() As LanguageOptions.Text
+    Public Overridable Property lbl_NewsletterProtocol_Info() As Text
 
     ''' <summary>
     ''' The txt_ properties give the captions of text fields, while lbl_NewsletterProtocol_Info and
@@ -92,15 +92,15 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("NewsletterProtocol"),
    System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Newsletter Protokoll - E-Mail Adresse' ein."),
    System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property txt_NewsletterProtocol_MailAddress() As LanguageOptions.Text
+    Public Overridable Property txt_NewsletterProtocol_MailAddress() As Text
 
     <System.ComponentModel.Category("NewsletterProtocol"),
    System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Newsletter Protokoll - Info' ein."),
    System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property txt_NewsletterProtocol_Info() As LanguageOptions.Text
+    Public Overridable Property txt_NewsletterProtocol_Info() As Text
 
     ''' <summary>
-    ''' List-view column captions are plain String, not LanguageOptions.Text. An auto-implemented
+    ''' List-view column captions are plain String, not Text. An auto-implemented
     ''' String property starts as Nothing, so reading it before a value is assigned yields Nothing
     ''' rather than text.
     ''' </summary>
@@ -194,7 +194,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("NewsletterProtocol"),
   System.ComponentModel.Description("Hier geben Sie die Beschriftung für das Context-Menü 'Newsletter Protokoll - Kunde im Hauptfenster aufrufen' an."),
   System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property mnu_NewsletterProtocol_GotoCustomer() As LanguageOptions.Text
+    Public Overridable Property mnu_NewsletterProtocol_GotoCustomer() As Text
 
     ''' <summary>
     ''' The three black-list entries differ as follows: one removes an entry, one removes it and
@@ -204,12 +204,12 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("NewsletterProtocol"),
    System.ComponentModel.Description("Hier geben Sie die Beschriftung für das Context-Menü 'Newsletter Protokoll - Eintrag aus der Black-List löschen' an."),
    System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property mnu_NewsletterProtocol_mnuDelFromBlackList() As LanguageOptions.Text
+    Public Overridable Property mnu_NewsletterProtocol_mnuDelFromBlackList() As Text
 
     <System.ComponentModel.Category("NewsletterProtocol"),
  System.ComponentModel.Description("Hier geben Sie die Beschriftung für das Context-Menü 'Newsletter Protokoll - Eintrag aus der Black-List löschen und Newsletter erneut senden' an."),
  System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property mnu_NewsletterProtocol_mnuDelFromBlackListAndSendAgain() As LanguageOptions.Text
+    Public Overridable Property mnu_NewsletterProtocol_mnuDelFromBlackListAndSendAgain() As Text
 
     ''' <summary>
     ''' Enable and disable are two separate captions, not one caption that toggles.
@@ -217,17 +217,17 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("NewsletterProtocol"),
    System.ComponentModel.Description("Hier geben Sie die Beschriftung für das Context-Menü 'Newsletter Protokoll - Newsletter deaktivieren' an."),
    System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property mnu_NewsletterProtocol_Disable() As LanguageOptions.Text
+    Public Overridable Property mnu_NewsletterProtocol_Disable() As Text
 
     <System.ComponentModel.Category("NewsletterProtocol"),
   System.ComponentModel.Description("Hier geben Sie die Beschriftung für das Context-Menü 'Newsletter Protokoll - Newsletter aktivieren' an."),
   System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property mnu_NewsletterProtocol_Enable() As LanguageOptions.Text
+    Public Overridable Property mnu_NewsletterProtocol_Enable() As Text
 
     <System.ComponentModel.Category("NewsletterProtocol"),
    System.ComponentModel.Description("Hier geben Sie die Beschriftung für das Context-Menü 'Newsletter Protokoll - Eintrag auf Black-List setzen' an."),
    System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property mnu_NewsletterProtocol_mnuSetToBlackList() As LanguageOptions.Text
+    Public Overridable Property mnu_NewsletterProtocol_mnuSetToBlackList() As Text
 
     ''' <summary>
     ''' NoError and Error are two separate checkboxes, each with its own caption, so both, either or
@@ -236,22 +236,22 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("NewsletterProtocol"),
   System.ComponentModel.Description("Hier geben Sie die Beschriftung der Checkbox für 'Newsletter Protokoll - Daten ohne Fehler' ein."),
   System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property chk_NewsletterProtocol_NoError() As LanguageOptions.Text
+    Public Overridable Property chk_NewsletterProtocol_NoError() As Text
 
     <System.ComponentModel.Category("NewsletterProtocol"),
   System.ComponentModel.Description("Hier geben Sie die Beschriftung der Checkbox für 'Newsletter Protokoll - Daten mit Fehler' ein."),
   System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property chk_NewsletterProtocol_Error() As LanguageOptions.Text
+    Public Overridable Property chk_NewsletterProtocol_Error() As Text
 
     ''' <summary>
     ''' By the descriptions, this radio button and msg_NewsletterProtocol_Event_Save both refer to
-    ''' writing events. The button caption is LanguageOptions.Text, while the message is a String
+    ''' writing events. The button caption is Text, while the message is a String
     ''' with placeholders.
     ''' </summary>
     <System.ComponentModel.Category("NewsletterProtocol"),
   System.ComponentModel.Description("Hier geben Sie die Beschriftung eines RadioButton für 'Newsletter Protokoll - Vorgang: Schreibe Ereignis' ein."),
   System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property rad_NewsletterProtocol_SetEvent() As LanguageOptions.Text
+    Public Overridable Property rad_NewsletterProtocol_SetEvent() As Text
 
     ''' <summary>
     ''' Per its description, this message may contain the placeholders #return#, #ds# and #error#,
@@ -281,17 +281,17 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("MediaLicenceProvision"),
    System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Haupt - Rabattvereinbarung - Überschrift' ein."),
    System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_MediaLicenceProvision_Headline() As LanguageOptions.Text
+    Public Overridable Property lbl_MediaLicenceProvision_Headline() As Text
 
     <System.ComponentModel.Category("MediaLicenceProvision"),
 System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Haupt - Rabattvereinbarung - Überschrift der Auflistung' ein."),
 System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_MediaLicenceProvision_Headline_Register() As LanguageOptions.Text
+    Public Overridable Property lbl_MediaLicenceProvision_Headline_Register() As Text
 
     <System.ComponentModel.Category("MediaLicenceProvision"),
    System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Haupt - Rabattvereinbarung - Zahlung-Art' ein."),
    System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_MediaLicenceProvision_PaymentPractice() As LanguageOptions.Text
+    Public Overridable Property lbl_MediaLicenceProvision_PaymentPractice() As Text
 
     ''' <summary>
     ''' The commission labels come in three tiers, each a separate caption: first year, second year,
@@ -300,26 +300,26 @@ System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.Desi
     <System.ComponentModel.Category("MediaLicenceProvision"),
 System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Haupt - Rabattvereinbarung - Provision 1. Jahr' ein."),
 System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_MediaLicenceProvision_ProvisionFirstYear() As LanguageOptions.Text
+    Public Overridable Property lbl_MediaLicenceProvision_ProvisionFirstYear() As Text
 
     <System.ComponentModel.Category("MediaLicenceProvision"),
 System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Haupt - Rabattvereinbarung - Provision 2. Jahr' ein."),
 System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_MediaLicenceProvision_ProvisionSecondYear() As LanguageOptions.Text
+    Public Overridable Property lbl_MediaLicenceProvision_ProvisionSecondYear() As Text
 
     <System.ComponentModel.Category("MediaLicenceProvision"),
 System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Haupt - Rabattvereinbarung - Provision Folgejahre' ein."),
 System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_MediaLicenceProvision_ProvisionFollowingYears() As LanguageOptions.Text
+    Public Overridable Property lbl_MediaLicenceProvision_ProvisionFollowingYears() As Text
 
     ''' <summary>
-    ''' This button also uses LanguageOptions.TextType, like the newsletter buttons, not
-    ''' LanguageOptions.Text.
+    ''' This button also uses TextType, like the newsletter buttons, not
+    ''' Text.
     ''' </summary>
     <System.ComponentModel.Category("MediaLicenceProvision"),
        System.ComponentModel.Description("Hier geben Sie die Beschriftung für die Schaltfläche 'Haupt - Rabattvereinbarung' ein."),
        System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property btn_MediaLicenceProvision() As LanguageOptions.TextType
+    Public Overridable Property btn_MediaLicenceProvision() As TextType
 
     ''' <summary>
     ''' The payment-type text exists twice: as the label at

@@ -1,6 +1,7 @@
 Imports System.ComponentModel
 
 Partial Public Class LanguageOptions
+    ' No language class overrides these properties, so they are not Overridable: Mono gives a class at most 32,768 virtual slots.
 #Region "Meldungen Ereignis Programm Anfang / Ende "
     ''' <summary>
     ''' Category and Description set how this text appears in a PropertyGrid. The category string
@@ -11,7 +12,7 @@ Partial Public Class LanguageOptions
     <Category("Login")>
     <Description("Hier geben Sie die Nachricht des Login-Ereignisses 'Instanz Warenzugang-Beleg laden' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
-    Public Overridable Property msg_Login_Event_SetProgramInstance_DocumentInwardGoodsMovement As String
+    Public Property msg_Login_Event_SetProgramInstance_DocumentInwardGoodsMovement As String
         Get
             ' The stored value is returned as it is, including Nothing. No fallback text is
             ' supplied when nothing was set.
@@ -27,7 +28,7 @@ Partial Public Class LanguageOptions
     <Category("Login")>
     <Description("Hier geben Sie die Nachricht des Login-Ereignisses 'Instanz Handelsvertreter-Beleg laden' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
-    Public Overridable Property msg_Login_Event_SetProgramInstance_DocumentCommercialAgency As String
+    Public Property msg_Login_Event_SetProgramInstance_DocumentCommercialAgency As String
         Get
             Return _msg_Login_Event_SetProgramInstance_DocumentCommercialAgency
         End Get
@@ -39,7 +40,7 @@ Partial Public Class LanguageOptions
     <Category("Login")>
     <Description("Hier geben Sie die Nachricht des Login-Ereignisses 'Instanz Such-Inlay laden' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
-    Public Overridable Property msg_Login_Event_SetProgramInstance_SearchInlay As String
+    Public Property msg_Login_Event_SetProgramInstance_SearchInlay As String
         Get
             Return _msg_Login_Event_SetProgramInstance_SearchInlay
         End Get
@@ -51,7 +52,7 @@ Partial Public Class LanguageOptions
     <Category("Login")>
     <Description("Hier geben Sie die Nachricht des Login-Ereignisses 'Temp-Ordner löschen' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
-    Public Overridable Property msg_Login_Event_DeleteTempPath As String
+    Public Property msg_Login_Event_DeleteTempPath As String
         Get
             Return _msg_Login_Event_DeleteTempPath
         End Get
@@ -66,7 +67,7 @@ Partial Public Class LanguageOptions
     ''' </summary>
     <Category("LogOut")>
     <Description("Hier geben Sie die Nachricht des LogOut-Ereignisses 'Speicher Mitarbeitereinstellung - Anzeige der Forms' ein.")>
-    Public Overridable Property EventMessageProgramEndSaveUserWorkflowFormShow As String
+    Public Property EventMessageProgramEndSaveUserWorkflowFormShow As String
         Get
             Return EventMessageProgramEndSaveUserWorkflowFormShow_Private
         End Get
@@ -77,7 +78,7 @@ Partial Public Class LanguageOptions
 
     <Category("LogOut")>
     <Description("Hier geben Sie die Nachricht des LogOut-Ereignisses 'Speicher Mitarbeitereinstellung - Anzeige der Controls' ein.")>
-    Public Overridable Property EventMessageProgramEndSaveUserWorkflowCtrlShow As String
+    Public Property EventMessageProgramEndSaveUserWorkflowCtrlShow As String
         Get
             Return EventMessageProgramEndSaveUserWorkflowCtrlShow_Private
         End Get
@@ -88,7 +89,7 @@ Partial Public Class LanguageOptions
 
     <Category("LogOut")>
     <Description("Hier geben Sie die Nachricht des LogOut-Ereignisses 'Speicher Mitarbeitereinstellung - Suche' ein.")>
-    Public Overridable Property EventMessageProgramEndSaveUserWorkflowSearch As String
+    Public Property EventMessageProgramEndSaveUserWorkflowSearch As String
         Get
             Return EventMessageProgramEndSaveUserWorkflowSearch_Private
         End Get
@@ -99,7 +100,7 @@ Partial Public Class LanguageOptions
 
     <Category("LogOut")>
     <Description("Hier geben Sie die Nachricht des LogOut-Ereignisses 'Speicher Mitarbeitereinstellung - Suchfilter' ein.")>
-    Public Overridable Property EventMessageProgramEndSaveUserWorkflowSearchFilter As String
+    Public Property EventMessageProgramEndSaveUserWorkflowSearchFilter As String
         Get
             Return EventMessageProgramEndSaveUserWorkflowSearchFilter_Private
         End Get
@@ -110,7 +111,7 @@ Partial Public Class LanguageOptions
 
     <Category("LogOut")>
     <Description("Hier geben Sie die Nachricht des LogOut-Ereignisses 'Speicher Mitarbeitereinstellung - Allgemein' ein.")>
-    Public Overridable Property EventMessageProgramEndSaveUserWorkflowGeneral As String
+    Public Property EventMessageProgramEndSaveUserWorkflowGeneral As String
         Get
             Return EventMessageProgramEndSaveUserWorkflowGeneral_Private
         End Get
@@ -121,7 +122,7 @@ Partial Public Class LanguageOptions
 
     <Category("LogOut")>
     <Description("Hier geben Sie die Nachricht des LogOut-Ereignisses 'Speicher Mitarbeitereinstellung - Suche der Reports' ein.")>
-    Public Overridable Property EventMessageProgramEndSaveUserWorkflowSearchReport As String
+    Public Property EventMessageProgramEndSaveUserWorkflowSearchReport As String
         Get
             Return EventMessageProgramEndSaveUserWorkflowSearchReport_Private
         End Get
@@ -137,7 +138,7 @@ Partial Public Class LanguageOptions
     ''' </summary>
     <Category("LogOut")>
     <Description("Hier geben Sie die Nachricht des LogOut-Ereignisses 'Speicher Mitarbeitereinstellung - Suche der Reports' ein.")>
-    Public Overridable Property EventMessageProgramEndSaveUserSubShowWorkflow As String
+    Public Property EventMessageProgramEndSaveUserSubShowWorkflow As String
         Get
             Return EventMessageProgramEndSaveUserSubShowWorkflow_Private
         End Get
@@ -148,7 +149,7 @@ Partial Public Class LanguageOptions
 
     <Category("LogOut")>
     <Description("Hier geben Sie die Nachricht des LogOut-Ereignisses 'Speicher Mitarbeitereinstellung - Einstellung der Statistik-Anzeige' ein.")>
-    Public Overridable Property EventMessageProgramEndSaveUserStatisticWorkflow As String
+    Public Property EventMessageProgramEndSaveUserStatisticWorkflow As String
         Get
             Return EventMessageProgramEndSaveUserStatisticWorkflow_Private
         End Get
@@ -159,7 +160,7 @@ Partial Public Class LanguageOptions
 
     <Category("LogOut")>
     <Description("Hier geben Sie die Nachricht des LogOut-Ereignisses 'Speicher Mitarbeitereinstellung - Dashboard' ein.")>
-    Public Overridable Property EventMessageProgramEndSaveDashboard As String
+    Public Property EventMessageProgramEndSaveDashboard As String
         Get
             Return EventMessageProgramEndSaveDashboard_Private
         End Get
@@ -170,7 +171,7 @@ Partial Public Class LanguageOptions
 
     <Category("LogOut")>
     <Description("Hier geben Sie die Nachricht des LogOut-Ereignisses 'Speicher Computereinstellung' ein.")>
-    Public Overridable Property EventMessageProgramEndSaveComputerWorkflow As String
+    Public Property EventMessageProgramEndSaveComputerWorkflow As String
         Get
             Return EventMessageProgramEndSaveComputerWorkflow_Private
         End Get
@@ -186,7 +187,7 @@ Partial Public Class LanguageOptions
     ''' </summary>
     <Category("LogOut")>
     <Description("Hier geben Sie die Nachricht des LogOut-Ereignisses 'Lade Mitarbeitereinstellung - Anzeige der Forms' ein.")>
-    Public Overridable Property EventMessageProgramBeginLoadUserWorkflowFormShow As String
+    Public Property EventMessageProgramBeginLoadUserWorkflowFormShow As String
         Get
             Return EventMessageProgramBeginLoadUserWorkflowFormShow_Private
         End Get
@@ -197,7 +198,7 @@ Partial Public Class LanguageOptions
 
     <Category("LogOut")>
     <Description("Hier geben Sie die Nachricht des LogOut-Ereignisses 'Lade Mitarbeitereinstellung - Anzeige der Controls' ein.")>
-    Public Overridable Property EventMessageProgramBeginLoadUserWorkflowCtrlShow As String
+    Public Property EventMessageProgramBeginLoadUserWorkflowCtrlShow As String
         Get
             Return EventMessageProgramBeginLoadUserWorkflowCtrlShow_Private
         End Get
@@ -208,7 +209,7 @@ Partial Public Class LanguageOptions
 
     <Category("LogOut")>
     <Description("Hier geben Sie die Nachricht des LogOut-Ereignisses 'Lade Mitarbeitereinstellung - Suche' ein.")>
-    Public Overridable Property EventMessageProgramBeginLoadUserWorkflowSearch As String
+    Public Property EventMessageProgramBeginLoadUserWorkflowSearch As String
         Get
             Return EventMessageProgramBeginLoadUserWorkflowSearch_Private
         End Get
@@ -219,7 +220,7 @@ Partial Public Class LanguageOptions
 
     <Category("LogOut")>
     <Description("Hier geben Sie die Nachricht des LogOut-Ereignisses 'Lade Mitarbeitereinstellung - Suchfilter' ein.")>
-    Public Overridable Property EventMessageProgramBeginLoadUserWorkflowSearchFilter As String
+    Public Property EventMessageProgramBeginLoadUserWorkflowSearchFilter As String
         Get
             Return EventMessageProgramBeginLoadUserWorkflowSearchFilter_Private
         End Get
@@ -230,7 +231,7 @@ Partial Public Class LanguageOptions
 
     <Category("LogOut")>
     <Description("Hier geben Sie die Nachricht des LogOut-Ereignisses 'Lade Mitarbeitereinstellung - Allgemein' ein.")>
-    Public Overridable Property EventMessageProgramBeginLoadUserWorkflowGeneral As String
+    Public Property EventMessageProgramBeginLoadUserWorkflowGeneral As String
         Get
             Return EventMessageProgramBeginLoadUserWorkflowGeneral_Private
         End Get
@@ -241,7 +242,7 @@ Partial Public Class LanguageOptions
 
     <Category("LogOut")>
     <Description("Hier geben Sie die Nachricht des LogOut-Ereignisses 'Lade Mitarbeitereinstellung - Report' ein.")>
-    Public Overridable Property EventMessageProgramBeginLoadUserWorkflowReport As String
+    Public Property EventMessageProgramBeginLoadUserWorkflowReport As String
         Get
             Return EventMessageProgramBeginLoadUserWorkflowReport_Private
         End Get
@@ -252,7 +253,7 @@ Partial Public Class LanguageOptions
 
     <Category("LogOut")>
     <Description("Hier geben Sie die Nachricht des LogOut-Ereignisses 'Lade Mitarbeiter-Berechtigungen' ein.")>
-    Public Overridable Property EventMessageProgramBeginLoadUserWorkflowAuthority As String
+    Public Property EventMessageProgramBeginLoadUserWorkflowAuthority As String
         Get
             Return EventMessageProgramBeginLoadUserWorkflowAuthority_Private
         End Get
@@ -263,7 +264,7 @@ Partial Public Class LanguageOptions
 
     <Category("LogOut")>
     <Description("Hier geben Sie die Nachricht des LogOut-Ereignisses 'Lade Mitarbeiter-Information zur ' ein.")>
-    Public Overridable Property EventMessageProgramBeginLoadUserWorkflowStatisticShow As String
+    Public Property EventMessageProgramBeginLoadUserWorkflowStatisticShow As String
         Get
             Return EventMessageProgramBeginLoadUserWorkflowStatisticShow_Private
         End Get
@@ -274,7 +275,7 @@ Partial Public Class LanguageOptions
 
     <Category("LogOut")>
     <Description("Hier geben Sie die Nachricht des LogOut-Ereignisses 'Lade Mitarbeiter-Information Dashboard' ein.")>
-    Public Overridable Property EventMessageProgramBeginLoadUserWorkflowDashboard As String
+    Public Property EventMessageProgramBeginLoadUserWorkflowDashboard As String
         Get
             Return EventMessageProgramBeginLoadUserWorkflowDashboard_Private
         End Get
@@ -285,7 +286,7 @@ Partial Public Class LanguageOptions
 
     <Category("LogOut")>
     <Description("Hier geben Sie die Nachricht des LogOut-Ereignisses 'Lade Mitarbeitereinstellung - Suche der Reports' ein.")>
-    Public Overridable Property EventMessageProgramBeginLoadUserWorkflowSearchReport As String
+    Public Property EventMessageProgramBeginLoadUserWorkflowSearchReport As String
         Get
             Return EventMessageProgramBeginLoadUserWorkflowSearchReport_Private
         End Get
@@ -296,7 +297,7 @@ Partial Public Class LanguageOptions
 
     <Category("LogOut")>
     <Description("Hier geben Sie die Nachricht des LogOut-Ereignisses 'Starte Hintergrundprozesse - Outlook' ein.")>
-    Public Overridable Property EventMessageProgramBeginLoadStartOutlook As String
+    Public Property EventMessageProgramBeginLoadStartOutlook As String
         Get
             Return EventMessageProgramBeginLoadStartOutlook_Private
         End Get
@@ -312,7 +313,7 @@ Partial Public Class LanguageOptions
     ''' </summary>
     <Category("LogOut")>
     <Description("Hier geben Sie die Nachricht des LogOut-Ereignisses 'Lade Mitarbeitereinstellung - Suche der Reports' ein.")>
-    Public Overridable Property EventMessageProgramBeginLoadUserSubShowWorkflow As String
+    Public Property EventMessageProgramBeginLoadUserSubShowWorkflow As String
         Get
             Return EventMessageProgramBeginLoadUserSubShowWorkflow_Private
         End Get
@@ -323,7 +324,7 @@ Partial Public Class LanguageOptions
 
     <Category("LogOut")>
     <Description("Hier geben Sie die Nachricht des LogOut-Ereignisses 'Ausführung Versionspflegen")>
-    Public Overridable Property EventMessageProgramBeginLoadVersionSupportExecute As String
+    Public Property EventMessageProgramBeginLoadVersionSupportExecute As String
         Get
             Return EventMessageProgramBeginLoadVersionSupportExecute_Private
         End Get
@@ -334,7 +335,7 @@ Partial Public Class LanguageOptions
 
     <Category("LogOut")>
     <Description("Hier geben Sie die Nachricht des LogOut-Ereignisses 'Hole Computer-Name' ein.")>
-    Public Overridable Property EventMessageProgramBeginGetComputerName As String
+    Public Property EventMessageProgramBeginGetComputerName As String
         Get
             Return EventMessageProgramBeginGetComputerName_Private
         End Get
@@ -345,7 +346,7 @@ Partial Public Class LanguageOptions
 
     <Category("LogOut")>
     <Description("Hier geben Sie die Nachricht des LogOut-Ereignisses 'Initialisiere Remoting' ein.")>
-    Public Overridable Property EventMessageProgramBeginInitRemote As String
+    Public Property EventMessageProgramBeginInitRemote As String
         Get
             Return EventMessageProgramBeginInitRemote_Private
         End Get
@@ -356,7 +357,7 @@ Partial Public Class LanguageOptions
 
     <Category("LogOut")>
     <Description("Hier geben Sie die Nachricht des LogOut-Ereignisses 'lade Programmeinstellungen' ein.")>
-    Public Overridable Property EventMessageProgramBegin_LoadProgramData As String
+    Public Property EventMessageProgramBegin_LoadProgramData As String
         Get
             Return EventMessageProgramBegin_LoadProgramData_Private
         End Get
@@ -367,7 +368,7 @@ Partial Public Class LanguageOptions
 
     <Category("LogOut")>
     <Description("Hier geben Sie die Nachricht des LogOut-Ereignisses 'lade Computereinstellungen' ein.")>
-    Public Overridable Property EventMessageComputerBegin_LoadComputerData As String
+    Public Property EventMessageComputerBegin_LoadComputerData As String
         Get
             Return EventMessageComputerBegin_LoadComputerData_Private
         End Get
@@ -384,7 +385,7 @@ Partial Public Class LanguageOptions
     ''' </summary>
     <Category("Login")>
     <Description("Hier geben Sie die Nachricht einer Message-Box für den fehlgeschlagenen Verbindungsaufbau zum angegebenen Server ein.")>
-    Public Overridable Property MessageErrorServerConnectionFailed As String
+    Public Property MessageErrorServerConnectionFailed As String
         Get
             Return MessageErrorServerConnectionFailed_Private
         End Get
@@ -395,7 +396,7 @@ Partial Public Class LanguageOptions
 
     <Category("Login")>
     <Description("Hier geben Sie die Nachricht einer Info-Message-Box für das Fehlen einer Datenbank in einem vorhandenen Lizenzordner ein.")>
-    Public Overridable Property MessageInfoNoDB As String
+    Public Property MessageInfoNoDB As String
         Get
             Return MessageInfoNoDB_Private
         End Get
@@ -406,7 +407,7 @@ Partial Public Class LanguageOptions
 
     <Category("Login")>
     <Description("Hier geben Sie die Nachricht einer Info-Message-Box für die Eingabe einer bereits vorhandenen IP-Adresse.")>
-    Public Overridable Property MessageInfoIpExisting As String
+    Public Property MessageInfoIpExisting As String
         Get
             Return MessageInfoIpExisting_Private
         End Get
@@ -423,7 +424,7 @@ Partial Public Class LanguageOptions
     ''' </summary>
     <Category("ErrorMessage")>
     <Description("Hier geben Sie die Beschriftung eines Überschrift Label-Feldes für 'Fehlermeldung' an.")>
-    Public Overridable Property LabelHeadlineError_1Normal As String
+    Public Property LabelHeadlineError_1Normal As String
         Get
             Return LabelHeadlineError_1Normal_Private
         End Get
@@ -434,7 +435,7 @@ Partial Public Class LanguageOptions
 
     <Category("ErrorMessage")>
     <Description("Hier geben Sie die ToolTip Beschriftung eines Überschrift Label-Feldes für 'Fehlermeldung' an.")>
-    Public Overridable Property LabelHeadlineError_3ToolTipNormal As String
+    Public Property LabelHeadlineError_3ToolTipNormal As String
         Get
             Return LabelHeadlineError_3ToolTipNormal_Private
         End Get
@@ -445,7 +446,7 @@ Partial Public Class LanguageOptions
 
     <Category("ErrorMessage")>
     <Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Allgemeine Beschreibung der Fehlermeldung' an.")>
-    Public Overridable Property LabelErrorText_1Normal As String
+    Public Property LabelErrorText_1Normal As String
         Get
             Return LabelErrorText_1Normal_Private
         End Get
@@ -456,7 +457,7 @@ Partial Public Class LanguageOptions
 
     <Category("ErrorMessage")>
     <Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes für 'Allgemeine Beschreibung der Fehlermeldungs' an.")>
-    Public Overridable Property LabelErrorText_3ToolTipNormal As String
+    Public Property LabelErrorText_3ToolTipNormal As String
         Get
             Return LabelErrorText_3ToolTipNormal_Private
         End Get
@@ -467,7 +468,7 @@ Partial Public Class LanguageOptions
 
     <Category("ErrorMessage")>
     <Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Herkunft des Fehlers' an.")>
-    Public Overridable Property LabelErrorModule_1Normal As String
+    Public Property LabelErrorModule_1Normal As String
         Get
             Return LabelErrorModule_1Normal_Private
         End Get
@@ -478,7 +479,7 @@ Partial Public Class LanguageOptions
 
     <Category("ErrorMessage")>
     <Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes für 'Herkunft des Fehlers' an.")>
-    Public Overridable Property LabelErrorModule_3ToolTipNormal As String
+    Public Property LabelErrorModule_3ToolTipNormal As String
         Get
             Return LabelErrorModule_3ToolTipNormal_Private
         End Get
@@ -489,7 +490,7 @@ Partial Public Class LanguageOptions
 
     <Category("ErrorMessage")>
     <Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Fehlernummer' an.")>
-    Public Overridable Property LabelErrorNumber_1Normal As String
+    Public Property LabelErrorNumber_1Normal As String
         Get
             Return LabelErrorNumber_1Normal_Private
         End Get
@@ -500,7 +501,7 @@ Partial Public Class LanguageOptions
 
     <Category("ErrorMessage")>
     <Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes für 'Fehlernummer' an.")>
-    Public Overridable Property LabelErrorNumber_3ToolTipNormal As String
+    Public Property LabelErrorNumber_3ToolTipNormal As String
         Get
             Return LabelErrorNumber_3ToolTipNormal_Private
         End Get
@@ -511,7 +512,7 @@ Partial Public Class LanguageOptions
 
     <Category("ErrorMessage")>
     <Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Fehlerbeschreibung' an.")>
-    Public Overridable Property LabelErrorMessage_1Normal As String
+    Public Property LabelErrorMessage_1Normal As String
         Get
             Return LabelErrorMessage_1Normal_Private
         End Get
@@ -522,7 +523,7 @@ Partial Public Class LanguageOptions
 
     <Category("ErrorMessage")>
     <Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes für 'Fehlerbeschreibung' an.")>
-    Public Overridable Property LabelErrorMessage_3ToolTipNormal As String
+    Public Property LabelErrorMessage_3ToolTipNormal As String
         Get
             Return LabelErrorMessage_3ToolTipNormal_Private
         End Get
@@ -533,7 +534,7 @@ Partial Public Class LanguageOptions
 
     <Category("ErrorMessage")>
     <Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Fehlerinfo' an.")>
-    Public Overridable Property LabelErrorInfo_1Normal As String
+    Public Property LabelErrorInfo_1Normal As String
         Get
             Return LabelErrorInfo_1Normal_Private
         End Get
@@ -544,7 +545,7 @@ Partial Public Class LanguageOptions
 
     <Category("ErrorMessage")>
     <Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes für 'Fehlerinfo' an.")>
-    Public Overridable Property LabelErrorInfo_3ToolTipNormal As String
+    Public Property LabelErrorInfo_3ToolTipNormal As String
         Get
             Return LabelErrorInfo_3ToolTipNormal_Private
         End Get
@@ -561,7 +562,7 @@ Partial Public Class LanguageOptions
     <Category("Global")>
     <Description("Hier geben Sie die Beschriftung des Labels für 'Fehlermeldung - Datenschutzinformation' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_ErrorCustomerInfo As Text
+    Public Property lbl_ErrorCustomerInfo As Text
         Get
             Return _lbl_ErrorCustomerInfo
         End Get
@@ -577,7 +578,7 @@ Partial Public Class LanguageOptions
     <Category("Global")>
     <Description("Hier geben Sie die Beschriftung des Labels für 'Fehlermeldung - Datenschutzinformation' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_ErrorDataProtectionInfo As Text
+    Public Property lbl_ErrorDataProtectionInfo As Text
         Get
             Return _lbl_ErrorDataProtectionInfo
         End Get
@@ -596,7 +597,7 @@ Partial Public Class LanguageOptions
     <Category("Global")>
     <Description("Hier geben Sie die Nachricht für 'Allgemein - Zusatzinfo - Keine Lizenz für den Programmpunkt' ein." & vbCrLf & "Platzhalter #return# - für Umbruch")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
-    Public Overridable Property msg_Global_NoLicenseAddOn As String
+    Public Property msg_Global_NoLicenseAddOn As String
         Get
             Return _msg_Global_NoLicenseAddOn
         End Get
@@ -612,7 +613,7 @@ Partial Public Class LanguageOptions
     <Category("Global")>
     <Description("Hier geben Sie die Nachricht für 'Allgemein - Plausibilitätsprüfung - Kassensystem - Aktivierung für Bar- und/oder EC-Verkauf' ein." & vbCrLf & "Platzhalter #return# - für Umbruch")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
-    Public Overridable Property msg_Global_CashSystem_PlausibilityCheckForCashAndEc As String
+    Public Property msg_Global_CashSystem_PlausibilityCheckForCashAndEc As String
         Get
             Return _msg_Global_CashSystem_PlausibilityCheckForCashAndEc
         End Get
@@ -628,7 +629,7 @@ Partial Public Class LanguageOptions
     <Category("Global")>
     <Description("Hier geben Sie die Nachricht für 'Datenpflege - Erfolgsmeldung' ein." & vbCrLf & "Platzhalter #return# - für Umbruch, #anzahl# für Anzahl der Datensätze")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
-    Public Overridable Property msg_DataAdministration_Ok As String
+    Public Property msg_DataAdministration_Ok As String
         Get
             Return _msg_DataAdministration_Ok
         End Get
@@ -643,7 +644,7 @@ Partial Public Class LanguageOptions
     <Category("Global")>
     <Description("Hier geben Sie die Nachricht für 'Datenpflege - Meldung-Keine zu bearbeitenden Datensätze gefunden' ein." & vbCrLf & "Platzhalter #return# - für Umbruch, #anzahl# für Anzahl der Datensätze")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
-    Public Overridable Property msg_DataAdministration_Cancel As String
+    Public Property msg_DataAdministration_Cancel As String
         Get
             Return _msg_DataAdministration_Cancel
         End Get
@@ -659,7 +660,7 @@ Partial Public Class LanguageOptions
     <Category("Global")>
     <Description("Hier geben Sie die Nachricht für 'Datenpflege - Erfolgsmeldung' ein." & vbCrLf & "Platzhalter #return# - für Umbruch, #anzahl# für Anzahl der Datensätze")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
-    Public Overridable Property msg_DataAdministrationGlobal_Ok As String
+    Public Property msg_DataAdministrationGlobal_Ok As String
         Get
             Return _msg_DataAdministrationGlobal_Ok
         End Get
@@ -671,7 +672,7 @@ Partial Public Class LanguageOptions
     <Category("Global")>
     <Description("Hier geben Sie die Nachricht für 'Funktion nicht verfügbar' ein." & vbCrLf & "Platzhalter #return# - für Umbruch")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
-    Public Overridable Property msg_FunctionNotAvailable As String
+    Public Property msg_FunctionNotAvailable As String
         Get
             Return _msg_FunctionNotAvailable
         End Get
@@ -687,7 +688,7 @@ Partial Public Class LanguageOptions
     <Category("Global")>
     <Description("Hier geben Sie die Nachricht für 'Datenpflege - Erfolgsmeldung für Löschung' ein." & vbCrLf & "Platzhalter #return# - für Umbruch, #anzahl# für Anzahl der Datensätze")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
-    Public Overridable Property msg_DataAdministration_DeleteOk As String
+    Public Property msg_DataAdministration_DeleteOk As String
         Get
             Return _msg_DataAdministration_DeleteOk
         End Get
@@ -699,7 +700,7 @@ Partial Public Class LanguageOptions
     <Category("Global")>
     <Description("Hier geben Sie die Nachricht für 'Datenpflege - Meldung-Keine zu löschenden Datensätze gefunden' ein." & vbCrLf & "Platzhalter #return# - für Umbruch, #anzahl# für Anzahl der Datensätze")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
-    Public Overridable Property msg_DataAdministration_DeleteCancel As String
+    Public Property msg_DataAdministration_DeleteCancel As String
         Get
             Return _msg_DataAdministration_DeleteCancel
         End Get
@@ -715,7 +716,7 @@ Partial Public Class LanguageOptions
     <Category("Global")>
     <Description("Hier geben Sie die Nachricht für 'Datenpflege - Neustart erforderlich' ein." & vbCrLf & "Platzhalter #return# - für Umbruch, #anzahl# für Anzahl der Datensätze")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
-    Public Overridable Property msg_DataAdministration_StartNew As String
+    Public Property msg_DataAdministration_StartNew As String
         Get
             Return _msg_DataAdministration_StartNew
         End Get
@@ -734,7 +735,7 @@ Partial Public Class LanguageOptions
     <Category("Messages")>
     <Description("Hier geben Sie die Frage für 'Haupt - Datenbankgröße kritisch' ein." & vbCrLf & "Platzhalter #return# - für Umbruch | #dbsize# - für Datenbankgröße | #maxdbsize# - für maximale Datenbankgröße | #percent# - für Größe in Prozent erreicht")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
-    Public Overridable Property msg_Main_DBSizeCritical As String
+    Public Property msg_Main_DBSizeCritical As String
         Get
             Return _msg_Main_DBSizeCritical
         End Get
@@ -750,7 +751,7 @@ Partial Public Class LanguageOptions
     <Category("Messages")>
     <Description("Hier geben Sie die Frage für 'Haupt - Neuer Kreditinstitut-Import verfügbar' ein." & vbCrLf & "Platzhalter #return# - für Umbruch | #date# - für Datum - Stand der Datei")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
-    Public Overridable Property msg_Main_Admin_NewBankImport As String
+    Public Property msg_Main_Admin_NewBankImport As String
         Get
             Return _msg_Main_Admin_NewBankImport
         End Get

@@ -1,6 +1,7 @@
 Imports System.ComponentModel
 
 Partial Public Class LanguageOptions
+    ' No language class overrides these properties, so they are not Overridable: Mono gives a class at most 32,768 virtual slots.
 
   Implements iLanguage_KanBan
 
@@ -15,7 +16,7 @@ Partial Public Class LanguageOptions
   ''' </summary>
   <Category("CheckBox")>
   <Description("Hier geben Sie die Beschriftung für Check-Boxen im Bereich 'Suche nach Steuer-Nummer' an.")>
-  Public Overridable Property CheckBoxSearchTaxNumber_1Normal As String
+  Public Property CheckBoxSearchTaxNumber_1Normal As String
     Get
       ' The getter hands back the stored text as it is. Nothing here supplies a fallback when the
       ' entry was never set or was set to an empty string, so a caller that needs a default has to
@@ -36,7 +37,7 @@ Partial Public Class LanguageOptions
   ''' </summary>
   <Category("CheckBox")>
   <Description("Hier geben Sie die ToolTip Beschriftung für Check-Boxen im Bereich 'Suche nach Steuer-Nummer' an.")>
-  Public Overridable Property CheckBoxSearchTaxNumber_3ToolTipNormal As String
+  Public Property CheckBoxSearchTaxNumber_3ToolTipNormal As String
     Get
       Return Me.CheckBoxSearchTaxNumber_3ToolTipNormal_Private
     End Get
@@ -47,7 +48,7 @@ Partial Public Class LanguageOptions
 
   <Category("CheckBox")>
   <Description("Hier geben Sie die Beschriftung für Check-Boxen im Bereich 'Suche nach GLN' an.")>
-  Public Overridable Property CheckBoxSearchGLN_1Normal As String
+  Public Property CheckBoxSearchGLN_1Normal As String
     Get
       Return Me.CheckBoxSearchGLN_1Normal_Private
     End Get
@@ -57,7 +58,7 @@ Partial Public Class LanguageOptions
   End Property
   <Category("CheckBox")>
   <Description("Hier geben Sie die ToolTip Beschriftung für Check-Boxen im Bereich 'Suche nach GLN' an.")>
-  Public Overridable Property CheckBoxSearchGLN_3ToolTipNormal As String
+  Public Property CheckBoxSearchGLN_3ToolTipNormal As String
     Get
       Return Me.CheckBoxSearchGLN_3ToolTipNormal_Private
     End Get
@@ -68,7 +69,7 @@ Partial Public Class LanguageOptions
 
   <Category("CheckBox")>
   <Description("Hier geben Sie die Beschriftung für Check-Boxen im Bereich 'Suche nach Kundennummer des Lieferanten' an.")>
-  Public Overridable Property CheckBoxSearchCustomerDistributorNumber_1Normal As String
+  Public Property CheckBoxSearchCustomerDistributorNumber_1Normal As String
     Get
       Return Me.CheckBoxSearchCustomerDistributorNumber_1Normal_Private
     End Get
@@ -78,7 +79,7 @@ Partial Public Class LanguageOptions
   End Property
   <Category("CheckBox")>
   <Description("Hier geben Sie die ToolTip Beschriftung für Check-Boxen im Bereich 'Suche nach Kundennummer des Lieferanten' an.")>
-  Public Overridable Property CheckBoxSearchCustomerDistributorNumber_3ToolTipNormal As String
+  Public Property CheckBoxSearchCustomerDistributorNumber_3ToolTipNormal As String
     Get
       Return Me.CheckBoxSearchCustomerDistributorNumber_3ToolTipNormal_Private
     End Get
@@ -89,7 +90,7 @@ Partial Public Class LanguageOptions
 
   <Category("CheckBox")>
   <Description("Hier geben Sie die Beschriftung für Check-Boxen im Bereich 'Suche nach Kundennummer des Vertreter' an.")>
-  Public Overridable Property CheckBoxSearchCustomerAgentNumber_1Normal As String
+  Public Property CheckBoxSearchCustomerAgentNumber_1Normal As String
     Get
       Return Me.CheckBoxSearchCustomerAgentNumber_1Normal_Private
     End Get
@@ -99,7 +100,7 @@ Partial Public Class LanguageOptions
   End Property
   <Category("CheckBox")>
   <Description("Hier geben Sie die ToolTip Beschriftung für Check-Boxen im Bereich 'Suche nach Kundennummer des Vertreter' an.")>
-  Public Overridable Property CheckBoxSearchCustomerAgentNumber_3ToolTipNormal As String
+  Public Property CheckBoxSearchCustomerAgentNumber_3ToolTipNormal As String
     Get
       Return Me.CheckBoxSearchCustomerAgentNumber_3ToolTipNormal_Private
     End Get
@@ -110,7 +111,7 @@ Partial Public Class LanguageOptions
 
   <Category("CheckBox")>
   <Description("Hier geben Sie die Beschriftung für Check-Boxen im Bereich 'Suche nach Kundennummer des Verband' an.")>
-  Public Overridable Property CheckBoxSearchCustomerAssociationNumber_1Normal As String
+  Public Property CheckBoxSearchCustomerAssociationNumber_1Normal As String
     Get
       Return Me.CheckBoxSearchCustomerAssociationNumber_1Normal_Private
     End Get
@@ -120,7 +121,7 @@ Partial Public Class LanguageOptions
   End Property
   <Category("CheckBox")>
   <Description("Hier geben Sie die ToolTip Beschriftung für Check-Boxen im Bereich 'Suche nach Kundennummer des Verband' an.")>
-  Public Overridable Property CheckBoxSearchCustomerAssociationNumber_3ToolTipNormal As String
+  Public Property CheckBoxSearchCustomerAssociationNumber_3ToolTipNormal As String
     Get
       Return Me.CheckBoxSearchCustomerAssociationNumber_3ToolTipNormal_Private
     End Get
@@ -131,7 +132,7 @@ Partial Public Class LanguageOptions
 
   <Category("CheckBox")>
   <Description("Hier geben Sie die Beschriftung für Check-Boxen im Bereich 'Suche nach Kunden-Nummer' an.")>
-  Public Overridable Property CheckBoxSearchCustomerNumber_1Normal As String
+  Public Property CheckBoxSearchCustomerNumber_1Normal As String
     Get
       Return Me.CheckBoxSearchCustomerNumber_1Normal_Private
     End Get
@@ -141,7 +142,7 @@ Partial Public Class LanguageOptions
   End Property
   <Category("CheckBox")>
   <Description("Hier geben Sie die ToolTip Beschriftung für Check-Boxen im Bereich 'Suche nach Kunden-Nummer' an.")>
-  Public Overridable Property CheckBoxSearchCustomerNumber_3ToolTipNormal As String
+  Public Property CheckBoxSearchCustomerNumber_3ToolTipNormal As String
     Get
       Return Me.CheckBoxSearchCustomerNumber_3ToolTipNormal_Private
     End Get
@@ -152,7 +153,7 @@ Partial Public Class LanguageOptions
 
   <Category("CheckBox")>
   <Description("Hier geben Sie die Beschriftung für Check-Boxen im Bereich 'Suche nach Lieferant-Nummer' an.")>
-  Public Overridable Property CheckBoxSearchDistributorNumber_1Normal As String
+  Public Property CheckBoxSearchDistributorNumber_1Normal As String
     Get
       Return Me.CheckBoxSearchDistributorNumber_1Normal_Private
     End Get
@@ -162,7 +163,7 @@ Partial Public Class LanguageOptions
   End Property
   <Category("CheckBox")>
   <Description("Hier geben Sie die ToolTip Beschriftung für Check-Boxen im Bereich 'Suche nach Kunden-Nummer' an.")>
-  Public Overridable Property CheckBoxSearchDistributorNumber_3ToolTipNormal As String
+  Public Property CheckBoxSearchDistributorNumber_3ToolTipNormal As String
     Get
       Return Me.CheckBoxSearchDistributorNumber_3ToolTipNormal_Private
     End Get
@@ -173,7 +174,7 @@ Partial Public Class LanguageOptions
 
   <Category("CheckBox")>
   <Description("Hier geben Sie die Beschriftung für Check-Boxen im Bereich 'Suche nach Debitor-Nummer' an.")>
-  Public Overridable Property CheckBoxSearchDebitorNumber_1Normal As String
+  Public Property CheckBoxSearchDebitorNumber_1Normal As String
     Get
       Return Me.CheckBoxSearchDebitorNumber_1Normal_Private
     End Get
@@ -183,7 +184,7 @@ Partial Public Class LanguageOptions
   End Property
   <Category("CheckBox")>
   <Description("Hier geben Sie die ToolTip Beschriftung für Check-Boxen im Bereich 'Suche nach Debitor-Nummer' an.")>
-  Public Overridable Property CheckBoxSearchDebitorNumber_3ToolTipNormal As String
+  Public Property CheckBoxSearchDebitorNumber_3ToolTipNormal As String
     Get
       Return Me.CheckBoxSearchDebitorNumber_3ToolTipNormal_Private
     End Get
@@ -194,7 +195,7 @@ Partial Public Class LanguageOptions
 
   <Category("CheckBox")>
   <Description("Hier geben Sie die Beschriftung für Check-Boxen im Bereich 'Suche nach Kreditor-Nummer' an.")>
-  Public Overridable Property CheckBoxSearchCreditorNumber_1Normal As String
+  Public Property CheckBoxSearchCreditorNumber_1Normal As String
     Get
       Return Me.CheckBoxSearchCreditorNumber_1Normal_Private
     End Get
@@ -204,7 +205,7 @@ Partial Public Class LanguageOptions
   End Property
   <Category("CheckBox")>
   <Description("Hier geben Sie die ToolTip Beschriftung für Check-Boxen im Bereich 'Suche nach Kreditor-Nummer' an.")>
-  Public Overridable Property CheckBoxSearchCreditorNumber_3ToolTipNormal As String
+  Public Property CheckBoxSearchCreditorNumber_3ToolTipNormal As String
     Get
       Return Me.CheckBoxSearchCreditorNumber_3ToolTipNormal_Private
     End Get
@@ -215,7 +216,7 @@ Partial Public Class LanguageOptions
 
   <Category("CheckBox")>
   <Description("Hier geben Sie die Beschriftung für Check-Boxen im Bereich 'Suche nach Kategorie' an.")>
-  Public Overridable Property CheckBoxSearchCategory_1Normal As String
+  Public Property CheckBoxSearchCategory_1Normal As String
     Get
       Return Me.CheckBoxSearchCategory_1Normal_Private
     End Get
@@ -225,7 +226,7 @@ Partial Public Class LanguageOptions
   End Property
   <Category("CheckBox")>
   <Description("Hier geben Sie die ToolTip Beschriftung für Check-Boxen im Bereich 'Suche nach Kategorie' an.")>
-  Public Overridable Property CheckBoxSearchCategory_3ToolTipNormal As String
+  Public Property CheckBoxSearchCategory_3ToolTipNormal As String
     Get
       Return Me.CheckBoxSearchCategory_3ToolTipNormal_Private
     End Get
@@ -236,7 +237,7 @@ Partial Public Class LanguageOptions
 
   <Category("CheckBox")>
   <Description("Hier geben Sie die Beschriftung für Check-Boxen im Bereich 'Suche nach Kontakt-Info' an.")>
-  Public Overridable Property CheckBoxSearchContactInfo_1Normal As String
+  Public Property CheckBoxSearchContactInfo_1Normal As String
     Get
       Return Me.CheckBoxSearchContactInfo_1Normal_Private
     End Get
@@ -246,7 +247,7 @@ Partial Public Class LanguageOptions
   End Property
   <Category("CheckBox")>
   <Description("Hier geben Sie die ToolTip Beschriftung für Check-Boxen im Bereich 'Suche nach Kontakt-Info' an.")>
-  Public Overridable Property CheckBoxSearchContactInfo_3ToolTipNormal As String
+  Public Property CheckBoxSearchContactInfo_3ToolTipNormal As String
     Get
       Return Me.CheckBoxSearchContactInfo_3ToolTipNormal_Private
     End Get
@@ -257,7 +258,7 @@ Partial Public Class LanguageOptions
 
   <Category("CheckBox")>
   <Description("Hier geben Sie die Beschriftung für Check-Boxen im Bereich 'Suche nach Sonstige Info 1' an.")>
-  Public Overridable Property CheckBoxSearchOtherInfo1_1Normal As String
+  Public Property CheckBoxSearchOtherInfo1_1Normal As String
     Get
       Return Me.CheckBoxSearchOtherInfo1_1Normal_Private
     End Get
@@ -267,7 +268,7 @@ Partial Public Class LanguageOptions
   End Property
   <Category("CheckBox")>
   <Description("Hier geben Sie die ToolTip Beschriftung für Check-Boxen im Bereich 'Suche nach Sonstige Info 1' an.")>
-  Public Overridable Property CheckBoxSearchOtherInfo1_3ToolTipNormal As String
+  Public Property CheckBoxSearchOtherInfo1_3ToolTipNormal As String
     Get
       Return Me.CheckBoxSearchOtherInfo1_3ToolTipNormal_Private
     End Get
@@ -278,7 +279,7 @@ Partial Public Class LanguageOptions
 
   <Category("CheckBox")>
   <Description("Hier geben Sie die Beschriftung für Check-Boxen im Bereich 'Suche nach Sonstige Info 2' an.")>
-  Public Overridable Property CheckBoxSearchOtherInfo2_1Normal As String
+  Public Property CheckBoxSearchOtherInfo2_1Normal As String
     Get
       Return Me.CheckBoxSearchOtherInfo2_1Normal_Private
     End Get
@@ -288,7 +289,7 @@ Partial Public Class LanguageOptions
   End Property
   <Category("CheckBox")>
   <Description("Hier geben Sie die ToolTip Beschriftung für Check-Boxen im Bereich 'Suche nach Sonstige Info 2' an.")>
-  Public Overridable Property CheckBoxSearchOtherInfo2_3ToolTipNormal As String
+  Public Property CheckBoxSearchOtherInfo2_3ToolTipNormal As String
     Get
       Return Me.CheckBoxSearchOtherInfo2_3ToolTipNormal_Private
     End Get
@@ -299,7 +300,7 @@ Partial Public Class LanguageOptions
 
   <Category("CheckBox")>
   <Description("Hier geben Sie die Beschriftung für Check-Boxen im Bereich 'Suche nach Sonstige Info 3' an.")>
-  Public Overridable Property CheckBoxSearchOtherInfo3_1Normal As String
+  Public Property CheckBoxSearchOtherInfo3_1Normal As String
     Get
       Return Me.CheckBoxSearchOtherInfo3_1Normal_Private
     End Get
@@ -309,7 +310,7 @@ Partial Public Class LanguageOptions
   End Property
   <Category("CheckBox")>
   <Description("Hier geben Sie die ToolTip Beschriftung für Check-Boxen im Bereich 'Suche nach Sonstige Info 3' an.")>
-  Public Overridable Property CheckBoxSearchOtherInfo3_3ToolTipNormal As String
+  Public Property CheckBoxSearchOtherInfo3_3ToolTipNormal As String
     Get
       Return Me.CheckBoxSearchOtherInfo3_3ToolTipNormal_Private
     End Get
@@ -320,7 +321,7 @@ Partial Public Class LanguageOptions
 
   <Category("CheckBox")>
   <Description("Hier geben Sie die Beschriftung für Check-Boxen im Bereich 'Suche nach Sperr-Information' an.")>
-  Public Overridable Property CheckBoxSearchLockInfo_1Normal As String
+  Public Property CheckBoxSearchLockInfo_1Normal As String
     Get
       Return Me.CheckBoxSearchLockInfo_1Normal_Private
     End Get
@@ -330,7 +331,7 @@ Partial Public Class LanguageOptions
   End Property
   <Category("CheckBox")>
   <Description("Hier geben Sie die ToolTip Beschriftung für Check-Boxen im Bereich 'Suche nach Sperr-Information' an.")>
-  Public Overridable Property CheckBoxSearchLockInfo_3ToolTipNormal As String
+  Public Property CheckBoxSearchLockInfo_3ToolTipNormal As String
     Get
       Return Me.CheckBoxSearchLockInfo_3ToolTipNormal_Private
     End Get
@@ -351,7 +352,7 @@ Partial Public Class LanguageOptions
   <Category("CheckBox")>
   <Description("Hier geben Sie die Beschriftung der Checkbox für 'Suche nach EDI-Kennung' ein.")>
   <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
-  Public Overridable Property chk_SearchEDIIdentifier As Text
+  Public Property chk_SearchEDIIdentifier As Text
     Get
       Return _chk_SearchEDIIdentifier
     End Get
@@ -365,7 +366,7 @@ Partial Public Class LanguageOptions
   ''' </summary>
   <Category("CheckBox")>
   <Description("Hier geben Sie die Beschriftung für Check-Boxen im Bereich 'Suche nach Objekt-Nummer' an.")>
-  Public Overridable Property CheckBoxSearchObjectNumber_1Normal As String
+  Public Property CheckBoxSearchObjectNumber_1Normal As String
     Get
       Return Me.CheckBoxSearchObjectNumber_1Normal_Private
     End Get
@@ -375,7 +376,7 @@ Partial Public Class LanguageOptions
   End Property
   <Category("CheckBox")>
   <Description("Hier geben Sie die ToolTip Beschriftung für Check-Boxen im Bereich 'Suche nach Objekt-Nummer' an.")>
-  Public Overridable Property CheckBoxSearchObjectNumber_3ToolTipNormal As String
+  Public Property CheckBoxSearchObjectNumber_3ToolTipNormal As String
     Get
       Return Me.CheckBoxSearchObjectNumber_3ToolTipNormal_Private
     End Get
@@ -396,7 +397,7 @@ Partial Public Class LanguageOptions
   ''' </summary>
   <Category("CheckBox")>
   <Description("Hier geben Sie die Beschriftung für Check-Boxen im Bereich 'Suche nach Vertrag-Nummer' an.")>
-  Public Overridable Property CheckBoxSearchAgreementNumber_1Normal As String
+  Public Property CheckBoxSearchAgreementNumber_1Normal As String
     Get
       Return Me.CheckBoxSearchAgreementNumber_1Normal_Private
     End Get
@@ -406,7 +407,7 @@ Partial Public Class LanguageOptions
   End Property
   <Category("CheckBox")>
   <Description("Hier geben Sie die ToolTip Beschriftung für Check-Boxen im Bereich 'Suche nach Vertrag-Nummer' an.")>
-  Public Overridable Property CheckBoxSearchAgreementNumber_3ToolTipNormal As String
+  Public Property CheckBoxSearchAgreementNumber_3ToolTipNormal As String
     Get
       Return Me.CheckBoxSearchAgreementNumber_3ToolTipNormal_Private
     End Get
@@ -417,7 +418,7 @@ Partial Public Class LanguageOptions
 
   <Category("CheckBox")>
   <Description("Hier geben Sie die Beschriftung für Check-Boxen im Bereich 'Suche nach Vertrag-Name' an.")>
-  Public Overridable Property CheckBoxSearchAgreementName_1Normal As String
+  Public Property CheckBoxSearchAgreementName_1Normal As String
     Get
       Return Me.CheckBoxSearchAgreementName_1Normal_Private
     End Get
@@ -427,7 +428,7 @@ Partial Public Class LanguageOptions
   End Property
   <Category("CheckBox")>
   <Description("Hier geben Sie die ToolTip Beschriftung für Check-Boxen im Bereich 'Suche nach Vertrag-Name' an.")>
-  Public Overridable Property CheckBoxSearchAgreementName_3ToolTipNormal As String
+  Public Property CheckBoxSearchAgreementName_3ToolTipNormal As String
     Get
       Return Me.CheckBoxSearchAgreementName_3ToolTipNormal_Private
     End Get
@@ -438,7 +439,7 @@ Partial Public Class LanguageOptions
 
   <Category("CheckBox")>
   <Description("Hier geben Sie die Beschriftung für Check-Boxen im Bereich 'Suche nach Vertrag-Info' an.")>
-  Public Overridable Property CheckBoxSearchAgreementInfo_1Normal As String
+  Public Property CheckBoxSearchAgreementInfo_1Normal As String
     Get
       Return Me.CheckBoxSearchAgreementInfo_1Normal_Private
     End Get
@@ -448,7 +449,7 @@ Partial Public Class LanguageOptions
   End Property
   <Category("CheckBox")>
   <Description("Hier geben Sie die ToolTip Beschriftung für Check-Boxen im Bereich 'Suche nach Vertrag-Info' an.")>
-  Public Overridable Property CheckBoxSearchAgreementInfo_3ToolTipNormal As String
+  Public Property CheckBoxSearchAgreementInfo_3ToolTipNormal As String
     Get
       Return Me.CheckBoxSearchAgreementInfo_3ToolTipNormal_Private
     End Get
@@ -468,7 +469,7 @@ Partial Public Class LanguageOptions
   ''' </summary>
   <Category("Label")>
   <Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Info der Neuerfassung' ein.")>
-  Public Overridable Property LabelSaveInfoNew_1Normal As String
+  Public Property LabelSaveInfoNew_1Normal As String
     Get
       Return Me.LabelSaveInfoNew_1Normal_Private
     End Get
@@ -478,7 +479,7 @@ Partial Public Class LanguageOptions
   End Property
   <Category("Label")>
   <Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes 'Info der Neuerfassung' ein.")>
-  Public Overridable Property LabelSaveInfoNew_3ToolTipNormal As String
+  Public Property LabelSaveInfoNew_3ToolTipNormal As String
     Get
       Return Me.LabelSaveInfoNew_3ToolTipNormal_Private
     End Get
@@ -489,7 +490,7 @@ Partial Public Class LanguageOptions
 
   <Category("Label")>
   <Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Info der Änderung' ein.")>
-  Public Overridable Property LabelSaveInfoEdit_1Normal As String
+  Public Property LabelSaveInfoEdit_1Normal As String
     Get
       Return Me.LabelSaveInfoEdit_1Normal_Private
     End Get
@@ -499,7 +500,7 @@ Partial Public Class LanguageOptions
   End Property
   <Category("Label")>
   <Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes 'Info der Änderung' ein.")>
-  Public Overridable Property LabelSaveInfoEdit_3ToolTipNormal As String
+  Public Property LabelSaveInfoEdit_3ToolTipNormal As String
     Get
       Return Me.LabelSaveInfoEdit_3ToolTipNormal_Private
     End Get
@@ -510,7 +511,7 @@ Partial Public Class LanguageOptions
 
   <Category("Label")>
   <Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Info zur Ereignis-Verkettung' ein.")>
-  Public Overridable Property LabelEventLinkingInfo_1Normal As String
+  Public Property LabelEventLinkingInfo_1Normal As String
     Get
       Return Me.LabelEventLinkingInfo_1Normal_Private
     End Get
@@ -520,7 +521,7 @@ Partial Public Class LanguageOptions
   End Property
   <Category("Label")>
   <Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes 'Info zur Ereignis-Verkettung' ein.")>
-  Public Overridable Property LabelEventLinkingInfo_3ToolTipNormal As String
+  Public Property LabelEventLinkingInfo_3ToolTipNormal As String
     Get
       Return Me.LabelEventLinkingInfo_3ToolTipNormal_Private
     End Get
@@ -531,7 +532,7 @@ Partial Public Class LanguageOptions
 
   <Category("Label")>
   <Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'CheckInfo zur Ereignis-Verkettung' ein.")>
-  Public Overridable Property LabelEventLinkingCheckInfo_1Normal As String
+  Public Property LabelEventLinkingCheckInfo_1Normal As String
     Get
       Return Me.LabelEventLinkingCheckInfo_1Normal_Private
     End Get
@@ -541,7 +542,7 @@ Partial Public Class LanguageOptions
   End Property
   <Category("Label")>
   <Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes 'CheckInfo zur Ereignis-Verkettung' ein.")>
-  Public Overridable Property LabelEventLinkingCheckInfo_3ToolTipNormal As String
+  Public Property LabelEventLinkingCheckInfo_3ToolTipNormal As String
     Get
       Return Me.LabelEventLinkingCheckInfo_3ToolTipNormal_Private
     End Get
@@ -557,7 +558,7 @@ Partial Public Class LanguageOptions
   ''' </summary>
   <Category("Label")>
   <Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Suchfilter Kunden-Daten' ein.")>
-  Public Overridable Property LabelSearchFilterCustomerData_1Normal As String
+  Public Property LabelSearchFilterCustomerData_1Normal As String
     Get
       Return Me.LabelSearchFilterCustomerData_1Normal_Private
     End Get
@@ -567,7 +568,7 @@ Partial Public Class LanguageOptions
   End Property
   <Category("Label")>
   <Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes 'Suchfilter Kunden-Daten' ein.")>
-  Public Overridable Property LabelSearchFilterCustomerData_3ToolTipNormal As String
+  Public Property LabelSearchFilterCustomerData_3ToolTipNormal As String
     Get
       Return Me.LabelSearchFilterCustomerData_3ToolTipNormal_Private
     End Get
@@ -578,7 +579,7 @@ Partial Public Class LanguageOptions
 
   <Category("Label")>
   <Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Suchfilter Lieferant-Daten' ein.")>
-  Public Overridable Property LabelSearchFilterDistributorData_1Normal As String
+  Public Property LabelSearchFilterDistributorData_1Normal As String
     Get
       Return Me.LabelSearchFilterDistributorData_1Normal_Private
     End Get
@@ -588,7 +589,7 @@ Partial Public Class LanguageOptions
   End Property
   <Category("Label")>
   <Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes 'Suchfilter Lieferant-Daten' ein.")>
-  Public Overridable Property LabelSearchFilterDistributorData_3ToolTipNormal As String
+  Public Property LabelSearchFilterDistributorData_3ToolTipNormal As String
     Get
       Return Me.LabelSearchFilterDistributorData_3ToolTipNormal_Private
     End Get
@@ -599,7 +600,7 @@ Partial Public Class LanguageOptions
 
   <Category("Label")>
   <Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Suchfilter Vertreter-Daten' ein.")>
-  Public Overridable Property LabelSearchFilterAgentData_1Normal As String
+  Public Property LabelSearchFilterAgentData_1Normal As String
     Get
       Return Me.LabelSearchFilterAgentData_1Normal_Private
     End Get
@@ -609,7 +610,7 @@ Partial Public Class LanguageOptions
   End Property
   <Category("Label")>
   <Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes 'Suchfilter Vertreter-Daten' ein.")>
-  Public Overridable Property LabelSearchFilterAgentData_3ToolTipNormal As String
+  Public Property LabelSearchFilterAgentData_3ToolTipNormal As String
     Get
       Return Me.LabelSearchFilterAgentData_3ToolTipNormal_Private
     End Get
@@ -620,7 +621,7 @@ Partial Public Class LanguageOptions
 
   <Category("Label")>
   <Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Suchfilter Verband-Daten' ein.")>
-  Public Overridable Property LabelSearchFilterAssociationData_1Normal As String
+  Public Property LabelSearchFilterAssociationData_1Normal As String
     Get
       Return Me.LabelSearchFilterAssociationData_1Normal_Private
     End Get
@@ -630,7 +631,7 @@ Partial Public Class LanguageOptions
   End Property
   <Category("Label")>
   <Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes 'Suchfilter Verband-Daten' ein.")>
-  Public Overridable Property LabelSearchFilterAssociationData_3ToolTipNormal As String
+  Public Property LabelSearchFilterAssociationData_3ToolTipNormal As String
     Get
       Return Me.LabelSearchFilterAssociationData_3ToolTipNormal_Private
     End Get
@@ -641,7 +642,7 @@ Partial Public Class LanguageOptions
 
   <Category("Label")>
   <Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Suchfilter Mitarbeiter-Daten' ein.")>
-  Public Overridable Property LabelSearchFilterUserData_1Normal As String
+  Public Property LabelSearchFilterUserData_1Normal As String
     Get
       Return Me.LabelSearchFilterUserData_1Normal_Private
     End Get
@@ -651,7 +652,7 @@ Partial Public Class LanguageOptions
   End Property
   <Category("Label")>
   <Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes 'Suchfilter Mitarbeiter-Daten' ein.")>
-  Public Overridable Property LabelSearchFilterUserData_3ToolTipNormal As String
+  Public Property LabelSearchFilterUserData_3ToolTipNormal As String
     Get
       Return Me.LabelSearchFilterUserData_3ToolTipNormal_Private
     End Get
@@ -662,7 +663,7 @@ Partial Public Class LanguageOptions
 
   <Category("Label")>
   <Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Suchfilter Hersteller-Daten' ein.")>
-  Public Overridable Property LabelSearchFilterProducerData_1Normal As String
+  Public Property LabelSearchFilterProducerData_1Normal As String
     Get
       Return Me.LabelSearchFilterProducerData_1Normal_Private
     End Get
@@ -672,7 +673,7 @@ Partial Public Class LanguageOptions
   End Property
   <Category("Label")>
   <Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes 'Suchfilter Hersteller-Daten' ein.")>
-  Public Overridable Property LabelSearchFilterProducerData_3ToolTipNormal As String
+  Public Property LabelSearchFilterProducerData_3ToolTipNormal As String
     Get
       Return Me.LabelSearchFilterProducerData_3ToolTipNormal_Private
     End Get
@@ -683,7 +684,7 @@ Partial Public Class LanguageOptions
 
   <Category("Label")>
   <Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Suchfilter Objekt-Daten' ein.")>
-  Public Overridable Property LabelSearchFilterObjectData_1Normal As String
+  Public Property LabelSearchFilterObjectData_1Normal As String
     Get
       Return Me.LabelSearchFilterObjectData_1Normal_Private
     End Get
@@ -693,7 +694,7 @@ Partial Public Class LanguageOptions
   End Property
   <Category("Label")>
   <Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes 'Suchfilter Objekt-Daten' ein.")>
-  Public Overridable Property LabelSearchFilterObjectData_3ToolTipNormal As String
+  Public Property LabelSearchFilterObjectData_3ToolTipNormal As String
     Get
       Return Me.LabelSearchFilterObjectData_3ToolTipNormal_Private
     End Get
@@ -713,7 +714,7 @@ Partial Public Class LanguageOptions
   ''' </summary>
   <Category("Label")>
   <Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Listen-Name' ein.")>
-  Public Overridable Property LabelReportName_1Normal As String
+  Public Property LabelReportName_1Normal As String
     Get
       Return Me.LabelReportName_1Normal_Private
     End Get
@@ -723,7 +724,7 @@ Partial Public Class LanguageOptions
   End Property
   <Category("Label")>
   <Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes 'Listen-Name' ein.")>
-  Public Overridable Property LabelReportName_3ToolTipNormal As String
+  Public Property LabelReportName_3ToolTipNormal As String
     Get
       Return Me.LabelReportName_3ToolTipNormal_Private
     End Get
@@ -734,7 +735,7 @@ Partial Public Class LanguageOptions
 
   <Category("Label")>
   <Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Listen-Beschreibung' ein.")>
-  Public Overridable Property LabelReportDescription_1Normal As String
+  Public Property LabelReportDescription_1Normal As String
     Get
       Return Me.LabelReportDescription_1Normal_Private
     End Get
@@ -744,7 +745,7 @@ Partial Public Class LanguageOptions
   End Property
   <Category("Label")>
   <Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes 'Listen-Beschreibung' ein.")>
-  Public Overridable Property LabelReportDescription_3ToolTipNormal As String
+  Public Property LabelReportDescription_3ToolTipNormal As String
     Get
       Return Me.LabelReportDescription_3ToolTipNormal_Private
     End Get
@@ -755,7 +756,7 @@ Partial Public Class LanguageOptions
 
   <Category("Label")>
   <Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Etiketten-Name' ein.")>
-  Public Overridable Property LabelReportLabelName_1Normal As String
+  Public Property LabelReportLabelName_1Normal As String
     Get
       Return Me.LabelReportLabelName_1Normal_Private
     End Get
@@ -765,7 +766,7 @@ Partial Public Class LanguageOptions
   End Property
   <Category("Label")>
   <Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes 'Etiketten-Name' ein.")>
-  Public Overridable Property LabelReportLabelName_3ToolTipNormal As String
+  Public Property LabelReportLabelName_3ToolTipNormal As String
     Get
       Return Me.LabelReportLabelName_3ToolTipNormal_Private
     End Get
@@ -776,7 +777,7 @@ Partial Public Class LanguageOptions
 
   <Category("Label")>
   <Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Etiketten-Beschreibung' ein.")>
-  Public Overridable Property LabelReportLabelDescription_1Normal As String
+  Public Property LabelReportLabelDescription_1Normal As String
     Get
       Return Me.LabelReportLabelDescription_1Normal_Private
     End Get
@@ -786,7 +787,7 @@ Partial Public Class LanguageOptions
   End Property
   <Category("Label")>
   <Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes 'Etiketten-Beschreibung' ein.")>
-  Public Overridable Property LabelReportLabelDescription_3ToolTipNormal As String
+  Public Property LabelReportLabelDescription_3ToolTipNormal As String
     Get
       Return Me.LabelReportLabelDescription_3ToolTipNormal_Private
     End Get

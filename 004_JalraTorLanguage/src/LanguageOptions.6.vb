@@ -3,11 +3,12 @@ Imports System.ComponentModel
 Partial Public Class LanguageOptions
     Implements iLanguage_KanBan
 
-    ''' <summary>
-    ''' Having no Category or Description attribute, this property appears under the property grid's
-    ''' default "Misc" group, and the designer serializes it as a plain value.
-    ''' </summary>
-    Public Overridable Property Language As String
+    ' Language is built once, in LanguageOptions.41.vb (with its File category); this copy stays out of the build:
+    ' <summary>
+    ' Having no Category or Description attribute, this property appears under the property grid's
+    ' default "Misc" group, and the designer serializes it as a plain value.
+    ' </summary>
+    ' Public Overridable Property Language As String
 
     ''' <summary>
     ''' Content visibility makes the designer write out the members of the existing Text object

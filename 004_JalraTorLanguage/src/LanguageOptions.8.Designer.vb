@@ -1,9 +1,10 @@
 Partial Public Class LanguageOptions
+    ' No language class overrides these properties, so they are not Overridable: Mono gives a class at most 32,768 virtual slots.
     Implements iLanguage_KanBan
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes 'Suchfilter Firmen-Bezeichnung 2' ein.")>
-    Public Overridable Property Label_Report_SearchFilterCompany2_3ToolTipNormal() As String
+    Public Property Label_Report_SearchFilterCompany2_3ToolTipNormal() As String
         Get
             Return Label_Report_SearchFilterCompany2_3ToolTipNormal_Private
         End Get
@@ -14,7 +15,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Suchfilter Firmen-Bezeichnung 3' ein.")>
-    Public Overridable Property Label_Report_SearchFilterCompany3_1Normal() As String
+    Public Property Label_Report_SearchFilterCompany3_1Normal() As String
         Get
             Return Label_Report_SearchFilterCompany3_1Normal_Private
         End Get
@@ -25,7 +26,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes 'Suchfilter Firmen-Bezeichnung 3' ein.")>
-    Public Overridable Property Label_Report_SearchFilterCompany3_3ToolTipNormal() As String
+    Public Property Label_Report_SearchFilterCompany3_3ToolTipNormal() As String
         Get
             Return Label_Report_SearchFilterCompany3_3ToolTipNormal_Private
         End Get
@@ -36,7 +37,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Suchfilter PLZ' ein.")>
-    Public Overridable Property Label_Report_SearchFilterPostCode_1Normal() As String
+    Public Property Label_Report_SearchFilterPostCode_1Normal() As String
         Get
             Return Label_Report_SearchFilterPostCode_1Normal_Private
         End Get
@@ -47,7 +48,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes 'Suchfilter PLZ' ein.")>
-    Public Overridable Property Label_Report_SearchFilterPostCode_3ToolTipNormal() As String
+    Public Property Label_Report_SearchFilterPostCode_3ToolTipNormal() As String
         Get
             Return Label_Report_SearchFilterPostCode_3ToolTipNormal_Private
         End Get
@@ -58,7 +59,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Suchfilter Ort' ein.")>
-    Public Overridable Property Label_Report_SearchFilterCity_1Normal() As String
+    Public Property Label_Report_SearchFilterCity_1Normal() As String
         Get
             Return Label_Report_SearchFilterCity_1Normal_Private
         End Get
@@ -69,7 +70,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes 'Suchfilter Ort' ein.")>
-    Public Overridable Property Label_Report_SearchFilterCity_3ToolTipNormal() As String
+    Public Property Label_Report_SearchFilterCity_3ToolTipNormal() As String
         Get
             Return Label_Report_SearchFilterCity_3ToolTipNormal_Private
         End Get
@@ -80,7 +81,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Suchfilter Ort-Teil' ein.")>
-    Public Overridable Property Label_Report_SearchFilterDistrict_1Normal() As String
+    Public Property Label_Report_SearchFilterDistrict_1Normal() As String
         Get
             Return Label_Report_SearchFilterDistrict_1Normal_Private
         End Get
@@ -91,7 +92,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes 'Suchfilter Ort-Teil' ein.")>
-    Public Overridable Property Label_Report_SearchFilterDistrict_3ToolTipNormal() As String
+    Public Property Label_Report_SearchFilterDistrict_3ToolTipNormal() As String
         Get
             Return Label_Report_SearchFilterDistrict_3ToolTipNormal_Private
         End Get
@@ -102,7 +103,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Suchfilter Strasse' ein.")>
-    Public Overridable Property Label_Report_SearchFilterStreet_1Normal() As String
+    Public Property Label_Report_SearchFilterStreet_1Normal() As String
         Get
             Return Label_Report_SearchFilterStreet_1Normal_Private
         End Get
@@ -113,7 +114,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes 'Suchfilter Strasse' ein.")>
-    Public Overridable Property Label_Report_SearchFilterStreet_3ToolTipNormal() As String
+    Public Property Label_Report_SearchFilterStreet_3ToolTipNormal() As String
         Get
             Return Label_Report_SearchFilterStreet_3ToolTipNormal_Private
         End Get
@@ -124,7 +125,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Suchfilter Erreichbarkeit' ein.")>
-    Public Overridable Property Label_Report_SearchFilterAvialability_1Normal() As String
+    Public Property Label_Report_SearchFilterAvialability_1Normal() As String
         Get
             Return Label_Report_SearchFilterAvialability_1Normal_Private
         End Get
@@ -135,7 +136,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes 'Suchfilter Erreichbarkeit' ein.")>
-    Public Overridable Property Label_Report_SearchFilterAvialability_3ToolTipNormal() As String
+    Public Property Label_Report_SearchFilterAvialability_3ToolTipNormal() As String
         Get
             Return Label_Report_SearchFilterAvialability_3ToolTipNormal_Private
         End Get
@@ -146,7 +147,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Suchfilter Kommunikation-Anschluss' ein.")>
-    Public Overridable Property Label_Report_SearchFilterCommunicationHookup_1Normal() As String
+    Public Property Label_Report_SearchFilterCommunicationHookup_1Normal() As String
         Get
             Return Label_Report_SearchFilterCommunicationHookup_1Normal_Private
         End Get
@@ -157,7 +158,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes 'Suchfilter Kommunikation-Anschluss' ein.")>
-    Public Overridable Property Label_Report_SearchFilterCommunicationHookup_3ToolTipNormal() As String
+    Public Property Label_Report_SearchFilterCommunicationHookup_3ToolTipNormal() As String
         Get
             Return Label_Report_SearchFilterCommunicationHookup_3ToolTipNormal_Private
         End Get
@@ -168,7 +169,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Suchfilter Kommunikation-Beschreibung' ein.")>
-    Public Overridable Property Label_Report_SearchFilterCommunicationDescription_1Normal() As String
+    Public Property Label_Report_SearchFilterCommunicationDescription_1Normal() As String
         Get
             Return Label_Report_SearchFilterCommunicationDescription_1Normal_Private
         End Get
@@ -179,7 +180,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes 'Suchfilter Kommunikation-Beschreibung' ein.")>
-    Public Overridable Property Label_Report_SearchFilterCommunicationDescription_3ToolTipNormal() As String
+    Public Property Label_Report_SearchFilterCommunicationDescription_3ToolTipNormal() As String
         Get
             Return Label_Report_SearchFilterCommunicationDescription_3ToolTipNormal_Private
         End Get
@@ -190,7 +191,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Suchfilter Artikel-Matchcode' ein.")>
-    Public Overridable Property Label_Report_SearchFilterArticleMatchCode_1Normal() As String
+    Public Property Label_Report_SearchFilterArticleMatchCode_1Normal() As String
         Get
             Return Label_Report_SearchFilterArticleMatchCode_1Normal_Private
         End Get
@@ -201,7 +202,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes 'Suchfilter Artikel-Matchcode' ein.")>
-    Public Overridable Property Label_Report_SearchFilterArticleMatchCode_3ToolTipNormal() As String
+    Public Property Label_Report_SearchFilterArticleMatchCode_3ToolTipNormal() As String
         Get
             Return Label_Report_SearchFilterArticleMatchCode_3ToolTipNormal_Private
         End Get
@@ -212,7 +213,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Suchfilter Artikel-ID' ein.")>
-    Public Overridable Property Label_Report_SearchFilterArticleIdKey_1Normal() As String
+    Public Property Label_Report_SearchFilterArticleIdKey_1Normal() As String
         Get
             Return Label_Report_SearchFilterArticleIdKey_1Normal_Private
         End Get
@@ -223,7 +224,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes 'Suchfilter Artikel-ID' ein.")>
-    Public Overridable Property Label_Report_SearchFilterArticleIdKey_3ToolTipNormal() As String
+    Public Property Label_Report_SearchFilterArticleIdKey_3ToolTipNormal() As String
         Get
             Return Label_Report_SearchFilterArticleIdKey_3ToolTipNormal_Private
         End Get
@@ -234,7 +235,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Suchfilter Artikel-Bezeichnung 1' ein.")>
-    Public Overridable Property Label_Report_SearchFilterArticleDescription1_1Normal() As String
+    Public Property Label_Report_SearchFilterArticleDescription1_1Normal() As String
         Get
             Return Label_Report_SearchFilterArticleDescription1_1Normal_Private
         End Get
@@ -245,7 +246,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes 'Suchfilter Artikel-Bezeichnung 1' ein.")>
-    Public Overridable Property Label_Report_SearchFilterArticleDescription1_3ToolTipNormal() As String
+    Public Property Label_Report_SearchFilterArticleDescription1_3ToolTipNormal() As String
         Get
             Return Label_Report_SearchFilterArticleDescription1_3ToolTipNormal_Private
         End Get
@@ -256,7 +257,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Suchfilter Artikel-Bezeichnung 2' ein.")>
-    Public Overridable Property Label_Report_SearchFilterArticleDescription2_1Normal() As String
+    Public Property Label_Report_SearchFilterArticleDescription2_1Normal() As String
         Get
             Return Label_Report_SearchFilterArticleDescription2_1Normal_Private
         End Get
@@ -267,7 +268,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes 'Suchfilter Artikel-Bezeichnung 2' ein.")>
-    Public Overridable Property Label_Report_SearchFilterArticleDescription2_3ToolTipNormal() As String
+    Public Property Label_Report_SearchFilterArticleDescription2_3ToolTipNormal() As String
         Get
             Return Label_Report_SearchFilterArticleDescription2_3ToolTipNormal_Private
         End Get
@@ -278,7 +279,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Suchfilter Artikel-Bezeichnung 3' ein.")>
-    Public Overridable Property Label_Report_SearchFilterArticleDescription3_1Normal() As String
+    Public Property Label_Report_SearchFilterArticleDescription3_1Normal() As String
         Get
             Return Label_Report_SearchFilterArticleDescription3_1Normal_Private
         End Get
@@ -289,7 +290,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes 'Suchfilter Artikel-Bezeichnung 4' ein.")>
-    Public Overridable Property Label_Report_SearchFilterArticleDescription3_3ToolTipNormal() As String
+    Public Property Label_Report_SearchFilterArticleDescription3_3ToolTipNormal() As String
         Get
             Return Label_Report_SearchFilterArticleDescription3_3ToolTipNormal_Private
         End Get
@@ -300,7 +301,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Suchfilter Artikel-Bezeichnung 4' ein.")>
-    Public Overridable Property Label_Report_SearchFilterArticleDescription4_1Normal() As String
+    Public Property Label_Report_SearchFilterArticleDescription4_1Normal() As String
         Get
             Return Label_Report_SearchFilterArticleDescription4_1Normal_Private
         End Get
@@ -311,7 +312,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes 'Suchfilter Artikel-Bezeichnung 5' ein.")>
-    Public Overridable Property Label_Report_SearchFilterArticleDescription4_3ToolTipNormal() As String
+    Public Property Label_Report_SearchFilterArticleDescription4_3ToolTipNormal() As String
         Get
             Return Label_Report_SearchFilterArticleDescription4_3ToolTipNormal_Private
         End Get
@@ -322,7 +323,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Suchfilter Artikel-Bezeichnung 5' ein.")>
-    Public Overridable Property Label_Report_SearchFilterArticleDescription5_1Normal() As String
+    Public Property Label_Report_SearchFilterArticleDescription5_1Normal() As String
         Get
             Return Label_Report_SearchFilterArticleDescription5_1Normal_Private
         End Get
@@ -333,7 +334,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes 'Suchfilter Artikel-Bezeichnung 3' ein.")>
-    Public Overridable Property Label_Report_SearchFilterArticleDescription5_3ToolTipNormal() As String
+    Public Property Label_Report_SearchFilterArticleDescription5_3ToolTipNormal() As String
         Get
             Return Label_Report_SearchFilterArticleDescription5_3ToolTipNormal_Private
         End Get
@@ -344,7 +345,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Suchfilter Artikel-Nummer' ein.")>
-    Public Overridable Property Label_Report_SearchFilterArticleNumber_1Normal() As String
+    Public Property Label_Report_SearchFilterArticleNumber_1Normal() As String
         Get
             Return Label_Report_SearchFilterArticleNumber_1Normal_Private
         End Get
@@ -355,7 +356,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes 'Suchfilter Artikel-Nummer' ein.")>
-    Public Overridable Property Label_Report_SearchFilterArticleNumber_3ToolTipNormal() As String
+    Public Property Label_Report_SearchFilterArticleNumber_3ToolTipNormal() As String
         Get
             Return Label_Report_SearchFilterArticleNumber_3ToolTipNormal_Private
         End Get
@@ -366,7 +367,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Suchfilter Lieferant Artikel-Nummer' ein.")>
-    Public Overridable Property Label_Report_SearchFilterDistributorArticleNumber_1Normal() As String
+    Public Property Label_Report_SearchFilterDistributorArticleNumber_1Normal() As String
         Get
             Return Label_Report_SearchFilterDistributorArticleNumber_1Normal_Private
         End Get
@@ -377,7 +378,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes 'Suchfilter Lieferant Artikel-Nummer' ein.")>
-    Public Overridable Property Label_Report_SearchFilterDistributorArticleNumber_3ToolTipNormal() As String
+    Public Property Label_Report_SearchFilterDistributorArticleNumber_3ToolTipNormal() As String
         Get
             Return Label_Report_SearchFilterDistributorArticleNumber_3ToolTipNormal_Private
         End Get
@@ -388,7 +389,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Suchfilter Artikel Strich-Code' ein.")>
-    Public Overridable Property Label_Report_SearchFilterArticleCode_1Normal() As String
+    Public Property Label_Report_SearchFilterArticleCode_1Normal() As String
         Get
             Return Label_Report_SearchFilterArticleCode_1Normal_Private
         End Get
@@ -399,7 +400,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes 'Suchfilter Artikel Strich-Code' ein.")>
-    Public Overridable Property Label_Report_SearchFilterArticleCode_3ToolTipNormal() As String
+    Public Property Label_Report_SearchFilterArticleCode_3ToolTipNormal() As String
         Get
             Return Label_Report_SearchFilterArticleCode_3ToolTipNormal_Private
         End Get
@@ -410,7 +411,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Bezeichnung für List-View Item im Bereich 'Report - Markierungen hinzufügen' an.")>
-    Public Overridable Property ListViewItem_ReportSearch_SetMarking_1Normal() As String
+    Public Property ListViewItem_ReportSearch_SetMarking_1Normal() As String
         Get
             Return ListViewItem_ReportSearch_SetMarking_1Normal_Private
         End Get
@@ -421,7 +422,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Bezeichnung für List-View Item im Bereich 'Report - Markierungen hinzufügen' an.")>
-    Public Overridable Property ListViewItem_ReportSearch_SetMarkingDescription_1Normal() As String
+    Public Property ListViewItem_ReportSearch_SetMarkingDescription_1Normal() As String
         Get
             Return ListViewItem_ReportSearch_SetMarkingDescription_1Normal_Private
         End Get
@@ -432,7 +433,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Bezeichnung für List-View Item im Bereich 'Report - Markierungen entfernen' an.")>
-    Public Overridable Property ListViewItem_ReportSearch_RemoveMarking_1Normal() As String
+    Public Property ListViewItem_ReportSearch_RemoveMarking_1Normal() As String
         Get
             Return ListViewItem_ReportSearch_RemoveMarking_1Normal_Private
         End Get
@@ -443,7 +444,7 @@ Partial Public Class LanguageOptions
 
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Bezeichnung für List-View Item im Bereich 'Report - Markierungen entfernen' an.")>
-    Public Overridable Property ListViewItem_ReportSearch_RemoveMarkingDescription_1Normal() As String
+    Public Property ListViewItem_ReportSearch_RemoveMarkingDescription_1Normal() As String
         Get
             Return ListViewItem_ReportSearch_RemoveMarkingDescription_1Normal_Private
         End Get
@@ -455,7 +456,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Report-Auswahl - Suchfilter Matchcode' ein."),
      System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property txt_Report_SearchFilter_MatchCode() As Text
+    Public Property txt_Report_SearchFilter_MatchCode() As Text
         Get
             Return _txt_Report_SearchFilter_MatchCode
         End Get
@@ -467,7 +468,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Report-Auswahl - Suchfilter Haupt-ID' ein."),
      System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property txt_Report_SearchFilter_IdKey() As Text
+    Public Property txt_Report_SearchFilter_IdKey() As Text
         Get
             Return _txt_Report_SearchFilter_IdKey
         End Get
@@ -479,7 +480,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Report-Auswahl - Suchfilter Titel' ein."),
      System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property txt_Report_SearchFilter_Title() As Text
+    Public Property txt_Report_SearchFilter_Title() As Text
         Get
             Return _txt_Report_SearchFilter_Title
         End Get
@@ -491,7 +492,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Report-Auswahl - Suchfilter Vorname' ein."),
      System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property txt_Report_SearchFilter_FirstName() As Text
+    Public Property txt_Report_SearchFilter_FirstName() As Text
         Get
             Return _txt_Report_SearchFilter_FirstName
         End Get
@@ -503,7 +504,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Report-Auswahl - Suchfilter Nachname' ein."),
      System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property txt_Report_SearchFilter_LastName() As Text
+    Public Property txt_Report_SearchFilter_LastName() As Text
         Get
             Return _txt_Report_SearchFilter_LastName
         End Get
@@ -515,7 +516,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Report-Auswahl - Suchfilter Firmen-Bezeichnung 1' ein."),
      System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property txt_Report_SearchFilter_Company1() As Text
+    Public Property txt_Report_SearchFilter_Company1() As Text
         Get
             Return _txt_Report_SearchFilter_Company1
         End Get
@@ -527,7 +528,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Report-Auswahl - Suchfilter Firmen-Bezeichnung 2' ein."),
      System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property txt_Report_SearchFilter_Company2() As Text
+    Public Property txt_Report_SearchFilter_Company2() As Text
         Get
             Return _txt_Report_SearchFilter_Company2
         End Get
@@ -539,7 +540,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Report-Auswahl - Suchfilter Firmen-Bezeichnung 3' ein."),
      System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property txt_Report_SearchFilter_Company3() As Text
+    Public Property txt_Report_SearchFilter_Company3() As Text
         Get
             Return _txt_Report_SearchFilter_Company3
         End Get
@@ -551,7 +552,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Report-Auswahl - Suchfilter PLZ' ein."),
      System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property txt_Report_SearchFilter_PostCode() As Text
+    Public Property txt_Report_SearchFilter_PostCode() As Text
         Get
             Return _txt_Report_SearchFilter_PostCode
         End Get
@@ -563,7 +564,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Report-Auswahl - Suchfilter Ort' ein."),
      System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property txt_Report_SearchFilter_City() As Text
+    Public Property txt_Report_SearchFilter_City() As Text
         Get
             Return _txt_Report_SearchFilter_City
         End Get
@@ -575,7 +576,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Report-Auswahl - Suchfilter Ortsteil' ein."),
      System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property txt_Report_SearchFilter_District() As Text
+    Public Property txt_Report_SearchFilter_District() As Text
         Get
             Return _txt_Report_SearchFilter_District
         End Get
@@ -587,7 +588,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Report-Auswahl - Suchfilter Straße' ein."),
      System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property txt_Report_SearchFilter_Street() As Text
+    Public Property txt_Report_SearchFilter_Street() As Text
         Get
             Return _txt_Report_SearchFilter_Street
         End Get
@@ -599,7 +600,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Report-Auswahl - Suchfilter Erreichbarkeit' ein."),
      System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property txt_Report_SearchFilter_Avialability() As Text
+    Public Property txt_Report_SearchFilter_Avialability() As Text
         Get
             Return _txt_Report_SearchFilter_Avialability
         End Get
@@ -611,7 +612,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Report-Auswahl - Suchfilter Kommunikation-Anschluss' ein."),
      System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property txt_Report_SearchFilter_Communication_Hookup() As Text
+    Public Property txt_Report_SearchFilter_Communication_Hookup() As Text
         Get
             Return _txt_Report_SearchFilter_Communication_Hookup
         End Get
@@ -623,7 +624,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Report-Auswahl - Suchfilter Kommunikation-Beschreibung' ein."),
      System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property txt_Report_SearchFilter_Communication_Description() As Text
+    Public Property txt_Report_SearchFilter_Communication_Description() As Text
         Get
             Return _txt_Report_SearchFilter_Communication_Description
         End Get
@@ -635,7 +636,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Report-Auswahl - Suchfilter Artikel-MatchCode' ein."),
      System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property txt_Report_SearchFilter_Article_MatchCode() As Text
+    Public Property txt_Report_SearchFilter_Article_MatchCode() As Text
         Get
             Return _txt_Report_SearchFilter_Article_MatchCode
         End Get
@@ -647,7 +648,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Report-Auswahl - Suchfilter Artikel-ID' ein."),
      System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property txt_Report_SearchFilter_Article_IdKey() As Text
+    Public Property txt_Report_SearchFilter_Article_IdKey() As Text
         Get
             Return _txt_Report_SearchFilter_Article_IdKey
         End Get
@@ -659,7 +660,7 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Report_SearchFilter"),
      System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Report-Auswahl - Suchfilter Artikel-Beschreibung 1' ein."),
      System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property txt_Report_SearchFilter_Article_Description1() As Text
+    Public Property txt_Report_SearchFilter_Article_Description1() As Text
         Get
             Return _txt_Report_SearchFilter_Article_Description1
         End Get

@@ -1,6 +1,7 @@
 Imports System.ComponentModel
 
 Partial Public Class LanguageOptions
+    ' No language class overrides these properties, so they are not Overridable: Mono gives a class at most 32,768 virtual slots.
     Implements iLanguage_KanBan
 
 #Region "ACD"
@@ -14,7 +15,7 @@ Partial Public Class LanguageOptions
     ''' </summary>
     <Category("ACD")>
     <Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Agent Benutzername' an.")>
-    Public Overridable Property Label_AcdAgentUserName_1Normal As String
+    Public Property Label_AcdAgentUserName_1Normal As String
 
     ''' <summary>
     ''' Labels come in pairs: the _1Normal member holds the visible caption and the matching
@@ -23,55 +24,55 @@ Partial Public Class LanguageOptions
     ''' </summary>
     <Category("ACD")>
     <Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes für 'Agent Benutzername' an.")>
-    Public Overridable Property Label_AcdAgentUserName_3ToolTipNormal As String
+    Public Property Label_AcdAgentUserName_3ToolTipNormal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Agent Computername' an.")>
-    Public Overridable Property Label_AcdAgentComputerName_1Normal As String
+    Public Property Label_AcdAgentComputerName_1Normal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes für 'Agent Computername' an.")>
-    Public Overridable Property Label_AcdAgentComputerName_3ToolTipNormal As String
+    Public Property Label_AcdAgentComputerName_3ToolTipNormal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Agent Durchwahl' an.")>
-    Public Overridable Property Label_AcdAgentDirectDial_1Normal As String
+    Public Property Label_AcdAgentDirectDial_1Normal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes für 'Agent Durchwahl' an.")>
-    Public Overridable Property Label_AcdAgentDirectDial_3ToolTipNormal As String
+    Public Property Label_AcdAgentDirectDial_3ToolTipNormal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Agent Status' an.")>
-    Public Overridable Property Label_AcdAgentCurrentState_1Normal As String
+    Public Property Label_AcdAgentCurrentState_1Normal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes für 'Agent Status' an.")>
-    Public Overridable Property Label_AcdAgentCurrentState_3ToolTipNormal As String
+    Public Property Label_AcdAgentCurrentState_3ToolTipNormal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Gesamt:' an.")>
-    Public Overridable Property Label_AcdStateAtWhole_1Normal As String
+    Public Property Label_AcdStateAtWhole_1Normal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes für 'Gesamt:' an.")>
-    Public Overridable Property Label_AcdStateAtWhole_3ToolTipNormal As String
+    Public Property Label_AcdStateAtWhole_3ToolTipNormal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Info Acd Pause' an.")>
-    Public Overridable Property Label_AcdPauseByAcdInfo_1Normal As String
+    Public Property Label_AcdPauseByAcdInfo_1Normal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes für 'Info Acd Pause' an.")>
-    Public Overridable Property Label_AcdPauseByAcdInfo_3ToolTipNormal As String
+    Public Property Label_AcdPauseByAcdInfo_3ToolTipNormal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Neuer Statuswert' an.")>
-    Public Overridable Property Label_AcdSetStateNewState_1Normal As String
+    Public Property Label_AcdSetStateNewState_1Normal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes für 'Neuer Statuswert' an.")>
-    Public Overridable Property Label_AcdSetStateNewState_3ToolTipNormal As String
+    Public Property Label_AcdSetStateNewState_3ToolTipNormal As String
 
     ''' <summary>
     ''' This 'Computer' label is separate from the 'Computer' list heading
@@ -79,43 +80,43 @@ Partial Public Class LanguageOptions
     ''' </summary>
     <Category("ACD")>
     <Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Computer' an.")>
-    Public Overridable Property Label_AcdSetStateComputer_1Normal As String
+    Public Property Label_AcdSetStateComputer_1Normal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes für 'Computer' an.")>
-    Public Overridable Property Label_AcdSetStateComputer_3ToolTipNormal As String
+    Public Property Label_AcdSetStateComputer_3ToolTipNormal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Telefonnummer' an.")>
-    Public Overridable Property Label_AcdMain_PhoneNumber_1Normal As String
+    Public Property Label_AcdMain_PhoneNumber_1Normal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes für 'Telefonnummer' an.")>
-    Public Overridable Property Label_AcdMain_PhoneNumber_3ToolTipNormal As String
+    Public Property Label_AcdMain_PhoneNumber_3ToolTipNormal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Anzahl Anrufe' an.")>
-    Public Overridable Property Label_AcdCallListSelection_NumberOfCalls_1Normal As String
+    Public Property Label_AcdCallListSelection_NumberOfCalls_1Normal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes für 'Anzahl Anrufe' an.")>
-    Public Overridable Property Label_AcdCallListSelection_NumberOfCalls_3ToolTipNormal As String
+    Public Property Label_AcdCallListSelection_NumberOfCalls_3ToolTipNormal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Dauer Gesamt' an.")>
-    Public Overridable Property Label_AcdCallListSelection_DurationAtAll_1Normal As String
+    Public Property Label_AcdCallListSelection_DurationAtAll_1Normal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes für 'Dauer Gesamt' an.")>
-    Public Overridable Property Label_AcdCallListSelection_DurationAtAll_3ToolTipNormal As String
+    Public Property Label_AcdCallListSelection_DurationAtAll_3ToolTipNormal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Dauer Durchschnitt' an.")>
-    Public Overridable Property Label_AcdCallListSelection_DurationAverage_1Normal As String
+    Public Property Label_AcdCallListSelection_DurationAverage_1Normal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes für 'Dauer Durchschnitt' an.")>
-    Public Overridable Property Label_AcdCallListSelection_DurationAverage_3ToolTipNormal As String
+    Public Property Label_AcdCallListSelection_DurationAverage_3ToolTipNormal As String
 
 
     ''' <summary>
@@ -124,11 +125,11 @@ Partial Public Class LanguageOptions
     ''' </summary>
     <Category("ACD")>
     <Description("Hier geben Sie die Beschriftung eines Label-Feldes für 'Lade Daten vom CTI-Server. Bitte warten' an.")>
-    Public Overridable Property Label_AcdMain_LoadingPleaseWait_1Normal As String
+    Public Property Label_AcdMain_LoadingPleaseWait_1Normal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die ToolTip Beschriftung eines Label-Feldes für 'Lade Daten vom CTI-Server. Bitte warten' an.")>
-    Public Overridable Property Label_AcdMain_LoadingPleaseWait_3ToolTipNormal As String
+    Public Property Label_AcdMain_LoadingPleaseWait_3ToolTipNormal As String
 
     ''' <summary>
     ''' ListView headings have only a _1Normal member and no tooltip partner, unlike the Label_
@@ -136,15 +137,15 @@ Partial Public Class LanguageOptions
     ''' </summary>
     <Category("ACD")>
     <Description("Hier geben Sie die Beschriftung eines Überschrift ListView-Feldes in der Rubrik ACD für 'Bild' an.")>
-    Public Overridable Property ListViewHeadline_AcdMain_AgentImage_1Normal As String
+    Public Property ListViewHeadline_AcdMain_AgentImage_1Normal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die Beschriftung eines Überschrift ListView-Feldes in der Rubrik ACD für 'Agentname' an.")>
-    Public Overridable Property ListViewHeadline_AcdMain_AgentUserName_1Normal As String
+    Public Property ListViewHeadline_AcdMain_AgentUserName_1Normal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die Beschriftung eines Überschrift ListView-Feldes in der Rubrik ACD für 'Durchwahl' an.")>
-    Public Overridable Property ListViewHeadline_AcdMain_AgentDirectDial_1Normal As String
+    Public Property ListViewHeadline_AcdMain_AgentDirectDial_1Normal As String
 
     ''' <summary>
     ''' This heading and ListViewHeadline_AcdMain_CallState_1Normal both describe 'Status', but
@@ -153,15 +154,15 @@ Partial Public Class LanguageOptions
     ''' </summary>
     <Category("ACD")>
     <Description("Hier geben Sie die Beschriftung eines Überschrift ListView-Feldes in der Rubrik ACD für 'Status' an.")>
-    Public Overridable Property ListViewHeadline_AcdMain_AgentUserState_1Normal As String
+    Public Property ListViewHeadline_AcdMain_AgentUserState_1Normal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die Beschriftung eines Überschrift ListView-Feldes in der Rubrik ACD für 'Gesprächspartner' an.")>
-    Public Overridable Property ListViewHeadline_AcdMain_AgentPartnerName_1Normal As String
+    Public Property ListViewHeadline_AcdMain_AgentPartnerName_1Normal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die Beschriftung eines Überschrift ListView-Feldes in der Rubrik ACD für 'Gesprächspartner-Nr' an.")>
-    Public Overridable Property ListViewHeadline_AcdMain_AgentPartnerNr_1Normal As String
+    Public Property ListViewHeadline_AcdMain_AgentPartnerNr_1Normal As String
 
     ''' <summary>
     ''' This is the agent list's 'Dauer' column. The call list's 'Dauer' column is
@@ -169,47 +170,47 @@ Partial Public Class LanguageOptions
     ''' </summary>
     <Category("ACD")>
     <Description("Hier geben Sie die Beschriftung eines Überschrift ListView-Feldes in der Rubrik ACD für 'Dauer' an.")>
-    Public Overridable Property ListViewHeadline_AcdMain_AgentStateDuration_1Normal As String
+    Public Property ListViewHeadline_AcdMain_AgentStateDuration_1Normal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die Beschriftung eines Überschrift ListView-Feldes in der Rubrik ACD für 'Seit' an.")>
-    Public Overridable Property ListViewHeadline_AcdMain_AgentStatePointInTime_1Normal As String
+    Public Property ListViewHeadline_AcdMain_AgentStatePointInTime_1Normal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die Beschriftung eines Überschrift ListView-Feldes in der Rubrik ACD für 'Computer' an.")>
-    Public Overridable Property ListViewHeadline_AcdMain_AgentStateComputer_1Normal As String
+    Public Property ListViewHeadline_AcdMain_AgentStateComputer_1Normal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die Beschriftung eines Überschrift ListView-Feldes in der Rubrik ACD für 'Beginn' an.")>
-    Public Overridable Property ListViewHeadline_AcdMain_CallTime_1Normal As String
+    Public Property ListViewHeadline_AcdMain_CallTime_1Normal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die Beschriftung eines Überschrift ListView-Feldes in der Rubrik ACD für 'Status' an.")>
-    Public Overridable Property ListViewHeadline_AcdMain_CallState_1Normal As String
+    Public Property ListViewHeadline_AcdMain_CallState_1Normal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die Beschriftung eines Überschrift ListView-Feldes in der Rubrik ACD für 'Dauer' an.")>
-    Public Overridable Property ListViewHeadline_AcdMain_CallDuration_1Normal As String
+    Public Property ListViewHeadline_AcdMain_CallDuration_1Normal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die Beschriftung eines Überschrift ListView-Feldes in der Rubrik ACD für 'Agent' an.")>
-    Public Overridable Property ListViewHeadline_AcdMain_CallAgentName_1Normal As String
+    Public Property ListViewHeadline_AcdMain_CallAgentName_1Normal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die Beschriftung eines Überschrift ListView-Feldes in der Rubrik ACD für 'Agent-Nr' an.")>
-    Public Overridable Property ListViewHeadline_AcdMain_CallAgentNr_1Normal As String
+    Public Property ListViewHeadline_AcdMain_CallAgentNr_1Normal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die Beschriftung eines Überschrift ListView-Feldes in der Rubrik ACD für 'Gesprächspartner' an.")>
-    Public Overridable Property ListViewHeadline_AcdMain_CallPartnerName_1Normal As String
+    Public Property ListViewHeadline_AcdMain_CallPartnerName_1Normal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die Beschriftung eines Überschrift ListView-Feldes in der Rubrik ACD für 'Gesprächspartner-Nr' an.")>
-    Public Overridable Property ListViewHeadline_AcdMain_CallPartnerNumber_1Normal As String
+    Public Property ListViewHeadline_AcdMain_CallPartnerNumber_1Normal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die Beschriftung eines Überschrift ListView-Feldes in der Rubrik ACD für 'Gesprächspartner-Nr' an.")>
-    Public Overridable Property ListViewHeadline_AcdMain_AcdGroup_1Normal As String
+    Public Property ListViewHeadline_AcdMain_AcdGroup_1Normal As String
 
     ''' <summary>
     ''' The AcdMailbox headings belong to the voicemail list, not to the AcdMain lists. They
@@ -217,15 +218,15 @@ Partial Public Class LanguageOptions
     ''' </summary>
     <Category("ACD")>
     <Description("Hier geben Sie die Beschriftung eines Überschrift ListView-Feldes in der Rubrik ACD für 'Datum' an.")>
-    Public Overridable Property ListViewHeadline_AcdMailbox_Date_1Normal As String
+    Public Property ListViewHeadline_AcdMailbox_Date_1Normal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die Beschriftung eines Überschrift ListView-Feldes in der Rubrik ACD für 'Gesprächspartner' an.")>
-    Public Overridable Property ListViewHeadline_AcdMailbox_PartnerInfo_1Normal As String
+    Public Property ListViewHeadline_AcdMailbox_PartnerInfo_1Normal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die Beschriftung eines Überschrift ListView-Feldes in der Rubrik ACD für 'Gesprächspartner-Nr' an.")>
-    Public Overridable Property ListViewHeadline_AcdMailbox_PartnerNr_1Normal As String
+    Public Property ListViewHeadline_AcdMailbox_PartnerNr_1Normal As String
 
     ''' <summary>
     ''' 'Länge' here is the heading for the length of a recording, and the next member is the
@@ -234,15 +235,15 @@ Partial Public Class LanguageOptions
     ''' </summary>
     <Category("ACD")>
     <Description("Hier geben Sie die Beschriftung eines Überschrift ListView-Feldes in der Rubrik ACD für 'Länge' an.")>
-    Public Overridable Property ListViewHeadline_AcdMailbox_SoundLength_1Normal As String
+    Public Property ListViewHeadline_AcdMailbox_SoundLength_1Normal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die Beschriftung eines Überschrift ListView-Feldes in der Rubrik ACD für 'Größe' an.")>
-    Public Overridable Property ListViewHeadline_AcdMailbox_SoundSize_1Normal As String
+    Public Property ListViewHeadline_AcdMailbox_SoundSize_1Normal As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die Beschriftung eines Überschrift ListView-Feldes in der Rubrik ACD für 'Abgehört von' an.")>
-    Public Overridable Property ListViewHeadline_AcdMailbox_ListenedBy_1Normal As String
+    Public Property ListViewHeadline_AcdMailbox_ListenedBy_1Normal As String
 
     ''' <summary>
     ''' Caption members have no numeric suffix because each is a single text with no tooltip
@@ -250,15 +251,15 @@ Partial Public Class LanguageOptions
     ''' </summary>
     <Category("ACD")>
     <Description("Hier geben Sie die Bezeichnung für die Anrufliste an.")>
-    Public Overridable Property AcdMain_CaptionCallList As String
+    Public Property AcdMain_CaptionCallList As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die Bezeichnung für die 'Ansicht' an.")>
-    Public Overridable Property AcdMain_CaptionMenuView As String
+    Public Property AcdMain_CaptionMenuView As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die Bezeichnung für die 'Agentinfo / Wähleblock anzeigen' an.")>
-    Public Overridable Property AcdMain_CaptionMenuViewAgentInfoDialPad As String
+    Public Property AcdMain_CaptionMenuViewAgentInfoDialPad As String
 
     ''' <summary>
     ''' This is the menu entry text for showing QoS, placed under the 'Ansicht' menu whose
@@ -266,11 +267,11 @@ Partial Public Class LanguageOptions
     ''' </summary>
     <Category("ACD")>
     <Description("Hier geben Sie die Bezeichnung für die 'QOS Anzeigen' an.")>
-    Public Overridable Property AcdMain_CaptionMenuViewQoS As String
+    Public Property AcdMain_CaptionMenuViewQoS As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die Bezeichnung für die 'Agentenbilder' an.")>
-    Public Overridable Property AcdMain_CaptionMenuViewAgentImages As String
+    Public Property AcdMain_CaptionMenuViewAgentImages As String
 
     ''' <summary>
     ''' This entry and the two that follow, for small and normal images, belong under the
@@ -278,7 +279,7 @@ Partial Public Class LanguageOptions
     ''' </summary>
     <Category("ACD")>
     <Description("Hier geben Sie die Bezeichnung für die 'Agentenbilder anzeigen' an.")>
-    Public Overridable Property AcdMain_CaptionMenuViewAgentImagesShow As String
+    Public Property AcdMain_CaptionMenuViewAgentImagesShow As String
 
     ''' <summary>
     ''' The description text has no space before 'an.', so it differs from the others only in
@@ -286,11 +287,11 @@ Partial Public Class LanguageOptions
     ''' </summary>
     <Category("ACD")>
     <Description("Hier geben Sie die Bezeichnung für 'Kleine Bilder anzeigen'an.")>
-    Public Overridable Property AcdMain_CaptionMenuViewAgentImagesSmall As String
+    Public Property AcdMain_CaptionMenuViewAgentImagesSmall As String
 
     <Category("ACD")>
     <Description("Hier geben Sie die Bezeichnung für 'Normale Bilder anzeigen'an.")>
-    Public Overridable Property AcdMain_CaptionMenuViewAgentImagesNormal As String
+    Public Property AcdMain_CaptionMenuViewAgentImagesNormal As String
 
 #End Region
 

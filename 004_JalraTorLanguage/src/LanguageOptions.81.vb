@@ -4,11 +4,11 @@ Partial Public Class LanguageOptions
     Implements iLanguage_KanBan
 
     ''' <summary>
-    ''' Each category name comes from NameOf of a member, so the property editor groups entries
-    ''' under that member's name. Renaming the member renames the group. Every property is
+    ''' Each category name is a literal string, so the property editor groups entries
+    ''' under that name. Every property is
     ''' Overridable, so a derived class can supply its own caption.
     ''' </summary>
-    <Category(NameOf(AddressCharacter))>
+    <Category("AddressCharacter")>
     <Description("Hier geben Sie die Bezeichnung für List-View Item im Bereich 'Anzeige - Besuchsadresse' an.")>
     Public Overridable Property ListViewItem_AddressCharacterVisitorAddress_1Normal As String
         Get
@@ -23,7 +23,7 @@ Partial Public Class LanguageOptions
     ''' The getter and setter pass the value through without any check. Nothing or an empty string
     ''' is stored as given.
     ''' </summary>
-    <Category(NameOf(AddressCharacter))>
+    <Category("AddressCharacter")>
     <Description("Hier geben Sie die Bezeichnung für List-View Item im Bereich 'Anzeige - Ansprechpartner' an.")>
     Public Overridable Property ListViewItem_AddressCharacterContactPersonAddress_1Normal As String
         Get
@@ -40,52 +40,52 @@ Partial Public Class LanguageOptions
     ''' existing object rather than assigning a new object to the property. The object a button or
     ''' label entry points to is therefore the one that gets filled.
     ''' </summary>
-    <Category(NameOf(Document_BatchProcessing))>
+    <Category("Document_BatchProcessing")>
     <Description("Hier geben Sie die Beschriftung für die Schaltfläche 'Beleg-Stapelverarbeitung - Kopfeingabe - Weiter' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property btn_Document_BatchProcessing_Continue As TextType
 
-    <Category(NameOf(Document_BatchProcessing))>
+    <Category("Document_BatchProcessing")>
     <Description("Hier geben Sie die Beschriftung für die Schaltfläche 'Beleg-Stapelverarbeitung - Import - Mobiles Gerät' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property btn_Document_BatchProcessing_ImportMobile As TextType
 
-    <Category(NameOf(Document_BatchProcessing))>
+    <Category("Document_BatchProcessing")>
     <Description("Hier geben Sie die Beschriftung für die Schaltfläche 'Beleg-Stapelverarbeitung - Import - Datei' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property btn_Document_BatchProcessing_ImportFile As TextType
 
-    <Category(NameOf(Document_BatchProcessing))>
+    <Category("Document_BatchProcessing")>
     <Description("Hier geben Sie die Beschriftung des Labels für 'Beleg-Stapelverarbeitung - Überschrift' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_Document_BatchProcessing_Headline As Text
 
-    <Category(NameOf(Document_BatchProcessing))>
+    <Category("Document_BatchProcessing")>
     <Description("Hier geben Sie die Beschriftung des Labels für 'Beleg-Stapelverarbeitung - Kunde' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_Document_BatchProcessing_Customer As Text
 
-    <Category(NameOf(Document_BatchProcessing))>
+    <Category("Document_BatchProcessing")>
     <Description("Hier geben Sie die Beschriftung des Labels für 'Beleg-Stapelverarbeitung - Kunde Lieferant-Kundennummer' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_Document_BatchProcessing_CustomerDistributorNumber As Text
 
-    <Category(NameOf(Document_BatchProcessing))>
+    <Category("Document_BatchProcessing")>
     <Description("Hier geben Sie die Beschriftung des Labels für 'Beleg-Stapelverarbeitung - Belegart' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_Document_BatchProcessing_DocumentType As Text
 
-    <Category(NameOf(Document_BatchProcessing))>
+    <Category("Document_BatchProcessing")>
     <Description("Hier geben Sie die Beschriftung des Textfeldes für 'Beleg-Stapelverarbeitung - Kunde' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property txt_Document_BatchProcessing_Customer As Text
 
-    <Category(NameOf(Document_BatchProcessing))>
+    <Category("Document_BatchProcessing")>
     <Description("Hier geben Sie die Beschriftung des Textfeldes für 'Beleg-Stapelverarbeitung - Kunde' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property txt_Document_BatchProcessing_CustomerDistributorNumber As Text
 
-    <Category(NameOf(Document_BatchProcessing))>
+    <Category("Document_BatchProcessing")>
     <Description("Hier geben Sie die Beschriftung eines RadioButton für 'Beleg-Stapelverarbeitung - Belegart - Auftrag' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property rad_Document_BatchProcessing_DocumentType_Order As Text
@@ -95,19 +95,19 @@ Partial Public Class LanguageOptions
     ''' vbNewLine is a constant, so the whole argument is still a compile-time constant. Replacing
     ''' it with Environment.NewLine would not compile here.
     ''' </summary>
-    <Category(NameOf(Document_BatchProcessing))>
+    <Category("Document_BatchProcessing")>
     <Description("Hier geben Sie die Nachricht für 'Beleg-Stapelverarbeitung - Artikel - Doppelte Artikelerfassung' ein." & vbNewLine &
                  "Platzhalter #return# - für Umbruch")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property msg_Document_BatchProcessing_DoubleArticle As String
 
-    <Category(NameOf(Document_BatchProcessing))>
+    <Category("Document_BatchProcessing")>
     <Description("Hier geben Sie die Nachricht für 'Beleg-Stapelverarbeitung - Import - Nachricht um Verbindung zu mobilen Gerät herzustellen' ein." & vbNewLine &
                  "Platzhalter #return# - für Umbruch")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property msg_Document_BatchProcessing_ConnectingMobileDevice As String
 
-    <Category(NameOf(Document_BatchProcessing))>
+    <Category("Document_BatchProcessing")>
     <Description("Hier geben Sie die Nachricht für 'Beleg-Stapelverarbeitung - Import - Nachricht das kein Mobile-Center installiert wurde' ein." & vbNewLine &
                  "Platzhalter #return# - für Umbruch")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
@@ -120,12 +120,12 @@ Partial Public Class LanguageOptions
     ''' Auto-properties like this start as Nothing until something assigns them. Code that reads
     ''' them before that point gets Nothing.
     ''' </summary>
-    <Category(NameOf(Association))>
+    <Category("Association")>
     <Description("Hier geben Sie die Beschriftung des Labels für 'Verband - Matchcode' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_Association_Matchcode As Text
 
-    <Category(NameOf(Association))>
+    <Category("Association")>
     <Description("Hier geben Sie die Beschriftung des Textfeldes für 'Verband - Matchcode' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property txt_Association_Matchcode As Text
@@ -136,97 +136,97 @@ Partial Public Class LanguageOptions
     ''' This button caption is the only TextType entry in the Bank region. All other Bank entries
     ''' are Text or String.
     ''' </summary>
-    <Category(NameOf(Bank))>
+    <Category("Bank")>
     <Description("Hier geben Sie die Beschriftung für die Schaltfläche 'Kreditinstitut' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property btn_Bank As TextType
 
-    <Category(NameOf(Bank))>
+    <Category("Bank")>
     <Description("Hier geben Sie die Beschriftung des Labels für 'Kreditinstitut - Überschrift' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_Bank_Headline As Text
 
-    <Category(NameOf(Bank))>
+    <Category("Bank")>
     <Description("Hier geben Sie die Beschriftung des Labels für 'Kreditinstitut - Überschrift der Auflistung' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_Bank_Headline_Register As Text
 
-    <Category(NameOf(Bank))>
+    <Category("Bank")>
     <Description("Hier geben Sie die Beschriftung des Labels für 'Kreditinstitut - Überschrift der Auflistung' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_Bank_Headline_Search As Text
 
-    <Category(NameOf(Bank))>
+    <Category("Bank")>
     <Description("Hier geben Sie die Beschriftung des Labels für 'Kreditinstitut - Überschrift der Auflistung' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_Bank_Headline_Selection As Text
 
-    <Category(NameOf(CustomsTariffNumber))>
+    <Category("CustomsTariffNumber")>
     <Description("Hier geben Sie die Beschriftung des Labels für 'Kreditinstitut - Überschrift der Auflistung' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_Bank_Headline_Interface As Text
 
-    <Category(NameOf(Bank))>
+    <Category("Bank")>
     <Description("Hier geben Sie die Beschriftung des Labels für 'Kreditinstitut - Name' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_Bank_Name As Text
 
-    <Category(NameOf(Bank))>
+    <Category("Bank")>
     <Description("Hier geben Sie die Beschriftung des Labels für 'Kreditinstitut - Bankleitzahl' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_Bank_BankCode As Text
 
-    <Category(NameOf(Bank))>
+    <Category("Bank")>
     <Description("Hier geben Sie die Beschriftung des Labels für 'Kreditinstitut - PLZ' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_Bank_PostCode As Text
 
-    <Category(NameOf(Bank))>
+    <Category("Bank")>
     <Description("Hier geben Sie die Beschriftung des Labels für 'Kreditinstitut - Ort' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_Bank_City As Text
 
-    <Category(NameOf(Bank))>
+    <Category("Bank")>
     <Description("Hier geben Sie die Beschriftung des Labels für 'Kreditinstitut - Land' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_Bank_State As Text
 
-    <Category(NameOf(Bank))>
+    <Category("Bank")>
     <Description("Hier geben Sie die Beschriftung des Labels für 'Kreditinstitut - Bank Identifier Code (BIC)' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_Bank_BIC As Text
 
-    <Category(NameOf(Bank))>
+    <Category("Bank")>
     <Description("Hier geben Sie die Beschriftung des Labels für 'Kreditinstitut - File-Info'' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_Bank_Interface_ReplicationInfo As Text
 
-    <Category(NameOf(Bank))>
+    <Category("Bank")>
     <Description("Hier geben Sie die Beschriftung des Textfeldes für 'Kreditinstitut - Name' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property txt_Bank_Name As Text
 
-    <Category(NameOf(Bank))>
+    <Category("Bank")>
     <Description("Hier geben Sie die Beschriftung des Textfeldes für 'Kreditinstitut - Bankleitzahl' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property txt_Bank_BankCode As Text
 
-    <Category(NameOf(Bank))>
+    <Category("Bank")>
     <Description("Hier geben Sie die Beschriftung des Textfeldes für 'Kreditinstitut - PLZ' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property txt_Bank_PostCode As Text
 
-    <Category(NameOf(Bank))>
+    <Category("Bank")>
     <Description("Hier geben Sie die Beschriftung des Textfeldes für 'Kreditinstitut - Ort' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property txt_Bank_City As Text
 
-    <Category(NameOf(Bank))>
+    <Category("Bank")>
     <Description("Hier geben Sie die Beschriftung des Textfeldes für 'Kreditinstitut - Land' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property txt_Bank_State As Text
 
-    <Category(NameOf(Bank))>
+    <Category("Bank")>
     <Description("Hier geben Sie die Beschriftung des Textfeldes für 'Kreditinstitut - Bank Identifier Code (BIC)' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property txt_Bank_BIC As Text
@@ -235,7 +235,7 @@ Partial Public Class LanguageOptions
     ''' The list view itself takes a Text object, while its columns further down are separate String
     ''' entries.
     ''' </summary>
-    <Category(NameOf(Bank))>
+    <Category("Bank")>
     <Description("Hier geben Sie die Beschriftung des List-View für 'Kreditinstitut - Auflistung' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property lsv_Bank As Text
@@ -244,27 +244,27 @@ Partial Public Class LanguageOptions
     ''' List-view column headers are plain String values rather than Text objects, so each column
     ''' holds only its caption.
     ''' </summary>
-    <Category(NameOf(Bank))>
+    <Category("Bank")>
     <Description("Hier geben Sie die Beschriftung des List-View-Columns für 'Kreditinstitut - BLZ (Bankleitzahl)' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property lsv_clm_Bank_BankCode As String
 
-    <Category(NameOf(Bank))>
+    <Category("Bank")>
     <Description("Hier geben Sie die Beschriftung des List-View-Columns für 'Kreditinstitut - Name' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property lsv_clm_Bank_BankName As String
 
-    <Category(NameOf(Bank))>
+    <Category("Bank")>
     <Description("Hier geben Sie die Beschriftung des List-View-Columns für 'Kreditinstitut - PLZ' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property lsv_clm_Bank_Postcode As String
 
-    <Category(NameOf(Bank))>
+    <Category("Bank")>
     <Description("Hier geben Sie die Beschriftung des List-View-Columns für 'Kreditinstitut - Ort' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property lsv_clm_Bank_City As String
 
-    <Category(NameOf(Bank))>
+    <Category("Bank")>
     <Description("Hier geben Sie die Beschriftung des List-View-Columns für 'Kreditinstitut - BIC' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property lsv_clm_Bank_BIC As String
@@ -272,7 +272,7 @@ Partial Public Class LanguageOptions
     ''' <summary>
     ''' Only the #return# token is documented for this message, so it carries no record details.
     ''' </summary>
-    <Category(NameOf(Bank))>
+    <Category("Bank")>
     <Description("Hier geben Sie die Nachricht für 'Kreditinstitut - Löschen' ein." & vbNewLine &
                  "Platzhalter #return# - für Umbruch")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
@@ -283,7 +283,7 @@ Partial Public Class LanguageOptions
     ''' and time, and #Benutzer# for the user who deleted the record. Only the description names
     ''' them, so if the token spellings change, this text must be changed with them.
     ''' </summary>
-    <Category(NameOf(Bank))>
+    <Category("Bank")>
     <Description("Hier geben Sie die Nachricht für 'Kreditinstitut - Bereits Gelöscht' ein." & vbNewLine &
                  "Platzhalter #return# - für Umbruch, " &
                  "#Zeit# - für Löschdatum und Zeit, " &
@@ -291,7 +291,7 @@ Partial Public Class LanguageOptions
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property msg_Bank_Killed As String
 
-    <Category(NameOf(Bank))>
+    <Category("Bank")>
     <Description("Hier geben Sie die Nachricht für 'Kreditinstitut - Bereits Vorhanden' ein." & vbNewLine &
                  "Platzhalter #return# - für Umbruch")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
@@ -301,7 +301,7 @@ Partial Public Class LanguageOptions
     ''' This message is filed under the Bank category alongside the other interface entries, and its
     ''' only documented token is #return#.
     ''' </summary>
-    <Category(NameOf(Bank))>
+    <Category("Bank")>
     <Description("Hier geben Sie die Nachricht für 'Kreditinstitut - Kein Land zu identifizieren' ein." & vbNewLine &
                  "Platzhalter #return# - für Umbruch")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
@@ -310,7 +310,7 @@ Partial Public Class LanguageOptions
     ''' <summary>
     ''' The form caption is a plain String, unlike the button and label entries around it.
     ''' </summary>
-    <Category(NameOf(Bank))>
+    <Category("Bank")>
     <Description("Hier geben Sie die Beschreibung eines Forms für 'Kreditinstitut - Import (Abgleich)' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property frm_Bank_Interface As String
@@ -320,17 +320,17 @@ Partial Public Class LanguageOptions
     ''' <summary>
     ''' This button caption uses TextType, like the other button entries.
     ''' </summary>
-    <Category(NameOf(BoilerPlate))>
+    <Category("BoilerPlate")>
     <Description("Hier geben Sie die Beschriftung für die Schaltfläche 'Textbaustein' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property btn_BoilerPlate As TextType
 
-    <Category(NameOf(BoilerPlate))>
+    <Category("BoilerPlate")>
     <Description("Hier geben Sie die Beschriftung des Labels für 'Textbaustein - Überschrift' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_BoilerPlate_Headline As Text
 
-    <Category(NameOf(BoilerPlate))>
+    <Category("BoilerPlate")>
     <Description("Hier geben Sie die Beschriftung des Labels für 'Textbaustein - Überschrift der Auflistung' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_BoilerPlate_Headline_Register As Text

@@ -11,13 +11,13 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Object")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Objekt - Überschrift der Auflistung' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_Object_Headline_Register As ZenbeTix.Text
+    Public Overridable Property lbl_Object_Headline_Register As Text
         Get
             ' Returns the stored field as is. Nothing is returned until a value has been assigned,
             ' because no default is set in this part.
             Return Me._lbl_Object_Headline_Register
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             ' Unlike txt_Object_Name and txt_Object_Info, this setter has no guard, so assigning
             ' Nothing clears the caption and later reads return Nothing.
             Me._lbl_Object_Headline_Register = value
@@ -27,7 +27,7 @@ Partial Public Class LanguageOptions
     ''' Starts as Nothing. The Content serialization setting on the property means the designer
     ''' writes the members of this object rather than replacing the reference.
     ''' </summary>
-    Private _lbl_Object_Headline_Register As ZenbeTix.Text
+    Private _lbl_Object_Headline_Register As Text
 
     ''' <summary>
     ''' Property XML for 'Objekt - Überschrift der Auflistung' 
@@ -35,17 +35,17 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Object")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Objekt - Überschrift der Auflistung' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_Object_Headline_Search As ZenbeTix.Text
+    Public Overridable Property lbl_Object_Headline_Search As Text
         Get
             ' Returns Nothing until the caption has been assigned.
             Return Me._lbl_Object_Headline_Search
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             ' Has no Nothing guard, so a Nothing assignment replaces the stored caption.
             Me._lbl_Object_Headline_Search = value
         End Set
     End Property
-    Private _lbl_Object_Headline_Search As ZenbeTix.Text
+    Private _lbl_Object_Headline_Search As Text
 
     ''' <summary>
     ''' Property XML for 'Objekt - Überschrift der Auflistung zur Selektion' 
@@ -53,17 +53,17 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Object")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Objekt - Überschrift der Auflistung zur Selektion' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_Object_Headline_Selection As ZenbeTix.Text
+    Public Overridable Property lbl_Object_Headline_Selection As Text
         Get
             ' Returns Nothing until the caption has been assigned.
             Return Me._lbl_Object_Headline_Selection
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             ' Has no Nothing guard, so a Nothing assignment replaces the stored caption.
             Me._lbl_Object_Headline_Selection = value
         End Set
     End Property
-    Private _lbl_Object_Headline_Selection As ZenbeTix.Text
+    Private _lbl_Object_Headline_Selection As Text
 
 #End Region
 
@@ -86,7 +86,7 @@ Partial Public Class LanguageOptions
         End Set
     End Property
     ''' <summary>
-    ''' The backing field has no leading underscore, unlike the ZenbeTix.Text fields. Renaming one
+    ''' The backing field has no leading underscore, unlike the Text fields. Renaming one
     ''' side has to keep the getter and setter in step.
     ''' </summary>
     Private Label_Object_1Normal_Private As String
@@ -147,13 +147,13 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Object")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Objekt - Name' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property txt_Object_Name As ZenbeTix.Text
+    Public Overridable Property txt_Object_Name As Text
         Get
             ' Can still return Nothing, but only if the setter has never received a non-Nothing
             ' value.
             Return Me._txt_Object_Name
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             ' A Nothing value is ignored, so the Text object assigned earlier stays in place. Once
             ' this field holds an object, no assignment through the property can reset it to
             ' Nothing.
@@ -163,7 +163,7 @@ Partial Public Class LanguageOptions
     ''' <summary>
     ''' Is only Nothing before the first non-Nothing assignment, because the setter drops Nothing.
     ''' </summary>
-    Private _txt_Object_Name As ZenbeTix.Text
+    Private _txt_Object_Name As Text
 
     ''' <summary>
     ''' Property XML of Textbox for 'Objekt - Objekt-Information' 
@@ -171,12 +171,12 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("Object")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Objekt - Objekt-Information' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property txt_Object_Info As ZenbeTix.Text
+    Public Overridable Property txt_Object_Info As Text
         Get
             ' Can still return Nothing, but only before the first non-Nothing assignment.
             Return Me._txt_Object_Info
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             ' Applies the same rule as txt_Object_Name: Nothing is ignored and the previous object
             ' is kept.
             If value IsNot Nothing Then Me._txt_Object_Info = value
@@ -185,7 +185,7 @@ Partial Public Class LanguageOptions
     ''' <summary>
     ''' Is only Nothing before the first non-Nothing assignment, because the setter drops Nothing.
     ''' </summary>
-    Private _txt_Object_Info As ZenbeTix.Text
+    Private _txt_Object_Info As Text
 
 #End Region
 
@@ -326,19 +326,19 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("PaymentPractice")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung für die Schaltfläche 'Zahlung-Art' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property btn_PaymentPractice As ZenbeTix.TextType
+    Public Overridable Property btn_PaymentPractice As TextType
         Get
-            ' This property uses ZenbeTix.TextType, while every other caption in this part uses
-            ' ZenbeTix.Text. Code that handles these captions generically must allow for both
+            ' This property uses TextType, while every other caption in this part uses
+            ' Text. Code that handles these captions generically must allow for both
             ' types.
             Return Me._btn_PaymentPractice
         End Get
-        Set(value As ZenbeTix.TextType)
+        Set(value As TextType)
             ' Has no Nothing guard, so a Nothing assignment clears the button caption.
             Me._btn_PaymentPractice = value
         End Set
     End Property
-    Private _btn_PaymentPractice As ZenbeTix.TextType
+    Private _btn_PaymentPractice As TextType
 
 #End Region
 
@@ -350,17 +350,17 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("PaymentPractice")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Zahlung-Art - Überschrift' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_PaymentPractice_Headline As ZenbeTix.Text
+    Public Overridable Property lbl_PaymentPractice_Headline As Text
         Get
             ' Holds the plain payment-method headline. It is separate from the Register, Search
             ' and Selection headlines that follow.
             Return Me._lbl_PaymentPractice_Headline
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             Me._lbl_PaymentPractice_Headline = value
         End Set
     End Property
-    Private _lbl_PaymentPractice_Headline As ZenbeTix.Text
+    Private _lbl_PaymentPractice_Headline As Text
 
     ''' <summary>
     ''' Property XML of Label for 'PaymentPractice - Überschrift der Auflistung' 
@@ -368,17 +368,17 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("PaymentPractice")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Zahlung-Art - Überschrift der Auflistung' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_PaymentPractice_Headline_Register As ZenbeTix.Text
+    Public Overridable Property lbl_PaymentPractice_Headline_Register As Text
         Get
             ' Holds the Register headline. The Search and Selection variants below have the same
             ' grid description and differ only by name.
             Return Me._lbl_PaymentPractice_Headline_Register
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             Me._lbl_PaymentPractice_Headline_Register = value
         End Set
     End Property
-    Private _lbl_PaymentPractice_Headline_Register As ZenbeTix.Text
+    Private _lbl_PaymentPractice_Headline_Register As Text
 
     ''' <summary>
     ''' Property XML of Label for 'PaymentPractice - Überschrift der Auflistung' 
@@ -386,17 +386,17 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("PaymentPractice")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Zahlung-Art - Überschrift der Auflistung' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_PaymentPractice_Headline_Search As ZenbeTix.Text
+    Public Overridable Property lbl_PaymentPractice_Headline_Search As Text
         Get
             ' Holds the Search headline. Its description text matches the Register variant, so
             ' only the property name tells them apart in the grid.
             Return Me._lbl_PaymentPractice_Headline_Search
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             Me._lbl_PaymentPractice_Headline_Search = value
         End Set
     End Property
-    Private _lbl_PaymentPractice_Headline_Search As ZenbeTix.Text
+    Private _lbl_PaymentPractice_Headline_Search As Text
 
     ''' <summary>
     ''' Property XML of Label for 'PaymentPractice - Überschrift der Auflistung' 
@@ -404,17 +404,17 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("PaymentPractice")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Zahlung-Art - Überschrift der Auflistung' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_PaymentPractice_Headline_Selection As ZenbeTix.Text
+    Public Overridable Property lbl_PaymentPractice_Headline_Selection As Text
         Get
             ' Holds the Selection headline. Its description text matches the Register variant, so
             ' only the property name tells them apart in the grid.
             Return Me._lbl_PaymentPractice_Headline_Selection
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             Me._lbl_PaymentPractice_Headline_Selection = value
         End Set
     End Property
-    Private _lbl_PaymentPractice_Headline_Selection As ZenbeTix.Text
+    Private _lbl_PaymentPractice_Headline_Selection As Text
 
     ''' <summary>
     ''' Property XML of Label for 'PaymentPractice - Überschrift der Auflistung' 
@@ -422,17 +422,17 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("PaymentPractice")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Zahlungseingang-Art - Überschrift der Auflistung' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_PaymentPractice_PaymentType_Headline_Selection As ZenbeTix.Text
+    Public Overridable Property lbl_PaymentPractice_PaymentType_Headline_Selection As Text
         Get
             ' Holds the Selection headline for payment types, which is a separate entry from
             ' lbl_PaymentPractice_Headline_Selection.
             Return Me._lbl_PaymentPractice_PaymentType_Headline_Selection
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             Me._lbl_PaymentPractice_PaymentType_Headline_Selection = value
         End Set
     End Property
-    Private _lbl_PaymentPractice_PaymentType_Headline_Selection As ZenbeTix.Text
+    Private _lbl_PaymentPractice_PaymentType_Headline_Selection As Text
 
     ''' <summary>
     ''' Property XML of Label for 'PaymentPractice - Matchcode' 
@@ -440,15 +440,15 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("PaymentPractice")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Zahlung-Art - Matchcode' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_PaymentPractice_Matchcode As ZenbeTix.Text
+    Public Overridable Property lbl_PaymentPractice_Matchcode As Text
         Get
             Return Me._lbl_PaymentPractice_Matchcode
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             Me._lbl_PaymentPractice_Matchcode = value
         End Set
     End Property
-    Private _lbl_PaymentPractice_Matchcode As ZenbeTix.Text
+    Private _lbl_PaymentPractice_Matchcode As Text
 
     ''' <summary>
     ''' Property XML of Label for 'PaymentPractice - PaymentType' 
@@ -456,15 +456,15 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("PaymentPractice")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Zahlung-Art - Art der Zahlung' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_PaymentPractice_PaymentType As ZenbeTix.Text
+    Public Overridable Property lbl_PaymentPractice_PaymentType As Text
         Get
             Return Me._lbl_PaymentPractice_PaymentType
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             Me._lbl_PaymentPractice_PaymentType = value
         End Set
     End Property
-    Private _lbl_PaymentPractice_PaymentType As ZenbeTix.Text
+    Private _lbl_PaymentPractice_PaymentType As Text
 
     ''' <summary>
     ''' Property XML of Label for 'PaymentPractice - DataMediumExchange' 
@@ -472,15 +472,15 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("PaymentPractice")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Zahlung-Art - Datenträgeraustausch (D.T.A.)' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_PaymentPractice_DataMediumExchange As ZenbeTix.Text
+    Public Overridable Property lbl_PaymentPractice_DataMediumExchange As Text
         Get
             Return Me._lbl_PaymentPractice_DataMediumExchange
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             Me._lbl_PaymentPractice_DataMediumExchange = value
         End Set
     End Property
-    Private _lbl_PaymentPractice_DataMediumExchange As ZenbeTix.Text
+    Private _lbl_PaymentPractice_DataMediumExchange As Text
 
     ''' <summary>
     ''' Property XML of Label for 'PaymentPractice - CashDiscountPeriod1' 
@@ -488,17 +488,17 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("PaymentPractice")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Zahlung-Art - Skonto-Frist 1' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_PaymentPractice_CashDiscountPeriod1 As ZenbeTix.Text
+    Public Overridable Property lbl_PaymentPractice_CashDiscountPeriod1 As Text
         Get
             ' Holds the label for cash discount period 1. Period 2 and the combined period have
             ' their own entries, so all three are edited separately.
             Return Me._lbl_PaymentPractice_CashDiscountPeriod1
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             Me._lbl_PaymentPractice_CashDiscountPeriod1 = value
         End Set
     End Property
-    Private _lbl_PaymentPractice_CashDiscountPeriod1 As ZenbeTix.Text
+    Private _lbl_PaymentPractice_CashDiscountPeriod1 As Text
 
     ''' <summary>
     ''' Property XML of Label for 'PaymentPractice - CashDiscountPeriod2' 
@@ -506,17 +506,17 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("PaymentPractice")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Zahlung-Art - Skonto-Frist 2' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_PaymentPractice_CashDiscountPeriod2 As ZenbeTix.Text
+    Public Overridable Property lbl_PaymentPractice_CashDiscountPeriod2 As Text
         Get
             ' Holds the label for cash discount period 2, kept apart from period 1 and the
             ' combined entry.
             Return Me._lbl_PaymentPractice_CashDiscountPeriod2
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             Me._lbl_PaymentPractice_CashDiscountPeriod2 = value
         End Set
     End Property
-    Private _lbl_PaymentPractice_CashDiscountPeriod2 As ZenbeTix.Text
+    Private _lbl_PaymentPractice_CashDiscountPeriod2 As Text
 
     ''' <summary>
     ''' Property XML of Label for 'PaymentPractice - CashDiscountPeriodComplete' 
@@ -524,17 +524,17 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("PaymentPractice")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Zahlung-Art - Skonto-Frist Gesamt' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_PaymentPractice_CashDiscountPeriodComplete As ZenbeTix.Text
+    Public Overridable Property lbl_PaymentPractice_CashDiscountPeriodComplete As Text
         Get
             ' Holds the label for the combined cash discount period. It is a separate caption and
             ' is not built from period 1 and period 2.
             Return Me._lbl_PaymentPractice_CashDiscountPeriodComplete
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             Me._lbl_PaymentPractice_CashDiscountPeriodComplete = value
         End Set
     End Property
-    Private _lbl_PaymentPractice_CashDiscountPeriodComplete As ZenbeTix.Text
+    Private _lbl_PaymentPractice_CashDiscountPeriodComplete As Text
 
     ''' <summary>
     ''' Property XML of Label for 'PaymentPractice - CashDiscount1' 
@@ -542,17 +542,17 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("PaymentPractice")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Zahlung-Art - Skonto 1' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_PaymentPractice_CashDiscount1 As ZenbeTix.Text
+    Public Overridable Property lbl_PaymentPractice_CashDiscount1 As Text
         Get
             ' Holds the label for cash discount 1, paired with
             ' lbl_PaymentPractice_CashDiscountPeriod1.
             Return Me._lbl_PaymentPractice_CashDiscount1
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             Me._lbl_PaymentPractice_CashDiscount1 = value
         End Set
     End Property
-    Private _lbl_PaymentPractice_CashDiscount1 As ZenbeTix.Text
+    Private _lbl_PaymentPractice_CashDiscount1 As Text
 
     ''' <summary>
     ''' Property XML of Label for 'PaymentPractice - CashDiscount2' 
@@ -560,17 +560,17 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("PaymentPractice")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Zahlung-Art - Skonto 2' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_PaymentPractice_CashDiscount2 As ZenbeTix.Text
+    Public Overridable Property lbl_PaymentPractice_CashDiscount2 As Text
         Get
             ' Holds the label for cash discount 2, paired with
             ' lbl_PaymentPractice_CashDiscountPeriod2.
             Return Me._lbl_PaymentPractice_CashDiscount2
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             Me._lbl_PaymentPractice_CashDiscount2 = value
         End Set
     End Property
-    Private _lbl_PaymentPractice_CashDiscount2 As ZenbeTix.Text
+    Private _lbl_PaymentPractice_CashDiscount2 As Text
 
     ''' <summary>
     ''' Property XML of Label for 'PaymentPractice - CashDiscountComplete' 
@@ -578,17 +578,17 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("PaymentPractice")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Zahlung-Art - Skonto Gesamt' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_PaymentPractice_CashDiscountComplete As ZenbeTix.Text
+    Public Overridable Property lbl_PaymentPractice_CashDiscountComplete As Text
         Get
             ' Holds the label for the combined cash discount. It is a separate caption and is not
             ' built from discount 1 and discount 2.
             Return Me._lbl_PaymentPractice_CashDiscountComplete
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             Me._lbl_PaymentPractice_CashDiscountComplete = value
         End Set
     End Property
-    Private _lbl_PaymentPractice_CashDiscountComplete As ZenbeTix.Text
+    Private _lbl_PaymentPractice_CashDiscountComplete As Text
 
     ''' <summary>
     ''' Property XML of Label for 'PaymentPractice - Header' 
@@ -596,15 +596,15 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("PaymentPractice")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Zahlung-Art - Kopftext' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_PaymentPractice_Header As ZenbeTix.Text
+    Public Overridable Property lbl_PaymentPractice_Header As Text
         Get
             Return Me._lbl_PaymentPractice_Header
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             Me._lbl_PaymentPractice_Header = value
         End Set
     End Property
-    Private _lbl_PaymentPractice_Header As ZenbeTix.Text
+    Private _lbl_PaymentPractice_Header As Text
 
     ''' <summary>
     ''' Property XML of Label for 'PaymentPractice - Footer' 
@@ -612,15 +612,15 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("PaymentPractice")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Zahlung-Art - Fusstext' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_PaymentPractice_Footer As ZenbeTix.Text
+    Public Overridable Property lbl_PaymentPractice_Footer As Text
         Get
             Return Me._lbl_PaymentPractice_Footer
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             Me._lbl_PaymentPractice_Footer = value
         End Set
     End Property
-    Private _lbl_PaymentPractice_Footer As ZenbeTix.Text
+    Private _lbl_PaymentPractice_Footer As Text
 
     ''' <summary>
     ''' Property XML of Label for 'PaymentPractice - ValutaDays' 
@@ -628,17 +628,17 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("PaymentPractice")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Zahlung-Art - Valuta in Tagen' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_PaymentPractice_ValutaDays As ZenbeTix.Text
+    Public Overridable Property lbl_PaymentPractice_ValutaDays As Text
         Get
             ' Holds the label for the value-date offset in days. The value-date caption has its
             ' own entry below.
             Return Me._lbl_PaymentPractice_ValutaDays
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             Me._lbl_PaymentPractice_ValutaDays = value
         End Set
     End Property
-    Private _lbl_PaymentPractice_ValutaDays As ZenbeTix.Text
+    Private _lbl_PaymentPractice_ValutaDays As Text
 
     ''' <summary>
     ''' Property XML of Label for 'PaymentPractice - ValutaDate' 
@@ -646,16 +646,16 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("PaymentPractice")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Zahlung-Art - Valuta-Datum' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_PaymentPractice_ValutaDate As ZenbeTix.Text
+    Public Overridable Property lbl_PaymentPractice_ValutaDate As Text
         Get
             ' Holds the label for the value date. It is independent of the days label above.
             Return Me._lbl_PaymentPractice_ValutaDate
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             Me._lbl_PaymentPractice_ValutaDate = value
         End Set
     End Property
-    Private _lbl_PaymentPractice_ValutaDate As ZenbeTix.Text
+    Private _lbl_PaymentPractice_ValutaDate As Text
 
     ''' <summary>
     ''' Property XML of Label for 'PaymentPractice - BookingFromDate' 
@@ -663,15 +663,15 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("PaymentPractice")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Zahlung-Art - Buchen ab (Datum)' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_PaymentPractice_BookingFromDate As ZenbeTix.Text
+    Public Overridable Property lbl_PaymentPractice_BookingFromDate As Text
         Get
             Return Me._lbl_PaymentPractice_BookingFromDate
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             Me._lbl_PaymentPractice_BookingFromDate = value
         End Set
     End Property
-    Private _lbl_PaymentPractice_BookingFromDate As ZenbeTix.Text
+    Private _lbl_PaymentPractice_BookingFromDate As Text
 
     ''' <summary>
     ''' Property XML of Label for 'PaymentPractice - PartPayment' 
@@ -679,15 +679,15 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("PaymentPractice")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Zahlung-Art - Anzahl der (Teil)Zahlungen' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_PaymentPractice_PartPayment As ZenbeTix.Text
+    Public Overridable Property lbl_PaymentPractice_PartPayment As Text
         Get
             Return Me._lbl_PaymentPractice_PartPayment
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             Me._lbl_PaymentPractice_PartPayment = value
         End Set
     End Property
-    Private _lbl_PaymentPractice_PartPayment As ZenbeTix.Text
+    Private _lbl_PaymentPractice_PartPayment As Text
 
     ''' <summary>
     ''' Property XML of Label for 'PaymentPractice - CashOnDeliveryCharge' 
@@ -695,17 +695,17 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("PaymentPractice")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Zahlung-Art - Nachnahmegebühr (Netto)' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_PaymentPractice_CashOnDeliveryCharge As ZenbeTix.Text
+    Public Overridable Property lbl_PaymentPractice_CashOnDeliveryCharge As Text
         Get
             ' Holds the label for the net cash-on-delivery charge. The gross charge has its own
             ' entry, so both captions must be maintained.
             Return Me._lbl_PaymentPractice_CashOnDeliveryCharge
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             Me._lbl_PaymentPractice_CashOnDeliveryCharge = value
         End Set
     End Property
-    Private _lbl_PaymentPractice_CashOnDeliveryCharge As ZenbeTix.Text
+    Private _lbl_PaymentPractice_CashOnDeliveryCharge As Text
 
     ''' <summary>
     ''' Property XML of Label for 'PaymentPractice - CashOnDeliveryChargeGross' 
@@ -713,17 +713,17 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("PaymentPractice")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Zahlung-Art - Nachnahmegebühr (Brutto)' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_PaymentPractice_CashOnDeliveryChargeGross As ZenbeTix.Text
+    Public Overridable Property lbl_PaymentPractice_CashOnDeliveryChargeGross As Text
         Get
             ' Holds the label for the gross cash-on-delivery charge, the counterpart of
             ' lbl_PaymentPractice_CashOnDeliveryCharge.
             Return Me._lbl_PaymentPractice_CashOnDeliveryChargeGross
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             Me._lbl_PaymentPractice_CashOnDeliveryChargeGross = value
         End Set
     End Property
-    Private _lbl_PaymentPractice_CashOnDeliveryChargeGross As ZenbeTix.Text
+    Private _lbl_PaymentPractice_CashOnDeliveryChargeGross As Text
 
     ''' <summary>
     ''' Property XML of Label for 'PaymentPractice - NoneCostOfDelivery' 
@@ -731,16 +731,16 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("PaymentPractice")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Zahlung-Art - Lieferkosten auf 0 setzen' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_PaymentPractice_NoneCostOfDelivery As ZenbeTix.Text
+    Public Overridable Property lbl_PaymentPractice_NoneCostOfDelivery As Text
         Get
             ' Holds the label for the option that sets delivery costs to zero.
             Return Me._lbl_PaymentPractice_NoneCostOfDelivery
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             Me._lbl_PaymentPractice_NoneCostOfDelivery = value
         End Set
     End Property
-    Private _lbl_PaymentPractice_NoneCostOfDelivery As ZenbeTix.Text
+    Private _lbl_PaymentPractice_NoneCostOfDelivery As Text
 
     ''' <summary>
     ''' Property XML of Label for the cloumn icon in the listboox 'ShopIcon'
@@ -748,16 +748,16 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("PaymentPractice")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Zahlung-Art - Icon - Anzeige Shop' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_PaymentPractice_IconShop As ZenbeTix.Text
+    Public Overridable Property lbl_PaymentPractice_IconShop As Text
         Get
             ' Holds the column caption for the shop icon in the list.
             Return Me._lbl_PaymentPractice_IconShop
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             Me._lbl_PaymentPractice_IconShop = value
         End Set
     End Property
-    Private _lbl_PaymentPractice_IconShop As ZenbeTix.Text
+    Private _lbl_PaymentPractice_IconShop As Text
 
     ''' <summary>
     ''' Property XML of Label for 'PaymentPractice - IncomingOutgoing' 
@@ -765,16 +765,16 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("PaymentPractice")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Zahlung-Art - Eingangs- oder Ausgangszahlart' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property lbl_PaymentPractice_IncomingOutgoing As ZenbeTix.Text
+    Public Overridable Property lbl_PaymentPractice_IncomingOutgoing As Text
         Get
             ' Holds the label that says whether a payment method is incoming or outgoing.
             Return Me._lbl_PaymentPractice_IncomingOutgoing
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             Me._lbl_PaymentPractice_IncomingOutgoing = value
         End Set
     End Property
-    Private _lbl_PaymentPractice_IncomingOutgoing As ZenbeTix.Text
+    Private _lbl_PaymentPractice_IncomingOutgoing As Text
 
 #End Region
 
@@ -786,17 +786,17 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("PaymentPractice")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Zahlung-Art - Matchcode' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property txt_PaymentPractice_Matchcode As ZenbeTix.Text
+    Public Overridable Property txt_PaymentPractice_Matchcode As Text
         Get
             ' Holds the textbox caption for the matchcode, which is distinct from the matchcode
             ' label lbl_PaymentPractice_Matchcode.
             Return Me._txt_PaymentPractice_Matchcode
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             Me._txt_PaymentPractice_Matchcode = value
         End Set
     End Property
-    Private _txt_PaymentPractice_Matchcode As ZenbeTix.Text
+    Private _txt_PaymentPractice_Matchcode As Text
 
     ''' <summary>
     ''' Property XML of Textbox for 'PaymentPractice - PartialPayment' 
@@ -804,17 +804,17 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("PaymentPractice")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Zahlung-Art - Teilzahlungen' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property txt_PaymentPractice_PartialPayment As ZenbeTix.Text
+    Public Overridable Property txt_PaymentPractice_PartialPayment As Text
         Get
             ' This property uses the name PartialPayment, while the matching label uses
             ' PartPayment. Searches for one name will not find the other.
             Return Me._txt_PaymentPractice_PartialPayment
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             Me._txt_PaymentPractice_PartialPayment = value
         End Set
     End Property
-    Private _txt_PaymentPractice_PartialPayment As ZenbeTix.Text
+    Private _txt_PaymentPractice_PartialPayment As Text
 
     ''' <summary>
     ''' Property XML of Textbox for 'PaymentPractice - CashDiscountPeriod1' 
@@ -822,17 +822,17 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("PaymentPractice")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Zahlung-Art - Skonto-Frist 1' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property txt_PaymentPractice_CashDiscountPeriod1 As ZenbeTix.Text
+    Public Overridable Property txt_PaymentPractice_CashDiscountPeriod1 As Text
         Get
             ' Holds the textbox caption for discount period 1. Label and textbox captions are
             ' stored separately, so changing one does not change the other.
             Return Me._txt_PaymentPractice_CashDiscountPeriod1
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             Me._txt_PaymentPractice_CashDiscountPeriod1 = value
         End Set
     End Property
-    Private _txt_PaymentPractice_CashDiscountPeriod1 As ZenbeTix.Text
+    Private _txt_PaymentPractice_CashDiscountPeriod1 As Text
 
     ''' <summary>
     ''' Property XML of Textbox for 'PaymentPractice - CashDiscountPeriod2' 
@@ -840,15 +840,15 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("PaymentPractice")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Zahlung-Art - Skonto-Frist 2' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property txt_PaymentPractice_CashDiscountPeriod2 As ZenbeTix.Text
+    Public Overridable Property txt_PaymentPractice_CashDiscountPeriod2 As Text
         Get
             Return Me._txt_PaymentPractice_CashDiscountPeriod2
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             Me._txt_PaymentPractice_CashDiscountPeriod2 = value
         End Set
     End Property
-    Private _txt_PaymentPractice_CashDiscountPeriod2 As ZenbeTix.Text
+    Private _txt_PaymentPractice_CashDiscountPeriod2 As Text
 
     ''' <summary>
     ''' Property XML of Textbox for 'PaymentPractice - CashDiscountPeriodComplete' 
@@ -856,17 +856,17 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("PaymentPractice")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Zahlung-Art - Skonto-Frist Gesamt' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property txt_PaymentPractice_CashDiscountPeriodComplete As ZenbeTix.Text
+    Public Overridable Property txt_PaymentPractice_CashDiscountPeriodComplete As Text
         Get
             ' Holds the textbox caption for the combined discount period, stored separately from
             ' its label.
             Return Me._txt_PaymentPractice_CashDiscountPeriodComplete
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             Me._txt_PaymentPractice_CashDiscountPeriodComplete = value
         End Set
     End Property
-    Private _txt_PaymentPractice_CashDiscountPeriodComplete As ZenbeTix.Text
+    Private _txt_PaymentPractice_CashDiscountPeriodComplete As Text
 
     ''' <summary>
     ''' Property XML of Textbox for 'PaymentPractice - CashDiscount1' 
@@ -874,15 +874,15 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("PaymentPractice")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Zahlung-Art - Skonto 1' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property txt_PaymentPractice_CashDiscount1 As ZenbeTix.Text
+    Public Overridable Property txt_PaymentPractice_CashDiscount1 As Text
         Get
             Return Me._txt_PaymentPractice_CashDiscount1
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             Me._txt_PaymentPractice_CashDiscount1 = value
         End Set
     End Property
-    Private _txt_PaymentPractice_CashDiscount1 As ZenbeTix.Text
+    Private _txt_PaymentPractice_CashDiscount1 As Text
 
     ''' <summary>
     ''' Property XML of Textbox for 'PaymentPractice - CashDiscount2' 
@@ -890,15 +890,15 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("PaymentPractice")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Zahlung-Art - Skonto 2' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property txt_PaymentPractice_CashDiscount2 As ZenbeTix.Text
+    Public Overridable Property txt_PaymentPractice_CashDiscount2 As Text
         Get
             Return Me._txt_PaymentPractice_CashDiscount2
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             Me._txt_PaymentPractice_CashDiscount2 = value
         End Set
     End Property
-    Private _txt_PaymentPractice_CashDiscount2 As ZenbeTix.Text
+    Private _txt_PaymentPractice_CashDiscount2 As Text
 
     ''' <summary>
     ''' Property XML of Textbox for 'PaymentPractice - CashDiscountComplete' 
@@ -906,17 +906,17 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("PaymentPractice")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Zahlung-Art - Skonto Gesamt' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property txt_PaymentPractice_CashDiscountComplete As ZenbeTix.Text
+    Public Overridable Property txt_PaymentPractice_CashDiscountComplete As Text
         Get
             ' Holds the textbox caption for the combined discount, stored separately from its
             ' label.
             Return Me._txt_PaymentPractice_CashDiscountComplete
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             Me._txt_PaymentPractice_CashDiscountComplete = value
         End Set
     End Property
-    Private _txt_PaymentPractice_CashDiscountComplete As ZenbeTix.Text
+    Private _txt_PaymentPractice_CashDiscountComplete As Text
 
     ''' <summary>
     ''' Property XML of Textbox for 'PaymentPractice - Header' 
@@ -924,17 +924,17 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("PaymentPractice")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Zahlung-Art - Kopftext' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property txt_PaymentPractice_Header As ZenbeTix.Text
+    Public Overridable Property txt_PaymentPractice_Header As Text
         Get
             ' Holds the textbox caption for the header text, stored separately from
             ' lbl_PaymentPractice_Header.
             Return Me._txt_PaymentPractice_Header
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             Me._txt_PaymentPractice_Header = value
         End Set
     End Property
-    Private _txt_PaymentPractice_Header As ZenbeTix.Text
+    Private _txt_PaymentPractice_Header As Text
 
     ''' <summary>
     ''' Property XML of Textbox for 'PaymentPractice - Footer' 
@@ -942,19 +942,19 @@ Partial Public Class LanguageOptions
     <System.ComponentModel.Category("PaymentPractice")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Zahlung-Art - Fusstext' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
-    Public Overridable Property txt_PaymentPractice_Footer As ZenbeTix.Text
+    Public Overridable Property txt_PaymentPractice_Footer As Text
         Get
             ' Holds the textbox caption for the footer text, stored separately from
             ' lbl_PaymentPractice_Footer.
             Return Me._txt_PaymentPractice_Footer
         End Get
-        Set(value As ZenbeTix.Text)
+        Set(value As Text)
             ' Has no Nothing guard, unlike the Object textboxes, so a Nothing assignment clears
             ' the caption.
             Me._txt_PaymentPractice_Footer = value
         End Set
     End Property
-    Private _txt_PaymentPractice_Footer As ZenbeTix.Text
+    Private _txt_PaymentPractice_Footer As Text
 
 #End Region
 
