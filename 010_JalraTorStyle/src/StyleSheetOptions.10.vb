@@ -5,6 +5,72 @@ Imports System.Drawing.Design
 ''' Stellt die allgemeinen CI-Richtlinien bzw. die grundlegenden Einstellungen ein (Öffentlich).
 ''' </summary>
 Partial Public Class StyleSheetOptions
+    ' Backing fields of the properties below.
+    Private _img_MsgBox_ExclamationMark As Image
+    Private _img_Up As ImageStyle
+    Private _img_Down As ImageStyle
+    Private _img_Search_Loading As ImageStyle
+    Private _img_Search_LoadingLarge As ImageStyle
+    Private _img_StatusMessageUnread As Image
+    Private _img_StatusMessageRead As Image
+    Private _img_MessagingMailbox As Image
+    Private _img_MessagingInbox As Image
+    Private _img_MessagingOutbox As Image
+    Private _img_DockPanel_DropDown As Image
+    Private _img_DockPanel_DockToLeft As Image
+    Private _img_DockPanel_DockToRight As Image
+    Private _img_Status_Unknown As Image
+    Private _img_Status_ListeningToAcdGreeting As Image
+    Private _img_Status_WaitingInQueue As Image
+    Private _img_Status_ListeningToMailbox As Image
+    Private _img_Status_TalkingToMailbox As Image
+    Private _img_Status_InboundAcdRingback As Image
+    Private _img_Status_InboundAcdMissed As Image
+    Private _img_Status_InboundAcdConnected As Image
+    Private _img_Status_InboundAcdConnecting As Image
+    Private _img_Status_InboundAcdDisconnected As Image
+    Private _img_Status_InboundRingback As Image
+    Private _img_Status_InboundMissed As Image
+    Private _img_Status_InboundConnected As Image
+    Private _img_Status_InboundConnecting As Image
+    Private _img_Status_InboundDisconnected As Image
+    Private _img_Status_OutboundRingback As Image
+    Private _img_Status_OutboundMissed As Image
+    Private _img_Status_OutboundConnected As Image
+    Private _img_Status_OutboundConnecting As Image
+    Private _img_Status_OutboundDisconnected As Image
+    Private _img_Status_InternalRingback As Image
+    Private _img_Status_InternalMissed As Image
+    Private _img_Status_InternalConnected As Image
+    Private _img_Status_InternalConnecting As Image
+    Private _img_Status_InternalDisconnected As Image
+    Private _StatusColor_CallAgentReady As System.Drawing.Color
+    Private _StatusColor_CallAgentNotReady As System.Drawing.Color
+    Private _StatusColor_CallAgentPause As System.Drawing.Color
+    Private _StatusColor_CallAgentShortPause As System.Drawing.Color
+    Private _StatusColor_CallAgentReworking As System.Drawing.Color
+    Private _StatusColor_CallAgentInbound As System.Drawing.Color
+    Private _StatusColor_CallAgentOutbound As System.Drawing.Color
+    Private _StatusColor_CallAgentInternalInbound As System.Drawing.Color
+    Private _StatusColor_CallAgentInternalOutbound As System.Drawing.Color
+    Private _StatusColor_CallAgentPauseByACD As System.Drawing.Color
+    Private _StatusColor_CallAgentMeetingIntern As System.Drawing.Color
+    Private _StatusColor_CallAgentMeetingExtern As System.Drawing.Color
+    Private _StatusColor_CallAgentOutOfOffice As System.Drawing.Color
+    Private _StatusColor_CallAgentRingback As System.Drawing.Color
+    Private _StateColor_StateUnknown As System.Drawing.Color
+    Private _StateColor_StateAvailable As System.Drawing.Color
+    Private _StateColor_StateWarning As System.Drawing.Color
+    Private _StateColor_StateUnavailable As System.Drawing.Color
+    Private _img_Unknown As Image
+    Private _img_Folder As Image
+    Private _img_Disk As Image
+    Private _img_Drive As Image
+    Private _img_DriveNetwork As Image
+    Private _img_DriveCd As Image
+    Private _img_Ram As Image
+    Private _img_Accept As Image
+    Private _img_File As Image
 
 #Region "Eigenschaften (öffentlich)"
 

@@ -16,8 +16,8 @@ Partial Public Class StyleSheetOptions
     <Description("Bitte wählen Sie ein Bild für 'Shop-Editor - Vorschau' aus."), Category("ShopEditor")>
     Public Property img_ShopEditor_Preview As Image
         Get
-            ' Returns Nothing until an image has been assigned. Nothing here loads a default, so
-            ' callers must check for Nothing before drawing.
+            ' Returns Nothing until an image has been assigned; the constructor assigns a blank
+            ' placeholder, and a loaded style file may hold its own image or Nothing.
             Return _img_ShopEditor_Preview
         End Get
         Set(value As Image)

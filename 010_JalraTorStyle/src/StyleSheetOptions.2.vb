@@ -1,5 +1,6 @@
 Imports JalraTor.Enum.CSEnumStatic
 
+<Serializable>
 Partial Public Class StyleSheetOptions
 
     ''' <summary>
@@ -718,6 +719,9 @@ Partial Public Class StyleSheetOptions
         Img_ShopEditor_TypeUnknown = New Bitmap(16, 16)
         Img_ShopEditor_TypeText = New Bitmap(16, 16)
         Img_ShopEditor_TypeImage = New Bitmap(16, 16)
+        img_ShopEditor_Preview = New Bitmap(16, 16)
+        img_ShopEditor_TypeOffer = New Bitmap(16, 16)
+        img_ShopEditor_TypeOfferWithBorder = New Bitmap(16, 16)
         Img_ShopEditor_ShoppingBasket = New Bitmap(32, 32)
         img_BriefcaseMailattachment = New Bitmap(16, 16)
         ' The EDI state flag images are 16 by 12, a 4:3 ratio. Twenty country codes are set

@@ -1,4 +1,56 @@
 Partial Public Class StyleSheetOptions
+    ' Backing fields of the properties below.
+    Private _img_menu_BaseSetting_Constant_OrganisationLegitimate_PrivacyInfo As Image
+    Private _img_menu_BaseSetting_Constant_OrganisationLegitimate_CorporationForm As Image
+    Private _img_menu_BaseSetting_Constant_OrganisationLegitimate_Imprint As Image
+    Private _img_menu_BaseSetting_Constant_OrganisationLegitimate_ContactInfo As Image
+    Private _img_menu_BaseSetting_Constant_OrganisationLegitimate_SupportInfo As Image
+    Private _img_menu_BaseSetting_Constant_OrganisationLegitimate_RightOfWithdrawal As Image
+    Private _img_menu_BaseSetting_Constant_OrganisationLegitimate_DispatchInfo As Image
+    Private _img_menu_BaseSetting_Constant_OrganisationLegitimate_Text As Image
+    Private _img_menu_BaseSetting_Constant_OrganisationLegitimate_Image As Image
+    Private _img_menu_BaseSetting_Constant_OrganisationLegitimate_ShopStartTemplate As Image
+    Private _img_menu_BaseSetting_Constant_OrganisationLegitimate_GoogleShopCategory As Image
+    Private _img_menu_BaseSetting_Constant_OrganisationLegitimate_LadenzeileCategory As Image
+    Private _img_menu_BaseSetting_Constant_OrganisationLegitimate_EbayCategory As Image
+    Private _img_menu_BaseSetting_Constant_GeoDefault As Image
+    Private _img_menu_BaseSetting_Constant_GeoDefault_State As Image
+    Private _img_menu_BaseSetting_Constant_GeoDefault_FederalState As Image
+    Private _img_menu_BaseSetting_Constant_GeoDefault_Language As Image
+    Private _img_menu_BaseSetting_Constant_GeoDefault_Currency As Image
+    Private _img_menu_BaseSetting_Constant_GeoDefault_PostCodeCity As Image
+    Private _img_menu_BaseSetting_Constant_GeoDefault_PostCodeStreet As Image
+    Private _img_menu_BaseSetting_Constant_GeoDefault_Bank As Image
+    Private _img_menu_BaseSetting_Constant_GeoDefault_PostCodeCounties As Image
+    Private _img_menu_BaseSetting_Constant_GeoDefault_PostCodeGovernmentDistrict As Image
+    Private _img_menu_BaseSetting_Constant_Templates As Image
+    Private _img_menu_BaseSetting_Constant_Templates_Mail As Image
+    Private _img_menu_BaseSetting_Constant_Templates_Event As Image
+    Private _img_menu_BaseSetting_Constant_Templates_Reminder As Image
+    Private _img_menu_BaseSetting_Constant_Templates_Memo As Image
+    Private _img_menu_BaseSetting_Constant_Cti As Image
+    Private _img_menu_BaseSetting_Constant_Cti_VoIP_Connection As Image
+    Private _img_menu_BaseSetting_Constant_Cti_VoIP_Account As Image
+    Private _img_menu_BaseSetting_Constant_Cti_VoIP_PhoneConfig As Image
+    Private _img_menu_BaseSetting_Constant_Cti_Soundfile As Image
+    Private _img_menu_BaseSetting_Constant_Cti_Holiday As Image
+    Private _img_menu_BaseSetting_Constant_Cti_Group As Image
+    Private _img_menu_BaseSetting_Constant_Cti_Redirection As Image
+    Private _img_menu_BaseSetting_ConstantSave As Image
+    Private _img_menu_System_Control_Billing As Image
+    Private _img_menu_System_Control_IncomingPayments As Image
+    Private _img_menu_System_Control_IncomingPayments_SEPA As Image
+    Private _img_menu_System_Control_IncomingPayments_SEPA_Edit As Image
+    Private _img_menu_System_Control_IncomingPayments_Import As Image
+    Private _img_menu_DocumentRelease As Image
+    Private _img_menu_DocumentReleaseTakingBack As Image
+    Private _img_menu_DocumentReserve As Image
+    Private _img_menu_DocumentReserveTakingBack As Image
+    Private _img_menu_System_Control_Management As Image
+    Private _img_menu_System_Control_Dunning As Image
+    Private _img_menu_System_Control_Invoicing As Image
+    Private _img_menu_System_RunningProcessing_AgencyMarkBillAsPayed As Image
+    Private _img_menu_System_RunningProcessing_Documents As Image
     ' 1505
     <System.ComponentModel.Category("Menu"), System.ComponentModel.Description("Bitte wählen Sie ein Bild mit der Größe von 16x16 Pixel für 'Einstellungen - Konstanten - Organisation-Rechtlich - Datenschutz-Info' aus.")> Public Property img_menu_BaseSetting_Constant_OrganisationLegitimate_PrivacyInfo As Image
         Get

@@ -1,6 +1,69 @@
 Imports System.ComponentModel
 
 Partial Public Class StyleSheetOptions
+    ' Backing fields of the properties below.
+    Private _img_DocumentCharacter_Ordering As Image
+    Private _img_InwardGoodsMovement As Image
+    Private _img_Document_Offering As Image
+    Private _img_Document_Order As Image
+    Private _img_Document_Delivery As Image
+    Private _img_Document_Bill As Image
+    Private _img_Document_AAccountBill As Image
+    Private _img_Document_Cash As Image
+    Private _img_Document_CashCancellation As Image
+    Private _img_Document_Credit As Image
+    Private _img_Document_Retoure As Image
+    Private _img_Document_Booking As Image
+    Private _img_Document_Request As Image
+    Private _img_Reminder_Priority_None As Image
+    Private _img_small_Reminder_Priority_low As Image
+    Private _img_big_Reminder_Priority_low As Image
+    Private _img_small_Reminder_Priority_middle As Image
+    Private _img_big_Reminder_Priority_middle As Image
+    Private _img_small_Reminder_Priority_high As Image
+    Private _img_big_Reminder_Priority_high As Image
+    Private _img_small_Reminder_Priority_directly As Image
+    Private _img_big_Reminder_Priority_directly As Image
+    Private _img_small_Reminder_RepeateInfo_Delay As Image
+    Private _img_big_Reminder_RepeateInfo_Delay As Image
+    Private _img_small_Reminder_RepeateInfo_IsReaded As Image
+    Private _img_big_Reminder_RepeateInfo_IsReaded As Image
+    Private _img_small_Reminder_RepeateInfo_DelayIsOver As Image
+    Private _img_big_Reminder_RepeateInfo_DelayIsOver As Image
+    Private _ReminderForeColor_Positive As Color
+    Private _ReminderForeColor_Negative As Color
+    Private _ReminderBackColor_Positive As Color
+    Private _ReminderBackColor_Negative As Color
+    Private _img_Ticket_State_Opened_Small As Image
+    Private _img_Ticket_State_Open_InternIsWaiting_Small As Image
+    Private _img_Ticket_State_Open_InProcess_Small As Image
+    Private _img_Ticket_State_Closed_Small As Image
+    Private _img_Ticket_State_Closed_Automatic_Small As Image
+    Private _img_Ticket_State_Opened_Big As Image
+    Private _img_Ticket_State_Open_InternIsWaiting_Big As Image
+    Private _img_Ticket_State_Open_InProcess_Big As Image
+    Private _img_Ticket_State_Closed_Big As Image
+    Private _img_Ticket_State_Closed_Automatic_Big As Image
+    Private _img_TicketText_Intern As Image
+    Private _img_TicketText_Extern As Image
+    Private _img_TicketText_SendError_Big As Image
+    Private _img_TicketText_SendWait_Big As Image
+    Private _img_SaveDs As Image
+    Private _img_DeleteDs As Image
+    Private _img_ReadyDs As Image
+    Private _img_SearchDs As Image
+    Private _img_LoadListDs As Image
+    Private _img_CheckIfRecordExistDs As Image
+    Private _img_CheckIfRecordDeleteDs As Image
+    Private _img_Import_New As ImageImportStyle
+    Private _img_Import_Change As ImageImportStyle
+    Private _img_Import_Unchange As ImageImportStyle
+    Private _img_Import_Delete As ImageImportStyle
+    Private _img_Export As ImageImportStyle
+    Private _img_MsgBox_None As Image
+    Private _img_MsgBox_Stop As Image
+    Private _img_MsgBox_Info As Image
+    Private _img_MsgBox_QuestionMark As Image
 
 
 #Region "Properties"
