@@ -509,7 +509,7 @@ namespace JalraTor.Forms.CSEBillViewer.ViewModels
         {
             try
             {
-                System.Reflection.Assembly currentAssembly = System.Reflection.Assembly.GetExecutingAssembly();
+                System.Reflection.Assembly currentAssembly = System.Reflection.Assembly.GetEntryAssembly();
                 if (currentAssembly != null)
                 {
                     FileInfo oInfo = new FileInfo(currentAssembly.Location);
@@ -798,8 +798,9 @@ namespace JalraTor.Forms.CSEBillViewer.ViewModels
         }
 
         /// <summary>
-        /// Matches element names as written in the document, and the first matching branch wins. A
-        /// file containing both Invoice and CreditNote gets the invoice stylesheet.
+        /// Matches element local names in any namespace (rsm:CrossIndustryInvoice counts as
+        /// CrossIndustryInvoice), and the first matching branch wins. A file containing both Invoice
+        /// and CreditNote gets the invoice stylesheet.
         /// </summary>
         private string GetXslForTypeOfFile(string inputPath)
         {
@@ -810,19 +811,19 @@ namespace JalraTor.Forms.CSEBillViewer.ViewModels
                 // With no resolver, external DTDs and entities are not fetched while parsing.
                 doc.XmlResolver = null;
                 doc.LoadXml(File.ReadAllText(inputPath));
-                if (doc.GetElementsByTagName("Invoice").Count > 0)
+                if (doc.GetElementsByTagName("Invoice", "*").Count > 0)
                 {
                     returnValue = AppDomain.CurrentDomain.BaseDirectory + @"\xsl\ubl-invoice-xr.xsl";
                 }
-                else if (doc.GetElementsByTagName("CrossIndustryInvoice").Count > 0)
+                else if (doc.GetElementsByTagName("CrossIndustryInvoice", "*").Count > 0)
                 {
                     returnValue = AppDomain.CurrentDomain.BaseDirectory + @"\xsl\cii-xr.xsl";
                 }
-                else if (doc.GetElementsByTagName("SCRDMCCBDACIOMessageStructure").Count > 0)
+                else if (doc.GetElementsByTagName("SCRDMCCBDACIOMessageStructure", "*").Count > 0)
                 {
                     returnValue = AppDomain.CurrentDomain.BaseDirectory + @"\xsl\cio-xr.xsl";
                 }
-                else if (doc.GetElementsByTagName("CreditNote").Count > 0)
+                else if (doc.GetElementsByTagName("CreditNote", "*").Count > 0)
                 {
                     returnValue = AppDomain.CurrentDomain.BaseDirectory + @"\xsl\ubl-creditnote-xr.xsl";
                 }

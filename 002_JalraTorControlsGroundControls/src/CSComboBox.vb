@@ -90,7 +90,7 @@ Public Class CSComboBox
     End Sub
 
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        If Me.InvokeRequired Then
+        If disposing AndAlso Me.InvokeRequired Then
             Me.Invoke(Sub()
                           Me.Items.Clear()
                       End Sub)

@@ -22,7 +22,7 @@ Partial Class CSDateBoxPopupCalendar
     'Das Bearbeiten mit dem Code-Editor ist nicht möglich.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.panBg = New JalraTor.CSPanel
+        Me.panBg = New JalraTor.Controls.GroundControls.CSPanel
         Me.mcDate = New System.Windows.Forms.MonthCalendar
         Me.panBg.SuspendLayout()
         Me.SuspendLayout()
@@ -36,7 +36,7 @@ Partial Class CSDateBoxPopupCalendar
         Me.panBg.FunctionActiv = False
         Me.panBg.Location = New System.Drawing.Point(0, 0)
         Me.panBg.Name = "panBg"
-        Me.panBg.PanelArt = JalraTor.CSPanel.PanelArt_Enum.Background
+        Me.panBg.PanelArt = JalraTor.Controls.GroundControls.CSPanel.PanelArt_Enum.Background
         Me.panBg.Size = New System.Drawing.Size(204, 164)
         Me.panBg.TabIndex = 2
         '
@@ -65,6 +65,6 @@ Partial Class CSDateBoxPopupCalendar
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents panBg As JalraTor.CSPanel
+    Friend WithEvents panBg As JalraTor.Controls.GroundControls.CSPanel
     Friend WithEvents mcDate As MonthCalendar
 End Class

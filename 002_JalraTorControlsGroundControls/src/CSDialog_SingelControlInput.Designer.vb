@@ -151,7 +151,7 @@ Partial Class CSDialog_SingelControlInput(Of T As Control)
         'pcbResize
         '
         Me.pcbResize.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.pcbResize.EditMode = JalraTor.Shared.SharedStructure.CSStructure.enumEditMode.None_Structure
+        Me.pcbResize.EditMode = JalraTor.Shared.SharedStructure.CSStructure.enumEditMode.None
         Me.pcbResize.Image = Nothing
         Me.pcbResize.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
         Me.pcbResize.Location = New System.Drawing.Point(276, 4)

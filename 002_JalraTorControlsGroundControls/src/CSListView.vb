@@ -179,7 +179,8 @@ Public Class CSListView
 	End Sub
 
 	Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-		Items.Clear()
+		' The finalizer's call (disposing False) finds the items' fonts already gone.
+		If disposing Then Items.Clear()
 		If MeToolTip IsNot Nothing Then
 			MeToolTip.Dispose()
 			MeToolTip = Nothing
@@ -916,6 +917,8 @@ Public Class CSListView
 			For insertionIndex As Integer = InsertItems.Count - 1 To 0 Step -1
 				Dim lvi As ListViewItem = CType(InsertItems(insertionIndex), ListViewItem)
 				Items.Insert(index, lvi)
+				' A clone takes over the selection of its original under Mono; only the originals stay selected.
+				lvi.Selected = False
 			Next
 
 			' At drop time the mouse button is already up, so KeyState 8 means only Ctrl is

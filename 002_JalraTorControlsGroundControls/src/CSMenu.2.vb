@@ -95,6 +95,18 @@ Partial Public Class CSMenu
         Select Case MenuType
 
             Case Else
+                ' The caption is the language's mnu_<entry> where the language has one.
+                Dim Caption As Reflection.PropertyInfo = GetType(JalraTor.Language.LanguageOptions).GetProperty("mnu_" & MenuType.ToString(), Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.IgnoreCase)
+                If Caption IsNot Nothing AndAlso JalraTor.Language.CSLanguageInit.CSlanguage IsNot Nothing Then
+                    Dim Value As Object = Caption.GetValue(JalraTor.Language.CSLanguageInit.CSlanguage, Nothing)
+                    If TypeOf Value Is JalraTor.Language.Menu Then
+                        Result = DirectCast(Value, JalraTor.Language.Menu).Text
+                    ElseIf TypeOf Value Is JalraTor.Language.Text Then
+                        Result = DirectCast(Value, JalraTor.Language.Text).Text
+                    ElseIf TypeOf Value Is String Then
+                        Result = DirectCast(Value, String)
+                    End If
+                End If
         End Select
 
         Return Result
@@ -112,6 +124,17 @@ Partial Public Class CSMenu
         Select Case MenuType
 
             Case Else
+                ' The icon is the style's img_menu_<entry> where the style has one, as PNG.
+                Dim Icon As Reflection.PropertyInfo = GetType(JalraTor.Style.StyleSheetOptions).GetProperty("img_menu_" & MenuType.ToString(), Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.IgnoreCase)
+                If Icon IsNot Nothing AndAlso JalraTor.Style.StyleSheetOptions.CSStyle IsNot Nothing Then
+                    Dim Picture As Image = TryCast(Icon.GetValue(JalraTor.Style.StyleSheetOptions.CSStyle, Nothing), Image)
+                    If Picture IsNot Nothing Then
+                        Using Stream As New IO.MemoryStream
+                            Picture.Save(Stream, Imaging.ImageFormat.Png)
+                            Result = Stream.ToArray()
+                        End Using
+                    End If
+                End If
         End Select
 
         Return Result

@@ -892,7 +892,7 @@ Partial Public Class CSMenu
                     ' The Office interface follows the user's configured mail client instead of a
                     ' licence module. UserWorkflow, clsEventLinking and clsAutoEventEMail must be
                     ' non-Nothing here, because the guard at the top does not cover them.
-                    cReturn = MenuSettings.UserWorkflow.clsEventLinking.clsAutoEventEMail.MailClientSelection = CSStructure.enumMailSelection.Office
+                    cReturn = MenuSettings.UserWorkflow.clsEventLinking.clsAutoEventEMail.MailClientSelection = CSStructure.enumMailSelection.Outlook
 
 
                 'Haupt-Adressen
@@ -1022,7 +1022,7 @@ Partial Public Class CSMenu
                 Case MenuItemType_Enum.System_Interface_GoogleShopping
 
                 ' These entries use IsCS or a debugger. Most individual branches below accept
-                ' IsCS_B instead and ignore a debugger. This one does the reverse.
+                ' IsCsBLicense instead and ignore a debugger. This one does the reverse.
                 Case MenuItemType_Enum.System_Interface_Individual_0000001_CS_Main,
                      MenuItemType_Enum.System_Interface_Individual_0000001_CS_Galabau,
                      MenuItemType_Enum.System_Interface_Individual_0000001_CS_Excel,
@@ -1036,32 +1036,32 @@ Partial Public Class CSMenu
                      MenuItemType_Enum.System_Interface_Individual_0000012_Welnedor_GGB_DocumentOffering,
                      MenuItemType_Enum.System_Interface_Individual_0000012_Welnedor_GGB_CustomerImport
                     ' Most customer-specific branches follow the pattern "own licence check Or
-                    ' IsCS_B" with no debugger override. Adding a debugger term would make the
+                    ' IsCsBLicense" with no debugger override. Adding a debugger term would make the
                     ' entries appear in every debug session.
                     cReturn = mdlConst.IsWelnedor_0000012A(MenuSettings.LicenseNumber) Or
-                              mdlConst.IsCS_B(MenuSettings.LicenseNumber)
+                              mdlConst.IsCsBLicense(MenuSettings.LicenseNumber)
 
 
                 Case MenuItemType_Enum.System_Interface_Individual_0000051_Fenvatec_Main,
                      MenuItemType_Enum.System_Interface_Individual_0000051_Fenvatec
-                    ' This branch follows the same licence-or-IsCS_B pattern.
-                    cReturn = mdlConst.IsFenvatec_0000051(MenuSettings.LicenseNumber) Or
-                              mdlConst.IsCS_B(MenuSettings.LicenseNumber)
+                    ' This branch follows the same licence-or-IsCsBLicense pattern.
+                    cReturn = mdlConst.IsCode0000051(MenuSettings.LicenseNumber) Or
+                              mdlConst.IsCsBLicense(MenuSettings.LicenseNumber)
 
 
                 Case MenuItemType_Enum.System_Interface_Individual_0000368_Obtatia_Main,
                      MenuItemType_Enum.System_Interface_Individual_0000368_Obtatia
-                    ' This branch accepts a debugger instead of IsCS_B, like the IsCS branch
+                    ' This branch accepts a debugger instead of IsCsBLicense, like the IsCS branch
                     ' above.
                     cReturn = mdlConst.IsObtatia_0000368A(MenuSettings.LicenseNumber) Or System.Diagnostics.Debugger.IsAttached
 
 
-                Case MenuItemType_Enum.System_Interface_Individual_0000376_Risse_Main,
-                     MenuItemType_Enum.System_Interface_Individual_0000376_Risse_Document_Order,
-                     MenuItemType_Enum.System_Interface_Individual_0000376_Risse_Document_Bill
-                    ' This branch follows the licence-or-IsCS_B pattern.
-                    cReturn = mdlConst.IsRisse_000376A(MenuSettings.LicenseNumber) Or
-                              mdlConst.IsCS_B(MenuSettings.LicenseNumber)
+                Case MenuItemType_Enum.System_Interface_Individual_0000376_Ralleria_Main,
+                     MenuItemType_Enum.System_Interface_Individual_0000376_Ralleria_Document_Order,
+                     MenuItemType_Enum.System_Interface_Individual_0000376_Ralleria_Document_Bill
+                    ' This branch follows the licence-or-IsCsBLicense pattern.
+                    cReturn = mdlConst.IsIxdaVan(MenuSettings.LicenseNumber) Or
+                              mdlConst.IsCsBLicense(MenuSettings.LicenseNumber)
 
 
                 Case MenuItemType_Enum.System_Interface_Individual_0001952_Cysatix_Main,
@@ -1076,12 +1076,12 @@ Partial Public Class CSMenu
                      MenuItemType_Enum.System_DataAdministration_0001952
                     ' This list includes System_DataAdministration_0001952, so that data
                     ' administration entry follows the same IsSyvibex-or-debugger test as the
-                    ' interfaces. IsCS_B does not unlock this group.
+                    ' interfaces. IsCsBLicense does not unlock this group.
                     cReturn = mdlConst.IsSyvibex(MenuSettings.LicenseNumber) Or System.Diagnostics.Debugger.IsAttached
 
                 ' This group mixes two RunningChanges entries, the Wolf interfaces and
                 ' System_MORE. All of them appear or disappear together for IsBrarinoA or
-                ' IsCS_B. The related System_RunningDelete_MORE entry checks the Wolf licence
+                ' IsCsBLicense. The related System_RunningDelete_MORE entry checks the Wolf licence
                 ' alone.
                 Case MenuItemType_Enum.System_RunningChanges_CustomerDistributor_MORE,
                      MenuItemType_Enum.System_RunningChanges_CustomerHelpForSale_MORE,
@@ -1092,96 +1092,96 @@ Partial Public Class CSMenu
                      MenuItemType_Enum.System_Interface_Individual_talraTec_TourPlanImport,
                      MenuItemType_Enum.System_MORE
                     cReturn = mdlConst.IsBrarinoA(MenuSettings.LicenseNumber) Or
-                              mdlConst.IsCS_B(MenuSettings.LicenseNumber)
+                              mdlConst.IsCsBLicense(MenuSettings.LicenseNumber)
 
                 Case MenuItemType_Enum.System_Interface_Individual_0003392_BelroLix_Main,
                      MenuItemType_Enum.System_Interface_Individual_0003392_BelroLix_Document_Import,
                      MenuItemType_Enum.System_Interface_Individual_0003392_BelroLix_Customer_Export
-                    ' This branch follows the licence-or-IsCS_B pattern.
-                    cReturn = mdlConst.IsBelroLix_0003392(MenuSettings.LicenseNumber) Or
-                              mdlConst.IsCS_B(MenuSettings.LicenseNumber)
+                    ' This branch follows the licence-or-IsCsBLicense pattern.
+                    cReturn = mdlConst.IsCode0003392(MenuSettings.LicenseNumber) Or
+                              mdlConst.IsCsBLicense(MenuSettings.LicenseNumber)
 
                 Case MenuItemType_Enum.System_Interface_Individual_0001145_Melrizo_Main,
                      MenuItemType_Enum.System_Interface_Individual_0001145_Melrizo_WM,
                      MenuItemType_Enum.System_Interface_Individual_0001145_Melrizo_Boso
-                    ' This branch follows the licence-or-IsCS_B pattern.
+                    ' This branch follows the licence-or-IsCsBLicense pattern.
                     cReturn = mdlConst.IsMelrizo_0001145A(MenuSettings.LicenseNumber) Or
-                              mdlConst.IsCS_B(MenuSettings.LicenseNumber)
+                              mdlConst.IsCsBLicense(MenuSettings.LicenseNumber)
 
 
                 Case MenuItemType_Enum.System_DataAdministration_0006442
                     ' A single data administration entry is gated like the customer interfaces, by
-                    ' its own licence or IsCS_B.
-                    cReturn = mdlConst.IsQuarinia_0006442(MenuSettings.LicenseNumber) Or mdlConst.IsCS_B(MenuSettings.LicenseNumber)
+                    ' its own licence or IsCsBLicense.
+                    cReturn = mdlConst.IsCode0006442(MenuSettings.LicenseNumber) Or mdlConst.IsCsBLicense(MenuSettings.LicenseNumber)
 
                 Case MenuItemType_Enum.System_Interface_Individual_0081805_Velbemex_Main,
                      MenuItemType_Enum.System_Interface_Individual_0081805_Velbemex_Customer,
                      MenuItemType_Enum.System_Interface_Individual_0081805_Velbemex_Article
-                    ' This branch follows the licence-or-IsCS_B pattern.
-                    cReturn = mdlConst.IsVelbemex_0081805(MenuSettings.LicenseNumber) Or mdlConst.IsCS_B(MenuSettings.LicenseNumber)
+                    ' This branch follows the licence-or-IsCsBLicense pattern.
+                    cReturn = mdlConst.IsCode0081805(MenuSettings.LicenseNumber) Or mdlConst.IsCsBLicense(MenuSettings.LicenseNumber)
 
                 Case MenuItemType_Enum.System_Interface_Individual_0090089_Caldevia_Main,
                      MenuItemType_Enum.System_Interface_Individual_0090089_Caldevia_Keso_Document,
                      MenuItemType_Enum.System_Interface_Individual_0090089_Caldevia_EiElectronics_Document,
                      MenuItemType_Enum.System_Interface_Individual_0090089_Caldevia_ArticleImport
-                    ' This branch follows the licence-or-IsCS_B pattern.
+                    ' This branch follows the licence-or-IsCsBLicense pattern.
                     cReturn = mdlConst.IsCaldevia_0090089A(MenuSettings.LicenseNumber) Or
-                              mdlConst.IsCS_B(MenuSettings.LicenseNumber)
+                              mdlConst.IsCsBLicense(MenuSettings.LicenseNumber)
 
                 Case MenuItemType_Enum.System_Interface_Individual_0090694_Taldetro_Main,
                      MenuItemType_Enum.System_Interface_Individual_0090694_Taldetro_Customer,
-                     MenuItemType_Enum.System_Interface_Individual_0090694_Taldetro_Document_Pririlix,
+                     MenuItemType_Enum.System_Interface_Individual_0090694_Taldetro_Document_Bruckner,
                      MenuItemType_Enum.System_Interface_Individual_0090694_Taldetro_Document_Nann
-                    ' This branch follows the licence-or-IsCS_B pattern.
-                    cReturn = mdlConst.IsTaldetro_0090694(MenuSettings.LicenseNumber) Or
-                              mdlConst.IsCS_B(MenuSettings.LicenseNumber)
+                    ' This branch follows the licence-or-IsCsBLicense pattern.
+                    cReturn = mdlConst.IsCode0090694(MenuSettings.LicenseNumber) Or
+                              mdlConst.IsCsBLicense(MenuSettings.LicenseNumber)
 
                 Case MenuItemType_Enum.System_Interface_Individual_0004092_Lorrevik_Main,
                      MenuItemType_Enum.System_Interface_Individual_0004092_Lorrevik_Order,
                      MenuItemType_Enum.System_Interface_Individual_0004092_Lorrevik_Bill
-                    ' This branch follows the licence-or-IsCS_B pattern.
+                    ' This branch follows the licence-or-IsCsBLicense pattern.
                     cReturn = mdlConst.IsLorrevik_0004092A(MenuSettings.LicenseNumber) Or
-                              mdlConst.IsCS_B(MenuSettings.LicenseNumber)
+                              mdlConst.IsCsBLicense(MenuSettings.LicenseNumber)
 
                 Case MenuItemType_Enum.System_Interface_Individual_0010723_Stein_Main,
                      MenuItemType_Enum.System_Interface_Individual_0010723_Stein_DocumentImport
-                    ' This branch follows the licence-or-IsCS_B pattern.
-                    cReturn = mdlConst.IsStein_0010723A(MenuSettings.LicenseNumber) Or
-                              mdlConst.IsCS_B(MenuSettings.LicenseNumber)
+                    ' This branch follows the licence-or-IsCsBLicense pattern.
+                    cReturn = mdlConst.IsSysaRel(MenuSettings.LicenseNumber) Or
+                              mdlConst.IsCsBLicense(MenuSettings.LicenseNumber)
 
                 Case MenuItemType_Enum.System_Interface_Individual_0000382_Dalrevia_Main,
-                     MenuItemType_Enum.System_Interface_Individual_0000382_Dalrevia_Document_Import_Pelralin
-                    ' This branch follows the licence-or-IsCS_B pattern.
+                     MenuItemType_Enum.System_Interface_Individual_0000382_Dalrevia_Document_Import_Gwinner
+                    ' This branch follows the licence-or-IsCsBLicense pattern.
                     cReturn = mdlConst.IsDalrevia_0000382A(MenuSettings.LicenseNumber) Or
-                              mdlConst.IsCS_B(MenuSettings.LicenseNumber)
+                              mdlConst.IsCsBLicense(MenuSettings.LicenseNumber)
 
                 Case MenuItemType_Enum.System_Interface_Individual_0096589_Pelvalor_Main,
                      MenuItemType_Enum.System_Interface_Individual_0096589_Pelvalor_DocumentImport,
                      MenuItemType_Enum.System_Interface_Individual_0096589_Pelvalor_EventImport
-                    ' This branch follows the licence-or-IsCS_B pattern.
-                    cReturn = mdlConst.IsPelvalor_0096589(MenuSettings.LicenseNumber) Or
-                              mdlConst.IsCS_B(MenuSettings.LicenseNumber)
+                    ' This branch follows the licence-or-IsCsBLicense pattern.
+                    cReturn = mdlConst.IsCode0096589(MenuSettings.LicenseNumber) Or
+                              mdlConst.IsCsBLicense(MenuSettings.LicenseNumber)
 
                 Case MenuItemType_Enum.System_Interface_Individual_0096067_Bribenor_Main,
                      MenuItemType_Enum.System_Interface_Individual_0096067_Bribenor_CustomerImport,
                      MenuItemType_Enum.System_Interface_Individual_0096067_Bribenor_DocumentImport
-                    ' This branch follows the licence-or-IsCS_B pattern.
-                    cReturn = mdlConst.IsBribenor_0096067(MenuSettings.LicenseNumber) Or
-                              mdlConst.IsCS_B(MenuSettings.LicenseNumber)
+                    ' This branch follows the licence-or-IsCsBLicense pattern.
+                    cReturn = mdlConst.IsCode0096067(MenuSettings.LicenseNumber) Or
+                              mdlConst.IsCsBLicense(MenuSettings.LicenseNumber)
 
-                Case MenuItemType_Enum.System_Interface_Individual_0003792_Martin_Main,
-                     MenuItemType_Enum.System_Interface_Individual_0003792_Martin_ArticleImport,
-                     MenuItemType_Enum.System_Interface_Individual_0003792_Martin_ArticleExportGambio
+                Case MenuItemType_Enum.System_Interface_Individual_0003792_Alnevan_Main,
+                     MenuItemType_Enum.System_Interface_Individual_0003792_Alnevan_ArticleImport,
+                     MenuItemType_Enum.System_Interface_Individual_0003792_Alnevan_ArticleExportGambio
                     ' The same IsRalleRia check also gates the GDPdU parent further down.
                     cReturn = mdlConst.IsRalleRia(MenuSettings.LicenseNumber) Or
-                              mdlConst.IsCS_B(MenuSettings.LicenseNumber)
+                              mdlConst.IsCsBLicense(MenuSettings.LicenseNumber)
 
                 Case MenuItemType_Enum.System_Interface_Individual_0004391_DORRAFEN_Main,
                      MenuItemType_Enum.System_Interface_Individual_0004391_DORRAFEN_Document_Bill_Amazon,
                      MenuItemType_Enum.System_Interface_Individual_0004391_DORRAFEN_Document_Bill_Bremer
-                    ' This branch follows the licence-or-IsCS_B pattern.
-                    cReturn = mdlConst.IsDORRAFEN_0004391(MenuSettings.LicenseNumber) Or
-                              mdlConst.IsCS_B(MenuSettings.LicenseNumber)
+                    ' This branch follows the licence-or-IsCsBLicense pattern.
+                    cReturn = mdlConst.IsCode0004391(MenuSettings.LicenseNumber) Or
+                              mdlConst.IsCsBLicense(MenuSettings.LicenseNumber)
 
 
                 Case MenuItemType_Enum.System_Interface_Individual_0003095_Vogel_Main,
@@ -1194,109 +1194,110 @@ Partial Public Class CSMenu
                      MenuItemType_Enum.System_Interface_Individual_0003095_Vogel_MapcoArticleStockAdjustment,
                      MenuItemType_Enum.System_Interface_Individual_0003095_Vogel_ExistingArticleDistribution
                     ' All nine entries share one test, so they appear or disappear together.
-                    cReturn = mdlConst.IsVogel_0003095(MenuSettings.LicenseNumber) Or
-                              mdlConst.IsCS_B(MenuSettings.LicenseNumber)
+                    cReturn = mdlConst.IsCode0003095(MenuSettings.LicenseNumber) Or
+                              mdlConst.IsCsBLicense(MenuSettings.LicenseNumber)
 
 
                 Case MenuItemType_Enum.System_Interface_Individual_0000701_Quanebex_Main,
                      MenuItemType_Enum.System_Interface_Individual_0000701_Quanebex_Customer,
                      MenuItemType_Enum.System_Interface_Individual_0000701_Quanebex_Document,
                      MenuItemType_Enum.System_Interface_Individual_0000701_Quanebex_Document_Keso
-                    ' This branch follows the licence-or-IsCS_B pattern.
-                    cReturn = mdlConst.IsQuanebex_0000701(MenuSettings.LicenseNumber) Or
-                              mdlConst.IsCS_B(MenuSettings.LicenseNumber)
+                    ' This branch follows the licence-or-IsCsBLicense pattern.
+                    cReturn = mdlConst.IsCode0000701(MenuSettings.LicenseNumber) Or
+                              mdlConst.IsCsBLicense(MenuSettings.LicenseNumber)
 
 
                 Case MenuItemType_Enum.System_Interface_Individual_0003458_Cydatix_Main,
                      MenuItemType_Enum.System_Interface_Individual_0003458_Cydatix_Article
-                    ' This branch follows the licence-or-IsCS_B pattern.
-                    cReturn = mdlConst.IsCydatix_0003458(MenuSettings.LicenseNumber) Or
-                              mdlConst.IsCS_B(MenuSettings.LicenseNumber)
+                    ' This branch follows the licence-or-IsCsBLicense pattern.
+                    cReturn = mdlConst.IsCode0003458(MenuSettings.LicenseNumber) Or
+                              mdlConst.IsCsBLicense(MenuSettings.LicenseNumber)
 
 
                 Case MenuItemType_Enum.System_Interface_Individual_0095783_Peltetec_Main,
                      MenuItemType_Enum.System_Interface_Individual_0095783_Peltetec_CustomerImport
-                    ' This branch follows the licence-or-IsCS_B pattern.
-                    cReturn = mdlConst.IsPeltetec_0095783(MenuSettings.LicenseNumber) Or
-                              mdlConst.IsCS_B(MenuSettings.LicenseNumber)
+                    ' This branch follows the licence-or-IsCsBLicense pattern.
+                    cReturn = mdlConst.IsCode0095783(MenuSettings.LicenseNumber) Or
+                              mdlConst.IsCsBLicense(MenuSettings.LicenseNumber)
 
 
                 Case MenuItemType_Enum.System_Interface_Individual_0095815_Nordwest_Main,
                      MenuItemType_Enum.System_Interface_Individual_0095815_Nordwest_ArticleCustomerList
-                    ' This branch follows the licence-or-IsCS_B pattern.
-                    cReturn = mdlConst.IsNordwest_0095815(MenuSettings.LicenseNumber) Or
-                              mdlConst.IsCS_B(MenuSettings.LicenseNumber)
+                    ' This branch follows the licence-or-IsCsBLicense pattern.
+                    cReturn = mdlConst.IsCode0095815(MenuSettings.LicenseNumber) Or
+                              mdlConst.IsCsBLicense(MenuSettings.LicenseNumber)
 
-                ' These ELTADEXGroup pilot entries are gated by IsTorriRaGmbH or a debugger, not
-                ' by the IsAlleTiaGroup test used for the larger ELTADEXGroup list below. A
-                ' AlleTiaGroup or IsCS_B licence alone does not show them.
-                Case MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_Pilot,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_PilotEdit,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_PilotEditReadOnly,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_SegmentAgentCustomerExport,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_PilotEditTeamLeader,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_PilotEditTeamLeaderReadOnly,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_CustomerWithOpenAgreements
+                ' These TorreRen pilot entries are gated by IsTorriRaGmbH or a debugger, not
+                ' by the IsAlleTiaGroup test used for the larger TorreRen list below. A
+                ' AlleTiaGroup or IsCsBLicense licence alone does not show them.
+                Case MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_Pilot,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_PilotEdit,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_PilotEditReadOnly,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_SegmentAgentCustomerExport,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_PilotEditTeamLeader,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_PilotEditTeamLeaderReadOnly,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_CustomerWithOpenAgreements
 
                     ' The blank line inside the Case above does not end the value list. All seven
                     ' pilot entries take this test.
-                    cReturn = mdlConst.IsTorriRaGmbH(MenuSettings.LicenseNumber) Or System.Diagnostics.Debugger.IsAttached
+                    ' IsTorriRaGmbH has no licence prefix in the sources, so its check answers False.
+                    cReturn = False Or System.Diagnostics.Debugger.IsAttached
 
                 'Provisionsberechnung
-                Case MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_CommissionCalculation,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_CommissionCalculationDataClean
+                Case MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_CommissionCalculation,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_CommissionCalculationDataClean
                     ' The commission entries are always hidden, even with a debugger attached.
                     cReturn = False
 
-                ' The other ELTADEXGroup entries, apart from the pilot group, the two commission
+                ' The other TorreRen entries, apart from the pilot group, the two commission
                 ' entries, EventImport and PilotEditProvisionMaintenance, are unlocked by this
                 ' branch.
-                Case MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_Main,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_StatisticExport,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_StatisticBillExport,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_StatisticAgreementSegmentExport,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_StatisticAgreementAgentExport,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_HistoryExport,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_StatisticAgreementSegmentExport_NoSegment,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_StatisticAgreementSegmentExport_NoDate,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_StatisticAgreementSegmentExport_NoSegmentNoDate,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_ProvisionExport,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_ObjectExport,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_OverduePayments,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_CommissionStop,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_YearPlanExport,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_YearPlanExportMasterList,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_MasterList,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_OPOS,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_Credits,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_OverviewObjectExport,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_MasterListAtLastQuitDate,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_BillCredits,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_SalesControl_ObjectEditor_Export,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_SalesControl_ObjectEditor_Import,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_LatePayment_Export,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_OverviewObjectExportExtended,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_DocumentEndCalculateExport,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_OPOS_Overview,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_UserAgent_Export,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_MasterListStorno,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_ExportExcel_AgreementOnClosedObject,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_ArticleInserted_Export,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_ExportExcel_ExistingCustomers,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_SegmentPayout,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_OverviewObjectExportOverall,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_OverviewObjectExportWithOutAgents,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_BackofficeUserImport,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_ServerLog,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_ExportExcel_ObjectsInDistrictsByGroups
-                    ' This is the only individual branch that accepts its own licence, IsCS_B and
+                Case MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_Main,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_StatisticExport,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_StatisticBillExport,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_StatisticAgreementSegmentExport,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_StatisticAgreementAgentExport,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_HistoryExport,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_StatisticAgreementSegmentExport_NoSegment,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_StatisticAgreementSegmentExport_NoDate,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_StatisticAgreementSegmentExport_NoSegmentNoDate,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_ProvisionExport,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_ObjectExport,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_OverduePayments,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_CommissionStop,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_YearPlanExport,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_YearPlanExportMasterList,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_MasterList,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_OPOS,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_Credits,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_OverviewObjectExport,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_MasterListAtLastQuitDate,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_BillCredits,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_SalesControl_ObjectEditor_Export,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_SalesControl_ObjectEditor_Import,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_LatePayment_Export,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_OverviewObjectExportExtended,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_DocumentEndCalculateExport,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_OPOS_Overview,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_UserAgent_Export,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_MasterListStorno,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_ExportExcel_AgreementOnClosedObject,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_ArticleInserted_Export,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_ExportExcel_ExistingCustomers,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_SegmentPayout,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_OverviewObjectExportOverall,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_OverviewObjectExportWithOutAgents,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_BackofficeUserImport,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_ServerLog,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_ExportExcel_ObjectsInDistrictsByGroups
+                    ' This is the only individual branch that accepts its own licence, IsCsBLicense and
                     ' a debugger together.
                     cReturn = mdlConst.IsAlleTiaGroup(MenuSettings.LicenseNumber) Or
-                              mdlConst.IsCS_B(MenuSettings.LicenseNumber) Or
+                              mdlConst.IsCsBLicense(MenuSettings.LicenseNumber) Or
                               System.Diagnostics.Debugger.IsAttached
 
                 ' EventImport is visible only under a debugger. No licence number unlocks it.
-                Case MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_EventImport
+                Case MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_EventImport
                     cReturn = System.Diagnostics.Debugger.IsAttached
 #End Region
 
@@ -1333,12 +1334,12 @@ Partial Public Class CSMenu
                 'SEPA - Iban & Bic festlegen
                 Case MenuItemType_Enum.System_DataAdministration_SetIbanBic
 
-                ' This list includes an ELTADEXGroup entry, PilotEditProvisionMaintenance. It is
-                ' gated only by the debugger, not by any of the ELTADEXGroup licence tests.
+                ' This list includes an TorreRen entry, PilotEditProvisionMaintenance. It is
+                ' gated only by the debugger, not by any of the TorreRen licence tests.
                 Case MenuItemType_Enum.System_DataAdministration_Rso,
                      MenuItemType_Enum.System_DataAdministration_DorlazaEvrevoLocationSettings,
                      MenuItemType_Enum.System_DataAdministration_DorlazaSycnLocationLicenseSettings,
-                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_ELTADEXGroup_PilotEditProvisionMaintenance,
+                     MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_PilotEditProvisionMaintenance,
                      MenuItemType_Enum.System_DataAdministration_ExportCity,
                      MenuItemType_Enum.System_DataAdministration_ExportStreet_FederalState_01,
                      MenuItemType_Enum.System_DataAdministration_ExportStreet_FederalState_02,
@@ -1398,7 +1399,7 @@ Partial Public Class CSMenu
                     ' Both 0091029 entries share this four-way test, which includes a debugger.
                     cReturn = mdlConst.IsDorlazaOrEvlaZa(MenuSettings.LicenseNumber) Or
                               mdlConst.IsGrapevine(MenuSettings.LicenseNumber) Or
-                              mdlConst.IsCS_B(MenuSettings.LicenseNumber) Or
+                              mdlConst.IsCsBLicense(MenuSettings.LicenseNumber) Or
                               System.Diagnostics.Debugger.IsAttached
 
                 'Kunde - Neben
@@ -1469,7 +1470,7 @@ Partial Public Class CSMenu
                 'GDPdU
                 Case MenuItemType_Enum.System_Interface_GDPDU
                     ' The GDPdU parent is shown only for IsRalleRia, with no debugger or
-                    ' IsCS_B override.
+                    ' IsCsBLicense override.
                     cReturn = mdlConst.IsRalleRia(MenuSettings.LicenseNumber)
 
                 ' The GDPdU export and the FAS entries set nothing and stay True. This method does

@@ -403,9 +403,9 @@ Partial Public Class CSMenu
                 Case MenuItemType_Enum.System_Interface_Individual_0000001_CS_Galabau_l4f
                 Case MenuItemType_Enum.System_Interface_Individual_0000368_Obtatia_Main
                 Case MenuItemType_Enum.System_Interface_Individual_0000368_Obtatia
-                Case MenuItemType_Enum.System_Interface_Individual_0000376_Risse_Main
-                Case MenuItemType_Enum.System_Interface_Individual_0000376_Risse_Document_Order
-                Case MenuItemType_Enum.System_Interface_Individual_0000376_Risse_Document_Bill
+                Case MenuItemType_Enum.System_Interface_Individual_0000376_Ralleria_Main
+                Case MenuItemType_Enum.System_Interface_Individual_0000376_Ralleria_Document_Order
+                Case MenuItemType_Enum.System_Interface_Individual_0000376_Ralleria_Document_Bill
                 Case MenuItemType_Enum.System_Interface_Individual_0001952_Cysatix_Main
                 Case MenuItemType_Enum.System_Interface_Individual_0001952_Cysatix_Document_Import
                 Case MenuItemType_Enum.System_Interface_Individual_0001952_Cysatix_ArticlePrice_ImportFromExport
@@ -440,12 +440,12 @@ Partial Public Class CSMenu
 
                 Case MenuItemType_Enum.System_Interface_Individual_0090694_Taldetro_Main
                 Case MenuItemType_Enum.System_Interface_Individual_0090694_Taldetro_Customer
-                Case MenuItemType_Enum.System_Interface_Individual_0090694_Taldetro_Document_Pririlix
-                Case MenuItemType_Enum.System_Interface_Individual_0090694_Taldetro_Document_Dordevio
+                Case MenuItemType_Enum.System_Interface_Individual_0090694_Taldetro_Document_Bruckner
+                Case MenuItemType_Enum.System_Interface_Individual_0090694_Taldetro_Document_Nann
 
-                Case MenuItemType_Enum.System_Interface_Individual_0003792_Martin_Main
-                Case MenuItemType_Enum.System_Interface_Individual_0003792_Martin_ArticleImport
-                Case MenuItemType_Enum.System_Interface_Individual_0003792_Martin_ArticleExportGambio
+                Case MenuItemType_Enum.System_Interface_Individual_0003792_Alnevan_Main
+                Case MenuItemType_Enum.System_Interface_Individual_0003792_Alnevan_ArticleImport
+                Case MenuItemType_Enum.System_Interface_Individual_0003792_Alnevan_ArticleExportGambio
 
                 Case MenuItemType_Enum.System_Interface_Individual_0004092_Lorrevik_Main
                 Case MenuItemType_Enum.System_Interface_Individual_0004092_Lorrevik_Order
@@ -546,7 +546,7 @@ Partial Public Class CSMenu
                 Case MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_ExportExcel_ObjectsInDistrictsByGroups
 
                 Case MenuItemType_Enum.System_Interface_Individual_0000382_Dalrevia_Main
-                Case MenuItemType_Enum.System_Interface_Individual_0000382_Dalrevia_Document_Import_Pelralin
+                Case MenuItemType_Enum.System_Interface_Individual_0000382_Dalrevia_Document_Import_Gwinner
 
                 Case MenuItemType_Enum.System_Interface_Individual_0096589_Pelvalor_Main
                 Case MenuItemType_Enum.System_Interface_Individual_0096589_Pelvalor_DocumentImport

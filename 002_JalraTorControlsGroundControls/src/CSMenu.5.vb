@@ -90,7 +90,7 @@ Partial Public Class CSMenu
                  MenuItemType_Enum.BaseSetting_Constant_MainTypes_MainTypeArticle_Allowance,
                  MenuItemType_Enum.BaseSetting_Constant_MainTypes_MainTypeArticle_Provision_Agency,
                  MenuItemType_Enum.BaseSetting_Constant_MainTypes_MainTypeArticle_Provision_Agent
-                 GetMainDisplayKeyByMenuType = enumMainDisplayKey.MainTypes
+                 GetMainDisplayKeyByMenuType = enumMainDisplayKey.ConstantTypes
             Case Is = MenuItemType_Enum.BaseSetting_Constant_OrganisationTypes,
                  MenuItemType_Enum.BaseSetting_Constant_OrganisationTypes_DocumentNote,
                  MenuItemType_Enum.BaseSetting_Constant_OrganisationTypes_DocumentText,
@@ -109,7 +109,7 @@ Partial Public Class CSMenu
                  MenuItemType_Enum.BaseSetting_Constant_OrganisationTypes_CustomsTariffNumber,
                  MenuItemType_Enum.BaseSetting_Constant_OrganisationTypes_FASAccount,
                  MenuItemType_Enum.BaseSetting_Constant_OrganisationTypes_BonusBoilerplate
-                 GetMainDisplayKeyByMenuType = enumMainDisplayKey.OrganisationTypes
+                 GetMainDisplayKeyByMenuType = enumMainDisplayKey.ConstantOrganisationTypes
             Case Is = MenuItemType_Enum.BaseSetting_Constant_OrganisationGeneral,
                  MenuItemType_Enum.BaseSetting_Constant_OrganisationGeneral_Department,
                  MenuItemType_Enum.BaseSetting_Constant_OrganisationGeneral_Trade,
@@ -128,7 +128,7 @@ Partial Public Class CSMenu
                  MenuItemType_Enum.BaseSetting_Constant_OrganisationGeneral_TicketType,
                  MenuItemType_Enum.BaseSetting_Constant_OrganisationGeneral_MeansOfProduction,
                  MenuItemType_Enum.BaseSetting_Constant_OrganisationGeneral_WorkSteps
-                GetMainDisplayKeyByMenuType = enumMainDisplayKey.OrganisationGeneral
+                GetMainDisplayKeyByMenuType = enumMainDisplayKey.ConstantOrganisationGeneral
             Case Is = MenuItemType_Enum.BaseSetting_Constant_OrganisationLegitimate,
                  MenuItemType_Enum.BaseSetting_Constant_OrganisationLegitimate_StandardBusinessConditions,
                  MenuItemType_Enum.BaseSetting_Constant_OrganisationLegitimate_PrivacyInfo,
@@ -144,7 +144,7 @@ Partial Public Class CSMenu
                  MenuItemType_Enum.BaseSetting_Constant_OrganisationLegitimate_GoogleShopCategory,
                  MenuItemType_Enum.BaseSetting_Constant_OrganisationLegitimate_LadenzeileCategory,
                  MenuItemType_Enum.BaseSetting_Constant_OrganisationLegitimate_EbayCategory
-                GetMainDisplayKeyByMenuType = enumMainDisplayKey.OrganisationLegitimate
+                GetMainDisplayKeyByMenuType = enumMainDisplayKey.ConstantOrganisationLegitimate
             Case Is = MenuItemType_Enum.BaseSetting_Constant_GeoDefault,
                  MenuItemType_Enum.BaseSetting_Constant_GeoDefault_State,
                  MenuItemType_Enum.BaseSetting_Constant_GeoDefault_FederalState,
@@ -155,24 +155,24 @@ Partial Public Class CSMenu
                  MenuItemType_Enum.BaseSetting_Constant_GeoDefault_Bank,
                  MenuItemType_Enum.BaseSetting_Constant_GeoDefault_PostCodeCounties,
                  MenuItemType_Enum.BaseSetting_Constant_GeoDefault_PostCodeGovernmentDistrict
-                GetMainDisplayKeyByMenuType = enumMainDisplayKey.Geo_Default
+                GetMainDisplayKeyByMenuType = enumMainDisplayKey.ConstantGeoDefault
             Case Is = MenuItemType_Enum.BaseSetting_Constant_Templates,
                  MenuItemType_Enum.BaseSetting_Constant_Templates_Mail,
                  MenuItemType_Enum.BaseSetting_Constant_Templates_Event,
                  MenuItemType_Enum.BaseSetting_Constant_Templates_Memo
-                GetMainDisplayKeyByMenuType = enumMainDisplayKey.Templates
+                GetMainDisplayKeyByMenuType = enumMainDisplayKey.ConstantTemplates
 
             Case Is = MenuItemType_Enum.BaseSetting_Constant_Cti,
                  MenuItemType_Enum.BaseSetting_Constant_Cti_Soundfile,
                  MenuItemType_Enum.BaseSetting_Constant_Cti_Holiday,
                  MenuItemType_Enum.BaseSetting_Constant_Cti_Group,
                  MenuItemType_Enum.BaseSetting_Constant_Cti_Redirection
-                GetMainDisplayKeyByMenuType = enumMainDisplayKey.CTI
+                GetMainDisplayKeyByMenuType = enumMainDisplayKey.ConstantCti
 
             ' The cash register entry maps one to one to its own screen key and belongs to no
             ' settings group.
             Case Is = MenuItemType_Enum.AdditionalApplication_CashRegister
-                GetMainDisplayKeyByMenuType = enumMainDisplayKey.AdditionalApplication_CashRegister
+                GetMainDisplayKeyByMenuType = enumMainDisplayKey.CashRegister
             Case Else
                 ' The break only happens while a debugger is attached, so unmapped types show up
                 ' during development. Without a debugger the method returns the default key

@@ -26,315 +26,313 @@ Partial Public Class CSMenu
                 ' In every branch the display key comes from GetMainDisplayKeyByMenuType with the
                 ' same MenuType, so a branch only chooses the list category. For example,
                 ' Salutation gets the key for BaseSetting_Constant_MainTypes_Salutation and
-                ' Constant ENUM_DB_Salutation.
+                ' Constant ConstantEnumeration.Salutation.
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_Salutation}
+                                                             .Constant = ConstantEnumeration.Salutation}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_MainTypes_EventType
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_EventType}
+                                                             .Constant = ConstantEnumeration.EventType}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_MainTypes_CommunicationType
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_CommunicationType}
+                                                             .Constant = ConstantEnumeration.CommunicationType}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_MainTypes_ContactPersonType
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_ContactPersonType}
+                                                             .Constant = ConstantEnumeration.ContactPersonType}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_MainTypes_ProductType
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_ProductType}
+                                                             .Constant = ConstantEnumeration.ProductType}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_MainTypes_QuantityUnit
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_QuantityUnit}
+                                                             .Constant = ConstantEnumeration.QuantityUnit}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_MainTypes_MainType
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_MainType}
+                                                             .Constant = ConstantEnumeration.MainType}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_MainTypes_MainTypeArticle_Allowance
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_MainTypeArticle_Allowance}
+                                                             .Constant = ConstantEnumeration.MainTypeArticleAllowance}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_MainTypes_MainTypeArticle_Provision_Agency
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_MainTypeArticle_Provision_Agency}
+                                                             .Constant = ConstantEnumeration.MainTypeArticle_Provision_Agency}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_MainTypes_MainTypeArticle_Provision_Agent
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_MainTypeArticle_Provision_Agent}
+                                                             .Constant = ConstantEnumeration.MainTypeArticle_Provision_Agent}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_MainTypes_Assortment
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_Assortment}
+                                                             .Constant = ConstantEnumeration.Assortment}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationTypes_CostCentre
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_CostCentre}
+                                                             .Constant = ConstantEnumeration.CostCentre}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationTypes_DocumentNote
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_DocumentNote}
+                                                             .Constant = ConstantEnumeration.DocumentNote}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationTypes_DocumentText
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_DocumentText}
+                                                             .Constant = ConstantEnumeration.DocumentText}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationTypes_Comment
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_Comment}
+                                                             .Constant = ConstantEnumeration.Comment}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationTypes_Container
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_Container}
+                                                             .Constant = ConstantEnumeration.Container}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationTypes_DeliveryCondition
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_DeliveryCondition}
+                                                             .Constant = ConstantEnumeration.DeliveryCondition}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationTypes_SalesTax
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_SalesTax}
+                                                             .Constant = ConstantEnumeration.SalesTax}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationTypes_Project
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_Project}
+                                                             .Constant = ConstantEnumeration.Project}
 
-            ' The menu entry is named Saison while the category is ENUM_DB_Season. This case alone
+            ' The menu entry is named Saison while the category is ConstantEnumeration.Saison. This case alone
             ' pairs them, not any match between the names.
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationTypes_Saison
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_Season}
+                                                             .Constant = ConstantEnumeration.Saison}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationTypes_SalesType
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_SalesType}
+                                                             .Constant = ConstantEnumeration.SalesType}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationTypes_HelpForSale
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_HelpForSale}
+                                                             .Constant = ConstantEnumeration.HelpForSale}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationTypes_Dispatch
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_Dispatch}
+                                                             .Constant = ConstantEnumeration.Dispatch}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationTypes_MaterialGroup
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_MaterialGroup}
+                                                             .Constant = ConstantEnumeration.MaterialGroup}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationTypes_PaymentPractice
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_PaymentPractice}
+                                                             .Constant = ConstantEnumeration.PaymentPractice}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationTypes_CustomsTariffNumber
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_CustomsTariffNumber}
+                                                             .Constant = ConstantEnumeration.CustomsTariffNumber}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationTypes_FASAccount
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_FASAccount}
+                                                             .Constant = ConstantEnumeration.FASAccount}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationTypes_BonusBoilerplate
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_BonusBoilerplate}
+                                                             .Constant = ConstantEnumeration.BonusBoilerplate}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationGeneral_Department
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_Department}
+                                                             .Constant = ConstantEnumeration.Department}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationGeneral_Trade
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_Trade}
+                                                             .Constant = ConstantEnumeration.Trade}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationGeneral_Function
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_Function}
+                                                             .Constant = ConstantEnumeration.[Function]}
 
-            ' This entry maps to ENUM_DB_Group, while the CTI group entry further down maps to
-            ' ENUM_DB_CtiGroup, so the two group entries open different lists.
+            ' This entry maps to ConstantEnumeration.Group, while the CTI group entry further down maps to
+            ' ConstantEnumeration.AcdGroup, so the two group entries open different lists.
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationGeneral_Group
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_Group}
+                                                             .Constant = ConstantEnumeration.Group}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationGeneral_Stock
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_Stock}
+                                                             .Constant = ConstantEnumeration.Stock}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationGeneral_Selection
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_Selection}
+                                                             .Constant = ConstantEnumeration.Selection}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationGeneral_HolidayGroup
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_HolidayGroup}
+                                                             .Constant = ConstantEnumeration.HolidayGroup}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationGeneral_PrintBackGroundImage
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_PrintBackGroundImage}
+                                                             .Constant = ConstantEnumeration.BackGroundImage}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationGeneral_BoilerPlate
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_BoilerPlate}
+                                                             .Constant = ConstantEnumeration.BoilerPlate}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationGeneral_Tour
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_Tour}
+                                                             .Constant = ConstantEnumeration.Tour}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationGeneral_VariantType
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_VariantType}
+                                                             .Constant = ConstantEnumeration.VariantType}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationGeneral_Variant
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_Variant}
+                                                             .Constant = ConstantEnumeration.[Variant]}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationGeneral_NewsletterBlackList
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_NewsletterBlackList}
+                                                             .Constant = ConstantEnumeration.NewsletterBlackList}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationGeneral_NewsletterWhiteList
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_NewsletterWhiteList}
+                                                             .Constant = ConstantEnumeration.NewsletterWhiteList}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationGeneral_TicketType
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_TicketType}
+                                                             .Constant = ConstantEnumeration.TicketType}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationGeneral_MeansOfProduction
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_MeansOfProduction}
+                                                             .Constant = ConstantEnumeration.MeansOfProduction}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationGeneral_WorkSteps
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_WorkSteps}
+                                                             .Constant = ConstantEnumeration.WorkSteps}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationLegitimate_StandardBusinessConditions
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_StandardBusinessConditions}
+                                                             .Constant = ConstantEnumeration.StandardBusinessConditions}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationLegitimate_PrivacyInfo
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_PrivacyInfo}
+                                                             .Constant = ConstantEnumeration.PrivacyInfo}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationLegitimate_CorporationForm
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_CorporationForm}
+                                                             .Constant = ConstantEnumeration.CorporationForm}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationLegitimate_Imprint
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_Imprint}
+                                                             .Constant = ConstantEnumeration.Imprint}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationLegitimate_ContactInfo
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_ContactInfo}
+                                                             .Constant = ConstantEnumeration.ContactInfo}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationLegitimate_SupportInfo
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_SupportInfo}
+                                                             .Constant = ConstantEnumeration.SupportInfo}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationLegitimate_RightOfWithdrawal
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_RightOfWithdrawal}
+                                                             .Constant = ConstantEnumeration.RightOfWithdrawal}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationLegitimate_DispatchInfo
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_DispatchInfo}
+                                                             .Constant = ConstantEnumeration.DispatchInfo}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationLegitimate_Text
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_Text}
+                                                             .Constant = ConstantEnumeration.Text}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationLegitimate_Image
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_Image}
+                                                             .Constant = ConstantEnumeration.Image}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationLegitimate_ShopStartTemplate
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_ShopStartTemplate}
+                                                             .Constant = ConstantEnumeration.ShopStartTemplate}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationLegitimate_GoogleShopCategory
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_GoogleShopCategory}
+                                                             .Constant = ConstantEnumeration.GoogleShopCategory}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationLegitimate_LadenzeileCategory
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_LadenzeileCategory}
+                                                             .Constant = ConstantEnumeration.LadenzeileCategory}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_OrganisationLegitimate_EbayCategory
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_EbayCategory}
+                                                             .Constant = ConstantEnumeration.EbayCategory}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_GeoDefault_State
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_State}
+                                                             .Constant = ConstantEnumeration.State}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_GeoDefault_FederalState
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_FederalState}
+                                                             .Constant = ConstantEnumeration.FederalState}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_GeoDefault_Language
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_Language}
+                                                             .Constant = ConstantEnumeration.Language}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_GeoDefault_Currency
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_Currency}
+                                                             .Constant = ConstantEnumeration.Currency}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_GeoDefault_PostCodeCity
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_PostCodeCity}
+                                                             .Constant = ConstantEnumeration.PostCodeCity}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_GeoDefault_PostCodeStreet
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_PostCodeStreet}
+                                                             .Constant = ConstantEnumeration.PostCodeStreet}
 
-            ' Unlike their neighbours, the counties and government-district entries use EnLEX_DB_
-            ' constants. The prefix is part of the member name and must stay as written; it does
-            ' not follow the ENUM_DB_ pattern.
+            ' The counties and government-district entries map to the PostCode* categories.
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_GeoDefault_PostCodeCounties
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.EnLEX_DB_County}
+                                                             .Constant = ConstantEnumeration.PostCodeCounties}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_GeoDefault_PostCodeGovernmentDistrict
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.EnLEX_DB_GovernmentDistrict}
+                                                             .Constant = ConstantEnumeration.PostCodeGovernmentDistrict}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_GeoDefault_Bank
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_Bank}
+                                                             .Constant = ConstantEnumeration.Bank}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_Templates_Mail
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_MailTemplate}
+                                                             .Constant = ConstantEnumeration.MailTemplate}
 
             ' Event and memo templates map to the calendar template categories. Their constant
             ' names differ from the menu entry names, so searching by the entry name will not find
             ' them.
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_Templates_Event
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_CalendarEventTemplate}
+                                                             .Constant = ConstantEnumeration.EventTemplate}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_Templates_Memo
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_CalendarMemoTemplate}
+                                                             .Constant = ConstantEnumeration.MemoTemplate}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_Cti_Soundfile
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_Soundfile}
+                                                             .Constant = ConstantEnumeration.Telephony_AudioFile}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_Cti_Holiday
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_Holiday}
+                                                             .Constant = ConstantEnumeration.Holiday}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_Cti_Group
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_CtiGroup}
+                                                             .Constant = ConstantEnumeration.AcdGroup}
 
             Case CSMenu.MenuItemType_Enum.BaseSetting_Constant_Cti_Redirection
                 result = New clsConstantButtonType With {.MainDisplayKey = CSMenu.GetMainDisplayKeyByMenuType(MenuType), _
-                                                             .Constant = CSSharedStructure.clsConstants.ENUM_DB_Redirection}
+                                                             .Constant = ConstantEnumeration.AcdRedirection}
 
             ' Group headings. Their enum names also contain "BaseSetting_Constant", so without
             ' this case they would fall into Case Else and stop an attached debugger every time a

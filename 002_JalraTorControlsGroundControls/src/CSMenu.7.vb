@@ -9,14 +9,15 @@ Partial Public Class CSMenu
 #Region " Properties "
 
 #Region "MenuArt"
-    <Category("Elementeigenschaften")>
-    Public Property MenuArt As MenuArt_Enum
+    ' MenuArt is built from its full property in CSMenu.vb.
+    '<Category("Elementeigenschaften")>
+    'Public Property MenuArt As MenuArt_Enum
 
 #End Region
 
 #Region "MenuItemArt"
     <Category("Elementeigenschaften")>
-    Public Property MenuItemType As MenuItemType_Enum
+    Public Property MenuItemType As MenuItemType_Enum = MenuItemType_Enum.Unknown
 
 #End Region
 
@@ -31,55 +32,55 @@ Partial Public Class CSMenu
     Public Shared Function GetMainReportKeyByMenuType(MenuType As MenuItemType_Enum, Optional ByVal IsCollectiveBillPrint As Boolean = False) As CSStructure.enumMainReportKey
         Select Case MenuType
             Case MenuItemType_Enum.Report_Main
-                Return CSStructure.enumMainReportKey.Report_Main
+                Return CSStructure.enumMainReportKey.ReportMain
             Case MenuItemType_Enum.Report_LabelMain
-                Return CSStructure.enumMainReportKey.Report_LabelMain
+                Return CSStructure.enumMainReportKey.ReportLabelMain
             Case MenuItemType_Enum.Report_Constant
-                Return CSStructure.enumMainReportKey.Report_Constant
+                Return CSStructure.enumMainReportKey.ReportConstant
             Case MenuItemType_Enum.Report_LabelConstant
-                Return CSStructure.enumMainReportKey.Report_LabelConstant
+                Return CSStructure.enumMainReportKey.ReportLabelConstant
             Case MenuItemType_Enum.Report_Action
-                Return CSStructure.enumMainReportKey.Report_Action
+                Return CSStructure.enumMainReportKey.ReportAction
             Case MenuItemType_Enum.Report_DocumentReport
-                Return CSStructure.enumMainReportKey.Report_DocumentReport
+                Return CSStructure.enumMainReportKey.ReportDocument
             Case MenuItemType_Enum.Report_Document
                 ' The collective bill flag is only read for Report_Document and has no effect
                 ' on any other type.
                 If IsCollectiveBillPrint Then
-                    Return CSStructure.enumMainReportKey.LS_CollectiveBill
+                    Return CSStructure.enumMainReportKey.DocumentDocument_CollectivBilling
                 Else
-                    Return CSStructure.enumMainReportKey.Report_Document
+                    Return CSStructure.enumMainReportKey.DocumentDocument
                 End If
             Case MenuItemType_Enum.Report_LabelDocument
-                Return CSStructure.enumMainReportKey.Report_LabelDocument
+                Return CSStructure.enumMainReportKey.ReportLabelDocument
             Case MenuItemType_Enum.Report_CashRegisterReport
-                Return CSStructure.enumMainReportKey.Report_CashRegisterReport
+                Return CSStructure.enumMainReportKey.CashRegisterReport
             Case MenuItemType_Enum.Report_CashRegister
-                Return CSStructure.enumMainReportKey.Report_CashRegister
+                Return CSStructure.enumMainReportKey.CashRegister
             Case MenuItemType_Enum.Report_DunningLetter
-                Return CSStructure.enumMainReportKey.Report_DunningLetter
+                Return CSStructure.enumMainReportKey.DunningLetter
             Case MenuItemType_Enum.Report_ProvisionReport
-                Return CSStructure.enumMainReportKey.Report_ProvisionReport
+                Return CSStructure.enumMainReportKey.ReportProvision
             Case MenuItemType_Enum.Report_MainAgreement
-                Return CSStructure.enumMainReportKey.Report_MainAgreement
+                Return CSStructure.enumMainReportKey.ReportMainAgreement
             Case MenuItemType_Enum.Report_Meeting
-                Return CSStructure.enumMainReportKey.Report_Meeting
+                Return CSStructure.enumMainReportKey.ReportMeeting
             Case MenuItemType_Enum.Report_ArticleBooking
-                Return CSStructure.enumMainReportKey.Report_ArticleBooking
+                Return CSStructure.enumMainReportKey.ReportArticleBooking
 
             Case MenuItemType_Enum.TextProcessing_Main
-                Return CSStructure.enumMainReportKey.TP_Reporting
+                Return CSStructure.enumMainReportKey.TextProcessingMain
 
             Case MenuItemType_Enum.Newsletter_Main
-                Return CSStructure.enumMainReportKey.NL_Gather
+                Return CSStructure.enumMainReportKey.NewsletterMain
             Case MenuItemType_Enum.Newsletter_Protocol
-                Return CSStructure.enumMainReportKey.NL_Protocol
+                Return CSStructure.enumMainReportKey.NewsletterProtocol
 
             Case MenuItemType_Enum.System_RunningChanges_Marking
-                Return CSStructure.enumMainReportKey.System_RunningChanges
+                Return CSStructure.enumMainReportKey.Marking
             Case MenuItemType_Enum.System_RunningChanges_Newsletter
                 ' This maps to the same key as Newsletter_Main.
-                Return CSStructure.enumMainReportKey.NL_Gather
+                Return CSStructure.enumMainReportKey.NewsletterMain
             Case Else
                 ' For an unmapped type, an attached debugger stops here. The function then
                 ' ends without a Return, so it gives the default value of enumMainReportKey.
@@ -96,8 +97,11 @@ Partial Public Class CSMenu
 
         If Item IsNot Nothing Then
             NewItem = New Controls.GroundControls.CSMenu() With {.MenuArt = MenuArt,
-                                                                 .MenuItemType = Item.MenuItemArt}
+                                                                 .MenuItemType = Item.MenuItemArt,
+                                                                 .Text = GetMenuItemTitle(Item.MenuItemArt)}
             NewItem.Enabled = Item.IsEnabled
+            Dim Icon As Byte() = GetMenuItemIcon(Item.MenuItemArt)
+            If Icon IsNot Nothing Then NewItem.Image = Image.FromStream(New IO.MemoryStream(Icon))
 
             'Ist der übergebene Menüpunkt zu öffnen und die Aktion nicht NOTHING, dann diesen dem Click-Ereignis zuweisen
             If Item.CanOpen AndAlso AcClickMenu IsNot Nothing Then

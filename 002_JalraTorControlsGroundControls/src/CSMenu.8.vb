@@ -660,7 +660,7 @@ Partial Public Class CSMenu
                 ' not sorted by the number in the name.
                 If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_Interface_Individual_0000001_CS_Main, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_Interface_Individual_0000001_CS_Main, MenuSettings, 0))
                 If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_Interface_Individual_0000012_Welnedor_Main, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_Interface_Individual_0000012_Welnedor_Main, MenuSettings, 0))
-                If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_Interface_Individual_0000376_Risse_Main, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_Interface_Individual_0000376_Risse_Main, MenuSettings, 0))
+                If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_Interface_Individual_0000376_Ralleria_Main, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_Interface_Individual_0000376_Ralleria_Main, MenuSettings, 0))
                 If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_Interface_Individual_0000051_Fenvatec_Main, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_Interface_Individual_0000051_Fenvatec_Main, MenuSettings, 0))
                 If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_Interface_Individual_0000368_Obtatia_Main, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_Interface_Individual_0000368_Obtatia_Main, MenuSettings, 0))
                 If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_Interface_Individual_0001145_Melrizo_Main, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_Interface_Individual_0001145_Melrizo_Main, MenuSettings, 0))
@@ -668,7 +668,7 @@ Partial Public Class CSMenu
                 If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_Interface_Individual_0010723_Stein_Main, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_Interface_Individual_0010723_Stein_Main, MenuSettings, 0))
                 If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_Interface_Individual_0000382_Dalrevia_Main, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_Interface_Individual_0000382_Dalrevia_Main, MenuSettings, 0))
                 If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_Interface_Individual_0096067_Bribenor_Main, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_Interface_Individual_0096067_Bribenor_Main, MenuSettings, 0))
-                If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_Interface_Individual_0003792_Martin_Main, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_Interface_Individual_0003792_Martin_Main, MenuSettings, 0))
+                If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_Interface_Individual_0003792_Alnevan_Main, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_Interface_Individual_0003792_Alnevan_Main, MenuSettings, 0))
                 If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_Interface_Individual_0090089_Caldevia_Main, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_Interface_Individual_0090089_Caldevia_Main, MenuSettings, 0))
                 If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_Interface_Individual_0003392_BelroLix_Main, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_Interface_Individual_0003392_BelroLix_Main, MenuSettings, 0))
                 If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_Interface_Individual_0003095_Vogel_Main, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_Interface_Individual_0003095_Vogel_Main, MenuSettings, 0))
@@ -700,12 +700,12 @@ Partial Public Class CSMenu
                 If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_Interface_Individual_0000368_Obtatia, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_Interface_Individual_0000368_Obtatia, MenuSettings, 0))
             Case MenuItemType_Enum.System_Interface_Individual_0000368_Obtatia
             '------------
-            Case MenuItemType_Enum.System_Interface_Individual_0000376_Risse_Main
+            Case MenuItemType_Enum.System_Interface_Individual_0000376_Ralleria_Main
                 ' Order and Bill documents, both in group 0.
-                If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_Interface_Individual_0000376_Risse_Document_Order, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_Interface_Individual_0000376_Risse_Document_Order, MenuSettings, 0))
-                If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_Interface_Individual_0000376_Risse_Document_Bill, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_Interface_Individual_0000376_Risse_Document_Bill, MenuSettings, 0))
-            Case MenuItemType_Enum.System_Interface_Individual_0000376_Risse_Document_Order
-            Case MenuItemType_Enum.System_Interface_Individual_0000376_Risse_Document_Bill
+                If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_Interface_Individual_0000376_Ralleria_Document_Order, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_Interface_Individual_0000376_Ralleria_Document_Order, MenuSettings, 0))
+                If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_Interface_Individual_0000376_Ralleria_Document_Bill, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_Interface_Individual_0000376_Ralleria_Document_Bill, MenuSettings, 0))
+            Case MenuItemType_Enum.System_Interface_Individual_0000376_Ralleria_Document_Order
+            Case MenuItemType_Enum.System_Interface_Individual_0000376_Ralleria_Document_Bill
             '------------
             Case MenuItemType_Enum.System_Interface_Individual_0001952_Cysatix_Main
                 ' The five imports share group 0. The two price imports share group 1, and the
@@ -775,18 +775,18 @@ Partial Public Class CSMenu
             Case MenuItemType_Enum.System_Interface_Individual_0090694_Taldetro_Main
                 ' Three children, all in group 0.
                 If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_Interface_Individual_0090694_Taldetro_Customer, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_Interface_Individual_0090694_Taldetro_Customer, MenuSettings, 0))
-                If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_Interface_Individual_0090694_Taldetro_Document_Pririlix, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_Interface_Individual_0090694_Taldetro_Document_Pririlix, MenuSettings, 0))
-                If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_Interface_Individual_0090694_Taldetro_Document_Dordevio, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_Interface_Individual_0090694_Taldetro_Document_Dordevio, MenuSettings, 0))
+                If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_Interface_Individual_0090694_Taldetro_Document_Bruckner, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_Interface_Individual_0090694_Taldetro_Document_Bruckner, MenuSettings, 0))
+                If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_Interface_Individual_0090694_Taldetro_Document_Nann, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_Interface_Individual_0090694_Taldetro_Document_Nann, MenuSettings, 0))
             Case MenuItemType_Enum.System_Interface_Individual_0090694_Taldetro_Customer
-            Case MenuItemType_Enum.System_Interface_Individual_0090694_Taldetro_Document_Pririlix
-            Case MenuItemType_Enum.System_Interface_Individual_0090694_Taldetro_Document_Dordevio
+            Case MenuItemType_Enum.System_Interface_Individual_0090694_Taldetro_Document_Bruckner
+            Case MenuItemType_Enum.System_Interface_Individual_0090694_Taldetro_Document_Nann
             '------------
-            Case MenuItemType_Enum.System_Interface_Individual_0003792_Martin_Main
+            Case MenuItemType_Enum.System_Interface_Individual_0003792_Alnevan_Main
                 ' Import and export, both in group 0.
-                If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_Interface_Individual_0003792_Martin_ArticleImport, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_Interface_Individual_0003792_Martin_ArticleImport, MenuSettings, 0))
-                If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_Interface_Individual_0003792_Martin_ArticleExportGambio, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_Interface_Individual_0003792_Martin_ArticleExportGambio, MenuSettings, 0))
-            Case MenuItemType_Enum.System_Interface_Individual_0003792_Martin_ArticleImport
-            Case MenuItemType_Enum.System_Interface_Individual_0003792_Martin_ArticleExportGambio
+                If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_Interface_Individual_0003792_Alnevan_ArticleImport, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_Interface_Individual_0003792_Alnevan_ArticleImport, MenuSettings, 0))
+                If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_Interface_Individual_0003792_Alnevan_ArticleExportGambio, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_Interface_Individual_0003792_Alnevan_ArticleExportGambio, MenuSettings, 0))
+            Case MenuItemType_Enum.System_Interface_Individual_0003792_Alnevan_ArticleImport
+            Case MenuItemType_Enum.System_Interface_Individual_0003792_Alnevan_ArticleExportGambio
             '------------
             Case MenuItemType_Enum.System_Interface_Individual_0004092_Lorrevik_Main
                 ' Order and Bill, both in group 0.
@@ -970,7 +970,7 @@ Partial Public Class CSMenu
             Case MenuItemType_Enum.System_Interface_Individual_00XXXXX_TorreRen_LatePayment_Export
             '------------
             Case MenuItemType_Enum.System_Interface_Individual_0000382_Dalrevia_Main
-            Case MenuItemType_Enum.System_Interface_Individual_0000382_Dalrevia_Document_Import_Pelralin
+            Case MenuItemType_Enum.System_Interface_Individual_0000382_Dalrevia_Document_Import_Gwinner
 
             Case MenuItemType_Enum.System_Interface_Individual_0096589_Pelvalor_Main
             Case MenuItemType_Enum.System_Interface_Individual_0096589_Pelvalor_DocumentImport

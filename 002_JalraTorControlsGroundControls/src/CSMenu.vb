@@ -5,7 +5,6 @@ Partial Public Class CSMenu
   '-- Languages
   Private itmlang As JalraTor.Language.Menu = Nothing
   Private _MenuArt As CSMenu.MenuArt_Enum = CSMenu.MenuArt_Enum.NORMAL
-  Private _MenuItemType As CSMenu.MenuItemType_Enum = CSMenu.MenuItemType_Enum.Unknown
 
   Protected Overrides Sub Dispose(disposing As Boolean)
     ' Only the reference is dropped. The language object itself is not disposed here.

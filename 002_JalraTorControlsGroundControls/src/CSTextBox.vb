@@ -878,12 +878,13 @@ Public Class CSTextBox
 
     Private Delegate Sub DisposeDelegate(ByVal disposing As Boolean)
     ''' <summary>
-    ''' Marshals to the UI thread first, since the icons are child controls owned by that
-    ''' thread. Exceptions while releasing icons are swallowed, breaking only under an attached
+    ''' Marshals an explicit Dispose to the UI thread first, since the icons are child controls
+    ''' owned by that thread; the finalizer's call has no window left to marshal to.
+    ''' Exceptions while releasing icons are swallowed, breaking only under an attached
     ''' debugger, so MyBase.Dispose still runs.
     ''' </summary>
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        If Me.InvokeRequired Then
+        If disposing AndAlso Me.InvokeRequired Then
 
 
             Dim Delegate_Dispose As New DisposeDelegate(AddressOf Dispose)

@@ -15,7 +15,7 @@ Public Class CSTimeBox
             _AutoScaleValue = If(_AutoScaleValue.IsEmpty _
                 Or (Not _AutoScaleValue.IsEmpty _
                     AndAlso _AutoScaleValue.Height = 1 _
-                    AndAlso _AutoScaleValue.Width = 1), GetScaleValue(DirectCast(Me, Control)), _AutoScaleValue)
+                    AndAlso _AutoScaleValue.Width = 1), CSForm.GetScaleValue(DirectCast(Me, Control)), _AutoScaleValue)
             Return _AutoScaleValue
         End Get
     End Property
@@ -28,7 +28,7 @@ Public Class CSTimeBox
         If Not HasParentChange _
             AndAlso TypeOf sender Is Control Then
             If sender.Parent IsNot Nothing Then
-                Dim oCTL As ContainerControl = GetContainerControlByBaseControl(DirectCast(sender, Control))
+                Dim oCTL As ContainerControl = CSForm.GetContainerControlByBaseControl(DirectCast(sender, Control))
                 If oCTL IsNot Nothing Then
                     AddHandler DirectCast(oCTL, ContainerControl).Layout, AddressOf _LayPreviewRoutine
                     HasParentChange = True
@@ -56,7 +56,7 @@ Public Class CSTimeBox
     Private _NoError As Boolean = False
     Dim _ErrorMsgTimeKeyDown As String = "...es werden nur Zahlen zwischen 0 und 9 akzeptiert."
     Dim _ErrorMsgTime As String = "...Falsches Zeit-Format"
-    Private _Language As Text = Nothing
+    Private _Language As JalraTor.Language.Text = Nothing
     Private _CsAutoSize As Boolean = False
     Private _FirstControl As Boolean = False
     Private _LastControl As Boolean = False
@@ -73,8 +73,8 @@ Public Class CSTimeBox
         ' this when they treat a part whose Trim is "" as empty.
         PromptChar = " "c
         SetCsStyle()
-        _ErrorMsgTime = CSLanguageInit.CSlanguage.MessageBoxControlTimeBoxTimeKeyDownError
-        _ErrorMsgTimeKeyDown = CSLanguageInit.CSlanguage.MessageBoxControlTimeBoxTimeCheckError
+        _ErrorMsgTime = CSLanguageInit.CSlanguage.MessageBoxControlTimeBoxTimeCheckError
+        _ErrorMsgTimeKeyDown = CSLanguageInit.CSlanguage.MessageBoxControlTimeBoxTimeKeyDownError
     End Sub
     ''' <summary>
     ''' The tooltip and error provider are released and set to Nothing here. LostFocus and
@@ -120,11 +120,11 @@ Public Class CSTimeBox
     End Property
 
     <Category("JalraTor")> _
-    Public Property Language As Text
+    Public Property Language As JalraTor.Language.Text
         Get
             Return _Language
         End Get
-        Set(ByVal Value As Text)
+        Set(ByVal Value As JalraTor.Language.Text)
             _Language = Value
             If _Language IsNot Nothing Then
                 _Text = _Language.Text
@@ -257,18 +257,18 @@ Public Class CSTimeBox
         If Not Me.Disposing AndAlso Not IsDisposed Then
             ' Read-only always gets the disabled style, regardless of focus.
             If [ReadOnly] Then
-                Me.Font = GetScaleFont(TimeBoxStyle.TextBox_Disabled.Font, AutoScaleValue)
+                Me.Font = CSForm.GetScaleFont(TimeBoxStyle.TextBox_Disabled.Font, AutoScaleValue)
                 Me.BackColor = TimeBoxStyle.TextBox_Disabled.BackColor
                 Me.ForeColor = TimeBoxStyle.TextBox_Disabled.ForeColor
                 Me.BorderStyle = TimeBoxStyle.TextBox_Disabled.BorderStyle
             Else
                 If Focused Then
-                    Me.Font = GetScaleFont(TimeBoxStyle.TextBox_Focused.Font, AutoScaleValue)
+                    Me.Font = CSForm.GetScaleFont(TimeBoxStyle.TextBox_Focused.Font, AutoScaleValue)
                     Me.BackColor = TimeBoxStyle.TextBox_Focused.BackColor
                     Me.ForeColor = TimeBoxStyle.TextBox_Focused.ForeColor
                     Me.BorderStyle = TimeBoxStyle.TextBox_Focused.BorderStyle
                 Else
-                    Me.Font = GetScaleFont(TimeBoxStyle.TextBox_Enabled.Font, AutoScaleValue)
+                    Me.Font = CSForm.GetScaleFont(TimeBoxStyle.TextBox_Enabled.Font, AutoScaleValue)
                     Me.BackColor = TimeBoxStyle.TextBox_Enabled.BackColor
                     Me.ForeColor = TimeBoxStyle.TextBox_Enabled.ForeColor
                     Me.BorderStyle = TimeBoxStyle.TextBox_Enabled.BorderStyle
@@ -510,8 +510,8 @@ Public Class CSTimeBox
     Private Sub _LayPreviewRoutine()
         If Not (DoChangeLayout OrElse HasChangedLayout) Then
             DoChangeLayout = True
-            Dim newScale As SizeF = GetScaleValue(DirectCast(Me, Control))
-            If newScale <> _AutoScaleValue Then Font = GetScaleFont(Font, AutoScaleValue)
+            Dim newScale As SizeF = CSForm.GetScaleValue(DirectCast(Me, Control))
+            If newScale <> _AutoScaleValue Then Font = CSForm.GetScaleFont(Font, AutoScaleValue)
             DoChangeLayout = False
             HasChangedLayout = True
         End If

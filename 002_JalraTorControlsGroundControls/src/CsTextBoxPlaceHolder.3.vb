@@ -17,7 +17,7 @@ Partial Public Class CsTextBoxPlaceHolder
         Disabled
         Enabled
     End Enum
-    Public Property LinkStatus As enumLinkStatus
+    ' LinkStatus is built from its full property in CsTextBoxPlaceHolder.designer.vb.
     Public Property PlaceHolderLink() As clsPlaceHolderLink
         Get
             Return _PlaceHolderLink
@@ -43,9 +43,9 @@ Partial Public Class CsTextBoxPlaceHolder
             ' The two part-payment states share the warning icon, all four cancelled states share
             ' the stop icon, and any other value gets the neutral icon.
             Select Case _DocumentBillStatus
-                Case enumDocumentBillStatus.ClarificationCase
+                Case enumDocumentBillStatus.OutstandingDunningClarificationCase
                     tmpPicStatus.Image = CSGroundControlStyles.TextBoxPlaceHolderStyle.img_PlaceHolder_Status_ClarificationCase.Enabled
-                Case enumDocumentBillStatus.InstallmentPayer
+                Case enumDocumentBillStatus.OutstandingDunningInstallmentPayer
                     tmpPicStatus.Image = CSGroundControlStyles.TextBoxPlaceHolderStyle.img_PlaceHolder_Status_InstallmentPayer.Enabled
                 Case enumDocumentBillStatus.Ok
                     tmpPicStatus.Image = CSGroundControlStyles.TextBoxPlaceHolderStyle.img_PlaceHolder_Status_Ok.Enabled

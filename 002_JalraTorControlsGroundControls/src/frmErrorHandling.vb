@@ -1,5 +1,5 @@
 Imports JalraTor.Forms.Form
-Imports JalraTor.Language.CSLanguageInit.CSlanguage
+Imports JalraTor.Language.CSLanguageInit
 
 Public Class frmErrorHandling
     Inherits CSForm
@@ -9,6 +9,23 @@ Public Class frmErrorHandling
 #End Region
 
 #Region "Properties"
+
+    Private _ErrorInfo As Exception = Nothing
+
+    ' The error shown: its number, where it arose, its message and its full text with the stack.
+    Public Property ErrorInfo As Exception
+        Get
+            Return _ErrorInfo
+        End Get
+        Set(value As Exception)
+            _ErrorInfo = value
+            If value Is Nothing Then Exit Property
+            txtErrorNumberText.Text = CStr(value.HResult)
+            txtErrorModulText.Text = If(value.TargetSite Is Nothing, value.Source, value.TargetSite.DeclaringType.FullName & "." & value.TargetSite.Name)
+            txtErrorDescriptionText.Text = value.Message
+            txtErrorDebugText.Text = value.ToString()
+        End Set
+    End Property
 
 #End Region
 
@@ -43,21 +60,21 @@ Public Class frmErrorHandling
     End Sub
 
     Public Sub SetLang()
-        lblHeadline.SetLanguage(LabelHeadlineError_1Normal, LabelHeadlineError_3ToolTipNormal)
-        lblErrorText.SetLanguage(LabelErrorText_1Normal, LabelErrorText_3ToolTipNormal)
-        lblErrorModul.SetLanguage(LabelErrorModule_1Normal, LabelErrorModule_3ToolTipNormal)
-        lblErrorNumber.SetLanguage(LabelErrorNumber_1Normal, LabelErrorNumber_3ToolTipNormal)
-        lblErrorDescription.SetLanguage(LabelErrorMessage_1Normal, LabelErrorMessage_3ToolTipNormal)
-        lblErrorDebug.SetLanguage(LabelErrorInfo_1Normal, LabelErrorInfo_3ToolTipNormal)
+        lblHeadline.SetLanguage(CSlanguage.LabelHeadlineError_1Normal, CSlanguage.LabelHeadlineError_3ToolTipNormal)
+        lblErrorText.SetLanguage(CSlanguage.LabelErrorText_1Normal, CSlanguage.LabelErrorText_3ToolTipNormal)
+        lblErrorModul.SetLanguage(CSlanguage.LabelErrorModule_1Normal, CSlanguage.LabelErrorModule_3ToolTipNormal)
+        lblErrorNumber.SetLanguage(CSlanguage.LabelErrorNumber_1Normal, CSlanguage.LabelErrorNumber_3ToolTipNormal)
+        lblErrorDescription.SetLanguage(CSlanguage.LabelErrorMessage_1Normal, CSlanguage.LabelErrorMessage_3ToolTipNormal)
+        lblErrorDebug.SetLanguage(CSlanguage.LabelErrorInfo_1Normal, CSlanguage.LabelErrorInfo_3ToolTipNormal)
 
         ' Language texts mark line breaks with "#return#", which is replaced by a real line break
         ' here before the text is shown.
-        lblErrorCustomerInfo.Text = lbl_ErrorCustomerInfo.Text.Replace("#return#", vbNewLine)
-        lblErrorDataProtectionInfo.Text = lbl_ErrorDataProtectionInfo.Text.Replace("#return#", vbNewLine)
+        lblErrorCustomerInfo.Text = CSlanguage.lbl_ErrorCustomerInfo.Text.Replace("#return#", vbNewLine)
+        lblErrorDataProtectionInfo.Text = CSlanguage.lbl_ErrorDataProtectionInfo.Text.Replace("#return#", vbNewLine)
 
-        btnReportShow.Language = btn_ErrorReport_Show
-        btnReportSend.Language = btn_ErrorReport_Send
-        btnSchließen.Language = btn_Cancel
+        btnReportShow.Language = CSlanguage.btn_ErrorReport_Show
+        btnReportSend.Language = CSlanguage.btn_ErrorReport_Send
+        btnSchließen.Language = CSlanguage.btn_Cancel
     End Sub
 
 #End Region

@@ -3,6 +3,16 @@ Imports JalraTor.Language.CSLanguageInit
 Public Class frmErrorReport
     Public Event ReportSend()
 
+    ' The report shown (read only for the user).
+    Public Property ReportText As String
+        Get
+            Return Me.txtErrorReport.Text
+        End Get
+        Set(value As String)
+            Me.txtErrorReport.Text = value
+        End Set
+    End Property
+
     Private Sub frmErrorReport_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         SetLang()
         ' Leaves the read-only report with nothing selected and the caret at its start.

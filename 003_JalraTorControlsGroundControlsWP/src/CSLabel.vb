@@ -259,7 +259,7 @@ Public Class CSLabel
             ' Search order: this element and its ancestors, then the application, then the
             ' label styles loaded locally.
             If objStyle Is Nothing Then
-                objStyle = Application.Current?.TryFindResource(strRessource)
+                objStyle = System.Windows.Application.Current?.TryFindResource(strRessource)
 
             End If
 

@@ -43,7 +43,7 @@ Public Class CSPanel
     End Sub
 
     <Category("JalraTor")>
-    Public Property IsEffectDefaultNull As Boolean = False
+    Public Property IsEffectDefaultNull As Boolean = False Implements iFadeBlur.IsEffectDefaultNull
     Private _CtrlEffect As System.Windows.Media.Effects.BlurEffect =
         New System.Windows.Media.Effects.BlurEffect() With
             {
@@ -51,7 +51,7 @@ Public Class CSPanel
                 .Radius = 0
             }
 
-    Public Property CtrlEffect As System.Windows.Media.Effects.BlurEffect
+    Public Property CtrlEffect As System.Windows.Media.Effects.BlurEffect Implements iFadeBlur.CtrlEffect
         Get
             Return _CtrlEffect
         End Get
@@ -266,7 +266,7 @@ Public Class CSStackPanel
     End Property
 
     <Category("JalraTor")>
-    Public Property IsEffectDefaultNull As Boolean = False
+    Public Property IsEffectDefaultNull As Boolean = False Implements iFadeBlur.IsEffectDefaultNull
 
     Private _CtrlEffect As System.Windows.Media.Effects.BlurEffect =
         New System.Windows.Media.Effects.BlurEffect() With
@@ -275,7 +275,7 @@ Public Class CSStackPanel
                 .Radius = 0
             }
 
-    Public Property CtrlEffect As System.Windows.Media.Effects.BlurEffect
+    Public Property CtrlEffect As System.Windows.Media.Effects.BlurEffect Implements iFadeBlur.CtrlEffect
         Get
             Return _CtrlEffect
         End Get
@@ -362,7 +362,7 @@ Public Class CSGrid
     Private _IsEffectDefaultNull As Boolean = False
 
     <Category("JalraTor")>
-    Public Property IsEffectDefaultNull As Boolean
+    Public Property IsEffectDefaultNull As Boolean Implements iFadeBlur.IsEffectDefaultNull
         Set(value As Boolean)
             ' Switching to True clears CtrlEffect only while its radius is 0, so a blur in use is
             ' kept. Switching back to False does not recreate an effect.
@@ -385,7 +385,7 @@ Public Class CSGrid
     Private _CtrlEffect As System.Windows.Media.Effects.BlurEffect = Nothing
 
 
-    Public Property CtrlEffect As System.Windows.Media.Effects.BlurEffect
+    Public Property CtrlEffect As System.Windows.Media.Effects.BlurEffect Implements iFadeBlur.CtrlEffect
         Get
             Return _CtrlEffect
         End Get

@@ -110,7 +110,7 @@ Partial Public Class CSTextBox : Inherits clsBaseUserControl
             Return GetValue(IsAdditionFieldProperty)
         End Get
         Set(value As Boolean)
-            _SetValue(UIElement.IsEnabledProperty, value, "IsAdditionField", Nothing)
+            _SetValue(IsAdditionFieldProperty, value, "IsAdditionField", Nothing)
         End Set
     End Property
     Public Shared Property IsAdditionFieldProperty As DependencyProperty = _

@@ -209,7 +209,7 @@ Public Class CsFunction
                             result = result & tmpState.PadRight(Convert.ToInt16(tmpStringFormatInfo(1))).Substring(0, Convert.ToInt16(tmpStringFormatInfo(1))).Trim
                         Case enumMatchCodeFormat.Number
                             result = result & Number.PadRight(Convert.ToInt16(tmpStringFormatInfo(1))).Substring(0, Convert.ToInt16(tmpStringFormatInfo(1))).Trim
-                        Case enumMatchCodeFormat.AddressType
+                        Case enumMatchCodeFormat.MainType
                             result = result & MainType.PadRight(Convert.ToInt16(tmpStringFormatInfo(1))).Substring(0, Convert.ToInt16(tmpStringFormatInfo(1))).Trim
                     End Select
 
@@ -261,7 +261,7 @@ Public Class CsFunction
     End Function
 
     ''' <summary>
-    ''' Number of billing runs for a run time in months; rounds up, e.g. Quarterly with 10
+    ''' Number of billing runs for a run time in months; rounds up, e.g. Quarter with 10
     ''' months gives 3 + 1 = 4.
     ''' </summary>
     Public Shared Function GetBillingCounts(BillingMode As enumBillingMode, RunTime As Integer, Optional ByRef retEx As Exception = Nothing) As Integer?
@@ -274,7 +274,7 @@ Public Class CsFunction
 
         Select Case BillingMode
 
-            Case enumBillingMode.Bimesterly
+            Case enumBillingMode.HalfYearly
                 If RunTime < 6 Then
                     'Nur Abrechnungsmonate also keine Vertragsabrechnung
                 Else
@@ -305,14 +305,14 @@ Public Class CsFunction
 
                 retVal = RunTime
 
-            Case enumBillingMode.Pause
+            Case enumBillingMode.OneTimeInPart
 
                 mRest = 0
 
-                ' A pause always counts as 2 runs.
+                ' A one-time sum paid in parts always counts as 2 runs.
                 retVal = 2
 
-            Case enumBillingMode.Quarterly
+            Case enumBillingMode.Quarter
 
                 If RunTime < 3 Then
                     'Nur Abrechnungsmonate also keine Vertragsabrechnung
@@ -401,7 +401,7 @@ Public Class CsFunction
     End Function
 
     ''' <summary>
-    ''' SameSales ignores the count; other modes that are not SameSalesTimesCounts multiply by
+    ''' SumOneTime ignores the count; other modes that are not SumPerBill multiply by
     ''' BillingCounts only for recurring billing modes.
     ''' </summary>
     Public Shared Function GetFullSales(AgreementMode As enumAgreementMode, PositionFullSales As Decimal, BillingCounts As Integer, BillingMode As enumBillingMode) As Decimal
@@ -410,11 +410,11 @@ Public Class CsFunction
 
         Select Case AgreementMode
 
-            Case enumAgreementMode.SameSales
+            Case enumAgreementMode.SumOneTime
 
                 retVal = PositionFullSales
 
-            Case enumAgreementMode.SameSalesTimesCounts
+            Case enumAgreementMode.SumPerBill
 
                 retVal = PositionFullSales * BillingCounts
 
@@ -422,7 +422,7 @@ Public Class CsFunction
 
                 Select Case BillingMode
 
-                    Case enumBillingMode.OneTime, enumBillingMode.Pause
+                    Case enumBillingMode.OneTime, enumBillingMode.OneTimeInPart
                         retVal = PositionFullSales
                     Case Else
                         retVal = PositionFullSales * BillingCounts
@@ -683,17 +683,19 @@ Public Class CsFunction
 
         ' Also removes apostrophes; the result can be longer than the input since one
         ' character may become two.
-        Return value.Replace("ß", "ss").Replace("ä", "ae").Replace("Ä", "Ae").Replace("ö", "oe").Replace("Ö", "Oe").Replace("ü", "ue").Replace("Ü", "Ue").Replace("'", "").Replace("e", "e").Replace("e", "e")
+        Return value.Replace("ß", "ss").Replace("ä", "ae").Replace("Ä", "Ae").Replace("ö", "oe").Replace("Ö", "Oe").Replace("ü", "ue").Replace("Ü", "Ue").Replace("'", "").Replace("é", "e").Replace("è", "e")
 
     End Function
 
 End Class
 Namespace Extension
     Public Module CsFunctionExtension
+        <Extension()>
         Public Function GetHookup(HookUpNumbers As iHookupNumbers) As String
             Return CsFunction.GetHookup(HookUpNumbers)
         End Function
 
+        <Extension()>
         Public Sub CalculateAgreementBilling(ByRef Agreement As iAgreementBilling, Optional ByRef retEx As Exception = Nothing)
 
             CsFunction.CalculateAgreementBilling(Agreement, retEx)

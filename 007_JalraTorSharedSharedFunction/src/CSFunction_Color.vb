@@ -8,7 +8,7 @@ Public Class CsFunction_Color
 
         Dim max = Math.Max(Math.Max(r, g), b)
         Dim d = max - Math.Min(Math.Min(r, g), b)
-        Dim h As Integer = 0
+        Dim h As Decimal = 0
 
         ' d is 0 for grey, which then gets hue 0 and saturation 0.
         If Convert.ToBoolean(d) Then
@@ -16,7 +16,6 @@ Public Class CsFunction_Color
             'h = { 0(d = 0), (60 × ((g − b)/d + 0))mod 360 = max(r,g,b) = r, (60 × ((b − r)/d + 2))mod 360 = max(r,g,b) = g, (60 × ((r − g)/d + 4))mod 360 = max(r,g,b) = b
 
             If max = r Then
-                ' h is an Integer, so each sector value is rounded before the multiply by 60.
                 h = (g - b) / d
             ElseIf max = g Then
                 h = 2 + (b - r) / d
@@ -31,7 +30,7 @@ Public Class CsFunction_Color
         ' A negative hue wraps into 0..360, e.g. -60 becomes 300.
         Dim tmpHue As Integer = If(60 * h < 0, 60 * h + 360, 60 * h)
         retValue.H = tmpHue
-        retValue.S = 100 * If(Convert.ToBoolean(d), If(Convert.ToDouble(max) <= 0.5, d / (2 * max - d), d / (2 - (2 * max - d))), 0D)
+        retValue.S = 100 * If(Convert.ToBoolean(d), If((2 * max - d) / 2 <= 0.5, d / (2 * max - d), d / (2 - (2 * max - d))), 0D)
         ' 2*max-d equals max+min, so L is their mean in percent.
         retValue.L = 100 * (2 * max - d) / 2
 

@@ -252,7 +252,7 @@ Public Class CsFunction_Convert
                 ' Each prefix check strips exactly the prefix's length: "Error-" is 6 characters,
                 ' "Task_Start_" 11, "Task_Successful_" 16 and "Task_NotSuccessful_" 19. Changing a
                 ' prefix string means changing its Substring offset too. For example,
-                ' "Task_Start_Backup" leaves "Backup" and returns """Sicherung"" gestartet".
+                ' "Task_Start_Licence_Backup" leaves "Licence_Backup" and returns """Sicherung"" gestartet".
                 If Task.StartsWith("Error-") Then
                     ' Enum.TryParse also accepts numeric text such as "Error-5". A number with no
                     ' named member still parses and reaches the Case Else branch of GetTitle.
@@ -265,7 +265,7 @@ Public Class CsFunction_Convert
                     If [Enum].TryParse(Of CSStructure.RemoteServerTask)(Task.Substring(19), _enumval) Then Return """" & CSFunction_Convert.GetTitle(_enumval) & """ nicht erfolgreich abgeschlossen"
                 Else
                     ' "Error-" codes never get here, because they are handled above. For other
-                    ' codes only the part before the first "-" is parsed, so "Backup-123" returns
+                    ' codes only the part before the first "-" is parsed, so "Licence_Backup-123" returns
                     ' """Sicherung""-Info". A code starting with "-" leaves an empty name, which
                     ' does not parse.
                     If Task.Contains("-") Then
@@ -288,54 +288,54 @@ Public Class CsFunction_Convert
     Public Shared Function GetTitle(_Task As CSStructure.RemoteServerTask)
         Dim title As String = String.Empty
         Select Case _Task
-            Case CSStructure.RemoteServerTask.wiederholendeReportVersand : title = "wiederholende Reports"
-            Case CSStructure.RemoteServerTask.einmaligeReportVersand : title = "einmalige Reports"
-            Case CSStructure.RemoteServerTask.AutomaticPrint : title = "Automatischer Druck"
-            Case CSStructure.RemoteServerTask.ReorganissationLicence : title = "Lizenz reorganisieren"
-            Case CSStructure.RemoteServerTask.AutomaticChange_SessionStatus : title = "Benutzer vom Server trennen"
+            Case CSStructure.RemoteServerTask.License_GenerateReports_Periodisch : title = "wiederholende Reports"
+            Case CSStructure.RemoteServerTask.License_GenerateReports_Singel : title = "einmalige Reports"
+            Case CSStructure.RemoteServerTask.License_AutoPrint : title = "Automatischer Druck"
+            Case CSStructure.RemoteServerTask.Licence_Shrink : title = "Lizenz reorganisieren"
+            Case CSStructure.RemoteServerTask.Licence_KickUser : title = "Benutzer vom Server trennen"
             Case CSStructure.RemoteServerTask.Licence_Exist : title = "Lizenz bereits vorhanden"
-            Case CSStructure.RemoteServerTask.SoftwareVersionAvailable : title = "Frameworkupdate verfügbar"
-            Case CSStructure.RemoteServerTask.SoftwareVersionNotReady : title = "Verbindung zum Updateserver nicht verfügbar"
-            Case CSStructure.RemoteServerTask.SoftwareVersion_UpdateComplete : title = "Updatevorgang abgeschlossen"
-            Case CSStructure.RemoteServerTask.SoftwareVersion_UpdateFailed : title = "Fehler beim Updatevorgang"
-            Case CSStructure.RemoteServerTask.Message : title = "Hinweis"
+            Case CSStructure.RemoteServerTask.Server_Update_FrameworkUpdateAvailable : title = "Frameworkupdate verfügbar"
+            Case CSStructure.RemoteServerTask.Server_Update_NoConnectionAvailable : title = "Verbindung zum Updateserver nicht verfügbar"
+            Case CSStructure.RemoteServerTask.Server_Update_Complete : title = "Updatevorgang abgeschlossen"
+            Case CSStructure.RemoteServerTask.Server_Update_Error : title = "Fehler beim Updatevorgang"
+            Case CSStructure.RemoteServerTask.Prg_ShowInfo : title = "Hinweis"
             Case CSStructure.RemoteServerTask.ProgramVersion : title = "Programmversion"
-            Case CSStructure.RemoteServerTask.GoogleShopImport : title = "Google Shopping Update"
-            Case CSStructure.RemoteServerTask.Newsletter : title = "Newsletter"
-            Case CSStructure.RemoteServerTask.SendArtikelBestand : title = "Artikel-Bestandsinfo Versand"
-            Case CSStructure.RemoteServerTask.Artikel_EKAdjustProcessing : title = "Artikel-EK-Preis Anpassung"
-            Case CSStructure.RemoteServerTask.ContractRenew : title = "Vertragsverlängerung"
-            Case CSStructure.RemoteServerTask.AuthentificatorProcessing : title = "2-Fact-Auth."
-            Case CSStructure.RemoteServerTask.ExecuteMail : title = "Automatische E-Mail Versand."
+            Case CSStructure.RemoteServerTask.Licence_GoogleShopUpdateStart : title = "Google Shopping Update"
+            Case CSStructure.RemoteServerTask.Licence_Newsletter : title = "Newsletter"
+            Case CSStructure.RemoteServerTask.Licence_ArticleStockInfoSend : title = "Artikel-Bestandsinfo Versand"
+            Case CSStructure.RemoteServerTask.Licence_ArticleBasePriceChange : title = "Artikel-EK-Preis Anpassung"
+            Case CSStructure.RemoteServerTask.Licence_CheckAgreementEnd : title = "Vertragsverlängerung"
+            Case CSStructure.RemoteServerTask.License_TwoFactAuth : title = "2-Fact-Auth."
+            Case CSStructure.RemoteServerTask.Licence_AutoSendMail : title = "Automatische E-Mail Versand."
             Case CSStructure.RemoteServerTask.CalendarCleanupProcessing : title = "Kal. Prüfung und Bereinigung"
             Case CSStructure.RemoteServerTask.CalendarSyncProcessing : title = "Kal.-Sync."
-            Case CSStructure.RemoteServerTask.AutomaticRecoverPassword : title = "Automatische Passworterneuerung"
+            Case CSStructure.RemoteServerTask.Licence_AutoPasswortReset : title = "Automatische Passworterneuerung"
             Case CSStructure.RemoteServerTask.Underpasses : title = "Standort-Pflege"
-            Case CSStructure.RemoteServerTask.DataTransfer : title = "Datenübertragung"
+            Case CSStructure.RemoteServerTask.Licence_DataTransfer : title = "Datenübertragung"
             Case CSStructure.RemoteServerTask.PostDataCSV_Import : title = "Post-Daten Import"
             Case CSStructure.RemoteServerTask.Exchange_365_Transfer : title = "Übertragung nach Exchange - 365"
-            Case CSStructure.RemoteServerTask.Jira_Transfer : title = "Übertragung von/nach JIRA"
-            Case CSStructure.RemoteServerTask.ExecuteMail_fromBeleg : title = "Automatische E-Mail von Belege"
-            Case CSStructure.RemoteServerTask.ExecuteEDIMail_fromBeleg : title = "Automatische EDI E-Mail von Belege"
-            Case CSStructure.RemoteServerTask.frmImportOBelege : title = "Beleg-Import"
-            Case CSStructure.RemoteServerTask.EvrevoUnderpassesProcessing : title = "Evrevo-Standorte Abgleich"
-            Case CSStructure.RemoteServerTask.EvrevoCustomerProcessing : title = "Evrevo-Kunden Abgleich"
-            Case CSStructure.RemoteServerTask.EvrevoContractProcessing : title = "Evrevo-Verträge Abgleich"
-            Case CSStructure.RemoteServerTask.VertreterProcessing : title = "Evrevo-Vertreter Abgleich"
-            Case CSStructure.RemoteServerTask.BranchProcessing : title = "Evrevo-Branchen Abgleich"
-            Case CSStructure.RemoteServerTask.Log_Reset : title = "Protokoll zurücksetzen"
-            Case CSStructure.RemoteServerTask.TSCheck : title = "Ticket-System überprüfung"
-            Case CSStructure.RemoteServerTask.LicenceDelete : title = "Lizenz entfernen"
+            Case CSStructure.RemoteServerTask.Licence_DataTransferJira : title = "Übertragung von/nach JIRA"
+            Case CSStructure.RemoteServerTask.License_AutoMailForDocument : title = "Automatische E-Mail von Belege"
+            Case CSStructure.RemoteServerTask.License_AutoMailForEdiDocument : title = "Automatische EDI E-Mail von Belege"
+            Case CSStructure.RemoteServerTask.License_ImportDocuments : title = "Beleg-Import"
+            Case CSStructure.RemoteServerTask.License_EvrevoSync : title = "Evrevo-Standorte Abgleich"
+            Case CSStructure.RemoteServerTask.License_EvrevoSync_Customer : title = "Evrevo-Kunden Abgleich"
+            Case CSStructure.RemoteServerTask.License_EvrevoSync_Agreement : title = "Evrevo-Verträge Abgleich"
+            Case CSStructure.RemoteServerTask.License_EvrevoSync_Agent : title = "Evrevo-Vertreter Abgleich"
+            Case CSStructure.RemoteServerTask.License_EvrevoSync_Branche : title = "Evrevo-Branchen Abgleich"
+            Case CSStructure.RemoteServerTask.ServerResetLog : title = "Protokoll zurücksetzen"
+            Case CSStructure.RemoteServerTask.License_TicketSystem : title = "Ticket-System überprüfung"
+            Case CSStructure.RemoteServerTask.Licence_Delete : title = "Lizenz entfernen"
             ' This case returns directly, while the others assign title. The result is the same
             ' either way.
             Case CSStructure.RemoteServerTask.LicenceRestore : Return "Lizenz wiederherstellen"
             Case CSStructure.RemoteServerTask.LicenceExpiredDelete : title = "Lizenz entfernen"
-            Case CSStructure.RemoteServerTask.DatabaseSynchronisation : title = "Datenbankabgleich"
-            Case CSStructure.RemoteServerTask.Backup : title = "Sicherung"
-            Case CSStructure.RemoteServerTask.Restore : title = "Wiederherstellung"
-            Case CSStructure.RemoteServerTask.frmMDILieferantMailSendManager : title = "MORE - Protokoll Lieferant Versand"
-            Case CSStructure.RemoteServerTask.ProtokollUpdateProcessing : title = "MORE - Protokoll Versand"
-            Case CSStructure.RemoteServerTask.Licence_Update : title = "Lizenz aktualisieren"
+            Case CSStructure.RemoteServerTask.Licence_DatabaseSync : title = "Datenbankabgleich"
+            Case CSStructure.RemoteServerTask.Licence_Backup : title = "Sicherung"
+            Case CSStructure.RemoteServerTask.Licence_Restore : title = "Wiederherstellung"
+            Case CSStructure.RemoteServerTask.License_MoreProtocolSendToDeliveryman : title = "MORE - Protokoll Lieferant Versand"
+            Case CSStructure.RemoteServerTask.License_MoreProtocolSend : title = "MORE - Protokoll Versand"
+            Case CSStructure.RemoteServerTask.Licence_UpdateLicence : title = "Lizenz aktualisieren"
             ' Every RemoteServerTask member without a case here ends up in this branch, including
             ' numeric values that parsed but have no name. Under an attached debugger execution
             ' halts at Stop; otherwise the title is "Fehler". A new enum member needs its own case

@@ -22,12 +22,12 @@ Partial Public Class clsCsSharedFunctionLanguage
     ''' <summary>
     ''' Maps a user work state to fixed German texts that do not come from the language options.
     ''' </summary>
-    Public Function GetTextFromEnum(EnumValue As User.enumUserWorkState, Optional InHouse As Boolean? = Nothing) As String
+    Public Function GetTextFromEnum(EnumValue As SharedStructure.User.enumUserWorkState, Optional InHouse As Boolean? = Nothing) As String
 
         Select Case EnumValue
-            Case User.enumUserWorkState.Working
+            Case SharedStructure.User.enumUserWorkState.AtWorking
                 Return "In Arbeit"
-            Case User.enumUserWorkState.Pause
+            Case SharedStructure.User.enumUserWorkState.InBreack
                 Return "In Pause"
         End Select
 
@@ -47,7 +47,7 @@ Partial Public Class clsCsSharedFunctionLanguage
     Public Function GetTextFromEnum(EnumValue As clsMainAgreement.enumAgreementRenewalMode) As String
 
         Select Case EnumValue
-            Case clsMainAgreement.enumAgreementRenewalMode.Original
+            Case clsMainAgreement.enumAgreementRenewalMode.Origin
                 Return "ursprünglich"
             Case clsMainAgreement.enumAgreementRenewalMode.Yearly
                 Return "jährlich"
@@ -65,19 +65,19 @@ Partial Public Class clsCsSharedFunctionLanguage
     Public Function GetTextFromEnum(EnumValue As clsMainAgentAdditionalInfo.enumAgentGroup, Optional NoneAsInactiv As Boolean = False) As String
 
         Select Case EnumValue
-            Case clsMainAgentAdditionalInfo.enumAgentGroup.SalesAgent
+            Case clsMainAgentAdditionalInfo.enumAgentGroup.CommercialAgent
                 Return "Handelsvertreter"
-            Case clsMainAgentAdditionalInfo.enumAgentGroup.EmployedSales
+            Case clsMainAgentAdditionalInfo.enumAgentGroup.Employee
                 Return "Festangestellte Vertriebsmitarbeiter"
-            Case clsMainAgentAdditionalInfo.enumAgentGroup.StudentFreelance
+            Case clsMainAgentAdditionalInfo.enumAgentGroup.CollegeStudent_SelfEmployed
                 Return "Student freiberuflich"
-            Case clsMainAgentAdditionalInfo.enumAgentGroup.StudentEmployed
+            Case clsMainAgentAdditionalInfo.enumAgentGroup.CollegeStudent_Employed
                 Return "Student festangestellt"
-            Case clsMainAgentAdditionalInfo.enumAgentGroup.EmployedWithoutBilling
+            Case clsMainAgentAdditionalInfo.enumAgentGroup.Employee_WithoiutAccounting
                 Return "Festangestellter ohne Abrechnung"
-            Case clsMainAgentAdditionalInfo.enumAgentGroup.SalesAgentWithoutBilling
+            Case clsMainAgentAdditionalInfo.enumAgentGroup.CommercialAgent_WithoiutAccounting
                 Return "Handelsvertreter ohne Abrechnung"
-            Case clsMainAgentAdditionalInfo.enumAgentGroup.EmployedMDSHH
+            Case clsMainAgentAdditionalInfo.enumAgentGroup.Employee_MDS_HH
                 Return "Festangestellte MDS HH"
             Case Else
                 If NoneAsInactiv Then
@@ -94,7 +94,7 @@ Partial Public Class clsCsSharedFunctionLanguage
         Select Case EnumValue
             Case enumMailSource.Agreement
                 result = "Vertragsbearbeitung"
-            Case enumMailSource.CreditNote
+            Case enumMailSource.Credit
                 result = "Gutschriftversand"
             Case enumMailSource.CustomerPortal
                 result = "Kundenportal"
@@ -106,7 +106,7 @@ Partial Public Class clsCsSharedFunctionLanguage
                 result = "Mitarbeiter"
             Case enumMailSource.Calendar
                 result = "Kalender"
-            Case enumMailSource.Invoice
+            Case enumMailSource.Invoicing
                 result = "Rechnungsversand"
             Case enumMailSource.More
                 result = "MORE"
@@ -114,7 +114,7 @@ Partial Public Class clsCsSharedFunctionLanguage
                 result = "MORE-Sarei"
             Case enumMailSource.Newsletter
                 result = "Newsletter"
-            Case enumMailSource.NotSet
+            Case enumMailSource.None
                 result = "nicht gesetzt"
             Case enumMailSource.Shop
                 result = "Shop"

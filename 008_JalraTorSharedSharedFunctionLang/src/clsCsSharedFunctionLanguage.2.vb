@@ -158,7 +158,7 @@ Partial Public Class clsCsSharedFunctionLanguage
             getDigitsFormat = clsWorkflowProgramNumDigits.NumDigitsAfterDecimalForAllowance
          Case TextboxArt_Enum.Percent_Addition
             getDigitsFormat = clsWorkflowProgramNumDigits.NumDigitsAfterDecimalForAddition
-         Case TextboxArt_Enum.Volume, TextboxArt_Enum.Volume_liter, TextboxArt_Enum.Volume_milliliter
+         Case TextboxArt_Enum.Volume, TextboxArt_Enum.Volume_centimeter, TextboxArt_Enum.Volume_millimeter
             getDigitsFormat = clsWorkflowProgramNumDigits.NumDigitsAfterDecimalForVolume
          Case TextboxArt_Enum.Dimensions, TextboxArt_Enum.Dimensions_centimeter, TextboxArt_Enum.Dimensions_millimeter
             getDigitsFormat = clsWorkflowProgramNumDigits.NumDigitsAfterDecimalForDimensions
@@ -213,14 +213,14 @@ Partial Public Class clsCsSharedFunctionLanguage
          Case CSStructure.enumStatisticType.AgentProvision : Return MeLanguage.lsv_itm_Global_Statistic_Type_AgentProvision.Text
          ' Average has no label, so it shows the same empty text as an unknown type.
          Case CSStructure.enumStatisticType.Average : Return ""
-         Case CSStructure.enumStatisticType.Number : Return MeLanguage.lsv_itm_Global_Statistic_Type_Count.Text
-         Case CSStructure.enumStatisticType.AgreementEnd : Return MeLanguage.lsv_itm_Global_Statistic_Type_AgreementEnd.Text
+         Case CSStructure.enumStatisticType.Count : Return MeLanguage.lsv_itm_Global_Statistic_Type_Count.Text
+         Case CSStructure.enumStatisticType.[End] : Return MeLanguage.lsv_itm_Global_Statistic_Type_AgreementEnd.Text
          Case CSStructure.enumStatisticType.GrossProfit : Return MeLanguage.lsv_itm_Global_Statistic_Type_GrossProfit.Text
          Case CSStructure.enumStatisticType.Lot : Return MeLanguage.lsv_itm_Global_Statistic_Type_Lot.Text
-         Case CSStructure.enumStatisticType.NetSum : Return MeLanguage.lsv_itm_Global_Statistic_Type_NetSum.Text
-         Case CSStructure.enumStatisticType.AgreementStart : Return MeLanguage.lsv_itm_Global_Statistic_Type_AgreementStart.Text
+         Case CSStructure.enumStatisticType.Net : Return MeLanguage.lsv_itm_Global_Statistic_Type_NetSum.Text
+         Case CSStructure.enumStatisticType.Start : Return MeLanguage.lsv_itm_Global_Statistic_Type_AgreementStart.Text
          Case CSStructure.enumStatisticType.Sum : Return MeLanguage.lsv_itm_Global_Statistic_Type_Sum.Text
-         Case CSStructure.enumStatisticType.TotalSum : Return MeLanguage.lsv_itm_Global_Statistic_Type_TotalSum.Text
+         Case CSStructure.enumStatisticType.Total : Return MeLanguage.lsv_itm_Global_Statistic_Type_TotalSum.Text
          Case Else : Return ""
       End Select
    End Function
@@ -237,7 +237,7 @@ Partial Public Class clsCsSharedFunctionLanguage
       Select Case tmpValue
          Case CSStructure.enumEMailPicUpType.Pickup
             Return MeLanguage.rad_Main_Agreement_Internet_EMail_PickupType_Pickup.Text
-         Case CSStructure.enumEMailPicUpType.ForwardToMail
+         Case CSStructure.enumEMailPicUpType.EMail
             Return MeLanguage.rad_Main_Agreement_Internet_EMail_PickupType_ForwardToMail.Text
          Case Else : Return ""
       End Select
@@ -252,7 +252,7 @@ Partial Public Class clsCsSharedFunctionLanguage
          Case CSStructure.enumBillingMode.OneTime : Return MeLanguage.RadioButton_MainAgreementBillingModeOneTime_1Normal
          ' Pay-part billing has no label of its own; it reuses the one-time label and appends the
          ' pay-part option text after " - ".
-         Case CSStructure.enumBillingMode.Paypart : Return MeLanguage.RadioButton_MainAgreementBillingModeOneTime_1Normal & " - " & MeLanguage.chk_MainAgreementBillingModeOneTime_PayPart.Text
+         Case CSStructure.enumBillingMode.OneTimeInPart : Return MeLanguage.RadioButton_MainAgreementBillingModeOneTime_1Normal & " - " & MeLanguage.chk_MainAgreementBillingModeOneTime_PayPart.Text
          Case Else : Return ""
       End Select
    End Function
@@ -267,7 +267,7 @@ Partial Public Class clsCsSharedFunctionLanguage
          Case CSStructure.clsMainAgreement.enumLockInfo.GivingUpPosition : Return MeLanguage.rad_Main_Agreement_LockInfoGround_GivingUpPosition.Text
          Case CSStructure.clsMainAgreement.enumLockInfo.Insolvency : Return MeLanguage.rad_Main_Agreement_LockInfoGround_Insolvency.Text
          Case CSStructure.clsMainAgreement.enumLockInfo.Other : Return MeLanguage.rad_Main_Agreement_LockInfoGround_Other.Text
-         Case CSStructure.clsMainAgreement.enumLockInfo.PartnerRejection : Return MeLanguage.rad_Main_Agreement_LockInfoGround_PartnerRejection.Text
+         Case CSStructure.clsMainAgreement.enumLockInfo.PartnerTejection : Return MeLanguage.rad_Main_Agreement_LockInfoGround_PartnerRejection.Text
          Case Else : Return ""
       End Select
    End Function

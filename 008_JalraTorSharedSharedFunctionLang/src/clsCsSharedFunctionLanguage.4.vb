@@ -1,4 +1,3 @@
-Imports JalraTor.Language.LanguageFunctions
 Imports JalraTor.Language
 
 Imports JalraTor.Shared.SharedStructure
@@ -44,15 +43,15 @@ Partial Public Class clsCsSharedFunctionLanguage
   ''' </summary>
   Public Function getCtiHolidayActionStringFromEnum(tmpEnum As enumACDAction) As String
     Select Case tmpEnum
-      Case CSStructure.enumACDAction.ActionNone
+      Case CSStructure.enumACDAction.Disconnect
         Return MeLanguage.rad_Telephony_Redirection_Disconnect.Text
-      Case CSStructure.enumACDAction.ActionMailboxWithoutRecord
+      Case CSStructure.enumACDAction.MailboxWithoutRecording
         Return MeLanguage.rad_Telephony_Redirection_MailboxWithoutRecording.Text
-      Case CSStructure.enumACDAction.ActionMailboxWithRecord
+      Case CSStructure.enumACDAction.MailboxWithRecording
         Return MeLanguage.rad_Telephony_Redirection_MailboxWithRecording.Text
-      Case CSStructure.enumACDAction.ActionNoReaction
+      Case CSStructure.enumACDAction.NoReaction
         Return MeLanguage.rad_Telephony_Redirection_NoReaction.Text
-      Case CSStructure.enumACDAction.ActionWaitingQueue
+      Case CSStructure.enumACDAction.WaitingQueue
         Return MeLanguage.rad_Telephony_Redirection_WaitingQueue.Text
       ' As with the audio file types, an unmapped action returns the "-" placeholder.
       Case Else
@@ -70,13 +69,13 @@ Partial Public Class clsCsSharedFunctionLanguage
         Return MeLanguage.def_CommunicationGroup_Phone
       Case CSStructure.enumCommunicationGroup.Fax
         Return MeLanguage.def_CommunicationGroup_Fax
-      Case CSStructure.enumCommunicationGroup.Mail
+      Case CSStructure.enumCommunicationGroup.EMail
         Return MeLanguage.def_CommunicationGroup_Mail
       Case CSStructure.enumCommunicationGroup.Internet
         Return MeLanguage.def_CommunicationGroup_Internet
-      Case CSStructure.enumCommunicationGroup.Handy
+      Case CSStructure.enumCommunicationGroup.Mobile
         Return MeLanguage.def_CommunicationGroup_Handy
-      Case CSStructure.enumCommunicationGroup.Brief
+      Case CSStructure.enumCommunicationGroup.Letter
         Return MeLanguage.def_CommunicationGroup_Letter
     End Select
     ' Only groups not listed above reach this line. myReturn is never reassigned, so the result is
@@ -194,7 +193,7 @@ Partial Public Class clsCsSharedFunctionLanguage
   End Function
 
   ''' <summary>
-  ''' Maps a statistic map display type to its caption. At national level only Postcode1, 2, 3 and 5
+  ''' Maps a statistic map display type to its caption. At national level only Plz1, 2, 3 and 5
   ''' are listed, and each state lists just the levels it has captions for. A new enum member needs
   ''' both a case here and a matching language entry, or it shows as blank text.
   ''' </summary>
@@ -205,14 +204,14 @@ Partial Public Class clsCsSharedFunctionLanguage
       Case Statistic.enumDisplayType.None
         _Return = MeLanguage.enum_Global_StatisticMap_DisplayType_None
 
-      ' The Postcode members map to the language entries named Plz.
-      Case Statistic.enumDisplayType.Postcode1
+      ' The nationwide postcode levels Plz1, Plz2, Plz3 and Plz5.
+      Case Statistic.enumDisplayType.Plz1
         _Return = MeLanguage.enum_Global_StatisticMap_DisplayType_Plz1
-      Case Statistic.enumDisplayType.Postcode2
+      Case Statistic.enumDisplayType.Plz2
         _Return = MeLanguage.enum_Global_StatisticMap_DisplayType_Plz2
-      Case Statistic.enumDisplayType.Postcode3
+      Case Statistic.enumDisplayType.Plz3
         _Return = MeLanguage.enum_Global_StatisticMap_DisplayType_Plz3
-      Case Statistic.enumDisplayType.Postcode5
+      Case Statistic.enumDisplayType.Plz5
         _Return = MeLanguage.enum_Global_StatisticMap_DisplayType_Plz5
 
       Case Statistic.enumDisplayType.Bundeslander

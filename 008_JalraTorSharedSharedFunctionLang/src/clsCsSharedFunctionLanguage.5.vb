@@ -30,7 +30,7 @@ Partial Public Class clsCsSharedFunctionLanguage
                 Return MeLanguage.des_Main_Document_Type_Credit
             Case CSStructure.enumDocumentType.Cash
                 Return MeLanguage.des_Main_Document_Type_Cash
-            Case CSStructure.enumDocumentType.CashCancellation
+            Case CSStructure.enumDocumentType.CashRetoure
                 Return MeLanguage.des_Main_Document_Type_CashCancellation
             Case Else
                 Return ""
@@ -43,13 +43,13 @@ Partial Public Class clsCsSharedFunctionLanguage
     ''' </summary>
     Public Function getActivityLogTypeApplicationFromEnum(enumTypeApplication As CSStructure.enumActivityLogApplication) As String
         Select Case enumTypeApplication
-            Case CSStructure.enumActivityLogApplication.MoreWeb
+            Case CSStructure.enumActivityLogApplication.More_WebSite
                 Return "MORE-Web"
-            Case CSStructure.enumActivityLogApplication.Client
+            Case CSStructure.enumActivityLogApplication.OfficePortale_Client
                 Return "OfficePortale.net - Client"
-            Case CSStructure.enumActivityLogApplication.Server
+            Case CSStructure.enumActivityLogApplication.OffciePortale_Server
                 Return "OfficePortale.net - Server"
-            Case CSStructure.enumActivityLogApplication.NotSet
+            Case CSStructure.enumActivityLogApplication.None
 
         End Select
         Return ""
@@ -62,10 +62,10 @@ Partial Public Class clsCsSharedFunctionLanguage
     ''' </summary>
     Public Function getActivityLogTypeActivityFromEnum(enumTypeActivity As CSStructure.enumActivityLog_More_WebSite) As String
         Select Case enumTypeActivity
-            Case enumTypeActivity.ArticleSupplierLogin
+            Case CSStructure.enumActivityLog_More_WebSite.Login_Distributer
                 Return "Lieferant-Login"
 
-            Case CSStructure.enumActivityLog_More_WebSite.NotSet
+            Case CSStructure.enumActivityLog_More_WebSite.None
         End Select
         Return ""
     End Function
@@ -81,7 +81,7 @@ Partial Public Class clsCsSharedFunctionLanguage
                 Return MeLanguage.rad_Main_Document_OrderType_Normal.Text
             Case CSStructure.enumOrderType.Day
                 Return MeLanguage.rad_Main_Document_OrderType_Day.Text
-            Case CSStructure.enumOrderType.NotSet
+            Case CSStructure.enumOrderType.None
         End Select
         Return ""
     End Function
@@ -116,9 +116,9 @@ Partial Public Class clsCsSharedFunctionLanguage
             Case MeLanguage.des_Main_Document_Type_Cash
                 Return CSStructure.enumDocumentType.Cash
             Case MeLanguage.des_Main_Document_Type_CashCancellation
-                Return CSStructure.enumDocumentType.CashCancellation
+                Return CSStructure.enumDocumentType.CashRetoure
             Case Else
-                Return CSStructure.enumDocumentType.NotSet
+                Return CSStructure.enumDocumentType.None
         End Select
     End Function
 
@@ -161,9 +161,9 @@ Partial Public Class clsCsSharedFunctionLanguage
 
     Public Function getDocumentBillStatusFromEnum(enumDocumentStatus As CSStructure.enumDocumentBillStatus, PercentagePayment As Long) As String
         Select Case enumDocumentStatus
-            ' NotSet shows a dash rather than an empty text, so the column is visibly filled.
+            ' None shows a dash rather than an empty text, so the column is visibly filled.
             ' Values that are not listed below fall through to the empty text after the Select.
-            Case enumDocumentBillStatus.NotSet
+            Case enumDocumentBillStatus.None
                 Return "-"
             Case enumDocumentBillStatus.OK
                 ' Only a payment share above 100 counts as overpaid. For example, 101 gives the
@@ -172,22 +172,22 @@ Partial Public Class clsCsSharedFunctionLanguage
                 Return MeLanguage.des_Main_Document_Status_Ok
             Case enumDocumentBillStatus.Outstanding
                 Return MeLanguage.des_Main_Document_Status_Outstanding
-            Case enumDocumentBillStatus.OutstandingDunning0
+            Case enumDocumentBillStatus.OutstandingStatementOfAccount
                 Return MeLanguage.des_Main_Document_Status_OutstandingDunningStatus0
-            Case enumDocumentBillStatus.OutstandingDunning1
+            Case enumDocumentBillStatus.OutstandingDunningStatus1
                 Return MeLanguage.des_Main_Document_Status_OutstandingDunningStatus1
-            Case enumDocumentBillStatus.OutstandingDunning2
+            Case enumDocumentBillStatus.OutstandingDunningStatus2
                 Return MeLanguage.des_Main_Document_Status_OutstandingDunningStatus2
-            Case enumDocumentBillStatus.OutstandingDunning3
+            Case enumDocumentBillStatus.OutstandingDunningStatus3
                 Return MeLanguage.des_Main_Document_Status_OutstandingDunningStatus3
             Case enumDocumentBillStatus.OutstandingDunningInstallmentPayer
                 Return MeLanguage.des_Main_Document_Status_OutstandingDunningStatusInstallmentPayer
 
-            Case enumDocumentBillStatus.OutstandingDunningAdvocat
+            Case enumDocumentBillStatus.OutstandingDunningStatusAdvocat
                 Return MeLanguage.des_Main_Document_Status_OutstandingDunningStatusAdvocat
-            Case enumDocumentBillStatus.OutstandingDunningSection
+            Case enumDocumentBillStatus.OutstandingDunningStatusSection
                 Return MeLanguage.des_Main_Document_Status_OutstandingDunningStatusSection
-            Case enumDocumentBillStatus.OutstandingDunningAdjust
+            Case enumDocumentBillStatus.OutstandingDunningStatusAdjust
                 Return MeLanguage.des_Main_Document_Status_OutstandingDunningStatusAdjust
             Case enumDocumentBillStatus.OutstandingDunningCashing
                 Return MeLanguage.des_Main_Document_Status_OutstandingDunningStatusCashing
@@ -218,13 +218,13 @@ Partial Public Class clsCsSharedFunctionLanguage
     End Function
 
     ''' <summary>
-    ''' NotSet and unlisted position kinds give an empty text after the Select.
+    ''' Unlisted position kinds give an empty text after the Select.
     ''' </summary>
     Public Function getPositionCharacterFromEnum(enumPositionCharacter As CSStructure.enumPositionCharacter) As String
         Select Case enumPositionCharacter
             Case CSStructure.enumPositionCharacter.Position
                 Return MeLanguage.des_Main_Document_Position_Character_Position
-            Case CSStructure.enumPositionCharacter.EventualPosition
+            Case CSStructure.enumPositionCharacter.ContingencyItem
                 Return MeLanguage.des_Main_Document_Position_Character_EventualPosition
             Case CSStructure.enumPositionCharacter.Comment
                 Return MeLanguage.des_Main_Document_Position_Character_Comment
@@ -235,18 +235,18 @@ Partial Public Class clsCsSharedFunctionLanguage
 
             Case CSStructure.enumPositionCharacter.Set
                 Return MeLanguage.des_Main_Document_Position_Character_Set
-            Case CSStructure.enumPositionCharacter.SetDisplay
+            Case CSStructure.enumPositionCharacter.Set_Display
                 Return MeLanguage.des_Main_Document_Position_Character_SetDisplay
             Case CSStructure.enumPositionCharacter.SetPosition
                 Return MeLanguage.des_Main_Document_Position_Character_SetPosition
-            Case CSStructure.enumPositionCharacter.SetPositionDisplay
+            Case CSStructure.enumPositionCharacter.SetPosition_Display
                 Return MeLanguage.des_Main_Document_Position_Character_SetPositionDisplay
 
             Case CSStructure.enumPositionCharacter.Set_Plus
                 Return MeLanguage.des_Main_Document_Position_Character_Set_Plus
             Case CSStructure.enumPositionCharacter.SetPosition_Plus
                 Return MeLanguage.des_Main_Document_Position_Character_SetPosition_Plus
-            Case CSStructure.enumPositionCharacter.NotSet
+            ' (no unset member: 009's enumPositionCharacter starts at Position = 0)
         End Select
         Return ""
     End Function
@@ -257,13 +257,13 @@ Partial Public Class clsCsSharedFunctionLanguage
     ''' </summary>
     Public Function GetTextFromEnum(enumAddressCharacter As CSStructure.enumAddressIdentifier) As String
         Select Case enumAddressCharacter
-            Case CSStructure.enumAddressIdentifier.VisitorAddress
+            Case CSStructure.enumAddressIdentifier.AddressVisitor
                 Return MeLanguage.ListViewItem_AddressCharacterVisitorAddress_1Normal
-            Case CSStructure.enumAddressIdentifier.BillingAddress
+            Case CSStructure.enumAddressIdentifier.AddressBilling
                 Return MeLanguage.ListViewItem_AddressCharacterBillingAddress_1Normal
-            Case CSStructure.enumAddressIdentifier.ShippingAddress
+            Case CSStructure.enumAddressIdentifier.AddressShipping
                 Return MeLanguage.ListViewItem_AddressCharacterShippingAddress_1Normal
-            Case CSStructure.enumAddressIdentifier.ContactPersonAddress
+            Case CSStructure.enumAddressIdentifier.AddressContactPerson
                 Return MeLanguage.ListViewItem_AddressCharacterContactPersonAddress_1Normal
             Case Else
                 Return ""
@@ -276,13 +276,13 @@ Partial Public Class clsCsSharedFunctionLanguage
     ''' </summary>
     Public Function getAddressCharacterFromEnum(enumAddressCharacter As CSStructure.enumAdditionalInfoDisplay) As String
         Select Case enumAddressCharacter
-            Case CSStructure.enumAdditionalInfoDisplay.VisitorAddress
+            Case CSStructure.enumAdditionalInfoDisplay.AddressVisitor
                 Return MeLanguage.ListViewItem_AddressCharacterVisitorAddress_1Normal
-            Case CSStructure.enumAdditionalInfoDisplay.BillingAddress
+            Case CSStructure.enumAdditionalInfoDisplay.AddressBilling
                 Return MeLanguage.ListViewItem_AddressCharacterBillingAddress_1Normal
-            Case CSStructure.enumAdditionalInfoDisplay.ShippingAddress
+            Case CSStructure.enumAdditionalInfoDisplay.AddressShipping
                 Return MeLanguage.ListViewItem_AddressCharacterShippingAddress_1Normal
-            Case CSStructure.enumAdditionalInfoDisplay.ContactPersonAddress
+            Case CSStructure.enumAdditionalInfoDisplay.AddressContactPerson
                 Return MeLanguage.ListViewItem_AddressCharacterContactPersonAddress_1Normal
             Case Else
                 Return ""
@@ -330,9 +330,9 @@ Partial Public Class clsCsSharedFunctionLanguage
     ''' </summary>
     Public Function getHolydayTypeFromEnum(enumHolidayType As CSStructure.enumSpecialDayType) As String
         Select Case enumHolidayType
-            Case CSStructure.enumSpecialDayType.CTI
+            Case CSStructure.enumSpecialDayType.Telephony
                 Return MeLanguage.lsv_itm_HolidayGroup_HolidayType_Cti
-            Case CSStructure.enumSpecialDayType.Holyday
+            Case CSStructure.enumSpecialDayType.Holiday
                 Return MeLanguage.lsv_itm_HolidayGroup_HolidayType_Holiday
             Case CSStructure.enumSpecialDayType.Ill
                 Return MeLanguage.lsv_itm_HolidayGroup_HolidayType_Ill
@@ -385,51 +385,51 @@ Partial Public Class clsCsSharedFunctionLanguage
 
             Case enumDocumentCreditReason_DORLAZA.LocationElimination
                 Return MeLanguage.def_CreditReason_DORLAZA_LocationElimination
-            Case enumDocumentCreditReason_DORLAZA.LocationSelection
+            Case enumDocumentCreditReason_DORLAZA.SiteSelection
                 Return MeLanguage.def_CreditReason_DORLAZA_SiteSelection
-            Case enumDocumentCreditReason_DORLAZA.Performance
+            Case enumDocumentCreditReason_DORLAZA.PerformanceIssue
                 Return MeLanguage.def_CreditReason_DORLAZA_PerformanceIssue
-            Case enumDocumentCreditReason_DORLAZA.InvoiceChange
+            Case enumDocumentCreditReason_DORLAZA.ChangeOfInvoice
                 Return MeLanguage.def_CreditReason_DORLAZA_ChangeOfInvoice
             Case enumDocumentCreditReason_DORLAZA.LocationProblem
                 Return MeLanguage.def_CreditReason_DORLAZA_LocationProblem
-            Case enumDocumentCreditReason_DORLAZA.InvoiceError
+            Case enumDocumentCreditReason_DORLAZA.InvalidBill
                 Return MeLanguage.def_CreditReason_DORLAZA_InvalidBill
-            Case enumDocumentCreditReason_DORLAZA.Reclassification
+            Case enumDocumentCreditReason_DORLAZA.WishReclassification
                 Return MeLanguage.def_CreditReason_DORLAZA_WishReclassification
             Case enumDocumentCreditReason_DORLAZA.FinalSettlement
                 Return MeLanguage.def_CreditReason_DORLAZA_FinalSettlement
-            Case enumDocumentCreditReason_DORLAZA.Kulanz
+            Case enumDocumentCreditReason_DORLAZA.KulanzCredit
                 Return MeLanguage.def_CreditReason_DORLAZA_KulanzCredit
             Case enumDocumentCreditReason_DORLAZA.SpecialRight
                 Return MeLanguage.def_CreditReason_DORLAZA_SpecialRight
-            Case enumDocumentCreditReason_DORLAZA.Virus
+            Case enumDocumentCreditReason_DORLAZA.VirusCorona
                 Return MeLanguage.def_CreditReason_DORLAZA_VirusCorona
-            Case enumDocumentCreditReason_DORLAZA.Insolvent
+            Case enumDocumentCreditReason_DORLAZA.Insolvency
                 Return MeLanguage.def_CreditReason_DORLAZA_Insolvency
-            Case enumDocumentCreditReason_DORLAZA.SalesTax
+            Case enumDocumentCreditReason_DORLAZA.SalesTaxChanged
                 Return MeLanguage.def_CreditReason_DORLAZA_SalesTaxChanged
             Case enumDocumentCreditReason_DORLAZA.UpSelling
                 Return MeLanguage.def_CreditReason_DORLAZA_UpSelling
-            Case enumDocumentCreditReason_DORLAZA.ReplacementInvoice
+            Case enumDocumentCreditReason_DORLAZA.ReplacementReceipt
                 Return MeLanguage.def_CreditReason_DORLAZA_ReplacementReceipt
-            Case enumDocumentCreditReason_DORLAZA.Agent_RechargeComission
+            Case enumDocumentCreditReason_DORLAZA.SpecialAgentRemuneration
                 Return MeLanguage.def_CreditReason_DORLAZA_SpecialAgentRemuneration
-            Case enumDocumentCreditReason_DORLAZA.Agent_AgencyDiscount
+            Case enumDocumentCreditReason_DORLAZA.AgencyDiscount
                 Return MeLanguage.def_CreditReason_DORLAZA_AgencyDiscount
-            Case enumDocumentCreditReason_DORLAZA.Entrepreneural_Closure
+            Case enumDocumentCreditReason_DORLAZA.BusinessDeregistration
                 Return MeLanguage.def_CreditReason_DORLAZA_BusinessDeregistration
-            Case enumDocumentCreditReason_DORLAZA.Entrepreneural_FinalBill
+            Case enumDocumentCreditReason_DORLAZA.CancellationTheFinalAccount
                 Return MeLanguage.def_CreditReason_DORLAZA_CancellationTheFinalAccount
-            Case enumDocumentCreditReason_DORLAZA.Entrepreneural_Energy
+            Case enumDocumentCreditReason_DORLAZA.EnergySavingMeasures
                 Return MeLanguage.def_CreditReason_DORLAZA_EnergySavingMeasures
-            Case enumDocumentCreditReason_DORLAZA.Entrepreneural_FinalBillPostPay
+            Case enumDocumentCreditReason_DORLAZA.CancellationAfterTermination
                 Return MeLanguage.def_CreditReason_DORLAZA_CancellationAfterTermination
-            Case enumDocumentCreditReason_DORLAZA.Entrepreneural_DebitCollection_Lawyer
+            Case enumDocumentCreditReason_DORLAZA.ComparisonAccordingToLawyerDebtCollection
                 Return MeLanguage.def_CreditReason_DORLAZA_ComparisonAccordingToLawyerDebtCollection
-            Case enumDocumentCreditReason_DORLAZA.Entrepreneural_DebitCollection_NoPayer
+            Case enumDocumentCreditReason_DORLAZA.NonPayerDebtCollectionLawyer
                 Return MeLanguage.def_CreditReason_DORLAZA_NonPayerDebtCollectionLawyer
-            Case enumDocumentCreditReason_DORLAZA.Entrepreneural_OrderWithdraw
+            Case enumDocumentCreditReason_DORLAZA.RejectionByThePartner
                 Return MeLanguage.def_CreditReason_DORLAZA_RejectionByThePartner
             Case Else
                 Return ""

@@ -234,7 +234,7 @@ Partial Public Class clsCsSharedFunctionLanguage
         getDeleteInfoStructureKilled = New clsDeleteInfo
         ' A killed record has no stored date or user, so both fields hold localized "unknown"
         ' texts.
-        getDeleteInfoStructureKilled.DelInfo = enumDelInfo.Killed
+        getDeleteInfoStructureKilled.DelInfo = enumDelInfo.Kill
         getDeleteInfoStructureKilled.DelDate = MeLanguage.MessageUnknownDeleteDate
         getDeleteInfoStructureKilled.DelUserMatchcode = MeLanguage.MessageUnknownDeleteUser
     End Function
@@ -492,7 +492,7 @@ Partial Public Class clsCsSharedFunctionLanguage
         Dim _SystemReportByte() As Byte = System.Text.Encoding.Default.GetBytes(SystemInfo)
         Dim _SystemReportMemoryStream As New IO.MemoryStream(_SystemReportByte)
         Dim _clsSmtpMessage As New JalraTor.Classes.CSMail.Classes.clsSmtpMessage
-        Dim _clsSmtpServer As New JalraTor.Classes.CSMail.Classes.clsSmtpServer("smtp.mailer.example", 465)
+        Dim _clsSmtpServer As New JalraTor.Classes.CSMail.Classes.clsSmtpServer(AutoMailSmtpHost, AutoMailSmtpPort)
         Select Case SendAutoMailCharacter
             Case enumSendAutoMailCharacter.Error
                 _clsSmtpServer.FromAddress = New JalraTor.Classes.CSMail.Classes.clsSmtpMailAddress("error@mailer.example", "OfficePortale.net - Fehlermeldung")

@@ -90,18 +90,7 @@ Partial Public Class clsCsSharedFunctionLanguage
 
 	End Enum
 
-	''' <summary>
-	''' Values step by ten, and stored numbers depend on them, so renumbering changes the meaning of
-	''' existing data.
-	''' </summary>
-	Enum enumTicketState
-		None = 0
-		Opened = 10
-		[Open_InternIsWaiting] = 20
-		Open_InProcess = 30
-		Closed = 40
-		Closed_Automatic = 50
-	End Enum
+	' enumTicketState is 009's CSStructure.enumTicketState (same members and values); a copy here hid it.
 
 	Enum enumSendAutoMailCharacter
 		None = 0
@@ -389,16 +378,16 @@ Partial Public Class clsCsSharedFunctionLanguage
 	Public Function GetSpecialFolder(ByVal FolderIdKey As enumFolder, ByVal BaseFolderName As String) As String
 
 		Select Case FolderIdKey
-			Case enumFolder.Briefcase_EventType : Return CSLanguage.Message_MainBriefcaseEventTypeFolderName
-			Case enumFolder.Brief_Agreement : Return CSLanguage.Message_MainBriefAgreementFolderName
-			Case enumFolder.Brief_BankConnection : Return CSLanguage.Message_MainBriefBankConnectionFolderName
-			Case enumFolder.Brief_DocumentCollectiveBill : Return CSLanguage.Message_MainBriefDocumentCollectiveBillFolderName
-			Case enumFolder.Brief_Document : Return CSLanguage.Message_MainBriefDocumentFolderName
-			Case enumFolder.Brief_Event : Return CSLanguage.Message_MainBriefEventFolderName
-			Case enumFolder.Brief_InwardGoodsMovement : Return CSLanguage.Message_MainBriefInwardGoodsMovementFolderName
-			Case enumFolder.Brief_Ticket : Return CSLanguage.Message_MainBriefTicketFolderName
+			Case enumFolder.EventTypeFolder : Return CSLanguage.Message_MainBriefcaseEventTypeFolderName
+			Case enumFolder.AgreementFolder : Return CSLanguage.Message_MainBriefAgreementFolderName
+			Case enumFolder.BankConnectionFolder : Return CSLanguage.Message_MainBriefBankConnectionFolderName
+			Case enumFolder.CollectiveBillFolder : Return CSLanguage.Message_MainBriefDocumentCollectiveBillFolderName
+			Case enumFolder.DocumentFolder : Return CSLanguage.Message_MainBriefDocumentFolderName
+			Case enumFolder.EventFolder : Return CSLanguage.Message_MainBriefEventFolderName
+			Case enumFolder.GoodsMovmentFolder : Return CSLanguage.Message_MainBriefInwardGoodsMovementFolderName
+			Case enumFolder.TicketFolder : Return CSLanguage.Message_MainBriefTicketFolderName
 
-			Case enumFolder.Brief_BaseFolder : Return BaseFolderName
+			Case enumFolder.BaseFolder : Return BaseFolderName
 
 			Case Else
 				' An unmapped key stops an attached debugger so it gets noticed. Without a

@@ -3,17 +3,19 @@ Imports JalraTor.Shared.SharedStructure.CSStructure
 
 Partial Public Class clsCsSharedFunctionLanguage
 
-    Private _MeLanguage As LanguageOptions = Nothing
-
+    ''' <summary>
+    ''' The process-wide language, CSLanguageInit.CSlanguage (the same object as 004's ZenbeTix),
+    ''' so the lookups reading MeLanguage and those reading CSlanguage give the same captions.
+    ''' </summary>
     Public Property MeLanguage As LanguageOptions
         Get
             ' Created on first read, so callers never receive Nothing. Setting Nothing makes
             ' the next read create a fresh instance.
-            If _MeLanguage Is Nothing Then _MeLanguage = New LanguageOptions
-            Return _MeLanguage
+            If CSLanguageInit.CSlanguage Is Nothing Then CSLanguageInit.CSlanguage = New LanguageOptions
+            Return CSLanguageInit.CSlanguage
         End Get
         Set(value As LanguageOptions)
-            _MeLanguage = value
+            CSLanguageInit.CSlanguage = value
         End Set
     End Property
 
@@ -62,6 +64,15 @@ Partial Public Class clsCsSharedFunctionLanguage
     Public Property ProgramName As String = ""
 
     Public Property LastFolder As String = ""
+
+    ''' <summary>
+    ''' SMTP server of SendAutoMail. The host and port the product names are the defaults; the
+    ''' program's configuration file overrides them with the appSettings keys AutoMailSmtpHost and
+    ''' AutoMailSmtpPort, and a caller (a test) may set them directly.
+    ''' </summary>
+    Public Property AutoMailSmtpHost As String = If(System.Configuration.ConfigurationManager.AppSettings("AutoMailSmtpHost"), "smtp.mailer.example")
+
+    Public Property AutoMailSmtpPort As Integer = CInt(If(System.Configuration.ConfigurationManager.AppSettings("AutoMailSmtpPort"), "465"))
 
 #End Region
 
@@ -485,7 +496,7 @@ Partial Public Class clsCsSharedFunctionLanguage
                 Return CSLanguageInit.CSlanguage.ListViewItemReminderIdentifierOrdering_1Normal
             Case enumSubIdentifier.Document
                 Return CSLanguageInit.CSlanguage.ListViewItemReminderIdentifierDocument_1Normal
-            Case enumSubIdentifier.DocumentPositionModel
+            Case enumSubIdentifier.DocumentPosition
                 Return CSLanguageInit.CSlanguage.ListViewItemReminderIdentifierDocumentPositionModel_1Normal
         End Select
 
@@ -497,9 +508,9 @@ Partial Public Class clsCsSharedFunctionLanguage
         Select Case value
             Case enumTicketState.Opened
                 Return CSLanguageInit.CSlanguage.rad_Ticket_State_Opened.Text
-            Case enumTicketState.InternIsWaiting
+            Case enumTicketState.Open_InternIsWaiting
                 Return CSLanguageInit.CSlanguage.rad_Ticket_State_InternIsWaiting.Text
-            Case enumTicketState.InProcess
+            Case enumTicketState.Open_InProcess
                 Return CSLanguageInit.CSlanguage.rad_Ticket_State_InProcess.Text
             Case enumTicketState.Closed
                 Return CSLanguageInit.CSlanguage.rad_Ticket_State_Closed.Text

@@ -158,6 +158,15 @@ Partial Public Class CSStructure
         Licence_Backup = 46
         Licence_Restore = 47
         Licence_UpdateLicence = 48
+        ProgramVersion = 50
+        Licence_Exist = 51
+        LicenceRestore = 52
+        LicenceExpiredDelete = 53
+        CalendarCleanupProcessing = 54
+        CalendarSyncProcessing = 55
+        Underpasses = 56
+        PostDataCSV_Import = 57
+        Exchange_365_Transfer = 58
     End Enum
 
     ''' <summary>

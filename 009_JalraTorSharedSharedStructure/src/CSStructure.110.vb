@@ -457,6 +457,8 @@ Partial Public Class CSStructure
         ''' 66 lies outside the 1–11 range of the other members.
         ''' </summary>
         RebookingProductionOrderArticle = 66
+        RebookingProduction_Back = 8
+        RebookingProduction_Pre = 9
         Other = 11
     End Enum
     Public Enum enumAutoImportState
@@ -978,6 +980,13 @@ Partial Public Class CSStructure
         OutstandingDunningCashing = 10
         OutstandingDunningClarificationCase = 11
         OutstandingDunningInstallmentPayer = 12
+        NoneGranted = 13
+        PartPayed = 14
+        PartReceived = 15
+        CanceledAfterReceive = 16
+        CanceledAfterSend = 17
+        CanceledBeforReceive = 18
+        CanceledBeforSend = 19
         OtherDocument = 100
     End Enum
     Public Enum enumDocumentCreditReason_DORLAZA

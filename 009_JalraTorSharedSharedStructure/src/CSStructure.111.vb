@@ -307,6 +307,16 @@ Partial Public Class CSStructure
         ''' </summary>
         DirectBankTransfer = 15
 
+        ''' <summary>
+        ''' Kasse
+        ''' </summary>
+        CashRegister = 16
+
+        ''' <summary>
+        ''' Kassenbestand
+        ''' </summary>
+        CashRegisterBalance = 17
+
     End Enum
 
     ''' <summary>
@@ -1341,6 +1351,8 @@ Partial Public Class CSStructure
         Invoicing = 4
         Shop = 5
         Agreement = 6
+        Employee = 7
+        Calendar = 8
         General = 10
         Dunning = 11
         Credit = 12

@@ -609,6 +609,13 @@ Partial Public Class CSStructure
         DocumentPercentAllowance2 = 1656
         DocumentIsCustomerPortalOrder = 1657
 
+        Rechnungsdatum_ohne_Kennzeichen_Kopfdaten = 3001
+        Rechnungsdatum_mit_Kennzeichen_Kopfdaten = 3002
+        Seite_x_von_y = 3003
+        Fußnoten_Freitext = 3004
+        Infotext_Kopfdaten = 3005
+        Page_Test = 3006
+
     End Enum
 
     ''' <summary>

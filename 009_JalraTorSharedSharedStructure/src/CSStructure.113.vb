@@ -710,6 +710,7 @@ Partial Public Class CSStructure
         ''' as in enumStatisticType.End.
         ''' </summary>
         [End] = 10
+        Average = 11
     End Enum
 
     Public Enum enumStatisticWorkStatus As Integer

@@ -324,7 +324,7 @@ Partial Public Class CSStructure
 		Implements System.ICloneable
 		Implements iKanbanMainInfo
 
-		Public Property IdKey As Long = -1
+		Public Property IdKey As Long = -1 Implements iKanbanMainInfo.IdKey
 		Public clsMain As New clsMain
 		Public clsTicketHeader As New clsTicketHeader
 		Public clsReminderData As New clsReminderData

@@ -579,6 +579,13 @@ Partial Public Class CSStructure
                 Return LineNr & ": " & LineName
             End If
         End Function
+
+        ''' <summary>
+        ''' A copy; all members are values or strings.
+        ''' </summary>
+        Public Function CloneStruct() As structCtiServerTapiDevice
+            Return Me
+        End Function
     End Structure
 
     Public Class clsCtiServerTapiCommand : Implements ICloneable
@@ -658,7 +665,7 @@ Partial Public Class CSStructure
         ''' so several sound-file joins in one query produce distinct result column names.
         ''' </summary>
         Public Shared Function getSqlFieldsString(ByVal prefix As String, ByVal withSound As Boolean) As String
-            Dim tmpSql As New Text.StringBuilder
+            Dim tmpSql As New System.Text.StringBuilder
 
             tmpSql.Append(prefix & ".AcdSnd_IdKey AS [" & prefix & ".AcdSnd_IdKey], ")
             tmpSql.Append(prefix & ".AcdSnd_Bezeichnung AS [" & prefix & ".AcdSnd_Bezeichnung], ")
@@ -677,7 +684,7 @@ Partial Public Class CSStructure
         ''' sound-file columns are returned.
         ''' </summary>
         Public Shared Function getSqlBlockFieldsString(ByVal prefix As String, ByVal withSound As Boolean, ByVal getSaveInfo As Boolean) As String
-            Dim tmpSql As New Text.StringBuilder
+            Dim tmpSql As New System.Text.StringBuilder
             tmpSql.Append(getSqlFieldsString(prefix, withSound))
             If getSaveInfo = True Then
                 tmpSql.Append(clsSaveInfo.getSqlFieldsString(prefix))
@@ -692,7 +699,7 @@ Partial Public Class CSStructure
         ''' LoeschDat set, therefore keeps the outer row and gives NULL sound columns.
         ''' </summary>
         Public Shared Function getSqlBlockCompleteJoinString(ByVal prefix As String, ByVal tmpSourceIdField As String, ByVal getSaveInfo As Boolean) As String
-            Dim tmpSql As New Text.StringBuilder
+            Dim tmpSql As New System.Text.StringBuilder
             tmpSql.Append("LEFT JOIN A_AcdSoundFile AS " & prefix & " ON " & tmpSourceIdField & " = " & prefix & ".AcdSnd_IdKey AND " & prefix & ".LoeschDat IS NULL ")
             ' The user joins reference prefix, so they must follow the A_AcdSoundFile join.
             tmpSql.Append(getSqlBlockJoinString(prefix, getSaveInfo))
@@ -705,7 +712,7 @@ Partial Public Class CSStructure
         ''' join that introduced prefix.
         ''' </summary>
         Public Shared Function getSqlBlockJoinString(ByVal prefix As String, getSaveInfo As Boolean) As String
-            Dim tmpSql As New Text.StringBuilder
+            Dim tmpSql As New System.Text.StringBuilder
             If getSaveInfo = True Then
                 tmpSql.Append("LEFT JOIN A_Haupt AS " & prefix & "Neu ON " & prefix & ".NeuHptUserIdKey = " & prefix & "Neu.Hpt_IdKey AND " & prefix & "Neu.LoeschDat IS NULL ")
                 tmpSql.Append("LEFT JOIN A_Haupt AS " & prefix & "Ae ON " & prefix & ".AeHptUserIdKey = " & prefix & "Ae.Hpt_IdKey AND " & prefix & "Ae.LoeschDat IS NULL ")

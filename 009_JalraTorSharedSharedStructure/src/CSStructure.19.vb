@@ -171,7 +171,7 @@ Partial Public Class CSStructure
         ''' separator.
         ''' </summary>
         Public Shared Function getSqlFieldsString(prefix As String, getRecording As Boolean) As String
-            Dim retval As New Text.StringBuilder
+            Dim retval As New System.Text.StringBuilder
 
             retval.Append(prefix & ".AcdAnrMailbox_IdKey AS [" & prefix & ".AcdAnrMailbox_IdKey], ")
             retval.Append(prefix & ".AcdAnrMailbox_SoundfileIdKey AS [" & prefix & ".AcdAnrMailbox_SoundfileIdKey], ")
@@ -195,7 +195,7 @@ Partial Public Class CSStructure
         ''' With getSaveInfo False the result equals getSqlFieldsString(prefix, getRecording).
         ''' </summary>
         Public Shared Function getSqlBlockFieldsString(prefix As String, getRecording As Boolean, getSaveInfo As Boolean) As String
-            Dim retval As New Text.StringBuilder
+            Dim retval As New System.Text.StringBuilder
 
             retval.Append(getSqlFieldsString(prefix, getRecording))
             retval.Append(If(getSaveInfo, clsSaveInfo.getSqlFieldsString(prefix), ""))
@@ -210,7 +210,7 @@ Partial Public Class CSStructure
         ''' other aliases in the same query.
         ''' </summary>
         Public Shared Function getSqlBlockJoinString(prefix As String, getSaveInfo As Boolean) As String
-            Dim retval As New Text.StringBuilder
+            Dim retval As New System.Text.StringBuilder
 
             ' The LoeschDat IS NULL test sits in the ON clause, not in a WHERE clause. A
             ' deleted or missing user therefore gives NULL user columns, and the mailbox row

@@ -5,7 +5,6 @@ Partial Public Class CSStructure
     Partial Public Class clsMailTemplate
         Implements ICloneable
 
-        Public Property MatchCode As String
 
     End Class
 End Class

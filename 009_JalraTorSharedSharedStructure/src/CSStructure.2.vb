@@ -69,7 +69,7 @@ Partial Public Class CSStructure
             sbReturn.AppendLine("TR069 Tone         :" & TR069Tone)
             ' Booleans are written as 1 or 0 (True gives 1) so they read like the integer
             ' flags around them.
-            sbReturn.AppendLine("Enable TR069       :" & Convert.ToInt32(EnableTR069))
+            sbReturn.AppendLine("Enable TR069       :" & System.Convert.ToInt32(EnableTR069))
             sbReturn.AppendLine("TLS Version        :" & TLSVersion)
             sbReturn.AppendLine("Periodix Interval  :" & PeriodixInterval)
             sbReturn.AppendLine("Area Code          :" & AreaCode)
@@ -259,7 +259,7 @@ Partial Public Class CSStructure
             sbReturn.AppendLine("P1 Privacy Rule    :" & P1PrivacyRule)
             sbReturn.AppendLine("Transf SDial       :" & TransfSDial)
             ' Written as 1 or 0, like the Integer flags around it.
-            sbReturn.AppendLine("Enable Code Plan   :" & Convert.ToInt32(EnableCodePlan))
+            sbReturn.AppendLine("Enable Code Plan   :" & System.Convert.ToInt32(EnableCodePlan))
             sbReturn.AppendLine("Country Code       :" & CountryCode)
             sbReturn.AppendLine("Area Code          :" & AreaCode)
             sbReturn.AppendLine("Transf DTMF Code   :" & TransfDTMFCode)

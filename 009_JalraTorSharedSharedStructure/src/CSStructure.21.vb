@@ -197,7 +197,7 @@ Partial Public Class CSStructure
         Public Property TableName As String
             Get
                 Select Case LogMessageType
-                    Case CSStructure.LogMessageType.INSERT, CSStructure.LogMessageType.DELETE, CSStructure.LogMessageType.UPDATE, CSStructure.LogMessageType.READ_BY_ID, CSStructure.LogMessageType.READ_BY_FILTER, CSStructure.LogMessageType.READ_BY_ID_VERSION
+                    Case CSStructure.LogMessageType.InsertDs, CSStructure.LogMessageType.DeleteDs, CSStructure.LogMessageType.UpdateDs, CSStructure.LogMessageType.READ_BY_ID, CSStructure.LogMessageType.READ_BY_FILTER, CSStructure.LogMessageType.READ_BY_ID_VERSION
 
                         Return tmpTableName
                     Case Else
@@ -567,11 +567,10 @@ Partial Public Class CSStructure
                 .SummeDsDM = value.Substring(tmpIndexOf1 + 16, 13)
                 .SummeKontoNr = value.Substring(tmpIndexOf1 + 29, 17)
                 .SummeBLZ = value.Substring(tmpIndexOf1 + 46, 17)
-                .X20 = value.Substring(tmpIndexOf1 + 63, 4)
-                .SummeDsEU = value.Substring(tmpIndexOf1 + 67, 13)
-                ' Takes everything from offset 80 after the anchor to the end of the string.
+                .SummeDsEU = value.Substring(tmpIndexOf1 + 63, 13)
+                ' Takes everything from offset 76 after the anchor to the end of the string.
                 ' The string must reach at least that far, or Substring throws.
-                .X20Ende = value.Substring(tmpIndexOf1 + 80, value.Length - tmpIndexOf1 - 80)
+                .X20Ende = value.Substring(tmpIndexOf1 + 76, value.Length - tmpIndexOf1 - 76)
 
             End With
         End Function

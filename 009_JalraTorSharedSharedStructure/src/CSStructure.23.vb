@@ -321,7 +321,7 @@ Partial Class CSStructure
         ''' </summary>
         Public ReadOnly Property MatchCodeCaption As String
             Get
-                Dim sb As New Text.StringBuilder()
+                Dim sb As New System.Text.StringBuilder()
 
                 sb.AppendLine(Matchcode)
                 sb.AppendLine(Caption)

@@ -69,16 +69,16 @@ Partial Public Class CSStructure
         Property Agent3_MatchCode As String
 
         Property State As enumStatus = enumStatus.none
-        Property BillingMode As enumBillingMode
-        Property AgreementMode As enumAgreementMode
-        Property RunTime As Integer
-        Property BillingCounts As Integer
+        Property BillingMode As enumBillingMode Implements Statistic.iAgreementBilling.BillingMode
+        Property AgreementMode As enumAgreementMode Implements Statistic.iAgreementBilling.AgreementMode
+        Property RunTime As Integer Implements Statistic.iAgreementBilling.RunTime
+        Property BillingCounts As Integer Implements Statistic.iAgreementBilling.BillingCounts
 
-        Property FullSales As Decimal
-        Property MonthSales As Decimal
-        Property YearSales As Decimal
+        Property FullSales As Decimal Implements Statistic.iAgreementBilling.FullSales
+        Property MonthSales As Decimal Implements Statistic.iAgreementBilling.MonthSales
+        Property YearSales As Decimal Implements Statistic.iAgreementBilling.YearSales
 
-        Property PositionFullSales As Decimal
+        Property PositionFullSales As Decimal Implements Statistic.iAgreementBilling.PositionFullSales
 
         ''' <summary>
         ''' LockInfoProvision_Stop_Info starts as Nothing while the Storno texts start as

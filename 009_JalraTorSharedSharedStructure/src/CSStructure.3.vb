@@ -164,7 +164,8 @@ Partial Public Class CSStructure
             Return myStringBuilder.ToString
         End Function
         Public Function Clone() As Object Implements ICloneable.Clone
-            Throw New NotImplementedException
+            Dim tmp As clsSipLineConfig = DirectCast(MemberwiseClone(), clsSipLineConfig)
+            Return tmp
         End Function
     End Class
 
@@ -218,7 +219,8 @@ Partial Public Class CSStructure
             Return myStringBuilder.ToString
         End Function
         Public Function Clone() As Object Implements ICloneable.Clone
-            Throw New NotImplementedException
+            Dim tmp As clsSipHotspotConfigModule = DirectCast(MemberwiseClone(), clsSipHotspotConfigModule)
+            Return tmp
         End Function
     End Class
 

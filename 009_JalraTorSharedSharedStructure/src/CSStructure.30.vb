@@ -256,8 +256,6 @@ Partial Public Class CSStructure
         Public Property IsSoftwareAgentBackoffice As Boolean
         Public Property IsSoftwareAgentBackofficeAdmin As Boolean
         Public Property IsAdmin As Boolean
-        Public Property UserPasswordToUpdate As Boolean
-        Public Property AgentPasswordToUpdate As Boolean
 
     End Class
 

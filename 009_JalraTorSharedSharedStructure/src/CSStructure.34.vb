@@ -540,13 +540,13 @@ Partial Public Class CSStructure
 
         Public Property clsSaveInfo As clsSaveInfo
 
-        Public ReadOnly Property TableName As String Implements iTableSettings.dbTableName
+        Public ReadOnly Property TableName As String Implements iTableSettings.TableName
             Get
                 Return "B_ChecklisteSubPosition"
             End Get
         End Property
 
-        Public ReadOnly Property PrimaryFieldName As String Implements iTableSettings.dbPrimaryFieldName
+        Public ReadOnly Property PrimaryFieldName As String Implements iTableSettings.PrimaryFieldName
             Get
                 Return "CLstSubPos_IdKey"
             End Get
@@ -622,13 +622,13 @@ Partial Public Class CSStructure
         Public Property KanBanStep_IdKey As Long Implements KanBan.iKanBanCheckListRef.KanBanStep_IdKey
         Public Property clsSaveInfo As clsSaveInfo
 
-        Public ReadOnly Property TableName As String Implements iTableSettings.dbTableName
+        Public ReadOnly Property TableName As String Implements iTableSettings.TableName
             Get
                 Return "F_SubCheckliste"
             End Get
         End Property
 
-        Public ReadOnly Property PrimaryFieldName As String Implements iTableSettings.dbPrimaryFieldName
+        Public ReadOnly Property PrimaryFieldName As String Implements iTableSettings.PrimaryFieldName
             Get
                 Return "SubCLst_IdKey"
             End Get

@@ -218,7 +218,7 @@ Partial Public Class CSStructure
         Public Property AgentSubProvisionPayment_IdKey As Long?
         Public Property Agreement_IdKey As Long?
         Public Property Agent_IdKey As Long
-        Public Property TargetDate As Date?
+        Public Property TargetDate As Date? Implements iDateRange.StartDate, iDateRange.EndDate
 
         Public Property Value As Decimal
             Get

@@ -16,32 +16,12 @@ Partial Public Class CSStructure
 
 #Region "Privat"
 
-        Private _dbTableName As String
-        Private _dbPrimaryFieldName As String
         Private _BasePayment_IdKey As Long?
         Private _BasePayment As clsAgreementSubProvisionPayment
 
 #End Region
 
 #Region "öffentlich"
-
-        Public Property dbTableName As String
-            Get
-                Return _dbTableName
-            End Get
-            Set(AutoPropertyValue As String)
-                _dbTableName = AutoPropertyValue
-            End Set
-        End Property
-
-        Public Property dbPrimaryFieldName As String
-            Get
-                Return _dbPrimaryFieldName
-            End Get
-            Set(AutoPropertyValue As String)
-                _dbPrimaryFieldName = AutoPropertyValue
-            End Set
-        End Property
 
         Public Property BasePayment_IdKey As Long?
             Get
@@ -68,7 +48,7 @@ Partial Public Class CSStructure
                     Case enumAgreementSubProvisionPaymentType.Advance
                         ' Advance is the only type whose label depends on MainType. For team
                         ' leaders it reads as a team-leader commission.
-                        If MainType = Statistic.PilotList.enumPilotListMainType.TeamLeader Then
+                        If MainType = Excel.Statistic.PilotList.enumPilotListMainType.TeamLeader Then
                             mTmpReturn = "Teamleiter-Provision"
                         Else
                             mTmpReturn = "Vorschuss"
@@ -250,7 +230,7 @@ Partial Public Class CSStructure
 
         Public Property Birthday As DateTime
 
-        Private Property __Birthday As DateTime? Implements iDateRange.TargetDate
+        Private Property __Birthday As DateTime? Implements iDateRange.StartDate, iDateRange.EndDate
             Get
                 ' The getter always returns a value, because Birthday is not nullable.
                 Return New DateTime?(Me.Birthday)

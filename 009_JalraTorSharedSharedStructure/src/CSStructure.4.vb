@@ -109,6 +109,12 @@ Partial Public Class CSStructure
             Return sb.ToString
         End Function
 
+        Public Function Clone() As Object Implements ICloneable.Clone
+            ' A field-by-field copy; lists and nested settings are copied too.
+            Dim tmp As clsSipConfigModule = DirectCast(MemberwiseClone(), clsSipConfigModule)
+            tmp.SIPLineList = Me.SIPLineList.CloneListOrNull
+            Return tmp
+        End Function
     End Class
 
     Partial Public Class clsScreenKeyConfigModule
@@ -163,6 +169,11 @@ Partial Public Class CSStructure
             Return sb.ToString
         End Function
 
+        Public Function Clone() As Object Implements ICloneable.Clone
+            ' A field-by-field copy; lists and nested settings are copied too.
+            Dim tmp As clsScreenKeyConfigModule = DirectCast(MemberwiseClone(), clsScreenKeyConfigModule)
+            Return tmp
+        End Function
     End Class
 
     Partial Public Class clsRecordConfigModule
@@ -192,6 +203,11 @@ Partial Public Class CSStructure
             Return sb.ToString
         End Function
 
+        Public Function Clone() As Object Implements ICloneable.Clone
+            ' A field-by-field copy; lists and nested settings are copied too.
+            Dim tmp As clsRecordConfigModule = DirectCast(MemberwiseClone(), clsRecordConfigModule)
+            Return tmp
+        End Function
     End Class
 
     Partial Public Class clsQOSConfigModule
@@ -250,6 +266,11 @@ Partial Public Class CSStructure
             Return sb.ToString
         End Function
 
+        Public Function Clone() As Object Implements ICloneable.Clone
+            ' A field-by-field copy; lists and nested settings are copied too.
+            Dim tmp As clsQOSConfigModule = DirectCast(MemberwiseClone(), clsQOSConfigModule)
+            Return tmp
+        End Function
     End Class
 
     Partial Public Class clsPPPoEConfigModule
@@ -270,6 +291,11 @@ Partial Public Class CSStructure
             Return sb.ToString
         End Function
 
+        Public Function Clone() As Object Implements ICloneable.Clone
+            ' A field-by-field copy; lists and nested settings are copied too.
+            Dim tmp As clsPPPoEConfigModule = DirectCast(MemberwiseClone(), clsPPPoEConfigModule)
+            Return tmp
+        End Function
     End Class
 
 #End Region
@@ -402,6 +428,17 @@ Partial Public Class CSStructure
                 FunctionKeyConfigList.Add(New clsFunctionKeyConfig(0, "", ""))
             Next
         End Sub
+        Public Function Clone() As Object Implements ICloneable.Clone
+            ' A field-by-field copy; lists and nested settings are copied too.
+            Dim tmp As clsPhoneConfigModule = DirectCast(MemberwiseClone(), clsPhoneConfigModule)
+            tmp.BWCallLogsConfigList = Me.BWCallLogsConfigList.CloneListOrNull
+            tmp.BWDirectoryConfigList = Me.BWDirectoryConfigList.CloneListOrNull
+            tmp.LDAPConfigList = Me.LDAPConfigList.CloneListOrNull
+            tmp.PhoneBookConfigList = Me.PhoneBookConfigList.CloneListOrNull
+            tmp.FunctionKeyConfigList = Me.FunctionKeyConfigList.CloneListOrNull
+            tmp.SoftDssKeyConfigList = Me.SoftDssKeyConfigList.CloneListOrNull
+            Return tmp
+        End Function
     End Class
 
 #End Region

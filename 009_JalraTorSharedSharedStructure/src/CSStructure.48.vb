@@ -296,7 +296,7 @@ Partial Public Class CSStructure
             End Set
         End Property
 
-        Public Property WithSSL As Boolean
+        Public Property WithSSL As Boolean Implements Classes.CSMail.Classes.iSmtpServer.WithSSL
             Get
                 Return Me._SSL
             End Get
@@ -305,7 +305,7 @@ Partial Public Class CSStructure
             End Set
         End Property
 
-        Public Property CCAddresses As String
+        Public Property CCAddresses As String Implements Classes.CSMail.Classes.iSmtpServer.CCAddresses
             Get
                 Return Me._MailCopy_CC
             End Get
@@ -314,7 +314,7 @@ Partial Public Class CSStructure
             End Set
         End Property
 
-        Public Property BCCAddresses As String
+        Public Property BCCAddresses As String Implements Classes.CSMail.Classes.iSmtpServer.BCCAddresses
             Get
                 Return Me._MailCopy_BCC
             End Get
@@ -599,11 +599,11 @@ Partial Public Class CSStructure
 
         Public ReadOnly Property Mode As Classes.CSMail.Classes.enumClientMode Implements Classes.CSMail.Classes.iImapServer.Mode, Classes.CSMail.Classes.iPop3Server.Mode
             Get
-                ' ReceiptType None, or any value other than IMAP and POP3, maps to Undefined.
+                ' ReceiptType None, or any value other than IMAP and POP3, maps to None.
                 Select Case Me.ReceiptType
                     Case enumMailReceiptType.IMAP : Return Classes.CSMail.Classes.enumClientMode.Imap
                     Case enumMailReceiptType.POP3 : Return Classes.CSMail.Classes.enumClientMode.Pop3
-                    Case Else : Return Classes.CSMail.Classes.enumClientMode.Undefined
+                    Case Else : Return Classes.CSMail.Classes.enumClientMode.None
                 End Select
             End Get
         End Property

@@ -195,6 +195,12 @@ Partial Public Class CSStructure
             Return sB.ToString
         End Function
 
+        Public Function Clone() As Object Implements ICloneable.Clone
+            ' A field-by-field copy; lists and nested settings are copied too.
+            Dim tmp As clsMMIConfigModule = DirectCast(MemberwiseClone(), clsMMIConfigModule)
+            tmp.MMIAccountList = Me.MMIAccountList.CloneListOrNull
+            Return tmp
+        End Function
     End Class
 
     Partial Public Class clsMMIAccount
@@ -226,6 +232,11 @@ Partial Public Class CSStructure
             Return sB.ToString
         End Function
 
+        Public Function Clone() As Object Implements ICloneable.Clone
+            ' A field-by-field copy; lists and nested settings are copied too.
+            Dim tmp As clsMMIAccount = DirectCast(MemberwiseClone(), clsMMIAccount)
+            Return tmp
+        End Function
     End Class
 
 #End Region
@@ -269,6 +280,12 @@ Partial Public Class CSStructure
             Return sB.ToString
         End Function
 
+        Public Function Clone() As Object Implements ICloneable.Clone
+            ' A field-by-field copy; lists and nested settings are copied too.
+            Dim tmp As clsMCastConfigModule = DirectCast(MemberwiseClone(), clsMCastConfigModule)
+            tmp.MCastAddressList = Me.MCastAddressList.CloneListOrNull
+            Return tmp
+        End Function
     End Class
 
     Partial Public Class clsMCastAddressConfig
@@ -302,6 +319,11 @@ Partial Public Class CSStructure
             Return sB.ToString
         End Function
 
+        Public Function Clone() As Object Implements ICloneable.Clone
+            ' A field-by-field copy; lists and nested settings are copied too.
+            Dim tmp As clsMCastAddressConfig = DirectCast(MemberwiseClone(), clsMCastAddressConfig)
+            Return tmp
+        End Function
     End Class
 
 #End Region
@@ -399,6 +421,11 @@ Partial Public Class CSStructure
             Return sB.ToString
         End Function
 
+        Public Function Clone() As Object Implements ICloneable.Clone
+            ' A field-by-field copy; lists and nested settings are copied too.
+            Dim tmp As clsLDAPConfig = DirectCast(MemberwiseClone(), clsLDAPConfig)
+            Return tmp
+        End Function
     End Class
 
 #End Region
@@ -560,6 +587,11 @@ Partial Public Class CSStructure
             WANIP = ClientIP
         End Sub
 
+        Public Function Clone() As Object Implements ICloneable.Clone
+            ' A field-by-field copy; lists and nested settings are copied too.
+            Dim tmp As clsGlobalConfigModule = DirectCast(MemberwiseClone(), clsGlobalConfigModule)
+            Return tmp
+        End Function
     End Class
 
 #End Region

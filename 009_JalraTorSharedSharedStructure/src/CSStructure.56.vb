@@ -232,33 +232,33 @@ Partial Public Class CSStructure
   <Serializable>
   Partial Public Class clsBriefcaseFile : Implements iBriefcaseFile, ICloneable, iBriefCase, iKanbanBriefcase
 
-    Public Property IdKey As Long = -1 Implements iBriefCase.IdKey, iBriefcaseFile.IdKey
+    Public Property IdKey As Long = -1 Implements iBriefCase.FileID, iBriefcaseFile.IdKey
     Public Property FolderIdKey As Long? Implements iBriefcaseFile.FolderIdKey
-    Public Property EventIdKey As Long? Implements iBriefCase.EventIdKey, iBriefcaseFile.EventIdKey
-    Public Property DocumentIdKey As Long? Implements iBriefCase.DocumentIdKey, iBriefcaseFile.DocumentIdKey
+    Public Property EventIdKey As Long? Implements iBriefcaseFile.EventIdKey
+    Public Property DocumentIdKey As Long? Implements iBriefcaseFile.DocumentIdKey
 
     Public Property InwardGoodsMovementIdKey As Long? Implements iBriefcaseFile.InwardGoodsMovementIdKey
 
-    Public Property AgreementIdKey As Long? Implements iBriefCase.AgreementIdKey, iBriefcaseFile.AgreementIdKey
-    Public Property BankConnectionIdKey As Long? Implements iBriefCase.BankConnectionIdKey, iBriefcaseFile.BankConnectionIdKey
-    Public Property TicketSubTxtIdKey As Long? Implements iBriefCase.TicketSubTxtIdKey, iBriefcaseFile.TicketSubTxtIdKey
+    Public Property AgreementIdKey As Long? Implements iBriefcaseFile.AgreementIdKey
+    Public Property BankConnectionIdKey As Long? Implements iBriefcaseFile.BankConnectionIdKey
+    Public Property TicketSubTxtIdKey As Long? Implements iBriefcaseFile.TicketSubTxtIdKey
 
-    Public Property IsDocumentCopy As Boolean = False Implements iBriefCase.IsDocumentCopy
+    Public Property IsDocumentCopy As Boolean = False
     ''' <summary>
     ''' MainIdKey defaults to -1, while LastOpenMainIdKey below defaults to 0, so checks on the
     ''' two must not assume the same empty value.
     ''' </summary>
-    Public Property MainIdKey As Long = -1 Implements iBriefCase.MainIdKey
-    Public Property CollectiveBillNumber As String = Nothing Implements iBriefCase.CollectiveBillNumber
+    Public Property MainIdKey As Long = -1
+    Public Property CollectiveBillNumber As String = Nothing
 
     Public Property KanBanStep_IdKey As Long? Implements iKanbanBriefcase.KanBanStep_IdKey
 
-    Public Property FileName As String = "" Implements iBriefcaseFile.FileName
+    Public Property FileName As String = "" Implements iBriefcaseFile.FileName, iBriefCase.FileName
     Public Property FileSize As Long = 0 Implements iBriefcaseFile.FileSize
     Public Property File As Byte() Implements iBriefcaseFile.File
     Public Property Preview As Byte() Implements iBriefcaseFile.Preview
 
-    Public Property FileType As String = "" Implements iBriefcaseFile.FileType
+    Public Property FileType As String = "" Implements iBriefcaseFile.FileType, iBriefCase.FileType
     Public Property LastOpenDate As String = "" Implements iBriefcaseFile.LastOpenDate
     Public Property LastOpenMainIdKey As Long = 0 Implements iBriefcaseFile.LastOpenMainIdKey
     Public Property LastOpenMatchcode As String = "" Implements iBriefcaseFile.LastOpenMatchcode

@@ -459,7 +459,7 @@ Partial Public Class CSStructure
 
         Public Property TableName As String Implements iTableSettings.TableName
         Public Property PrimaryFieldName As String Implements iTableSettings.PrimaryFieldName
-        Public Property IdKey As Long Implements iTableSettings.IdKey
+        Public Property IdKey As Long
 
         ''' <summary>
         ''' Leaves TableName and PrimaryFieldName as Nothing and IdKey as 0 until they are set.

@@ -137,6 +137,11 @@ Partial Public Class CSStructure
             Return result.ToString
         End Function
 
+        Public Function Clone() As Object Implements ICloneable.Clone
+            ' A field-by-field copy; lists and nested settings are copied too.
+            Dim tmp As clsFunctionKeyConfig = DirectCast(MemberwiseClone(), clsFunctionKeyConfig)
+            Return tmp
+        End Function
     End Class
 
     Partial Public Class clsDspConfigModule
@@ -288,6 +293,12 @@ Partial Public Class CSStructure
             Return result.ToString
         End Function
 
+        Public Function Clone() As Object Implements ICloneable.Clone
+            ' A field-by-field copy; lists and nested settings are copied too.
+            Dim tmp As clsDspConfigModule = DirectCast(MemberwiseClone(), clsDspConfigModule)
+            tmp.AlertInfoList = Me.AlertInfoList.CloneListOrNull
+            Return tmp
+        End Function
     End Class
 
     Partial Public Class clsDot1xConfigModule
@@ -315,6 +326,11 @@ Partial Public Class CSStructure
             Return result.ToString
         End Function
 
+        Public Function Clone() As Object Implements ICloneable.Clone
+            ' A field-by-field copy; lists and nested settings are copied too.
+            Dim tmp As clsDot1xConfigModule = DirectCast(MemberwiseClone(), clsDot1xConfigModule)
+            Return tmp
+        End Function
     End Class
 
     Partial Public Class clsDebugConfigModule
@@ -340,6 +356,11 @@ Partial Public Class CSStructure
             Return result.ToString
         End Function
 
+        Public Function Clone() As Object Implements ICloneable.Clone
+            ' A field-by-field copy; lists and nested settings are copied too.
+            Dim tmp As clsDebugConfigModule = DirectCast(MemberwiseClone(), clsDebugConfigModule)
+            Return tmp
+        End Function
     End Class
 
     Partial Public Class clsBWDirectoryConfig
@@ -378,6 +399,11 @@ Partial Public Class CSStructure
             Return result.ToString
         End Function
 
+        Public Function Clone() As Object Implements ICloneable.Clone
+            ' A field-by-field copy; lists and nested settings are copied too.
+            Dim tmp As clsBWDirectoryConfig = DirectCast(MemberwiseClone(), clsBWDirectoryConfig)
+            Return tmp
+        End Function
     End Class
 
     Partial Public Class clsBWCallLogsConfig
@@ -413,6 +439,11 @@ Partial Public Class CSStructure
             result.AppendLine("BWCLog" & position & " SipLine    :" & Me.BWCLogSipLine)
 
             Return result.ToString
+        End Function
+        Public Function Clone() As Object Implements ICloneable.Clone
+            ' A field-by-field copy; lists and nested settings are copied too.
+            Dim tmp As clsBWCallLogsConfig = DirectCast(MemberwiseClone(), clsBWCallLogsConfig)
+            Return tmp
         End Function
     End Class
 
@@ -522,12 +553,22 @@ Partial Public Class CSStructure
             Return result.ToString
         End Function
 
+        Public Function Clone() As Object Implements ICloneable.Clone
+            ' A field-by-field copy; lists and nested settings are copied too.
+            Dim tmp As clsAutoUpdateConfigModule = DirectCast(MemberwiseClone(), clsAutoUpdateConfigModule)
+            Return tmp
+        End Function
     End Class
 
 
     Partial Public Class clsAlertInfoRingConfig
         Implements ICloneable
 
+        Public Function Clone() As Object Implements ICloneable.Clone
+            ' A field-by-field copy; lists and nested settings are copied too.
+            Dim tmp As clsAlertInfoRingConfig = DirectCast(MemberwiseClone(), clsAlertInfoRingConfig)
+            Return tmp
+        End Function
     End Class
 
 

@@ -129,7 +129,7 @@ Partial Public Class CSStructure
 
 
         Public Shared Function getSqlFieldsString(prefix As String) As String
-            Dim tmpStringBuilder As New Text.StringBuilder
+            Dim tmpStringBuilder As New System.Text.StringBuilder
             ' Each column is aliased as the bracketed text prefix.column, so with prefix "EA" the
             ' first entry reads EA.EArt_IdKey As [EA.EArt_IdKey], and result columns carry the
             ' prefix in their names. Every entry, the last one included, ends with ", ", so the
@@ -157,7 +157,7 @@ Partial Public Class CSStructure
         End Function
 
         Public Shared Function getSqlBlockFieldsString(prefix As String, getSaveInfo As Boolean) As String
-            Dim tmpStringBuilder As New Text.StringBuilder
+            Dim tmpStringBuilder As New System.Text.StringBuilder
             tmpStringBuilder.Append(getSqlFieldsString(prefix))
             ' Pass the same getSaveInfo value to getSqlBlockCompleteJoinString so that the save
             ' info fields and their joins are requested together.
@@ -166,7 +166,7 @@ Partial Public Class CSStructure
         End Function
 
         Public Shared Function getSqlBlockCompleteJoinString(prefix As String, tmpSourceIdField As String, getSaveInfo As Boolean) As String
-            Dim tmpStringBuilder As New Text.StringBuilder
+            Dim tmpStringBuilder As New System.Text.StringBuilder
             ' LoeschDat Is NULL sits in the ON clause, so a source row whose event type is missing
             ' or marked deleted is still returned, with NULL in every event type column.
             ' tmpSourceIdField must be a qualified column of a table that is already in the query.
@@ -263,7 +263,7 @@ Partial Public Class CSStructure
         End Function
 
         Public Shared Function getSqlFieldsString(prefix As String) As String
-            Dim tmpStringBuilder As New Text.StringBuilder
+            Dim tmpStringBuilder As New System.Text.StringBuilder
             tmpStringBuilder.Append(prefix & ".TckArt_IdKey As [" & prefix & ".TckArt_IdKey], ")
             tmpStringBuilder.Append(prefix & ".TckArt_Matchcode As [" & prefix & ".TckArt_Matchcode], ")
             tmpStringBuilder.Append(prefix & ".TckArt_Prioritaet As [" & prefix & ".TckArt_Prioritaet], ")
@@ -285,7 +285,7 @@ Partial Public Class CSStructure
         End Function
 
         Public Shared Function getSqlBlockFieldsString(prefix As String, getMailTxt As Boolean, getSaveInfo As Boolean) As String
-            Dim tmpStringBuilder As New Text.StringBuilder
+            Dim tmpStringBuilder As New System.Text.StringBuilder
             tmpStringBuilder.Append(getSqlFieldsString(prefix))
             If getMailTxt Then
                 ' The mail template aliases are fixed and do not use prefix, so a query can hold
@@ -308,7 +308,7 @@ Partial Public Class CSStructure
             Return tmpStringBuilder.ToString
         End Function
         Public Shared Function getSqlBlockCompleteJoinString(prefix As String, tmpSourceIdField As String, getMailTxt As Boolean, getSaveInfo As Boolean) As String
-            Dim tmpStringBuilder As New Text.StringBuilder
+            Dim tmpStringBuilder As New System.Text.StringBuilder
             ' The ticket type table must be joined first, because the mail text and save info
             ' joins appended after it refer to its columns through prefix.
             tmpStringBuilder.Append("LEFT JOIN A_TicketArt As " & prefix & " On " & tmpSourceIdField & " = " & prefix & ".TckArt_IdKey And " & prefix & ".LoeschDat Is NULL ")
@@ -322,7 +322,7 @@ Partial Public Class CSStructure
         ''' getSqlBlockCompleteJoinString.
         ''' </summary>
         Public Shared Function getSqlBlockJoinString(prefix As String, getMailTxt As Boolean, getSaveInfo As Boolean) As String
-            Dim tmpStringBuilder As New Text.StringBuilder
+            Dim tmpStringBuilder As New System.Text.StringBuilder
             If getMailTxt Then
                 ' Each join ties one fixed alias to one mail text id column of this ticket type.
                 ' The last argument is False here and in getSqlBlockFieldsString, and both sides
@@ -389,7 +389,7 @@ Partial Public Class CSStructure
 
 
         Public Shared Function getSqlFieldsString(prefix As String) As String
-            Dim tmpStringBuilder As New Text.StringBuilder
+            Dim tmpStringBuilder As New System.Text.StringBuilder
             tmpStringBuilder.Append(prefix & ".ProdMit_IdKey As [" & prefix & ".ProdMit_IdKey], ")
             tmpStringBuilder.Append(prefix & ".ProdMit_Bezeichnung As [" & prefix & ".ProdMit_Bezeichnung], ")
             tmpStringBuilder.Append(prefix & ".ProdMit_Info As [" & prefix & ".ProdMit_Info], ")
@@ -398,14 +398,14 @@ Partial Public Class CSStructure
         End Function
 
         Public Shared Function getSqlBlockFieldsString(prefix As String, getSaveInfo As Boolean) As String
-            Dim tmpStringBuilder As New Text.StringBuilder
+            Dim tmpStringBuilder As New System.Text.StringBuilder
             tmpStringBuilder.Append(getSqlFieldsString(prefix))
             tmpStringBuilder.Append(If(getSaveInfo, clsSaveInfo.getSqlFieldsString(prefix), ""))
             Return tmpStringBuilder.ToString
         End Function
 
         Public Shared Function getSqlBlockCompleteJoinString(prefix As String, tmpSourceIdField As String, getSaveInfo As Boolean) As String
-            Dim tmpStringBuilder As New Text.StringBuilder
+            Dim tmpStringBuilder As New System.Text.StringBuilder
             ' The base table must come before the save info joins, because those refer to its
             ' columns through prefix.
             tmpStringBuilder.Append("LEFT JOIN A_Produktion_Mittel As " & prefix & " On " & tmpSourceIdField & " = " & prefix & ".ProdMit_IdKey And " & prefix & ".LoeschDat Is NULL ")
@@ -418,7 +418,7 @@ Partial Public Class CSStructure
         ''' empty string when getSaveInfo is False.
         ''' </summary>
         Public Shared Function getSqlBlockJoinString(prefix As String, getSaveInfo As Boolean) As String
-            Dim tmpStringBuilder As New Text.StringBuilder
+            Dim tmpStringBuilder As New System.Text.StringBuilder
             tmpStringBuilder.Append(If(getSaveInfo, "LEFT JOIN A_Haupt As " & prefix & "Neu On " & prefix & ".NeuHptUserIdKey = " & prefix & "Neu.Hpt_IdKey And " & prefix & "Neu.LoeschDat Is NULL LEFT JOIN A_Haupt As " & prefix & "Ae On " & prefix & ".AeHptUserIdKey = " & prefix & "Ae.Hpt_IdKey And " & prefix & "Ae.LoeschDat Is NULL ", ""))
             Return tmpStringBuilder.ToString
         End Function
@@ -470,7 +470,7 @@ Partial Public Class CSStructure
         End Function
 
         Public Shared Function getSqlFieldsString(prefix As String) As String
-            Dim tmpStringBuilder As New Text.StringBuilder
+            Dim tmpStringBuilder As New System.Text.StringBuilder
             tmpStringBuilder.Append(prefix & ".ArbSrt_IdKey As [" & prefix & ".ArbSrt_IdKey], ")
             tmpStringBuilder.Append(prefix & ".ArbSrt_Bezeichnung As [" & prefix & ".ArbSrt_Bezeichnung], ")
             tmpStringBuilder.Append(prefix & ".ArbSrt_Produktion As [" & prefix & ".ArbSrt_Produktion], ")
@@ -481,14 +481,14 @@ Partial Public Class CSStructure
         End Function
 
         Public Shared Function getSqlBlockFieldsString(prefix As String, getSaveInfo As Boolean) As String
-            Dim tmpStringBuilder As New Text.StringBuilder
+            Dim tmpStringBuilder As New System.Text.StringBuilder
             tmpStringBuilder.Append(getSqlFieldsString(prefix))
             tmpStringBuilder.Append(If(getSaveInfo, clsSaveInfo.getSqlFieldsString(prefix), ""))
             Return tmpStringBuilder.ToString
         End Function
 
         Public Shared Function getSqlBlockCompleteJoinString(prefix As String, tmpSourceIdField As String, getSaveInfo As Boolean) As String
-            Dim tmpStringBuilder As New Text.StringBuilder
+            Dim tmpStringBuilder As New System.Text.StringBuilder
             ' The work step table must be joined before the save info joins appended after it,
             ' because those refer to it through prefix.
             tmpStringBuilder.Append("LEFT JOIN A_ArbeitsSchritte As " & prefix & " On " & tmpSourceIdField & " = " & prefix & ".ArbSrt_IdKey And " & prefix & ".LoeschDat Is NULL ")
@@ -501,7 +501,7 @@ Partial Public Class CSStructure
         ''' getSaveInfo is False.
         ''' </summary>
         Public Shared Function getSqlBlockJoinString(prefix As String, getSaveInfo As Boolean) As String
-            Dim tmpStringBuilder As New Text.StringBuilder
+            Dim tmpStringBuilder As New System.Text.StringBuilder
             tmpStringBuilder.Append(If(getSaveInfo, "LEFT JOIN A_Haupt As " & prefix & "Neu On " & prefix & ".NeuHptUserIdKey = " & prefix & "Neu.Hpt_IdKey And " & prefix & "Neu.LoeschDat Is NULL LEFT JOIN A_Haupt As " & prefix & "Ae On " & prefix & ".AeHptUserIdKey = " & prefix & "Ae.Hpt_IdKey And " & prefix & "Ae.LoeschDat Is NULL ", ""))
             Return tmpStringBuilder.ToString
         End Function
@@ -561,7 +561,7 @@ Partial Public Class CSStructure
 
 
         Public Shared Function getSqlFieldsString(prefix As String) As String
-            Dim tmpStringBuilder As New Text.StringBuilder
+            Dim tmpStringBuilder As New System.Text.StringBuilder
             tmpStringBuilder.Append(prefix & ".KBn_IdKey As [" & prefix & ".KBn_IdKey], ")
             tmpStringBuilder.Append(prefix & ".KBn_Bezeichnung As [" & prefix & ".KBn_Bezeichnung], ")
             tmpStringBuilder.Append(prefix & ".KBn_Info As [" & prefix & ".KBn_Info], ")
@@ -570,14 +570,14 @@ Partial Public Class CSStructure
         End Function
 
         Public Shared Function getSqlBlockFieldsString(prefix As String, getSaveInfo As Boolean) As String
-            Dim tmpStringBuilder As New Text.StringBuilder
+            Dim tmpStringBuilder As New System.Text.StringBuilder
             tmpStringBuilder.Append(getSqlFieldsString(prefix))
             tmpStringBuilder.Append(If(getSaveInfo, clsSaveInfo.getSqlFieldsString(prefix), ""))
             Return tmpStringBuilder.ToString
         End Function
 
         Public Shared Function getSqlBlockCompleteJoinString(prefix As String, tmpSourceIdField As String, getSaveInfo As Boolean) As String
-            Dim tmpStringBuilder As New Text.StringBuilder
+            Dim tmpStringBuilder As New System.Text.StringBuilder
             ' The board table must be joined before the save info joins, because those refer to it
             ' through prefix.
             tmpStringBuilder.Append("LEFT JOIN A_KanBan As " & prefix & " On " & tmpSourceIdField & " = " & prefix & ".KBn_IdKey And " & prefix & ".LoeschDat Is NULL ")
@@ -586,7 +586,7 @@ Partial Public Class CSStructure
         End Function
 
         Public Shared Function getSqlBlockJoinString(prefix As String, getSaveInfo As Boolean) As String
-            Dim tmpStringBuilder As New Text.StringBuilder
+            Dim tmpStringBuilder As New System.Text.StringBuilder
             tmpStringBuilder.Append(If(getSaveInfo, "LEFT JOIN A_Haupt As " & prefix & "Neu On " & prefix & ".NeuHptUserIdKey = " & prefix & "Neu.Hpt_IdKey And " & prefix & "Neu.LoeschDat Is NULL LEFT JOIN A_Haupt As " & prefix & "Ae On " & prefix & ".AeHptUserIdKey = " & prefix & "Ae.Hpt_IdKey And " & prefix & "Ae.LoeschDat Is NULL ", ""))
             Return tmpStringBuilder.ToString
         End Function

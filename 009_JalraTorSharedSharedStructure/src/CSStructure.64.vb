@@ -13,7 +13,7 @@ Partial Public Class CSStructure
     Public Class clsKanBanStep
         Implements ICloneable, iKanBanStep, iTableSettings, Calendar.Date.iDateRange, iKanban_Archiv
 
-        Public Property IdKey As Long Implements Calendar.Date.iDateRange.IdKey, iKanban_Archiv.IdKey
+        Public Property IdKey As Long Implements iKanban_Archiv.IdKey
         Public Property KanBanWorkstep_Idkey As Long = CLng(0) Implements iKanBanStep.KanBanWorkstep_Idkey 'Arbeitsschritte_IdKey
         Public Property Matchcode As String = String.Empty
         Public Property Info As String = String.Empty Implements iKanBanStep.Info

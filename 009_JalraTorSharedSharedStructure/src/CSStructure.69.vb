@@ -247,7 +247,7 @@ Partial Public Class CSStructure
         End Function
 
         Public Shared Function getSqlFieldsString(ByVal prefix As String) As String
-            Dim str As New Text.StringBuilder
+            Dim str As New System.Text.StringBuilder
             str.Append(prefix & ".Sel_IdKey AS [" & prefix & ".Sel_IdKey], ")
             str.Append(prefix & ".Sel_Selektion AS [" & prefix & ".Sel_Selektion], ")
             str.Append(prefix & ".Sel_KngKd AS [" & prefix & ".Sel_KngKd], ")

@@ -47,6 +47,11 @@ Partial Public Class CSStructure
             Return aus.ToString
         End Function
 
+        Public Function Clone() As Object Implements ICloneable.Clone
+            ' A field-by-field copy; lists and nested settings are copied too.
+            Dim tmp As clsAccessConfigModule = DirectCast(MemberwiseClone(), clsAccessConfigModule)
+            Return tmp
+        End Function
     End Class
     Partial Public Class clsAAAConfigModule
         Implements ICloneable
@@ -70,6 +75,11 @@ Partial Public Class CSStructure
             Return aus.ToString
         End Function
 
+        Public Function Clone() As Object Implements ICloneable.Clone
+            ' A field-by-field copy; lists and nested settings are copied too.
+            Dim tmp As clsAAAConfigModule = DirectCast(MemberwiseClone(), clsAAAConfigModule)
+            Return tmp
+        End Function
     End Class
 #End Region
 

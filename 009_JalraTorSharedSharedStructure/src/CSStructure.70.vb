@@ -356,7 +356,7 @@ Partial Public Class CSStructure
         Public DisplayNameRecipient As String = ""
         Public AddressIdKey As Int64 = -1
         Public Property ContactPersonIdKey As Int64 = -1
-        Public Property MailAddress As String = ""
+        Public Property MailAddress As String = "" Implements JalraTor.Classes.CSMail.Classes.iSmtpMailAddress.MailAddress
         Public Property CombineSendType As enumCombineSendType = enumCombineSendType.None
         ''' <summary>
         ''' Although it is Private, this member can still be read and set through

@@ -256,13 +256,13 @@ Partial Public Class CSStructure
 
         Public ReadOnly Property TableName As String Implements iTableSettings.TableName
             Get
-                Return tablesNames(enumDBTables.clsVoIPConnection)
+                Return "A_VoIPAnbieterAnschluss"
             End Get
         End Property
 
         Public ReadOnly Property PrimaryFieldName As String Implements iTableSettings.PrimaryFieldName
             Get
-                Return fieldNames(enumDBFields.VoIPConnectionIdKey)
+                Return "VAnAn_IdKey"
             End Get
         End Property
 

@@ -308,7 +308,7 @@ Partial Public Class CSStructure
 			RaiseEvent PropertyChanged(Me, New ComponentModel.PropertyChangedEventArgs(propertyName))
 		End Sub
 
-		Public Property IdKey As Long = -1 Implements iTableSettings.IdKey
+		Public Property IdKey As Long = -1
 		Public clsMain As New clsMain
 		Public clsReminder As New clsReminder
 

@@ -5,7 +5,6 @@ Partial Public Class CSStructure
     Partial Public Class clsPosition
         Implements ICloneable
 
-        Public Property clsDocument As clsDocument
 
         Public Function Clone() As Object Implements System.ICloneable.Clone
             Dim newClsPosition As New clsPosition

@@ -477,8 +477,8 @@ Partial Public Class CSStructure
         Implements iMainInfo
 
 
-        Public Property IdKey As Long = -1 Implements iMainInfo.IdKey
-        Public Property MatchCode As String = "" Implements iMainInfo.MatchCode
+        Public Property IdKey As Long = -1 Implements iMainInfo.IdKey, KanBan.iKanbanMainInfo.IdKey
+        Public Property MatchCode As String = "" Implements iMainInfo.MatchCode, KanBan.iKanbanMainInfo.MatchCode
         Public IdentifierCustomer As Boolean = False
         Public IdentifierDistributor As Boolean = False
         Public IdentifierAgent As Boolean = False

@@ -134,8 +134,8 @@ Partial Public Class CSStructure
         ''' Neither property has a column in getSqlFieldsString, so they are not filled from
         ''' this column list. They are only carried along, including by Clone.
         ''' </summary>
-        Public Property NotInDB_Map_TourEntryBackgroundColor As Windows.Media.Color
-        Public Property NotInDB_Map_TourEntryForegroundColor As Windows.Media.Color
+        Public Property NotInDB_Map_TourEntryBackgroundColor As System.Drawing.Color
+        Public Property NotInDB_Map_TourEntryForegroundColor As System.Drawing.Color
 
         Public ContactPersonExtern As Boolean = False
         Public clsMainBankConnection As New CSStructure.clsMainBankConnection

@@ -511,8 +511,8 @@ Partial Public Class CSStructure
     Partial Public Class clsMainCustomerAdditionalInfo
         Implements ICloneable, iGoToMainSub
 
-        Public Property Sub_IdKey As Int64 Implements iGoToMainSub.Sub_IdKey
-        Public Property Main_IdKey As Int64 Implements iGoToMainSub.Main_IdKey
+        Public Property Sub_IdKey As Int64
+        Public Property Main_IdKey As Int64
 
         ' Customer
         Public CustomerNumber As String
@@ -607,8 +607,6 @@ Partial Public Class CSStructure
 
         Public clsSaveInfo As clsSaveInfo
 
-        Public Property iGoToMain_Main_DisplayKey As enumMainDisplayKey Implements iGoToMainSub.Main_DisplayKey
-        Public Property iGoToMainSub_Sub_DisplayKey As enumAdditionalInfoDisplay Implements iGoToMainSub.Sub_DisplayKey
 
 
         ''' <summary>

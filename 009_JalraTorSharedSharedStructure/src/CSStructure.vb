@@ -613,7 +613,8 @@ Partial Public Class CSStructure
         End Function
 
         Public Function Clone() As Object Implements ICloneable.Clone
-            Throw New NotImplementedException()
+            Dim tmp As clsFanvilConfig = DirectCast(MemberwiseClone(), clsFanvilConfig)
+            Return tmp
         End Function
 
 
@@ -661,7 +662,8 @@ Partial Public Class CSStructure
         End Function
 
         Public Function Clone() As Object Implements ICloneable.Clone
-            Throw New NotImplementedException()
+            Dim tmp As clsXmlPhoneBookConfig = DirectCast(MemberwiseClone(), clsXmlPhoneBookConfig)
+            Return tmp
         End Function
 
     End Class
@@ -714,7 +716,8 @@ Partial Public Class CSStructure
         End Function
 
         Public Function Clone() As Object Implements ICloneable.Clone
-            Throw New NotImplementedException()
+            Dim tmp As clsVPNConfigModule = DirectCast(MemberwiseClone(), clsVPNConfigModule)
+            Return tmp
         End Function
 
     End Class

@@ -500,6 +500,9 @@ Partial Public Class CSStructure
         UpdateLicence
         CheckIntegrity
         ServerSafeMode
+        READ_BY_ID
+        READ_BY_FILTER
+        READ_BY_ID_VERSION
     End Enum
 
 End Class

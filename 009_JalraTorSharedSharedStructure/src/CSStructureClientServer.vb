@@ -310,7 +310,7 @@ Partial Public Class CSStructure
         ''' No initializer, so a new instance has IdKey 0, not the -1 that
         ''' clsWorkflowProgram_CustomerPortal starts with.
         ''' </summary>
-        Public Property IdKey As Long Implements iTableSettings.IdKey
+        Public Property IdKey As Long
 
         Public Property clsDefaultCustomerPortale_DocumentInput As New clsDefaultCustomerPortale_DocumentInput
         Public Property clsDefaultCustomerPortale_AgreementInput As New clsDefaultCustomerPortale_AgreementInput

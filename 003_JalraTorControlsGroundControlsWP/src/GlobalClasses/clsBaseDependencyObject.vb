@@ -102,12 +102,12 @@ Namespace GlobalClasses
 
             Dim fObject As Object = Nothing
 
-            If Not Application.Current Is Nothing AndAlso
-                Not Application.Current.Dispatcher Is Nothing AndAlso
-                Not Application.Current.Dispatcher.CheckAccess() Then
+            If Not System.Windows.Application.Current Is Nothing AndAlso
+                Not System.Windows.Application.Current.Dispatcher Is Nothing AndAlso
+                Not System.Windows.Application.Current.Dispatcher.CheckAccess() Then
 
                 Dim fBackingStore As System.Windows.DependencyProperty = backingStore
-                Application.Current.Dispatcher.Invoke(Sub() fObject = _GetValueByInvoke(Obj, fBackingStore))
+                System.Windows.Application.Current.Dispatcher.Invoke(Sub() fObject = _GetValueByInvoke(Obj, fBackingStore))
 
             Else
 

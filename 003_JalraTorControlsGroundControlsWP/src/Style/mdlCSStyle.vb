@@ -10,7 +10,7 @@ Public Module mdlCSStyle
         If String.IsNullOrWhiteSpace(StyleKey) = False Then
             Dim SourcesFromSettings = Control.TryFindResource(StyleKey)
             If SourcesFromSettings Is Nothing Then
-                Dim App = Application.Current
+                Dim App = System.Windows.Application.Current
                 If Not App Is Nothing Then
                     SourcesFromSettings = App.TryFindResource(StyleKey)
                 End If
@@ -306,8 +306,10 @@ Public Module mdlCSStyle
             If _GRes IsNot Nothing Then
                 _GRes.LoadStyle(GetType(System.Windows.Controls.ContextMenu), ButtonStyle, CheckboxStyle, ComboBoxStyle, LabelStyle, ListViewStyle, OverlayIconStyle, PanelStyle, TabControlStyle, BaseStyle)
             End If
+            ButtonStyle.LoadStyle(Resources)
             CheckboxStyle.LoadStyle(Resources)
             ComboBoxStyle.LoadStyle(Resources)
+            LabelStyle.LoadStyle(Resources)
             ListViewStyle.LoadStyle(Resources)
             OverlayIconStyle.LoadStyle(Resources)
             PanelStyle.LoadStyle(Resources)

@@ -206,5 +206,21 @@ Namespace Style
 
         Public Sub New()
         End Sub
+
+        ''' <summary>
+        ''' Holds no text box style of its own, so it adds no resource.
+        ''' </summary>
+        Public Overrides Sub LoadStyle(ByRef Resources As System.Windows.ResourceDictionary)
+        End Sub
+
+        Protected Overrides Function GetSetters(Style As JalraTor.Style.TextStyle) As IEnumerable(Of Setter)
+            Return mdlCSStyle.GetSetters(Style)
+        End Function
+
+        ''' <summary>
+        ''' Holds no font to scale.
+        ''' </summary>
+        Public Overrides Sub Scale(ScaleValue As Single)
+        End Sub
     End Class
 End Namespace

@@ -70,7 +70,7 @@ Public Class CSWindow
 
 #Region "Fade and Blur"
     <System.ComponentModel.Category("Sample Vendor")>
-    Public Property IsEffectDefaultNull As Boolean = False
+    Public Property IsEffectDefaultNull As Boolean = False Implements iFadeBlur.IsEffectDefaultNull
 
     Protected _FadeBlurControls As IEnumerable(Of iFadeBlur) = Nothing
     Public Overridable ReadOnly Property FadeBlurControls As IEnumerable(Of iFadeBlur) Implements iFadeBlurContainer.FadeBlurControls
@@ -86,7 +86,7 @@ Public Class CSWindow
         .RenderingBias = RenderingBias.Performance,
         .Radius = 0D
     }
-    Public Overridable Property CtrlEffect As BlurEffect
+    Public Overridable Property CtrlEffect As BlurEffect Implements iFadeBlur.CtrlEffect
         Get
             Return _CtrlEffect
         End Get

@@ -10,15 +10,15 @@ Public Module mdlUser
 	Public Function GetMainHptIdkeyName(enumKey As enumMainHptIdkey) As String
 		Dim NameKey As String = Nothing
 		Select Case enumKey
-			Case enumMainHptIdkey.OtherConverter
+			Case enumMainHptIdkey.OnlineRegistrierung
 				NameKey = "Online-Registrierung"
-			Case enumMainHptIdkey.ImportwaveLetter
+			Case enumMainHptIdkey.OfficeSync
 				NameKey = "OfficeSync"
-			Case enumMainHptIdkey.CustomerServer
+			Case enumMainHptIdkey.Server
 				NameKey = "Server"
-			Case enumMainHptIdkey.EnumActor
+			Case enumMainHptIdkey.Shop
 				NameKey = "Shop"
-			Case enumMainHptIdkey.Manuell
+			Case enumMainHptIdkey.HandelNet
 				NameKey = "Übernahme aus Handel.net"
 			Case enumMainHptIdkey.Administrator
 				NameKey = "Administrator"

@@ -33,7 +33,7 @@ Namespace Calendar
         End Sub
         Public Property IdKey As Long
         Public Property Name As String
-        Public Property TargetDate As Date? Implements iDateRange.StartDate
+        Public Property TargetDate As Date? Implements iDateRange.StartDate, iDateRange.EndDate
         Public Property Art As Integer
         Public Property BW As Boolean
         Public Property BY As Boolean

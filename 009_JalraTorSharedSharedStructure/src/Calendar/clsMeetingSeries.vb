@@ -370,11 +370,10 @@ Namespace Calendar
                             Case enumSeriesType_EndType.Counter
                                 If .EndCounter <> val2.EndCounter Then xRet = False
                             Case enumSeriesType_EndType.TargetDate
-                                ' If either EndDate is Nothing, the lifted comparison yields
-                                ' Nothing, which If treats as False. So a missing date never marks
-                                ' the series as unequal. Only the date part is compared, so time
-                                ' of day is ignored.
-                                If .EndDate?.Date <> val2.EndDate?.Date Then xRet = False
+                                ' A date on one side only marks the series as unequal; two
+                                ' missing dates are equal. Only the date part is compared, so
+                                ' time of day is ignored.
+                                If Not Nullable.Equals(.EndDate?.Date, val2.EndDate?.Date) Then xRet = False
                         End Select
                     End If
 
@@ -402,8 +401,8 @@ Namespace Calendar
                     If .SeriesType_Yearly_Type <> val2.SeriesType_Yearly_Type Then xRet = False
                     If .SeriesType_Yearly_YearRange <> val2.SeriesType_Yearly_YearRange Then xRet = False
                     ' The StartDate comparison follows the same rule: time of day is ignored, and
-                    ' Nothing on either side leaves xRet unchanged.
-                    If .StartDate?.Date <> val2.StartDate?.Date Then xRet = False
+                    ' a date on one side only is a difference.
+                    If Not Nullable.Equals(.StartDate?.Date, val2.StartDate?.Date) Then xRet = False
                 End With
             Else
                 xRet = False

@@ -12,8 +12,8 @@ Public Class clsUserFilter
     Public Property Main_IdKey As Long? = Nothing
     Public Property IsSelected As Boolean = False
     Public Property Target_IdKey As Long? = Nothing
-    Public Property Target_Name As String = Nothing
-    Public Property Type As enumMeetingReferences = enumMeetingReferences.None
+    Public Property Target_Name As String = Nothing Implements iReferences.Target_Name
+    Public Property Type As enumMeetingReferences = enumMeetingReferences.None Implements iReferences.Type
 
     Public Sub New()
         dbTableName = "C_HauptUserKonstantenKalenderFilter"

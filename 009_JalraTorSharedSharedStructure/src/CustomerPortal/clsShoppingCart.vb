@@ -33,7 +33,7 @@ Public Class clsShoppingCart
     ''' Table and key names can be set per instance; these defaults hold unless a caller overwrites
     ''' them.
     ''' </summary>
-    Public Property dbTableName As String = "AC_Shop_Warenkorb" Implements iTableSettings.dbTableName
-    Public Property dbPrimaryFieldName As String = "ShopWk_IdKey" Implements iTableSettings.dbPrimaryFieldName
+    Public Property dbTableName As String = "AC_Shop_Warenkorb" Implements iTableSettings.TableName, iDatabaseItem.dbTableName
+    Public Property dbPrimaryFieldName As String = "ShopWk_IdKey" Implements iTableSettings.PrimaryFieldName, iDatabaseItem.dbPrimaryFieldName
 End Class
 End Namespace

@@ -27,7 +27,7 @@ Public Class clsShoppingCartPosition
     Public Property AdditionalRequest_Title As String
     Public Property AdditionalRequest_Value As String
 
-    Public Property dbTableName As String = "AD_Shop_WarenkorbSubPosition" Implements iTableSettings.dbTableName
-    Public Property dbPrimaryFieldName As String = "ShopWkSubPos_IdKey" Implements iTableSettings.dbPrimaryFieldName
+    Public Property dbTableName As String = "AD_Shop_WarenkorbSubPosition" Implements iTableSettings.TableName, iDatabaseItem.dbTableName
+    Public Property dbPrimaryFieldName As String = "ShopWkSubPos_IdKey" Implements iTableSettings.PrimaryFieldName, iDatabaseItem.dbPrimaryFieldName
 End Class
 End Namespace

@@ -41,7 +41,7 @@ Namespace Dashboard
       If Not TypeOf Item Is clsDashboardItemOrderInfoShippingDate Then Return Nothing
 
       Dim Obj As clsDashboardItemOrderInfoShippingDate = CType(Item, clsDashboardItemOrderInfoShippingDate)
-      Result = Result = ((New Nullable(Of enumPriority)(Priority)).IsLower((New Nullable(Of enumPriority)(Obj.Priority))))
+      Result = ((New Nullable(Of enumPriority)(Priority)).IsLower((New Nullable(Of enumPriority)(Obj.Priority))))
 
       Return Result
 
@@ -54,7 +54,7 @@ Namespace Dashboard
       If Not TypeOf Item Is clsDashboardItemOrderInfoShippingDate Then Return Nothing
 
       Dim Obj As clsDashboardItemOrderInfoShippingDate = CType(Item, clsDashboardItemOrderInfoShippingDate)
-      Result = Result = ((New Nullable(Of enumPriority)(Priority)).IsUpper((New Nullable(Of enumPriority)(Obj.Priority))))
+      Result = ((New Nullable(Of enumPriority)(Priority)).IsUpper((New Nullable(Of enumPriority)(Obj.Priority))))
 
       Return Result
 

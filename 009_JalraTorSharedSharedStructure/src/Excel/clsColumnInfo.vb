@@ -10,7 +10,7 @@ Namespace Excel
         Public Property ColumnType As TEnum Implements iColumnInfo(Of TEnum, TClass).ColumnType
         Public Property Title As String = "" Implements iColumnInfo(Of TEnum, TClass).Title
         Public Property Style As clsRangeFormatBase = Nothing Implements iColumnInfo(Of TEnum, TClass).Style
-        Public Overridable ReadOnly Property IsMethode As Boolean
+        Public Overridable ReadOnly Property IsMethode As Boolean Implements iColumnInfo.IsMethode
             Get
                 Return False
             End Get
@@ -19,33 +19,33 @@ Namespace Excel
         ''' When a subclass returns True, TrueValue and FalseValue give the yes/no text shown for
         ''' the column.
         ''' </summary>
-        Public Overridable ReadOnly Property IsBoolean As Boolean
+        Public Overridable ReadOnly Property IsBoolean As Boolean Implements iColumnInfo.IsBoolean
             Get
                 Return False
             End Get
         End Property
-        Public Overridable ReadOnly Property TrueValue As String
+        Public Overridable ReadOnly Property TrueValue As String Implements iColumnInfo.TrueValue
             Get
                 Return "Ja"
             End Get
         End Property
-        Public Overridable ReadOnly Property FalseValue As String
+        Public Overridable ReadOnly Property FalseValue As String Implements iColumnInfo.FalseValue
             Get
                 Return "Nein"
             End Get
         End Property
-        Public Property DisplayInFooter As Boolean
-        Public Property IsEditable As Boolean = False
+        Public Property DisplayInFooter As Boolean Implements iColumnInfo.DisplayInFooter
+        Public Property IsEditable As Boolean = False Implements iColumnInfo.IsEditable
 
-        Public MustOverride Function GetValue(ByVal Item As TClass, ByVal TargetDate As Date?) As Object
-        Public MustOverride Function GetFooterValue(ByVal Items As IEnumerable(Of TClass), ByVal TargetDate As Date?) As Object
-        Public MustOverride Function GetValueStyle(ByVal Item As TClass, ByVal TargetDate As Date?) As clsRangeFormatBase
+        Public MustOverride Function GetValue(ByVal Item As TClass, ByVal TargetDate As Date?) As Object Implements iColumnInfo(Of TEnum, TClass).GetValue
+        Public MustOverride Function GetFooterValue(ByVal Items As IEnumerable(Of TClass), ByVal TargetDate As Date?) As Object Implements iColumnInfo(Of TEnum, TClass).GetFooterValue
+        Public MustOverride Function GetValueStyle(ByVal Item As TClass, ByVal TargetDate As Date?) As clsRangeFormatBase Implements iColumnInfo(Of TEnum, TClass).GetValueStyle
         ''' <summary>
         ''' Returns the enum member name of ColumnType, used as the binding name. It returns Nothing
         ''' when TEnum is not an enum, when ColumnType is Nothing, or when the value matches no
         ''' defined member.
         ''' </summary>
-        Public Overridable Function GetBindingName() As String
+        Public Overridable Function GetBindingName() As String Implements iColumnInfo.GetBindingName
             If TypeOf Me.ColumnType Is [Enum] Then
                 Return [Enum].GetName(Me.ColumnType.GetType, Me.ColumnType)
             Else

@@ -23,6 +23,8 @@ Namespace Excel
     Public Interface iColumnInfo(Of TEnum, TClass)
         Inherits iColumnInfo
 
+        Property ColumnType As TEnum
+
         ''' <summary>
         ''' TargetDate is nullable and is passed alike to the value, footer and style calls.
         ''' </summary>

@@ -21,7 +21,7 @@ Namespace FastAccess
         ''' <summary>
         ''' sets or gets a value that indicates the Save Information for the entry
         ''' </summary>
-        Public Property clsSaveInfo As CSStructure.clsSaveInfo Implements CSStructure.iTableSettings.clsSaveInfo
+        Public Property clsSaveInfo As CSStructure.clsSaveInfo
 
         ''' <summary>
         ''' returns the name of the table

@@ -33,7 +33,7 @@ Namespace FastAccess
 
         End Sub
 
-        Public Property IdKey As Long Implements CSStructure.iTableSettings.IdKey
+        Public Property IdKey As Long
 
         Public Property Login_IdKey As Long Implements iFastAccessConfig.Login_IdKey
             Get
@@ -71,15 +71,15 @@ Namespace FastAccess
             End Set
         End Property
 
-        Public Property clsSaveInfo As CSStructure.clsSaveInfo Implements CSStructure.iTableSettings.clsSaveInfo
+        Public Property clsSaveInfo As CSStructure.clsSaveInfo
 
-        Public ReadOnly Property PrimaryFieldName As String
+        Public ReadOnly Property PrimaryFieldName As String Implements CSStructure.iTableSettings.PrimaryFieldName
             Get
                 Return _dbPrimaryFieldName
             End Get
         End Property
 
-        Public ReadOnly Property TableName As String
+        Public ReadOnly Property TableName As String Implements CSStructure.iTableSettings.TableName
             Get
                 Return _dbTableName
             End Get

@@ -6,17 +6,17 @@ Namespace Statistic
         Implements ICloneable
         Implements iAgreementBilling
 
-        Public Property IdKey As Long Implements iAgreementBilling.IdKey
+        Public Property IdKey As Long
 
-        Public Property StartDate As Date? Implements iAgreementBilling.StartDate
+        Public Property StartDate As Date?
 
-        Public Property EndDate As Date? Implements iAgreementBilling.EndDate
+        Public Property EndDate As Date?
 
-        Public Property CustomerIdKey As Long Implements iAgreementBilling.CustomerIdKey
+        Public Property CustomerIdKey As Long
 
-        Public Property ObjectIdKey As Long? Implements iAgreementBilling.ObjectIdKey
+        Public Property ObjectIdKey As Long?
 
-        Public Property TargetDate As Date Implements iAgreementBilling.TargetDate
+        Public Property TargetDate As Date
         Public Property Agent1 As clsStatisticDashboard_Agent
         Public Property Agent2 As clsStatisticDashboard_Agent
         Public Property Agent3 As clsStatisticDashboard_Agent
@@ -65,6 +65,10 @@ Namespace Statistic
             Result.RunTime = RunTime
             Result.StartDate = StartDate
             Result.TargetDate = TargetDate
+            Result.BillingCounts = BillingCounts
+            Result.MonthSales = MonthSales
+            Result.YearSales = YearSales
+            Result.FullSales = FullSales
 
             ' Assigning to the function name sets the return value.
             Clone = Result

@@ -7,7 +7,7 @@ Namespace User
 
         Public Property RefreashTime As Date
         Public Property IdKey As Long Implements iUserName.IdKey
-        Public Property Name As String
+        Public Property Name As String Implements iUserName.Name
         ''' <summary>
         ''' Nothing until assigned, since no list is created here, so callers must check before
         ''' iterating.

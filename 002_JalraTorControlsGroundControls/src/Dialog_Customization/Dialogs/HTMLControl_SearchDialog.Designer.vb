@@ -26,22 +26,22 @@ Partial Class HTMLControl_SearchDialog
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(HTMLControl_SearchDialog))
         Me.ilDrive = New System.Windows.Forms.ImageList(Me.components)
-        Me.pnlBackground = New JalraTor.CSPanel()
-        Me.chkMatchCase = New JalraTor.CSCheckBox()
-        Me.chkMatchWholeWordOnly = New JalraTor.CSCheckBox()
+        Me.pnlBackground = New JalraTor.Controls.GroundControls.CSPanel()
+        Me.chkMatchCase = New JalraTor.Controls.GroundControls.CSCheckBox()
+        Me.chkMatchWholeWordOnly = New JalraTor.Controls.GroundControls.CSCheckBox()
         Me.groupBox1 = New System.Windows.Forms.GroupBox()
-        Me.lblDirection = New JalraTor.CSLabel()
-        Me.radDirectionDown = New JalraTor.CSRadioButton()
-        Me.radDirectionUp = New JalraTor.CSRadioButton()
-        Me.btnReplaceAll = New JalraTor.CSButton()
-        Me.btnReplace = New JalraTor.CSButton()
-        Me.txtReplace = New JalraTor.CSTextBox()
-        Me.lblReplace = New JalraTor.CSLabel()
-        Me.btnCancel = New JalraTor.CSButton()
-        Me.btnFindNext = New JalraTor.CSButton()
-        Me.txtSearch = New JalraTor.CSTextBox()
-        Me.lblSearch = New JalraTor.CSLabel()
-        Me.lblHeadline = New JalraTor.CSLabel()
+        Me.lblDirection = New JalraTor.Controls.GroundControls.CSLabel()
+        Me.radDirectionDown = New JalraTor.Controls.GroundControls.CSRadioButton()
+        Me.radDirectionUp = New JalraTor.Controls.GroundControls.CSRadioButton()
+        Me.btnReplaceAll = New JalraTor.Controls.GroundControls.CSButton()
+        Me.btnReplace = New JalraTor.Controls.GroundControls.CSButton()
+        Me.txtReplace = New JalraTor.Controls.GroundControls.CSTextBox()
+        Me.lblReplace = New JalraTor.Controls.GroundControls.CSLabel()
+        Me.btnCancel = New JalraTor.Controls.GroundControls.CSButton()
+        Me.btnFindNext = New JalraTor.Controls.GroundControls.CSButton()
+        Me.txtSearch = New JalraTor.Controls.GroundControls.CSTextBox()
+        Me.lblSearch = New JalraTor.Controls.GroundControls.CSLabel()
+        Me.lblHeadline = New JalraTor.Controls.GroundControls.CSLabel()
         Me.cmnuFolder = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.cmnuNewFolder = New System.Windows.Forms.ToolStripMenuItem()
         Me.cmnuRenameFolder = New System.Windows.Forms.ToolStripMenuItem()
@@ -77,7 +77,7 @@ Partial Class HTMLControl_SearchDialog
         Me.pnlBackground.FunctionActiv = False
         Me.pnlBackground.Location = New System.Drawing.Point(0, 0)
         Me.pnlBackground.Name = "pnlBackground"
-        Me.pnlBackground.PanelArt = JalraTor.CSPanel.PanelArt_Enum.Background
+        Me.pnlBackground.PanelArt = JalraTor.Controls.GroundControls.CSPanel.PanelArt_Enum.Background
         Me.pnlBackground.Size = New System.Drawing.Size(368, 142)
         Me.pnlBackground.TabIndex = 0
         '
@@ -85,7 +85,7 @@ Partial Class HTMLControl_SearchDialog
         '
         Me.chkMatchCase.AutoSize = True
         Me.chkMatchCase.BackColor = System.Drawing.Color.Transparent
-        Me.chkMatchCase.CheckBoxArt = JalraTor.CSCheckBox.CheckBoxArt_Enum.Global
+        Me.chkMatchCase.CheckBoxArt = JalraTor.Controls.GroundControls.CSCheckBox.CheckBoxArt_Enum.Global
         Me.chkMatchCase.FirstControl = False
         Me.chkMatchCase.Font = New System.Drawing.Font("Verdana", 6.75!)
         Me.chkMatchCase.ForeColor = System.Drawing.Color.FromArgb(CType(CType(85, Byte), Integer), CType(CType(89, Byte), Integer), CType(CType(134, Byte), Integer))
@@ -102,7 +102,7 @@ Partial Class HTMLControl_SearchDialog
         '
         Me.chkMatchWholeWordOnly.AutoSize = True
         Me.chkMatchWholeWordOnly.BackColor = System.Drawing.Color.Transparent
-        Me.chkMatchWholeWordOnly.CheckBoxArt = JalraTor.CSCheckBox.CheckBoxArt_Enum.Global
+        Me.chkMatchWholeWordOnly.CheckBoxArt = JalraTor.Controls.GroundControls.CSCheckBox.CheckBoxArt_Enum.Global
         Me.chkMatchWholeWordOnly.FirstControl = False
         Me.chkMatchWholeWordOnly.Font = New System.Drawing.Font("Verdana", 6.75!)
         Me.chkMatchWholeWordOnly.ForeColor = System.Drawing.Color.FromArgb(CType(CType(85, Byte), Integer), CType(CType(89, Byte), Integer), CType(CType(134, Byte), Integer))
@@ -134,7 +134,7 @@ Partial Class HTMLControl_SearchDialog
         Me.lblDirection.Font = New System.Drawing.Font("Verdana", 6.75!)
         Me.lblDirection.ForeColor = System.Drawing.Color.FromArgb(CType(CType(71, Byte), Integer), CType(CType(71, Byte), Integer), CType(CType(81, Byte), Integer))
         Me.lblDirection.HeadlineActiv = False
-        Me.lblDirection.LabelArt = JalraTor.CSLabel.LabelArt_Enum.Caption
+        Me.lblDirection.LabelArt = JalraTor.Controls.GroundControls.CSLabel.LabelArt_Enum.Caption
         Me.lblDirection.Language = Nothing
         Me.lblDirection.Location = New System.Drawing.Point(6, 1)
         Me.lblDirection.Name = "lblDirection"
@@ -154,7 +154,7 @@ Partial Class HTMLControl_SearchDialog
         Me.radDirectionDown.LastControl = False
         Me.radDirectionDown.Location = New System.Drawing.Point(66, 19)
         Me.radDirectionDown.Name = "radDirectionDown"
-        Me.radDirectionDown.RadioButtonArt = JalraTor.CSRadioButton.RadioButtonArt_Enum.NORMAL
+        Me.radDirectionDown.RadioButtonArt = JalraTor.Controls.GroundControls.CSRadioButton.RadioButtonArt_Enum.NORMAL
         Me.radDirectionDown.Size = New System.Drawing.Size(59, 16)
         Me.radDirectionDown.TabIndex = 1
         Me.radDirectionDown.TabStop = True
@@ -172,7 +172,7 @@ Partial Class HTMLControl_SearchDialog
         Me.radDirectionUp.LastControl = False
         Me.radDirectionUp.Location = New System.Drawing.Point(6, 19)
         Me.radDirectionUp.Name = "radDirectionUp"
-        Me.radDirectionUp.RadioButtonArt = JalraTor.CSRadioButton.RadioButtonArt_Enum.NORMAL
+        Me.radDirectionUp.RadioButtonArt = JalraTor.Controls.GroundControls.CSRadioButton.RadioButtonArt_Enum.NORMAL
         Me.radDirectionUp.Size = New System.Drawing.Size(46, 16)
         Me.radDirectionUp.TabIndex = 0
         Me.radDirectionUp.TabStop = True
@@ -182,7 +182,7 @@ Partial Class HTMLControl_SearchDialog
         'btnReplaceAll
         '
         Me.btnReplaceAll.BackColor = System.Drawing.Color.FromArgb(CType(CType(85, Byte), Integer), CType(CType(89, Byte), Integer), CType(CType(134, Byte), Integer))
-        Me.btnReplaceAll.ButtonArt = JalraTor.CSButton.ButtonArt_Enum.Functions
+        Me.btnReplaceAll.ButtonArt = JalraTor.Controls.GroundControls.CSButton.ButtonArt_Enum.Functions
         Me.btnReplaceAll.ButtonOptionActiveClick = False
         Me.btnReplaceAll.ExistingRecords = CType(0, Long)
         Me.btnReplaceAll.ExistingRecordsShow = True
@@ -202,7 +202,7 @@ Partial Class HTMLControl_SearchDialog
         'btnReplace
         '
         Me.btnReplace.BackColor = System.Drawing.Color.FromArgb(CType(CType(85, Byte), Integer), CType(CType(89, Byte), Integer), CType(CType(134, Byte), Integer))
-        Me.btnReplace.ButtonArt = JalraTor.CSButton.ButtonArt_Enum.Functions
+        Me.btnReplace.ButtonArt = JalraTor.Controls.GroundControls.CSButton.ButtonArt_Enum.Functions
         Me.btnReplace.ButtonOptionActiveClick = False
         Me.btnReplace.ExistingRecords = CType(0, Long)
         Me.btnReplace.ExistingRecordsShow = True
@@ -246,8 +246,8 @@ Partial Class HTMLControl_SearchDialog
         Me.txtReplace.Size = New System.Drawing.Size(190, 20)
         Me.txtReplace.SurpressSelectionOnFocusComplete = False
         Me.txtReplace.TabIndex = 18
-        Me.txtReplace.TextBoxArt = JalraTor.CSTextBox.TextboxArt_Enum.Normal
-        Me.txtReplace.TextBoxSelectionCharacter = JalraTor.CSTextBox.TextBoxSelectionCharacter_Enum.NONE
+        Me.txtReplace.TextBoxArt = JalraTor.Controls.GroundControls.CSTextBox.TextboxArt_Enum.Normal
+        Me.txtReplace.TextBoxSelectionCharacter = JalraTor.Controls.GroundControls.CSTextBox.TextBoxSelectionCharacter_Enum.NONE
         Me.txtReplace.Warning = False
         '
         'lblReplace
@@ -258,7 +258,7 @@ Partial Class HTMLControl_SearchDialog
         Me.lblReplace.Font = New System.Drawing.Font("Verdana", 6.75!)
         Me.lblReplace.ForeColor = System.Drawing.Color.FromArgb(CType(CType(71, Byte), Integer), CType(CType(71, Byte), Integer), CType(CType(81, Byte), Integer))
         Me.lblReplace.HeadlineActiv = False
-        Me.lblReplace.LabelArt = JalraTor.CSLabel.LabelArt_Enum.Caption
+        Me.lblReplace.LabelArt = JalraTor.Controls.GroundControls.CSLabel.LabelArt_Enum.Caption
         Me.lblReplace.Language = Nothing
         Me.lblReplace.Location = New System.Drawing.Point(4, 56)
         Me.lblReplace.Name = "lblReplace"
@@ -269,7 +269,7 @@ Partial Class HTMLControl_SearchDialog
         'btnCancel
         '
         Me.btnCancel.BackColor = System.Drawing.Color.FromArgb(CType(CType(85, Byte), Integer), CType(CType(89, Byte), Integer), CType(CType(134, Byte), Integer))
-        Me.btnCancel.ButtonArt = JalraTor.CSButton.ButtonArt_Enum.Functions
+        Me.btnCancel.ButtonArt = JalraTor.Controls.GroundControls.CSButton.ButtonArt_Enum.Functions
         Me.btnCancel.ButtonOptionActiveClick = False
         Me.btnCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.btnCancel.ExistingRecords = CType(0, Long)
@@ -290,7 +290,7 @@ Partial Class HTMLControl_SearchDialog
         'btnFindNext
         '
         Me.btnFindNext.BackColor = System.Drawing.Color.FromArgb(CType(CType(85, Byte), Integer), CType(CType(89, Byte), Integer), CType(CType(134, Byte), Integer))
-        Me.btnFindNext.ButtonArt = JalraTor.CSButton.ButtonArt_Enum.Functions
+        Me.btnFindNext.ButtonArt = JalraTor.Controls.GroundControls.CSButton.ButtonArt_Enum.Functions
         Me.btnFindNext.ButtonOptionActiveClick = False
         Me.btnFindNext.ExistingRecords = CType(0, Long)
         Me.btnFindNext.ExistingRecordsShow = True
@@ -334,8 +334,8 @@ Partial Class HTMLControl_SearchDialog
         Me.txtSearch.Size = New System.Drawing.Size(190, 20)
         Me.txtSearch.SurpressSelectionOnFocusComplete = False
         Me.txtSearch.TabIndex = 17
-        Me.txtSearch.TextBoxArt = JalraTor.CSTextBox.TextboxArt_Enum.Normal
-        Me.txtSearch.TextBoxSelectionCharacter = JalraTor.CSTextBox.TextBoxSelectionCharacter_Enum.NONE
+        Me.txtSearch.TextBoxArt = JalraTor.Controls.GroundControls.CSTextBox.TextboxArt_Enum.Normal
+        Me.txtSearch.TextBoxSelectionCharacter = JalraTor.Controls.GroundControls.CSTextBox.TextBoxSelectionCharacter_Enum.NONE
         Me.txtSearch.Warning = False
         '
         'lblSearch
@@ -346,7 +346,7 @@ Partial Class HTMLControl_SearchDialog
         Me.lblSearch.Font = New System.Drawing.Font("Verdana", 6.75!)
         Me.lblSearch.ForeColor = System.Drawing.Color.FromArgb(CType(CType(71, Byte), Integer), CType(CType(71, Byte), Integer), CType(CType(81, Byte), Integer))
         Me.lblSearch.HeadlineActiv = False
-        Me.lblSearch.LabelArt = JalraTor.CSLabel.LabelArt_Enum.Caption
+        Me.lblSearch.LabelArt = JalraTor.Controls.GroundControls.CSLabel.LabelArt_Enum.Caption
         Me.lblSearch.Language = Nothing
         Me.lblSearch.Location = New System.Drawing.Point(4, 27)
         Me.lblSearch.Name = "lblSearch"
@@ -363,7 +363,7 @@ Partial Class HTMLControl_SearchDialog
         Me.lblHeadline.Font = New System.Drawing.Font("Verdana", 8.0!)
         Me.lblHeadline.ForeColor = System.Drawing.Color.FromArgb(CType(CType(85, Byte), Integer), CType(CType(89, Byte), Integer), CType(CType(134, Byte), Integer))
         Me.lblHeadline.HeadlineActiv = True
-        Me.lblHeadline.LabelArt = JalraTor.CSLabel.LabelArt_Enum.Headline
+        Me.lblHeadline.LabelArt = JalraTor.Controls.GroundControls.CSLabel.LabelArt_Enum.Headline
         Me.lblHeadline.Language = Nothing
         Me.lblHeadline.Location = New System.Drawing.Point(1, 1)
         Me.lblHeadline.Name = "lblHeadline"
@@ -418,8 +418,8 @@ Partial Class HTMLControl_SearchDialog
 
     End Sub
     Friend WithEvents ilDrive As System.Windows.Forms.ImageList
-    Friend WithEvents pnlBackground As JalraTor.CSPanel
-    Friend WithEvents lblHeadline As JalraTor.CSLabel
+    Friend WithEvents pnlBackground As JalraTor.Controls.GroundControls.CSPanel
+    Friend WithEvents lblHeadline As JalraTor.Controls.GroundControls.CSLabel
     Friend WithEvents cmnuFolder As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents cmnuNewFolder As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents cmnuRenameFolder As System.Windows.Forms.ToolStripMenuItem
@@ -427,20 +427,20 @@ Partial Class HTMLControl_SearchDialog
 
 #Region "Components"
 
-    Private WithEvents chkMatchCase As JalraTor.CSCheckBox
-    Private WithEvents chkMatchWholeWordOnly As JalraTor.CSCheckBox
+    Private WithEvents chkMatchCase As JalraTor.Controls.GroundControls.CSCheckBox
+    Private WithEvents chkMatchWholeWordOnly As JalraTor.Controls.GroundControls.CSCheckBox
     Private WithEvents groupBox1 As System.Windows.Forms.GroupBox
-    Private WithEvents btnReplaceAll As JalraTor.CSButton
-    Private WithEvents btnReplace As JalraTor.CSButton
-    Private WithEvents txtReplace As JalraTor.CSTextBox
-    Private WithEvents lblReplace As JalraTor.CSLabel
-    Private WithEvents btnCancel As JalraTor.CSButton
-    Private WithEvents btnFindNext As JalraTor.CSButton
-    Private WithEvents txtSearch As JalraTor.CSTextBox
-    Private WithEvents lblSearch As JalraTor.CSLabel
-    Private WithEvents lblDirection As JalraTor.CSLabel
-    Private WithEvents radDirectionDown As JalraTor.CSRadioButton
-    Private WithEvents radDirectionUp As JalraTor.CSRadioButton
+    Private WithEvents btnReplaceAll As JalraTor.Controls.GroundControls.CSButton
+    Private WithEvents btnReplace As JalraTor.Controls.GroundControls.CSButton
+    Private WithEvents txtReplace As JalraTor.Controls.GroundControls.CSTextBox
+    Private WithEvents lblReplace As JalraTor.Controls.GroundControls.CSLabel
+    Private WithEvents btnCancel As JalraTor.Controls.GroundControls.CSButton
+    Private WithEvents btnFindNext As JalraTor.Controls.GroundControls.CSButton
+    Private WithEvents txtSearch As JalraTor.Controls.GroundControls.CSTextBox
+    Private WithEvents lblSearch As JalraTor.Controls.GroundControls.CSLabel
+    Private WithEvents lblDirection As JalraTor.Controls.GroundControls.CSLabel
+    Private WithEvents radDirectionDown As JalraTor.Controls.GroundControls.CSRadioButton
+    Private WithEvents radDirectionUp As JalraTor.Controls.GroundControls.CSRadioButton
 #End Region
 
 End Class

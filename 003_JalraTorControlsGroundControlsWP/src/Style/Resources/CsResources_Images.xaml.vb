@@ -8,7 +8,7 @@ Partial Public Class Images
     End Sub
 
     Private Sub SetImageSourceAsync(Key As String, Image As Drawing.Image)
-        Dim ImgSource As Media.ImageSource = ImageToImageSource(Image)
+        Dim ImgSource As Media.ImageSource = CsFunction.ImageToImageSource(Image)
         Me(Key) = ImgSource
     End Sub
 

@@ -37,8 +37,8 @@ Namespace Window.Dialog
             newButton.Content = Text.Replace("&", "_")
 
             ' If both actions are set, one click runs both.
-            If Ac IsNot Nothing Then AddHandler newButton.Click, Sub() Ac()
-            If AcSender IsNot Nothing Then AddHandler newButton.Click, Sub(sSender As Object, sE As RoutedEventArgs) AcSender(sSender)
+            If Ac IsNot Nothing Then AddHandler newButton.Click, Sub() Ac.Invoke()
+            If AcSender IsNot Nothing Then AddHandler newButton.Click, Sub(sSender As Object, sE As RoutedEventArgs) AcSender.Invoke(sSender)
 
             Return newButton
         End Function

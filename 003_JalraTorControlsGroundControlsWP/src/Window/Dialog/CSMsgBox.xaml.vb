@@ -63,9 +63,32 @@ Partial Public Class CSMsgBox : Inherits CSWindow : Implements INotifyPropertyCh
                         DialogButton2 = New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 1, .Tag = enumDialogResult.No, .Text = CSLanguageInit.CSlanguage.btn_MessageBox_Delete.Normal.Text}
                         DialogButton3 = New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 2, .Tag = enumDialogResult.Cancel, .Text = CSLanguageInit.CSlanguage.btn_MessageBox_Cancel.Normal.Text}
                 End Select
+                PlaceDialogButtons()
             End If
         End Set
     End Property
+
+    ''' <summary>
+    ''' Puts the buttons of DialogButton1 to 5 into the footer panel of their Position, in
+    ''' PositionIndex order, each reporting its click to CSButton_Click.
+    ''' </summary>
+    Private Sub PlaceDialogButtons()
+        spnlFooterLeft.Children.Clear()
+        spnlFooterCenter.Children.Clear()
+        spnlFooterRight.Children.Clear()
+        For Each oDialogButton In {DialogButton1, DialogButton2, DialogButton3, DialogButton4, DialogButton5}.Where(Function(obj) obj IsNot Nothing).OrderBy(Function(obj) obj.PositionIndex)
+            Dim oButton As CSButton = oDialogButton.GetNewButton()
+            AddHandler oButton.Click, AddressOf CSButton_Click
+            Select Case oDialogButton.Position
+                Case enumDialogButtonPosition.Left
+                    spnlFooterLeft.Children.Add(oButton)
+                Case enumDialogButtonPosition.Center
+                    spnlFooterCenter.Children.Add(oButton)
+                Case Else
+                    spnlFooterRight.Children.Add(oButton)
+            End Select
+        Next
+    End Sub
 
     Public Property DialogButton1 As clsDialogButton = Nothing
     Public Property DialogButton2 As clsDialogButton = Nothing
@@ -234,15 +257,15 @@ Partial Public Class CSMsgBox : Inherits CSWindow : Implements INotifyPropertyCh
             Return _Focus
         End Get
         Set(value As enumFocus)
-            ' Focus is only applied when the value changes and the right footer panel already
-            ' holds buttons. Otherwise only the stored value is updated.
+            ' Focus is only applied when the value changes and the centre footer panel, where
+            ' the buttons stand, already holds buttons. Otherwise only the stored value is updated.
             If Not Equals(_Focus, value) Then
                 _Focus = value
-                If spnlFooterRight IsNot Nothing AndAlso spnlFooterRight.Children.Count > 0 Then
+                If spnlFooterCenter IsNot Nothing AndAlso spnlFooterCenter.Children.Count > 0 Then
                     If Not _Focus = enumFocus.CsNoFocus Then
                         ' The first button whose Tag matches gets focus. Buttons without an
                         ' enumDialogResult Tag are skipped.
-                        For Each oButton In spnlFooterRight.Children.OfType(Of CSButton)()
+                        For Each oButton In spnlFooterCenter.Children.OfType(Of CSButton)()
                             If oButton.Tag IsNot Nothing AndAlso TypeOf (oButton.Tag) Is enumDialogResult Then
                                 Dim eResult As enumDialogResult = CType(oButton.Tag, enumDialogResult)
                                 Select Case _Focus

@@ -38,11 +38,11 @@ Namespace Window.Dialog
             Dim WHeight As Integer = 150
             MessageText = Msg
 
-            ' These bindings look up an ancestor window by type, so they only resolve once the
-            ' controls are inside that window's tree.
-            lblMessage.SetBinding(ContentControl.ContentProperty, New Binding("MessageText") With {.RelativeSource = New RelativeSource(RelativeSourceMode.FindAncestor) With {.AncestorType = GetType(CSMsgBox)}})
-            cbxMessage.SetBinding(ToggleButton.IsCheckedProperty, New Binding("IsCheckboxChecked") With {.RelativeSource = New RelativeSource(RelativeSourceMode.FindAncestor) With {.AncestorType = GetType(CSMsgBox)}})
-            cbxMessage.SetBinding(ContentControl.ContentProperty, New Binding("CheckboxText") With {.RelativeSource = New RelativeSource(RelativeSourceMode.FindAncestor) With {.AncestorType = GetType(CSMsgBox)}})
+            ' These bindings look up this message box by type, so they only resolve once the
+            ' controls are inside its tree.
+            lblMessage.SetBinding(ContentControl.ContentProperty, New Binding("MessageText") With {.RelativeSource = New RelativeSource(RelativeSourceMode.FindAncestor) With {.AncestorType = GetType(_CSMsgBox)}})
+            cbxMessage.SetBinding(ToggleButton.IsCheckedProperty, New Binding("IsCheckboxChecked") With {.RelativeSource = New RelativeSource(RelativeSourceMode.FindAncestor) With {.AncestorType = GetType(_CSMsgBox)}})
+            cbxMessage.SetBinding(ContentControl.ContentProperty, New Binding("CheckboxText") With {.RelativeSource = New RelativeSource(RelativeSourceMode.FindAncestor) With {.AncestorType = GetType(_CSMsgBox)}})
 
             Dim grdMessage As CSGrid = New CSGrid()
 
@@ -59,7 +59,7 @@ Namespace Window.Dialog
             Dim adv As New RowDefinition() With {.Height = New GridLength(0, GridUnitType.Pixel)}
             Dim sty As System.Windows.Style = New System.Windows.Style(GetType(RowDefinition))
             Dim tg As DataTrigger = New DataTrigger() With {.Value = True}
-            tg.Binding = New Binding("WithCheckbox") With {.RelativeSource = New RelativeSource(RelativeSourceMode.FindAncestor) With {.AncestorType = GetType(CSMsgBox)}}
+            tg.Binding = New Binding("WithCheckbox") With {.RelativeSource = New RelativeSource(RelativeSourceMode.FindAncestor) With {.AncestorType = GetType(_CSMsgBox)}}
             Dim setter As New Setter(RowDefinition.HeightProperty, New GridLength(0, GridUnitType.Auto))
             tg.Setters.Add(setter)
             sty.Triggers.Clear()

@@ -247,16 +247,16 @@ Namespace Calendar.Date
         ''' <returns></returns>
         ''' <remarks></remarks>
         Public Function Contains(ByVal Range1 As iDateRange, ByVal Range2 As iDateRange) As enumContainsInRange
-            Dim ret As enumContainsInRange = enumContainsInRange.NoRange
+            Dim ret As enumContainsInRange = enumContainsInRange.None
             If Range1 IsNot Nothing AndAlso Range2 IsNot Nothing Then
-                ' Both dates are compared by day only. InRange needs Range1 to cover Range2 at
+                ' Both dates are compared by day only. Full needs Range1 to cover Range2 at
                 ' both ends, so Range1 is the container and argument order matters. A missing
                 ' start or end on either side fails this test, and the pair then falls to the
                 ' overlap check.
                 If LowerEqual(Date1:=Range1.StartDate, Date2:=Range2.StartDate) AndAlso GreaterEqual(Date1:=Range1.EndDate, Date2:=Range2.EndDate) Then
-                    ret = enumContainsInRange.InRange
+                    ret = enumContainsInRange.Full
                 ElseIf IsInRange(Range1:=Range1, Range2:=Range2) Then
-                    ret = enumContainsInRange.Conflict
+                    ret = enumContainsInRange.[Partial]
                 End If
             End If
 
@@ -546,10 +546,10 @@ Namespace Calendar.Date
                         ' constructor throw in years that are not leap years.
                         Dim testdate As New Date(y, BaseDate.Month, BaseDate.Day)
 
-                        ' Any result other than NoRange, that is containment or overlap at day
+                        ' Any result other than None, that is containment or overlap at day
                         ' level, keeps that year's date. Dates are added in ascending year order.
                         Select Case Contains(New SimpleDateRange(testdate), Range)
-                            Case Is <> enumContainsInRange.NoRange
+                            Case Is <> enumContainsInRange.None
                                 ret.Add(testdate)
                         End Select
 
@@ -561,7 +561,7 @@ Namespace Calendar.Date
                     Dim testdate As New Date(Range.StartDate.Value.Year, BaseDate.Month, BaseDate.Day)
 
                     Select Case Contains(New SimpleDateRange(testdate), Range)
-                        Case Is <> enumContainsInRange.NoRange
+                        Case Is <> enumContainsInRange.None
                             ret.Add(testdate)
                     End Select
                 End If

@@ -49,16 +49,4 @@ Namespace Validate.Dorlaza
 
     End Class
 
-    Public Enum enumValidateDorlazaWeekArticleState
-        None
-        NoSalesInfo
-        ArticleName2MissingStartingChar
-        SalesInfoVeUnequalArticleName2
-    End Enum
-
-    Public Enum enumValidateDorlazaWeekAgreementState
-        None
-        UnequalSumValue
-        UnequalRunTime
-    End Enum
 End Namespace

@@ -13,7 +13,6 @@ Namespace Excel.Statistic.DORLAZA
         End Sub
         Public Property MainType As Excel.Statistic.PilotList.enumPilotListMainType
 
-        Private Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
         ''' <summary>
         ''' Raises the event for the given property name. The auto-properties in this file do not
         ''' call it themselves.

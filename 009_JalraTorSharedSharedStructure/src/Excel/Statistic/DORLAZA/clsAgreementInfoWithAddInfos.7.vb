@@ -29,12 +29,12 @@ Namespace Excel.Statistic.DORLAZA
             Dim CanTeamLeader2 As Boolean = (Item.Upseller2_IdKey.HasValue AndAlso Item.Upseller2_IdKey.Value >= 0)
 
             ' Divisors for each combination of extra roles: matMod is the main agent's share,
-            ' matMod1 Agent3's, matMod2 Upseller1's and matMod3 Upseller2's. In the five listed
+            ' matMod1 Agent3's, matMod2 Upseller1's and matMod3 Upseller2's. In the seven listed
             ' branches the reciprocals add up to one, so the split records together keep the
             ' original totals. With PositionFullValue 1000, all three roles give 250 to each of
             ' four records. Agent3 with Upseller1 gives 250, 250 and 500 for Upseller1. Both
             ' upsellers without Agent3 give 500 for the main agent and 250 for each upseller. A
-            ' single extra role gives 500 and 500. In these five branches a divisor of zero only
+            ' single extra role gives 500 and 500. In these seven branches a divisor of zero only
             ' belongs to a role that is absent.
             If CanAgent3 = True And CanTeamLeader1 = True And CanTeamLeader2 = True Then
                 matMod = 4
@@ -61,6 +61,16 @@ Namespace Excel.Statistic.DORLAZA
                 matMod1 = 2
                 matMod2 = 0
                 matMod3 = 0
+            ElseIf CanAgent3 = True And CanTeamLeader1 = False And CanTeamLeader2 = True Then
+                matMod = 4
+                matMod1 = 4
+                matMod2 = 0
+                matMod3 = 2
+            ElseIf CanAgent3 = False And CanTeamLeader1 = False And CanTeamLeader2 = True Then
+                matMod = 2
+                matMod1 = 0
+                matMod2 = 0
+                matMod3 = 2
             Else
                 ' With no extra role the main share stays whole, and the record is returned below
                 ' without a split.

@@ -240,12 +240,12 @@ Namespace Excel.Statistic.DORLAZA
         ''' <summary>
         ''' All six lists stay Nothing until created. Adding to one first needs a New List.
         ''' </summary>
-        Private _ListAppendAgreementMovements As List(Of DralaVex.clsAgreementSubProvisionPayment)
-        Private _ListAppendAgreementMovements_Agent1_SpecialPayment As List(Of DralaVex.clsAgreementSubProvisionPayment)
-        Private _ListAppendAgreementMovements_Agent1_AdditionalAdvance As List(Of DralaVex.clsAgreementSubProvisionPayment)
-        Private _ListAppendAgreementMovements_Agent1_SpecialPaymentIncentive As List(Of DralaVex.clsAgreementSubProvisionPayment)
-        Private _ListAppendAgreementMovements_Agent1_FocusBoni As List(Of DralaVex.clsAgreementSubProvisionPayment)
-        Private _ListAppendAgreementMovements_Agent1_FocusBoniManually As List(Of DralaVex.clsAgreementSubProvisionPayment)
+        Private _ListAppendAgreementMovements As List(Of CSStructure.clsAgreementSubProvisionPayment)
+        Private _ListAppendAgreementMovements_Agent1_SpecialPayment As List(Of CSStructure.clsAgreementSubProvisionPayment)
+        Private _ListAppendAgreementMovements_Agent1_AdditionalAdvance As List(Of CSStructure.clsAgreementSubProvisionPayment)
+        Private _ListAppendAgreementMovements_Agent1_SpecialPaymentIncentive As List(Of CSStructure.clsAgreementSubProvisionPayment)
+        Private _ListAppendAgreementMovements_Agent1_FocusBoni As List(Of CSStructure.clsAgreementSubProvisionPayment)
+        Private _ListAppendAgreementMovements_Agent1_FocusBoniManually As List(Of CSStructure.clsAgreementSubProvisionPayment)
 
         Private _Agent3_AdvanceMaxMonth As Integer?
         Private _Upseller1_AdvanceMaxMonth As Integer?

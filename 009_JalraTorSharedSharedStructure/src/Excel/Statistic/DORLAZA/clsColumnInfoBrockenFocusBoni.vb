@@ -622,7 +622,7 @@ Public Class clsColumnInfoBrockenFocusBoni
   ''' Passes column type, title and base style to the base class and stores the five conditional
   ''' styles. Any style left Nothing is never applied.
   ''' </summary>
-  Public Sub New(ColumnType As enumColumnTypeAgreement, Title As String, Optional Style As clsRangeFormatBase = Nothing, Optional Style_SameMonth As clsRangeFormatBase = Nothing, Optional Style_Agent1_InActiv As clsRangeFormatBase = Nothing, Optional Style_Agent2_InActiv As clsRangeFormatBase = Nothing, Optional Style_Agent3_InActiv As clsRangeFormatBase = Nothing, Optional Style_IsMultiAgent As clsRangeFormatBase = Nothing)
+  Public Sub New(ColumnType As enumColumnTypeBrockenFocusBoni, Title As String, Optional Style As clsRangeFormatBase = Nothing, Optional Style_SameMonth As clsRangeFormatBase = Nothing, Optional Style_Agent1_InActiv As clsRangeFormatBase = Nothing, Optional Style_Agent2_InActiv As clsRangeFormatBase = Nothing, Optional Style_Agent3_InActiv As clsRangeFormatBase = Nothing, Optional Style_IsMultiAgent As clsRangeFormatBase = Nothing)
     MyBase.New(ColumnType, Title, Style)
     Me.Style_SameMonth = Style_SameMonth
     Me.Style_Agent1_InActiv = Style_Agent1_InActiv

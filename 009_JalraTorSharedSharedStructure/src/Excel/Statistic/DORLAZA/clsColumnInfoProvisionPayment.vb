@@ -519,12 +519,10 @@ Public Class clsColumnInfoProvisionPayment
     End Sub
 
     ''' <summary>
-    ''' The column type arrives as enumColumnTypeAgreement and is converted by its numeric value.
-    ''' Both enums must give the same number to the intended column, or the column reads a different
-    ''' field.
+    ''' The column type is the payment column itself.
     ''' </summary>
-    Sub New(ColumnType As enumColumnTypeAgreement, Title As String, Optional Style As clsRangeFormatBase = Nothing, Optional Style_SameMonth As clsRangeFormatBase = Nothing, Optional Style_Agent1_InActiv As clsRangeFormatBase = Nothing, Optional Style_Agent2_InActiv As clsRangeFormatBase = Nothing, Optional Style_Agent3_InActiv As clsRangeFormatBase = Nothing, Optional Style_IsMultiAgent As clsRangeFormatBase = Nothing)
-        MyBase.New(CType(ColumnType, enumColumnTypePayment), Title, Style)
+    Sub New(ColumnType As enumColumnTypePayment, Title As String, Optional Style As clsRangeFormatBase = Nothing, Optional Style_SameMonth As clsRangeFormatBase = Nothing, Optional Style_Agent1_InActiv As clsRangeFormatBase = Nothing, Optional Style_Agent2_InActiv As clsRangeFormatBase = Nothing, Optional Style_Agent3_InActiv As clsRangeFormatBase = Nothing, Optional Style_IsMultiAgent As clsRangeFormatBase = Nothing)
+        MyBase.New(ColumnType, Title, Style)
         Me.Style_SameMonth = Style_SameMonth
         Me.Style_Agent1_InActiv = Style_Agent1_InActiv
         Me.Style_Agent2_InActiv = Style_Agent2_InActiv

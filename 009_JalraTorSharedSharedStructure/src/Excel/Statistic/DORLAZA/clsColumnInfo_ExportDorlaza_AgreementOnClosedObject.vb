@@ -72,8 +72,8 @@ Public Class clsColumnInfo_ExportDorlaza_AgreementOnClosedObject
       ' Item?. turns the HasValue test into Nothing when the row itself is missing, and If treats
       ' that as false, so both a missing row and an unset flag give "-". Otherwise the cell reads
       ' "Ja" or "Nein".
-      Case enumColumnInfo_ExportDorlaza_AgreementOnClosedObject.Agreement_IsRepeated : Return If(Item?.Agreement_IsRepeated.HasValue, If(Item?.Agreement_IsRepeated, "Ja", "Nein"), "-")
-      Case enumColumnInfo_ExportDorlaza_AgreementOnClosedObject.Agreement_IsUpselling : Return If(Item?.Agreement_IsUpselling.HasValue, If(Item?.Agreement_IsUpselling, "Ja", "Nein"), "-")
+      Case enumColumnInfo_ExportDorlaza_AgreementOnClosedObject.Agreement_IsRepeated : Return If((Item?.Agreement_IsRepeated).HasValue, If(Item?.Agreement_IsRepeated, "Ja", "Nein"), "-")
+      Case enumColumnInfo_ExportDorlaza_AgreementOnClosedObject.Agreement_IsUpselling : Return If((Item?.Agreement_IsUpselling).HasValue, If(Item?.Agreement_IsUpselling, "Ja", "Nein"), "-")
 
       ' A column type without a branch here breaks into an attached debugger and otherwise leaves
       ' the cell empty. A new enum member therefore needs its own Case line.

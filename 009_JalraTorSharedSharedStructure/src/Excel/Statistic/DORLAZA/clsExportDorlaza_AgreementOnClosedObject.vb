@@ -13,71 +13,71 @@ Namespace Excel.Statistic.DORLAZA
 
 #Region "Properties"
 
-        Property Segment_IdKey As Long? Implements iAgreementBilling.Segment_IdKey
+        Property Segment_IdKey As Long?
 
-        Property Segment_Name As String Implements iAgreementBilling.Segment_Name
+        Property Segment_Name As String
 
-        Property Partner_IdKey As Long? Implements iAgreementBilling.Partner_IdKey
+        Property Partner_IdKey As Long?
 
-        Property Partner_Name As String Implements iAgreementBilling.Partner_Name
+        Property Partner_Name As String
 
-        Property Agreement_SegmentSupervisor_IdKey As Long? Implements iAgreementBilling.Agreement_SegmentSupervisor_IdKey
+        Property Agreement_SegmentSupervisor_IdKey As Long?
 
-        Property Agreement_SegmentSupervisor_MatchCode As String Implements iAgreementBilling.Agreement_SegmentSupervisor_MatchCode
+        Property Agreement_SegmentSupervisor_MatchCode As String
 
 #Region "Object"
 
-        Property Object_IdKey As Long Implements iAgreementBilling.Object_IdKey
+        Property Object_IdKey As Long
 
-        Property Object_MatchCode As String Implements iAgreementBilling.Object_MatchCode
+        Property Object_MatchCode As String
 
-        Property Object_EndDate As Date? Implements iAgreementBilling.Object_EndDate
+        Property Object_EndDate As Date?
 
-        Property Object_Nr As String Implements iAgreementBilling.Object_Nr
+        Property Object_Nr As String
 
-        Property Object_OtherInfo3 As String Implements iAgreementBilling.Object_OtherInfo3
+        Property Object_OtherInfo3 As String
 
 #End Region
 
 #Region "Customer"
 
-        Property Customer_IdKey As Long Implements iAgreementBilling.Customer_IdKey
+        Property Customer_IdKey As Long
 
-        Property Customer_MatchCode As String Implements iAgreementBilling.Customer_MatchCode
+        Property Customer_MatchCode As String
 
-        Property Customer_Number As String Implements iAgreementBilling.Customer_Number
+        Property Customer_Number As String
 
 #End Region
 
 #Region "Agreement"
 
-        Property Agreement_IdKey As Long Implements iAgreementBilling.Agreement_IdKey
+        Property Agreement_IdKey As Long
 
-        Property Agreement_StartDate As Date? Implements iAgreementBilling.Agreement_StartDate
+        Property Agreement_StartDate As Date?
 
-        Property Agreement_EndDate As Date? Implements iAgreementBilling.Agreement_EndDate
+        Property Agreement_EndDate As Date?
 
-        Property Agreement_QuitDate As Date? Implements iAgreementBilling.Agreement_QuitDate
+        Property Agreement_QuitDate As Date?
 
-        Property Agreement_IsRepeated As Boolean Implements iAgreementBilling.Agreement_IsRepeated
+        Property Agreement_IsRepeated As Boolean
 
-        Property Agreement_IsUpselling As Boolean Implements iAgreementBilling.Agreement_IsUpselling
+        Property Agreement_IsUpselling As Boolean
 
-        Property Agent1_IdKey As Long? Implements iAgreementBilling.Agent1_IdKey
+        Property Agent1_IdKey As Long?
 
-        Property Agent1_MatchCode As String Implements iAgreementBilling.Agent1_MatchCode
+        Property Agent1_MatchCode As String
 
-        Property Agent2_IdKey As Long? Implements iAgreementBilling.Agent2_IdKey
+        Property Agent2_IdKey As Long?
 
-        Property Agent2_MatchCode As String Implements iAgreementBilling.Agent2_MatchCode
+        Property Agent2_MatchCode As String
 
-        Property Upseller1_IdKey As Long? Implements iAgreementBilling.Upseller1_IdKey
+        Property Upseller1_IdKey As Long?
 
-        Property Upseller1_MatchCode As String Implements iAgreementBilling.Upseller1_MatchCode
+        Property Upseller1_MatchCode As String
 
-        Property Upseller2_IdKey As Long? Implements iAgreementBilling.Upseller2_IdKey
+        Property Upseller2_IdKey As Long?
 
-        Property Upseller2_MatchCode As String Implements iAgreementBilling.Upseller2_MatchCode
+        Property Upseller2_MatchCode As String
 
 #End Region
 
@@ -89,7 +89,7 @@ Namespace Excel.Statistic.DORLAZA
         ''' </summary>
         Property Bills As New List(Of clsExportDorlaza_Document)
 
-        ReadOnly Property Bill_Numbers As String Implements iAgreementBilling.Bill_Numbers
+        ReadOnly Property Bill_Numbers As String
             Get
                 Dim result As String = String.Empty
 
@@ -106,7 +106,7 @@ Namespace Excel.Statistic.DORLAZA
 
         End Property
 
-        ReadOnly Property Bill_TotelSum As Decimal Implements iAgreementBilling.Bill_TotelSum
+        ReadOnly Property Bill_TotelSum As Decimal
             Get
                 Dim result As Decimal = 0
 
@@ -122,7 +122,7 @@ Namespace Excel.Statistic.DORLAZA
 
         End Property
 
-        ReadOnly Property Bill_IncomingSum As Decimal Implements iAgreementBilling.Bill_IncomingSum
+        ReadOnly Property Bill_IncomingSum As Decimal
             Get
                 Dim result As Decimal = 0
 
@@ -142,30 +142,28 @@ Namespace Excel.Statistic.DORLAZA
 #Region "Agreement A240Contract"
 
         ''' <summary>
-        ''' The name differs from the interface member it implements. Callers that use
-        ''' iAgreementBilling see Agreement_BillingMode. The same applies to AgreementMode and
-        ''' RunTime.
+        ''' The billing values are what iAgreementBilling hands to the billing calculation.
         ''' </summary>
-        Property BillingMode As enumBillingMode Implements iAgreementBilling.Agreement_BillingMode
+        Property BillingMode As enumBillingMode Implements iAgreementBilling.BillingMode
 
-        Property Agreement_BillingMode_Title As String Implements iAgreementBilling.Agreement_BillingMode_Title
+        Property Agreement_BillingMode_Title As String
 
-        Property AgreementMode As enumAgreementMode Implements iAgreementBilling.Agreement_AgreementMode
+        Property AgreementMode As enumAgreementMode Implements iAgreementBilling.AgreementMode
 
 
-        Property Agreement_AgreementMode_Title As String Implements iAgreementBilling.Agreement_AgreementMode_Title
+        Property Agreement_AgreementMode_Title As String
 
-        Property RunTime As Integer Implements iAgreementBilling.Agreement_RunTime
+        Property RunTime As Integer Implements iAgreementBilling.RunTime
 
-        Property BillingCounts As Integer Implements iAgreementBilling.Agreement_BillingCounts
+        Property BillingCounts As Integer Implements iAgreementBilling.BillingCounts
 
-        Property FullSales As Decimal Implements iAgreementBilling.Agreement_FullSales
+        Property FullSales As Decimal Implements iAgreementBilling.FullSales
 
-        Property MonthSales As Decimal Implements iAgreementBilling.Agreement_MonthSales
+        Property MonthSales As Decimal Implements iAgreementBilling.MonthSales
 
-        Property YearSales As Decimal Implements iAgreementBilling.Agreement_YearSales
+        Property YearSales As Decimal Implements iAgreementBilling.YearSales
 
-        Property PositionFullSales As Decimal Implements iAgreementBilling.Agreement_PositionFullSales
+        Property PositionFullSales As Decimal Implements iAgreementBilling.PositionFullSales
 
 #End Region
 

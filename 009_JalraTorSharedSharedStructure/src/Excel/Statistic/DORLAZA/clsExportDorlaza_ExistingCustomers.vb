@@ -1,19 +1,18 @@
 Namespace Excel.Statistic.DORLAZA
 
     ''' <summary>
-    ''' Members tagged with iAgreement compile only because iAgreementBilling inherits iAgreement,
-    ''' so listing iAgreementBilling alone covers both interfaces, and this class must satisfy both.
+    ''' Holds the agreement row (iAgreement) and its billing values (iAgreementBilling).
     ''' </summary>
     Public Class clsExportDorlaza_ExistingCustomers
-        Implements SharedStructure.Statistic.iAgreementBilling
+        Implements SharedStructure.Statistic.iAgreementBilling, SharedStructure.Statistic.iAgreement
 
 
         ''' <summary>
         ''' Implements binds to the named interface member, so renaming this property keeps the
         ''' binding, but its type must stay the same as the interface member's.
         ''' </summary>
-        Public Property Customer_IdKey As Long Implements SharedStructure.Statistic.iAgreementBilling.Customer_IdKey
-        Public Property Customer_MatchCode As String Implements SharedStructure.Statistic.iAgreementBilling.Customer_MatchCode
+        Public Property Customer_IdKey As Long Implements SharedStructure.Statistic.iAgreement.Customer_IdKey
+        Public Property Customer_MatchCode As String Implements SharedStructure.Statistic.iAgreement.Customer_MatchCode
         ''' <summary>
         ''' Properties with no Implements clause, such as this one, Object_District and the two
         ''' title fields, can be seen only through this class type. Code that holds the row as
