@@ -9,9 +9,10 @@ Partial Public Class CSMenu
 #Region " Properties "
 
 #Region "MenuArt"
-    ' MenuArt is built from its full property in CSMenu.vb.
-    '<Category("Elementeigenschaften")>
-    'Public Property MenuArt As MenuArt_Enum
+#If False Then ' MenuArt is built from its full property in CSMenu.vb; this copy stays out of the build.
+    <Category("Elementeigenschaften")>
+    Public Property MenuArt As MenuArt_Enum
+#End If
 
 #End Region
 

@@ -5,6 +5,9 @@ Partial Public Class CSMenu
   '-- Languages
   Private itmlang As JalraTor.Language.Menu = Nothing
   Private _MenuArt As CSMenu.MenuArt_Enum = CSMenu.MenuArt_Enum.NORMAL
+#If False Then ' MenuItemType is built as the auto-property of CSMenu.7.vb; this field stays out of the build.
+  Private _MenuItemType As CSMenu.MenuItemType_Enum = CSMenu.MenuItemType_Enum.Unknown
+#End If
 
   Protected Overrides Sub Dispose(disposing As Boolean)
     ' Only the reference is dropped. The language object itself is not disposed here.

@@ -17,7 +17,9 @@ Partial Public Class CsTextBoxPlaceHolder
         Disabled
         Enabled
     End Enum
-    ' LinkStatus is built from its full property in CsTextBoxPlaceHolder.designer.vb.
+#If False Then ' LinkStatus is built from its full property in CsTextBoxPlaceHolder.designer.vb; this copy stays out of the build.
+    Public Property LinkStatus As enumLinkStatus
+#End If
     Public Property PlaceHolderLink() As clsPlaceHolderLink
         Get
             Return _PlaceHolderLink

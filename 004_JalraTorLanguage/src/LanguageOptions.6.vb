@@ -3,12 +3,13 @@ Imports System.ComponentModel
 Partial Public Class LanguageOptions
     Implements iLanguage_KanBan
 
-    ' Language is built once, in LanguageOptions.41.vb (with its File category); this copy stays out of the build:
-    ' <summary>
-    ' Having no Category or Description attribute, this property appears under the property grid's
-    ' default "Misc" group, and the designer serializes it as a plain value.
-    ' </summary>
-    ' Public Overridable Property Language As String
+#If False Then ' Language is built once, in LanguageOptions.41.vb (with its File category); this copy stays out of the build.
+    ''' <summary>
+    ''' Having no Category or Description attribute, this property appears under the property grid's
+    ''' default "Misc" group, and the designer serializes it as a plain value.
+    ''' </summary>
+    Public Overridable Property Language As String
+#End If
 
     ''' <summary>
     ''' Content visibility makes the designer write out the members of the existing Text object

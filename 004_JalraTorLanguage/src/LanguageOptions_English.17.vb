@@ -1,12 +1,13 @@
 Partial Public Class LanguageOptions_English
     Inherits LanguageOptions
 
-    ' Language is built once, in LanguageOptions_English.40.vb (with its File category); this copy stays out of the build:
-    ' <summary>
-    ' Carries no Category or Description attribute, so the property editor lists it in its default
-    ' Misc group with an empty description pane, apart from the areas below.
-    ' </summary>
-    ' Public Overrides Property Language As String
+#If False Then ' Language is built once, in LanguageOptions_English.40.vb (with its File category); this copy stays out of the build.
+    ''' <summary>
+    ''' Carries no Category or Description attribute, so the property editor lists it in its default
+    ''' Misc group with an empty description pane, apart from the areas below.
+    ''' </summary>
+    Public Overrides Property Language As String
+#End If
 
     ' AREA "Currency"
     <System.ComponentModel.Category("Currency"),

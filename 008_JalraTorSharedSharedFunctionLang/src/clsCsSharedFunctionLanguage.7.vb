@@ -90,7 +90,20 @@ Partial Public Class clsCsSharedFunctionLanguage
 
 	End Enum
 
-	' enumTicketState is 009's CSStructure.enumTicketState (same members and values); a copy here hid it.
+#If False Then ' enumTicketState is 009's CSStructure.enumTicketState (same members and values); this copy hid it and stays out of the build.
+	''' <summary>
+	''' Values step by ten, and stored numbers depend on them, so renumbering changes the meaning of
+	''' existing data.
+	''' </summary>
+	Enum enumTicketState
+		None = 0
+		Opened = 10
+		[Open_InternIsWaiting] = 20
+		Open_InProcess = 30
+		Closed = 40
+		Closed_Automatic = 50
+	End Enum
+#End If
 
 	Enum enumSendAutoMailCharacter
 		None = 0

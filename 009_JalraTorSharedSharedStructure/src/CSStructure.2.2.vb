@@ -5,6 +5,9 @@ Partial Public Class CSStructure
     Partial Public Class clsMailTemplate
         Implements ICloneable
 
+#If False Then ' A repeat of members that this class holds elsewhere: left out of the build.
+        Public Property MatchCode As String
+#End If
 
     End Class
 End Class

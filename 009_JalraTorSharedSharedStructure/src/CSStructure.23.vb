@@ -140,10 +140,10 @@ Partial Class CSStructure
 
                     Next
                     If .SubControls.Count > SubControls.Count Then
-                        ' Target children from this start index up to the end of the target list
-                        ' are added to SubControls_Deleted. They are not removed from .SubControls
-                        ' here.
-                        For i As Integer = SubControls.Count - If(SubControls.Count > 0, 1, 0) To .SubControls.Count - 1
+                        ' The target children beyond the source's count are added to
+                        ' SubControls_Deleted; the ones overwritten above stay. They are not
+                        ' removed from .SubControls here.
+                        For i As Integer = SubControls.Count To .SubControls.Count - 1
                             .SubControls_Deleted.Add(.SubControls(i))
                         Next
                     End If

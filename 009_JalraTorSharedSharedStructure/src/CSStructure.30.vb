@@ -256,6 +256,10 @@ Partial Public Class CSStructure
         Public Property IsSoftwareAgentBackoffice As Boolean
         Public Property IsSoftwareAgentBackofficeAdmin As Boolean
         Public Property IsAdmin As Boolean
+#If False Then ' A repeat of members that this class holds elsewhere: left out of the build.
+        Public Property UserPasswordToUpdate As Boolean
+        Public Property AgentPasswordToUpdate As Boolean
+#End If
 
     End Class
 

@@ -16,6 +16,10 @@ Partial Public Class CSStructure
 
 #Region "Privat"
 
+#If False Then ' A repeat of members that this class holds elsewhere: left out of the build.
+        Private _dbTableName As String
+        Private _dbPrimaryFieldName As String
+#End If
         Private _BasePayment_IdKey As Long?
         Private _BasePayment As clsAgreementSubProvisionPayment
 
@@ -23,6 +27,26 @@ Partial Public Class CSStructure
 
 #Region "öffentlich"
 
+#If False Then ' A repeat of members that this class holds elsewhere: left out of the build.
+        Public Property dbTableName As String
+            Get
+                Return _dbTableName
+            End Get
+            Set(AutoPropertyValue As String)
+                _dbTableName = AutoPropertyValue
+            End Set
+        End Property
+
+        Public Property dbPrimaryFieldName As String
+            Get
+                Return _dbPrimaryFieldName
+            End Get
+            Set(AutoPropertyValue As String)
+                _dbPrimaryFieldName = AutoPropertyValue
+            End Set
+        End Property
+
+#End If
         Public Property BasePayment_IdKey As Long?
             Get
                 Return _BasePayment_IdKey

@@ -283,10 +283,10 @@ Partial Public Class CSStructure
                 ret.CardNumber = fields(24).Trim(ControlChars.Quote)
                 If Not String.IsNullOrEmpty(expDateMonth) Then ret.CardExpiry = Date.Parse(expDateMonth)
                 ret.Comments = fields(26).Trim(ControlChars.Quote)
-                ' Total and discount are parsed with the current culture, unlike the item
-                ' quantities and prices, which are parsed as en-US.
-                If Not String.IsNullOrEmpty(fields(27).Trim) Then ret.Total = Decimal.Parse(fields(27).Trim(ControlChars.Quote))
-                If Not String.IsNullOrEmpty(fields(28).Trim) Then ret.DiscountAmount = Decimal.Parse(fields(28).Trim(ControlChars.Quote))
+                ' Total and discount are parsed as en-US, like the item quantities and prices: the
+                ' comma separates the fields, so the file writes amounts with a decimal point.
+                If Not String.IsNullOrEmpty(fields(27).Trim) Then ret.Total = Decimal.Parse(fields(27).Trim(ControlChars.Quote), Globalization.NumberStyles.Float, New Globalization.CultureInfo("en-US"))
+                If Not String.IsNullOrEmpty(fields(28).Trim) Then ret.DiscountAmount = Decimal.Parse(fields(28).Trim(ControlChars.Quote), Globalization.NumberStyles.Float, New Globalization.CultureInfo("en-US"))
                 ret.LinkFrom = fields(29).Trim(ControlChars.Quote)
                 ret.Warning = fields(30).Trim(ControlChars.Quote)
                 ret.AuthCode = fields(31).Trim(ControlChars.Quote)

@@ -5,6 +5,9 @@ Partial Public Class CSStructure
     Partial Public Class clsPosition
         Implements ICloneable
 
+#If False Then ' A repeat of members that this class holds elsewhere: left out of the build.
+        Public Property clsDocument As clsDocument
+#End If
 
         Public Function Clone() As Object Implements System.ICloneable.Clone
             Dim newClsPosition As New clsPosition

@@ -607,6 +607,10 @@ Partial Public Class CSStructure
 
         Public clsSaveInfo As clsSaveInfo
 
+#If False Then ' A repeat of members that this class holds elsewhere: left out of the build.
+        Public Property iGoToMain_Main_DisplayKey As enumMainDisplayKey Implements iGoToMainSub.Main_DisplayKey
+        Public Property iGoToMainSub_Sub_DisplayKey As enumAdditionalInfoDisplay Implements iGoToMainSub.Sub_DisplayKey
+#End If
 
 
         ''' <summary>

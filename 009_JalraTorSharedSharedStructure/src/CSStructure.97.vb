@@ -66,6 +66,137 @@ Partial Public Class CSStructure
     Partial Public Class clsMainAgreement_TempDataCustomer
         Implements iDatabaseItem, ICloneable
 
+#If False Then ' A repeat of members that this class holds elsewhere: left out of the build.
+        Private _BillAdr_Name2 As String
+        Private _BillAdr_Name3 As String
+        Private _BillAdr_Street As String
+        Private _BillAdr_StreetNr As String
+        Private _BillAdr_City As String
+        Private _BillAdr_Zip As String
+        Private _BillAdr_FederalState As String
+        Private _BillAdr_Additonal As String
+        Private _BillAdr_Tel As String
+        Private _BillAdr_Fax As String
+        Private _BillAdr_Mail As String
+        Private _BillAdr_BillMail As String
+
+        Private _Branche_IdKey As Nullable(Of Long)
+        Private _Branche_MatchCode As String
+
+        Public Property BillAdr_Name2 As String
+            Get
+                Return _BillAdr_Name2
+            End Get
+            Set(value As String)
+                _BillAdr_Name2 = value
+            End Set
+        End Property
+        Public Property BillAdr_Name3 As String
+            Get
+                Return _BillAdr_Name3
+            End Get
+            Set(value As String)
+                _BillAdr_Name3 = value
+            End Set
+        End Property
+        Public Property BillAdr_Street As String
+            Get
+                Return _BillAdr_Street
+            End Get
+            Set(value As String)
+                _BillAdr_Street = value
+            End Set
+        End Property
+        Public Property BillAdr_StreetNr As String
+            Get
+                Return _BillAdr_StreetNr
+            End Get
+            Set(value As String)
+                _BillAdr_StreetNr = value
+            End Set
+        End Property
+        Public Property BillAdr_City As String
+            Get
+                Return _BillAdr_City
+            End Get
+            Set(value As String)
+                _BillAdr_City = value
+            End Set
+        End Property
+        Public Property BillAdr_Zip As String
+            Get
+                Return _BillAdr_Zip
+            End Get
+            Set(value As String)
+                _BillAdr_Zip = value
+            End Set
+        End Property
+        Public Property BillAdr_FederalState As String 'Bundesland
+            Get
+                Return _BillAdr_FederalState
+            End Get
+            Set(value As String)
+                _BillAdr_FederalState = value
+            End Set
+        End Property
+        Public Property BillAdr_Additonal As String 'Zusatz
+            Get
+                Return _BillAdr_Additonal
+            End Get
+            Set(value As String)
+                _BillAdr_Additonal = value
+            End Set
+        End Property
+        Public Property BillAdr_Tel As String
+            Get
+                Return _BillAdr_Tel
+            End Get
+            Set(value As String)
+                _BillAdr_Tel = value
+            End Set
+        End Property
+        Public Property BillAdr_Fax As String
+            Get
+                Return _BillAdr_Fax
+            End Get
+            Set(value As String)
+                _BillAdr_Fax = value
+            End Set
+        End Property
+        Public Property BillAdr_Mail As String
+            Get
+                Return _BillAdr_Mail
+            End Get
+            Set(value As String)
+                _BillAdr_Mail = value
+            End Set
+        End Property
+        Public Property BillAdr_BillMail As String
+            Get
+                Return _BillAdr_BillMail
+            End Get
+            Set(value As String)
+                _BillAdr_BillMail = value
+            End Set
+        End Property
+
+        Public Property Branche_IdKey As Nullable(Of Long)
+            Get
+                Return _Branche_IdKey
+            End Get
+            Set(value As Nullable(Of Long))
+                _Branche_IdKey = value
+            End Set
+        End Property
+        Public Property Branche_MatchCode As String
+            Get
+                Return _Branche_MatchCode
+            End Get
+            Set(value As String)
+                _Branche_MatchCode = value
+            End Set
+        End Property
+#End If
 
         ''' <summary>
         ''' Unlike the read-only table and key names in clsMainAgreement, these are settable and

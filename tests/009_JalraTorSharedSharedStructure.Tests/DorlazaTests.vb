@@ -38,6 +38,16 @@ Public Class DorlazaTests
     End Sub
 
     <Fact>
+    Public Sub Billing_RunTimeCountsWholeMonths()
+        Dim a As New clsAgreementBillingInfo With {.StartDate = #2024-03-15#, .EndDate = #2025-03-14#}
+        Assert.Equal(12, a.RealRunTime)
+        a.EndDate = #2024-04-13#
+        Assert.Equal(0, a.RealRunTime)
+        a.EndDate = Nothing
+        Assert.Equal(0, a.RealRunTime)
+    End Sub
+
+    <Fact>
     Public Sub Commission_SplitPerRole()
         Dim a As New clsAgreementInfoWithAddInfos With {.PositionFullValue = 1000D, .PositionNettoFullValue = 840D, .Agent1_IdKey = 1, .Agent3_IdKey = 3, .Upseller1_IdKey = 4}
         Dim lst = clsAgreementInfoWithAddInfos.GetAgreementListByAgent(a)
@@ -56,6 +66,23 @@ Public Class DorlazaTests
         Dim single1 As New clsAgreementInfoWithAddInfos With {.PositionFullValue = 1000D, .Agent1_IdKey = 1}
         Dim one = clsAgreementInfoWithAddInfos.GetAgreementListByAgent(single1)
         Assert.Same(single1, one.Single)
+    End Sub
+
+    <Fact>
+    Public Sub Commission_TeamLeaderRecordsTakeTheLeadersRates()
+        Dim a As New clsAgreementInfoWithAddInfos With {.PositionFullValue = 1000D, .Agent1_IdKey = 1,
+            .TeamLeader1_IdKey = 7, .TeamLeader2_IdKey = 8, .TeamLeader1_Prov_NewAgreement = 3D, .TeamLeader2_Prov_NewAgreement = 2D}
+        Dim tl = clsAgreementInfoWithAddInfos.GetAgreementListByTeamLeader(a)
+        Assert.Equal(New Long() {7, 8}, tl.Select(Function(x) x.Agent1_IdKey.Value).ToArray)
+        Assert.Equal(clsAgreementInfoWithAddInfos.enumAgent1IdKeyType.TeamLeader1, tl(0).Agent1_IdKey_Type)
+        Assert.Equal(clsAgreementInfoWithAddInfos.enumAgent1IdKeyType.TeamLeader2, tl(1).Agent1_IdKey_Type)
+        Assert.Equal(New Decimal?(3D), tl(0).Agent1_Prov_NewAgreement)
+        Assert.Equal(New Decimal?(2D), tl(1).Agent1_Prov_NewAgreement)
+        Assert.Equal(New Long?(1), a.Agent1_IdKey)
+
+        ' An upselling agreement of the agent himself pays no team leader.
+        a.IsUpselling = True
+        Assert.Empty(clsAgreementInfoWithAddInfos.GetAgreementListByTeamLeader(a))
     End Sub
 
     <Fact>
@@ -102,6 +129,20 @@ Public Class DorlazaTests
     End Sub
 
     <Fact>
+    Public Sub Payments_MultiAgentPaymentIsHalvedPerAgent()
+        Dim agr As New clsAgreementInfoWithAddInfos With {.PositionFullValue = 1000D, .Agent1_IdKey = 1, .Agent3_IdKey = 3, .IsMultiAgent = True}
+        Dim pay As New clsIncomeingPaymentsWithAgreementInfos With {.SumValue = 100D, .StornoValue = 20D, .Agreement = agr}
+        Dim split = clsIncomeingPaymentsWithAgreementInfos.GetIncommingList(pay)
+        Assert.Equal(New Decimal() {50D, 50D}, split.Select(Function(x) x.SumValue).ToArray)
+        Assert.Equal(New Decimal?(10D), split(1).StornoValue)
+        Assert.Same(agr.AgreementList(1), split(1).Agreement)
+        Assert.Equal(100D, pay.SumValue)
+
+        agr.IsMultiAgent = False
+        Assert.Same(pay, clsIncomeingPaymentsWithAgreementInfos.GetIncommingList(pay).Single)
+    End Sub
+
+    <Fact>
     Public Sub ColumnModel_ValueFooterAndName()
         Dim col As New clsColumnInfoIncoming(enumColumnTypeIncoming.SumValue, "Summe")
         Dim rows = {New clsIncomeingPaymentsWithAgreementInfos With {.SumValue = 10D}, New clsIncomeingPaymentsWithAgreementInfos With {.SumValue = 5D}}
@@ -111,6 +152,28 @@ Public Class DorlazaTests
         Dim asInterface As Excel.iColumnInfo(Of enumColumnTypeIncoming, clsIncomeingPaymentsWithAgreementInfos) = col
         Assert.Equal(enumColumnTypeIncoming.SumValue, asInterface.ColumnType)
         Assert.Equal(5D, asInterface.GetValue(rows(1), Nothing))
+    End Sub
+
+    <Fact>
+    Public Sub ColumnModel_PaymentColumnReadsItsOwnField()
+        Dim row As New clsAgreementSubProvisionPaymentWithAgreementInfos With {.Value = 42D, .Note = "Bonus"}
+        Dim valueCol As New clsColumnInfoProvisionPayment(enumColumnTypePayment.Value, "Betrag")
+        Assert.Equal("Value", valueCol.GetBindingName)
+        Assert.Equal(42D, valueCol.GetValue(row, Nothing))
+        Assert.Equal("Bonus", New clsColumnInfoProvisionPayment(enumColumnTypePayment.Note, "Notiz").GetValue(row, Nothing))
+        ' Agreement columns of a row without agreement stay empty.
+        Assert.Null(New clsColumnInfoProvisionPayment(enumColumnTypePayment.Agreement_Segment_Title, "Segment").GetValue(row, Nothing))
+    End Sub
+
+    <Fact>
+    Public Sub ColumnModel_SameMonthStyleAndCellAddress()
+        Dim sameMonth As New Excel.clsRangeFormatBase(IsBold:=True)
+        Dim dateCol As New clsColumnInfoProvisionPayment(enumColumnTypePayment.TargetDate, "Datum", Nothing, sameMonth)
+        Dim row As New clsAgreementSubProvisionPaymentWithAgreementInfos With {.TargetDate = #2024-03-10#}
+        Assert.Same(sameMonth, dateCol.GetValueStyle(row, #2024-03-31#))
+        Assert.Null(dateCol.GetValueStyle(row, #2024-04-01#))
+        Assert.Null(dateCol.GetValueStyle(row, Nothing))
+        Assert.Equal("AA2:AB4", New Excel.clsRangeAddress(2, 27, 3, 2).GetExcelAddressString)
     End Sub
 
     <Fact>
@@ -163,6 +226,14 @@ Public Class DorlazaTests
         Assert.Null(c.DatumEingang)
         Dim w As New CSInterface.Wolf.CustomerData With {.Agent_FirstName = "Anna", .Agent_LastName = "Muster"}
         Assert.Equal("Muster, Anna", w.Agent_FullName)
+        Dim agent As New CSInterface.DORLAZA.Evrevo.clsAgentSync With {.Terminierer = 1}
+        Assert.Equal(New clsMainAgentAdditionalInfo.enumAgentType?(clsMainAgentAdditionalInfo.enumAgentType.ToShedule), agent.AgentType)
+        agent.Terminierer = 0
+        Assert.Null(agent.AgentType)
+        agent.AgentType = clsMainAgentAdditionalInfo.enumAgentType.CallCenter
+        agent.Terminierer = 0
+        Assert.Equal(0, agent.Terminierer)
+        Assert.Equal(New clsMainAgentAdditionalInfo.enumAgentType?(clsMainAgentAdditionalInfo.enumAgentType.CallCenter), agent.AgentType)
     End Sub
 
     <Fact>

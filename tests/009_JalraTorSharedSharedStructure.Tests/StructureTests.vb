@@ -20,6 +20,14 @@ Public Class StructureTests
     End Sub
 
     <Fact>
+    Public Sub SearchBox_SubSelectWritesNumbersBareAndTextQuoted()
+        Assert.Equal("( h.Id = ANY ( SELECT T.HptId FROM T WHERE T.LoeschDat IS NULL AND t.Kat = 7 OR t.Kat = 'O''B'  ) ) ",
+                     CSStructure.getSQLSearchBoxSubSelectString("t.Kat", "h.Id", "T", "T.HptId", True, False, Operator_Enum.OR, "7;O'B;"))
+        Assert.Equal("( h.Id = ANY ( SELECT T.HptId FROM T WHERE T.LoeschDat IS NULL AND t.Kat = 7 ) AND h.Id = ANY ( SELECT T.HptId FROM T WHERE T.LoeschDat IS NULL AND t.Kat = 8 )  ) ",
+                     CSStructure.getSQLSearchBoxSubSelectString("t.Kat", "h.Id", "T", "T.HptId", True, False, Operator_Enum.AND, "7;8;"))
+    End Sub
+
+    <Fact>
     Public Sub SearchBox_ReminderKindsByNumber()
         Dim r = CSStructure.getSQLSearchBoxSelectStringReminderIdentifier(True, False, "1;3;")
         Assert.Equal("( NOT SubWv.SubWv_EIdKey IS NULL ) ", r.SqlSearchReminderEvent)
@@ -113,6 +121,37 @@ Public Class StructureTests
     End Sub
 
     <Fact>
+    Public Sub Sepa_WritesOnlyFilledGroupsAsWellFormedXml()
+        Dim d As New clsDTAUS
+        d.clsSEPA.clsSEPAHeader.MessageIdentification__1_1.Value = "MSG1"
+        Dim grp = d.clsSEPA.clsSEPAGroup_CORE_OOFF
+        grp.NumberOfTransactions__2_4.Value = "1"
+        grp.SequenceType__2_14.Value = "OOFF"
+        Dim tx As New clsSEPAData(False)
+        tx.InstructedAmount__2_44.Value = "12.50"
+        tx.MandateIdentification__2_48.Value = "M-1"
+        grp.clsSEPAData = {tx}
+        Dim doc = XDocument.Parse(d.SEPAData)
+        Dim ns As XNamespace = "urn:iso:std:iso:20022:tech:xsd:pain.008.001.02"
+        Assert.Equal("MSG1", doc.Descendants(ns + "MsgId").Single.Value)
+        Assert.Single(doc.Descendants(ns + "PmtInf"))
+        Assert.Equal("OOFF", doc.Descendants(ns + "SeqTp").Single.Value)
+        Dim amount = doc.Descendants(ns + "InstdAmt").Single
+        Assert.Equal("EUR", amount.Attribute("Ccy").Value)
+        Assert.Equal("M-1", doc.Descendants(ns + "MndtId").Single.Value)
+
+        ' A credit transfer leaves out the mandate and nests the amount in Amt.
+        Dim c As New clsDTAUS With {.isCredit = True}
+        c.clsSEPA.clsSEPAGroup_CORE_RCUR.NumberOfTransactions__2_4.Value = "1"
+        c.clsSEPA.clsSEPAGroup_CORE_RCUR.clsSEPAData = {New clsSEPAData(True)}
+        Dim credit = XDocument.Parse(c.SEPAData)
+        Dim cns As XNamespace = "urn:iso:std:iso:20022:tech:xsd:pain.001.001.03"
+        Assert.Empty(credit.Descendants(cns + "MndtId"))
+        Assert.Equal("Amt", credit.Descendants(cns + "InstdAmt").Single.Parent.Name.LocalName)
+        Assert.Single(credit.Descendants(cns + "CdtTrfTxInf"))
+    End Sub
+
+    <Fact>
     Public Sub NumberFormat_BuildsNumberAndReadsCounterBack()
         Dim lst = clsNumberFormat.ConvertNumberFormatStringToList("A-{Year:34:Year}/{Counter:4:Counter}")
         Assert.Equal("A-24/0007", clsNumberFormat.GenerateNumberByNumberFormat(lst, 7, #2024-03-01#))
@@ -139,6 +178,30 @@ Public Class StructureTests
     End Sub
 
     <Fact>
+    Public Sub Import_MagentoOrderLine()
+        Dim fields = Enumerable.Repeat("""""", 42).ToArray
+        fields(0) = """500""" : fields(1) = """7/3/2024""" : fields(2) = "1709900000" : fields(3) = """Anna Muster"""
+        fields(19) = """anna@example.org""" : fields(25) = """1/12/2027""" : fields(27) = "12.50" : fields(28) = "2.5" : fields(41) = """Muster GmbH"""
+        Dim trigger As Boolean = False
+        Dim ex As Exception = Nothing
+        Dim order = clsMagentoOrderDetails.FromCsv(String.Join(",", fields), trigger, ex)
+        Assert.Null(ex)
+        Assert.False(trigger)
+        Assert.Equal("500", order.OrderID)
+        Assert.Equal(#2024-07-03#, order.OrderDate)
+        Assert.Equal(#2027-01-12#, order.CardExpiry)
+        Assert.Equal(12.5D, order.Total)
+        Assert.Equal(2.5D, order.DiscountAmount)
+        Assert.Equal("Anna Muster", order.ShipName)
+        Assert.Equal("Muster GmbH", order.BillCompany)
+
+        ' A short line is no order: the flag and the error tell the caller.
+        clsMagentoOrderDetails.FromCsv("""501"",""7/3/2024""", trigger, ex)
+        Assert.True(trigger)
+        Assert.IsType(Of IndexOutOfRangeException)(ex)
+    End Sub
+
+    <Fact>
     Public Sub DateTexts_AndBirthdays()
         Dim d As New clsCSDate With {.DateTimeValue = #2024-03-05#}
         Assert.Equal("05.03.2024", d.ToCSDateTimeString)
@@ -153,6 +216,26 @@ Public Class StructureTests
     End Sub
 
     <Fact>
+    Public Sub PhoneConfig_WholeFileAndFunctionKeysOnly()
+        Dim keys As New List(Of clsFunctionKeyConfig) From {New clsFunctionKeyConfig(2, "Chef", "201")}
+        Dim text = New clsFanvilConfig(New List(Of clsSipLineConfig), keys, False, "10.0.0.1", "stun.local", 3478, "10.0.0.2", 8080).ToString
+        Assert.StartsWith("<<VOIP CONFIG FILE>>Version:2.0002 ", text)
+        Assert.EndsWith("<<END OF FILE>>", text)
+        Assert.Contains("STUN Server        :stun.local", text)
+        ' Without a provisioning address the phone loads its updates from the server address.
+        Assert.Contains("Download Server IP :10.0.0.1:8080", text)
+        Assert.Contains("Fkey1 Value        :201", text)
+        Assert.Contains("Fkey1 Title        :Chef", text)
+        Assert.True(text.IndexOf("<SIP CONFIG MODULE>") < text.IndexOf("<VPN CONFIG MODULE>"))
+        Assert.Contains("Download Server IP :prov.local:8080", New clsFanvilConfig(New List(Of clsSipLineConfig), keys, False, "10.0.0.1", "stun.local", 3478, "10.0.0.2", 8080, "prov.local").ToString)
+
+        Dim keysOnly = New clsFanvilConfig(New List(Of clsSipLineConfig), keys, True, "10.0.0.1", "stun.local", 3478, "10.0.0.2", 8080).ToString
+        Assert.DoesNotContain("<SIP CONFIG MODULE>", keysOnly)
+        Assert.Contains("--Function Key--   :", keysOnly)
+        Assert.Contains("Fkey39 Type", keysOnly)
+    End Sub
+
+    <Fact>
     Public Sub ShopDesign_CopyToPreviewClearsKeys()
         Dim design As New clsShopDesign With {.ContentName = "Start"}
         design.Controls.Add(New clsShopDesignPage)
@@ -164,6 +247,46 @@ Public Class StructureTests
         Assert.Equal(12L, design.IdKey)
         Assert.NotSame(design.Controls(0), preview.Controls(0))
         Assert.Equal(12L, design.Copy.IdKey)
+    End Sub
+
+    <Fact>
+    Public Sub ShopDesign_CopySettingsKeepsTargetKeys()
+        Dim src As New clsShopDesignPageControl With {.IdKey = 5, .ControlTyp = enumShopControlTyp.Text, .FontName = "Arial", .Width = 200}
+        src.SubControls.Add(New clsShopDesignPageControl With {.IdKey = 6, .FontName = "Sub"})
+
+        Dim created = src.CopySettings(Nothing, True)
+        Assert.Equal(0L, created.IdKey)
+        Assert.Equal(enumShopControlTyp.Text, created.ControlTyp)
+        Assert.Equal(200L, created.Width)
+        Assert.NotSame(src.BackgroundColor, created.BackgroundColor)
+        Assert.Equal("Sub", created.SubControls.Single.FontName)
+        Assert.Equal(0L, created.SubControls.Single.IdKey)
+
+        Dim target As New clsShopDesignPageControl With {.IdKey = 9, .PageIdKey = 3, .ControlTyp = enumShopControlTyp.Image}
+        Assert.Same(target, src.CopySettings(target, False))
+        Assert.Equal(9L, target.IdKey)
+        Assert.Equal(3L, target.PageIdKey)
+        Assert.Equal(enumShopControlTyp.Image, target.ControlTyp)
+        Assert.Equal("Arial", target.FontName)
+        Assert.Empty(target.SubControls)
+
+        ' With sub items, the target's children are paired by position; only the surplus ones
+        ' are marked deleted.
+        src.SubControls.Add(New clsShopDesignPageControl With {.FontName = "Sub2"})
+        Dim surplus As New clsShopDesignPageControl With {.IdKey = 13}
+        target.SubControls.AddRange({New clsShopDesignPageControl With {.IdKey = 11}, New clsShopDesignPageControl With {.IdKey = 12}, surplus})
+        src.CopySettings(target, True)
+        Assert.Equal(New String() {"Sub", "Sub2"}, target.SubControls.Take(2).Select(Function(c) c.FontName).ToArray)
+        Assert.Equal(11L, target.SubControls(0).IdKey)
+        Assert.Same(surplus, target.SubControls_Deleted.Single)
+
+        ' A copy with cleared keys also starts a new save info; the source keeps its own.
+        src.IdKey = 5 ' hands the key on to the sub-controls as BaseControlIdKey
+        Dim copy = src.Copy(True)
+        Assert.Equal(0L, copy.IdKey)
+        Assert.All(copy.SubControls, Sub(c) Assert.Equal(0L, c.BaseControlIdKey))
+        Assert.NotSame(src.clsSaveInfo, copy.clsSaveInfo)
+        Assert.Equal(5L, src.SubControls(1).BaseControlIdKey)
     End Sub
 
     <Fact>

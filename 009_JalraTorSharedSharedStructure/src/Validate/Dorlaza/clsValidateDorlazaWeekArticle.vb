@@ -49,4 +49,18 @@ Namespace Validate.Dorlaza
 
     End Class
 
+#If False Then ' A repeat of members that this class holds elsewhere: left out of the build.
+    Public Enum enumValidateDorlazaWeekArticleState
+        None
+        NoSalesInfo
+        ArticleName2MissingStartingChar
+        SalesInfoVeUnequalArticleName2
+    End Enum
+
+    Public Enum enumValidateDorlazaWeekAgreementState
+        None
+        UnequalSumValue
+        UnequalRunTime
+    End Enum
+#End If
 End Namespace

@@ -13,6 +13,9 @@ Namespace Excel.Statistic.DORLAZA
         End Sub
         Public Property MainType As Excel.Statistic.PilotList.enumPilotListMainType
 
+#If False Then ' A repeat of members that this class holds elsewhere: left out of the build.
+        Private Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+#End If
         ''' <summary>
         ''' Raises the event for the given property name. The auto-properties in this file do not
         ''' call it themselves.
