@@ -45,16 +45,6 @@ Namespace Global.JalraTor.Publics
         Functions_Highlighted = 12
     End Enum
 
-    ''' <summary>
-    ''' Look of a CSButton; None is -1, so Options is 0, Functions 1 and SubOptions 2.
-    ''' </summary>
-    Public Enum enumButtonArt
-        None = -1
-        Options
-        Functions
-        SubOptions
-    End Enum
-
     Public Enum enumOverlayIconType
         None
         Notification
