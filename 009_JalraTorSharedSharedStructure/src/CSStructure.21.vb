@@ -567,7 +567,7 @@ Partial Public Class CSStructure
                 .SummeDsDM = value.Substring(tmpIndexOf1 + 16, 13)
                 .SummeKontoNr = value.Substring(tmpIndexOf1 + 29, 17)
                 .SummeBLZ = value.Substring(tmpIndexOf1 + 46, 17)
-                .SummeDsEU = value.Substring(tmpIndexOf1 + 63, 13)
+                .SummeDsEU = CDec(value.Substring(tmpIndexOf1 + 63, 13)) / 100
                 ' Takes everything from offset 76 after the anchor to the end of the string.
                 ' The string must reach at least that far, or Substring throws.
                 .X20Ende = value.Substring(tmpIndexOf1 + 76, value.Length - tmpIndexOf1 - 76)

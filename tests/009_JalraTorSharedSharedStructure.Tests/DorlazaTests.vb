@@ -131,12 +131,14 @@ Public Class DorlazaTests
     <Fact>
     Public Sub Payments_MultiAgentPaymentIsHalvedPerAgent()
         Dim agr As New clsAgreementInfoWithAddInfos With {.PositionFullValue = 1000D, .Agent1_IdKey = 1, .Agent3_IdKey = 3, .IsMultiAgent = True}
-        Dim pay As New clsIncomeingPaymentsWithAgreementInfos With {.SumValue = 100D, .StornoValue = 20D, .Agreement = agr}
+        Dim pay As New clsIncomeingPaymentsWithAgreementInfos With {.SumValue = 107D, .MwSt = 7D, .StornoValue = 20D, .Agreement = agr}
         Dim split = clsIncomeingPaymentsWithAgreementInfos.GetIncommingList(pay)
-        Assert.Equal(New Decimal() {50D, 50D}, split.Select(Function(x) x.SumValue).ToArray)
+        Assert.Equal(New Decimal() {53.5D, 53.5D}, split.Select(Function(x) x.SumValue).ToArray)
+        ' Each half keeps the payment's 7 %.
+        Assert.Equal(New Decimal() {50D, 50D}, split.Select(Function(x) x.SumValue_Netto).ToArray)
         Assert.Equal(New Decimal?(10D), split(1).StornoValue)
         Assert.Same(agr.AgreementList(1), split(1).Agreement)
-        Assert.Equal(100D, pay.SumValue)
+        Assert.Equal(107D, pay.SumValue)
 
         agr.IsMultiAgent = False
         Assert.Same(pay, clsIncomeingPaymentsWithAgreementInfos.GetIncommingList(pay).Single)

@@ -116,7 +116,7 @@ Public Class StructureTests
         Dim f = clsDTAUS.getDTAUSFooterFromVolume(text)
         Assert.Equal("E", f.Satzart)
         Assert.Equal("0000001", f.AnzahlDS)
-        Assert.Equal(-12345D, f.SummeDsEU)
+        Assert.Equal(-123.45D, f.SummeDsEU)
         Assert.Equal(51, f.X20Ende.Length)
     End Sub
 

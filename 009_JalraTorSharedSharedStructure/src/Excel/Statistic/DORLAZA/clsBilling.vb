@@ -193,6 +193,7 @@ Namespace Excel.Statistic.DORLAZA
             tmpItem.PayType = Me.PayType
             tmpItem.PayTypeTitle = Me.PayTypeTitle
             tmpItem.SumValue = Me.SumValue
+            tmpItem.MwSt = Me.MwSt
 
             Return tmpItem
         End Function
@@ -254,6 +255,7 @@ Namespace Excel.Statistic.DORLAZA
             tmpItem.PayType = Me.PayType
             tmpItem.PayTypeTitle = Me.PayTypeTitle
             tmpItem.SumValue = Me.SumValue
+            tmpItem.MwSt = Me.MwSt
 
             tmpItem.IsStorno = Me.IsStorno
             tmpItem.StornoDate = Me.StornoDate
@@ -303,6 +305,7 @@ Namespace Excel.Statistic.DORLAZA
             tmpItem.PayType = Me.PayType
             tmpItem.PayTypeTitle = Me.PayTypeTitle
             tmpItem.SumValue = Me.SumValue
+            tmpItem.MwSt = Me.MwSt
 
             tmpItem.IsStorno = Me.IsStorno
             tmpItem.StornoDate = Me.StornoDate
