@@ -209,8 +209,8 @@ Public Class CSWindow
     ''' <summary>
     ''' Gets the LoadingPanel.
     ''' </summary>
-    Private _LoadingPanel As CSStatusDisplay
-    Protected Overridable ReadOnly Property LoadingPanel As CSStatusDisplay
+    Private _LoadingPanel As Global.JalraTor.Controls.GroundControls.WPF.CSStatusDisplay
+    Protected Overridable ReadOnly Property LoadingPanel As Global.JalraTor.Controls.GroundControls.WPF.CSStatusDisplay
         Get
             If _LoadingPanel Is Nothing Then
 
@@ -219,7 +219,7 @@ Public Class CSWindow
                 ' synchronous, so _LoadingPanel is set before the return below.
                 If Not Me.Dispatcher.CheckAccess Then
                     Me.Dispatcher.Invoke(Sub()
-                                             _LoadingPanel = New CSStatusDisplay() With
+                                             _LoadingPanel = New Global.JalraTor.Controls.GroundControls.WPF.CSStatusDisplay() With
                                               {
                                                   .CancelButtonTrue = False,
                                                   .VerticalAlignment = VerticalAlignment.Center,
@@ -229,7 +229,7 @@ Public Class CSWindow
                                               }
                                          End Sub)
                 Else
-                    _LoadingPanel = New CSStatusDisplay() With
+                    _LoadingPanel = New Global.JalraTor.Controls.GroundControls.WPF.CSStatusDisplay() With
                                               {
                                                   .CancelButtonTrue = False,
                                                   .VerticalAlignment = VerticalAlignment.Center,
@@ -487,8 +487,8 @@ Public Class CSWindow
     ''' Returns Nothing unless the element sits in a CSWindow. Otherwise it creates the window's
     ''' panel on first access.
     ''' </summary>
-    Public Shared Function GetLoadingPanel(ByVal controll As FrameworkElement) As CSStatusDisplay
-        Dim ReturnValue As CSStatusDisplay = Nothing
+    Public Shared Function GetLoadingPanel(ByVal controll As FrameworkElement) As Global.JalraTor.Controls.GroundControls.WPF.CSStatusDisplay
+        Dim ReturnValue As Global.JalraTor.Controls.GroundControls.WPF.CSStatusDisplay = Nothing
         If Not controll Is Nothing Then
             Dim w = GetMaxParent(controll)
             If Not w Is Nothing AndAlso TypeOf w Is CSWindow Then
