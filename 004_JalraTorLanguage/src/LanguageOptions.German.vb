@@ -18,8 +18,9 @@ Partial Class LanguageOptions
 
     ''' <summary>
     ''' Builds the German language: every caption still Nothing gets the label that its Description quotes
-    ''' ('...', empty where it quotes none), the other parts (error messages, list-view menu) their German
-    ''' defaults. Saves it to LanguagePfad and returns it.
+    ''' ('...'); where it quotes none, the Description's own text, or without a Description the name after
+    ''' its last "_" (a ToolTip that quotes none stays empty). The other parts (error messages, list-view
+    ''' menu) get their German defaults. Saves it to LanguagePfad and returns it.
     ''' </summary>
     Public Shared Function SaveGerman(ByVal LanguagePfad As String) As LanguageOptions
         Dim German As New LanguageOptions With {.Language = "Deutsch"}
@@ -27,6 +28,7 @@ Partial Class LanguageOptions
             If Not Prop.CanWrite OrElse Prop.GetIndexParameters.Length > 0 OrElse Prop.GetValue(German) IsNot Nothing Then Continue For
             Dim Desc As DescriptionAttribute = Prop.GetCustomAttribute(Of DescriptionAttribute)()
             Dim Label As String = Regex.Match(If(Desc Is Nothing, "", Desc.Description), "'([^']*)'?").Groups(1).Value
+            If Label = "" AndAlso Not Prop.Name.Contains("ToolTip") Then Label = If(Desc Is Nothing, Prop.Name.Substring(Prop.Name.LastIndexOf("_") + 1), Desc.Description)
             Select Case Prop.PropertyType
                 Case GetType(String) : Prop.SetValue(German, Label)
                 Case GetType(Text) : Prop.SetValue(German, New Text(Label))

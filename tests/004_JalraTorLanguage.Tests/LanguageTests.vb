@@ -67,14 +67,17 @@ Public Class LanguageTests
         Assert.Equal("Eintrag löschen", german.lsv_MenuHeader._Delete)
     End Sub
 
-    ' The label rule: the quoted text (also where the closing quote is missing), empty where nothing is
-    ' quoted, and a caption that has its own German default keeps it.
+    ' The label rule: the quoted text (also where the closing quote is missing); where nothing is quoted the
+    ' Description's own text, without a Description the name after its last "_", a ToolTip quoting nothing
+    ' stays empty; and a caption that has its own German default keeps it.
     <Fact>
     Public Sub GermanCaptionsFollowTheirDescriptions()
         Dim german = LanguageOptions.Load(GermanPath)
         Assert.Equal("Ok", german.btn_MessageBox_OK.Normal.Text)
         Assert.Equal("Bearbeitung fortlaufend - Erfolgreich", german.MsgBox_RunningProcessing_Documents_TaskCompleted)
-        Assert.Equal("", german.msg_OnlyForAdmin)
+        Assert.Equal("Hier geben Sie die Nachricht einer Message-Box für die Information, dass der ausgewählte Programmpunkt nur für Nutzer mit Administrationsrechten zur Verfügung steht", german.msg_OnlyForAdmin)
+        Assert.Equal("NoSalesInfo", german.enum_Global_Validate_DORLAZA_ArticleState_NoSalesInfo.Text)
+        Assert.Equal("", german.Label_MessagingAlertCloseTimer_3ToolTipNormal)
         Assert.Equal("Anfrage", german.rad_Workflow_Program_Shop_DocumentType_Request.Text)
         Assert.Equal("Mitarbeiter-Workflow", german.btn_Workflow_User.Normal.Text)
     End Sub

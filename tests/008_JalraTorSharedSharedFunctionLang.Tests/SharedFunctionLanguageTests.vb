@@ -377,6 +377,16 @@ Public Class SharedFunctionLanguageTests
                      Fn.getDeleteMessageForRecordAssociated("MEIER", Records))
     End Sub
 
+    ' The shipped German language, as the start loads it, gives a status text and the delete message with its counts.
+    <Fact>
+    Public Sub Job10_GermanLanguage_StatusTextAndDeleteMessage()
+        Fn.MeLanguage = LanguageOptions.Load(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(SharedFunctionLanguageTests).Assembly.Location), "Setup", "CSBin", "CsLanguage", "Deutsch.cslanguage"))
+        Assert.NotEqual("", Fn.getStatusText(JalraTor.Shared.SharedStructure.Validate.Dorlaza.enumValidateDorlazaWeekArticleState.NoSalesInfo).Text)
+        Dim Message = Fn.getDeleteMessageForRecordAssociated("MEIER", New clsDataRecords With {.CustomerRecords = 3, .DocumentBillingRecords = 12})
+        Assert.Contains("3 für Anzahl der Kunden-Datensätze", Message)
+        Assert.Contains("12 für Anzahl der Faktura-Beleg-Datensätze", Message)
+    End Sub
+
     <Fact>
     Public Sub Job10_ReportGroups_MapBothWays()
         For Each Group In {"Report-MainReport", "Report-DTAReport", "Report-Document CollectivBillPrint", "Report-Label_Main", "Report-Constant_Stock", "Report-AgreementReport", "Report-ArticleBooking"}
