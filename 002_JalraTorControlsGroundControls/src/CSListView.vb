@@ -1253,7 +1253,7 @@ Public Class CSListView
 								Dim ActimeTimerRadius = CInt(14 * AutoScaleValue.Height) '(14 x 14) Standard CheckBoxSizeHeigth!
 								Dim ElementSeperation As Integer = 4 '4px zwischen Icon und Text
 								Dim CheckBoxHeight As Integer = CInt((subItemBounds.Height / 2) - (ActimeTimerRadius / 2))
-								CheckBoxRenderer.RenderMatchingApplicationState = False
+								If VisualStyleRenderer.IsSupported Then CheckBoxRenderer.RenderMatchingApplicationState = False
 
 								CheckBoxRenderer.DrawCheckBox(e.Graphics, New Point(subItemBounds.X + ElementSeperation, subItemBounds.Y + CheckBoxHeight), If(e.Item.Checked, CheckBoxState.CheckedNormal, CheckBoxState.UncheckedNormal))
 
@@ -1387,6 +1387,7 @@ Public Class CSListView
 	End Sub
 	Private Sub Me_DrawColumnHeader(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawListViewColumnHeaderEventArgs) Handles Me.DrawColumnHeader
 		Dim column = Columns(e.ColumnIndex)
+		_headerHeight = e.Bounds.Height
 
 		Dim FontCSheader As Font = CSGroundControlStyles.ListViewStyle.ListView_HeaderNormal_Font
 		Dim columnFont = JalraTor.Forms.Form.CSForm.GetScaleFont(FontCSheader, AutoScaleValue)
@@ -1490,9 +1491,14 @@ Public Class CSListView
 		If AllowRestoreHeaderContextMenue Then
 			If View = View.Details And Not HeaderStyle = ColumnHeaderStyle.None Then
 				' The callback returns False, so only the first child window's screen
-				' rectangle is stored in _headerRect. Both it and MousePosition are in screen
-				' coordinates.
-				EnumChildWindows(Handle, AddressOf EnumWindowCallBack, IntPtr.Zero)
+				' rectangle is stored in _headerRect. Where user32 has no EnumChildWindows
+				' (Mono), _headerRect is the strip of the header's drawn height at the top.
+				' Both it and MousePosition are in screen coordinates.
+				Try
+					EnumChildWindows(Handle, AddressOf EnumWindowCallBack, IntPtr.Zero)
+				Catch ex As TypeLoadException
+					_headerRect = RectangleToScreen(New Rectangle(0, 0, ClientSize.Width, _headerHeight))
+				End Try
 				If _headerRect.Contains(Control.MousePosition) Then
 					e.Cancel = True
 					' Old handlers are detached before the submenu is rebuilt, so repeated
@@ -1638,6 +1644,7 @@ Public Class CSListView
 
 	End Function
 	Dim _headerRect As Rectangle
+	Dim _headerHeight As Integer
 	Private Function EnumWindowCallBack(
 	 ByVal hwnd As IntPtr,
 	 ByVal lParam As IntPtr

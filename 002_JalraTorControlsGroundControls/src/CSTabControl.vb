@@ -249,7 +249,7 @@ Public Class CSTabControl
 
         If Me.TabPages(index).ImageIndex > -1 AndAlso Not Me.ImageList Is Nothing Then
             img = Me.ImageList.Images(Me.TabPages(index).ImageIndex)
-        ElseIf Me.TabPages(index).ImageKey.Trim.Length > 0 AndAlso Not Me.ImageList Is Nothing Then
+        ElseIf If(Me.TabPages(index).ImageKey, "").Trim.Length > 0 AndAlso Not Me.ImageList Is Nothing Then
             img = Me.ImageList.Images(Me.TabPages(index).ImageKey)
         End If
         If Not img Is Nothing Then

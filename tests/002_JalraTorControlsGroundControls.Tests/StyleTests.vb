@@ -11,6 +11,15 @@ Public Class StyleTests
     Private Shared ReadOnly Mark As Color = Color.FromArgb(255, 1, 2, 3)
     Private Const MarkWidth As Integer = 7
 
+    Private Class ClickTabControl
+        Inherits CSTabControl
+        Public Sub LeftClick(At As Point)
+            For Each oMessage In TestEnv.Click(Me, At)
+                WndProc(oMessage)
+            Next
+        End Sub
+    End Class
+
     ' The types of the part; the WPF text block cannot load under Mono.
     Private Shared Function PartTypes() As IEnumerable(Of Type)
         Try
@@ -162,6 +171,19 @@ Public Class StyleTests
             Assert.Equal(CSGroundControlStyles.PanelStyle.Panel_FunctionActive.BackColor, oPanel.BackColor)
             oCombo.CSReadOnly = True
             Assert.Equal(CSGroundControlStyles.ComboBoxStyle.Combo_Disabled.BackColor, oCombo.BackColor)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TabControl_PaintsItsTabsAndSelectsTheClickedOne()
+        Using oForm = TestEnv.NewForm()
+            Dim oTabs As New ClickTabControl With {.Size = New Size(300, 200)}
+            oTabs.TabPages.AddRange({New CSTabPage With {.Text = "Eins"}, New CSTabPage With {.Text = "Zwei"}})
+            oForm.Controls.Add(oTabs)
+            Application.DoEvents()
+            Dim oTab = oTabs.GetTabRect(1)
+            oTabs.LeftClick(New Point(oTab.X + oTab.Width \ 2, oTab.Y + oTab.Height \ 2))
+            Assert.Same(oTabs.TabPages(1), oTabs.SelectedTab)
         End Using
     End Sub
 

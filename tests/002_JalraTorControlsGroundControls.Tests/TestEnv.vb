@@ -19,6 +19,8 @@ Friend Module TestEnv
     Friend Sub Init()
         Thread.CurrentThread.CurrentCulture = German
         If _Ready Then Return
+        ' As the program's start does, before the first control is made.
+        Application.EnableVisualStyles()
         Directory.CreateDirectory(Folder)
         Dim sBin As String = Path.GetDirectoryName(GetType(TestEnv).Assembly.Location)
         CSLanguageInit.CSlanguage = LanguageOptions.Load(Path.Combine(sBin, "Setup", "CSBin", "CsLanguage", "Deutsch.cslanguage"))
@@ -92,6 +94,16 @@ Friend Module TestEnv
             oTimer.Dispose()
         End Try
     End Sub
+
+    ''' <summary>
+    ''' The window messages of a click at At in Target, as the window system passes them on:
+    ''' the button goes down, then up. Right for the right button.
+    ''' </summary>
+    Friend Function Click(Target As Control, At As Point, Optional Right As Boolean = False) As Message()
+        Dim oAt As New IntPtr(At.Y * &H10000 + At.X)
+        Return {Message.Create(Target.Handle, If(Right, &H204, &H201), New IntPtr(If(Right, 2, 1)), oAt),
+                Message.Create(Target.Handle, If(Right, &H205, &H202), IntPtr.Zero, oAt)}
+    End Function
 
     Friend Function Find(Of T As Control)(Parent As Control, Name As String) As T
         Return DirectCast(Parent.Controls.Find(Name, True).Single(), T)
