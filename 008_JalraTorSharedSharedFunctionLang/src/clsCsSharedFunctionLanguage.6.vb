@@ -94,7 +94,7 @@ Partial Public Class clsCsSharedFunctionLanguage
             Replace("-1", 0).
             Replace("#BelegFktDs#", tmpStructDataRecords.DocumentBillingRecords).
             Replace("-1", 0).
-            Replace("#BelegHvDs#", tmpStructDataRecords.DocumentCommercialAgencyRecords).
+            Replace("#BestellHVDs#", tmpStructDataRecords.DocumentCommercialAgencyRecords).
             Replace("-1", 0).
             Replace("#BelegBstDs#", tmpStructDataRecords.DocumentBookingRecords).
             Replace("-1", 0)

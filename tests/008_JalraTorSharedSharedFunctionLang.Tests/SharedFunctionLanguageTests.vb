@@ -382,9 +382,10 @@ Public Class SharedFunctionLanguageTests
     Public Sub Job10_GermanLanguage_StatusTextAndDeleteMessage()
         Fn.MeLanguage = LanguageOptions.Load(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(SharedFunctionLanguageTests).Assembly.Location), "Setup", "CSBin", "CsLanguage", "Deutsch.cslanguage"))
         Assert.NotEqual("", Fn.getStatusText(JalraTor.Shared.SharedStructure.Validate.Dorlaza.enumValidateDorlazaWeekArticleState.NoSalesInfo).Text)
-        Dim Message = Fn.getDeleteMessageForRecordAssociated("MEIER", New clsDataRecords With {.CustomerRecords = 3, .DocumentBillingRecords = 12})
+        Dim Message = Fn.getDeleteMessageForRecordAssociated("MEIER", New clsDataRecords With {.CustomerRecords = 3, .DocumentBillingRecords = 12, .DocumentCommercialAgencyRecords = 5})
         Assert.Contains("3 für Anzahl der Kunden-Datensätze", Message)
         Assert.Contains("12 für Anzahl der Faktura-Beleg-Datensätze", Message)
+        Assert.Contains("5 für Anzahl der HV-Beleg-Datensätze", Message)
     End Sub
 
     <Fact>
