@@ -80,10 +80,11 @@ Public Class CSButtonStyle
         Catch ex As Exception
         End Try
         Dim formatter As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
-        Dim s As IO.Stream = IO.File.Open(StylePath, IO.FileMode.Open)
-        Dim Return_ As CSButtonStyle = DirectCast(formatter.Deserialize(s), CSButtonStyle)
-        s.Close()
-        Return Return_
+        Using s As IO.Stream = IO.File.Open(StylePath, IO.FileMode.Open, IO.FileAccess.Read)
+          Dim Return_ As CSButtonStyle = DirectCast(formatter.Deserialize(s), CSButtonStyle)
+          s.Close()
+          Return Return_
+        End Using
       End If
 
       Return New CSButtonStyle
@@ -100,9 +101,10 @@ Public Class CSButtonStyle
     End If
 
     Dim formatter As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
-    Dim s As IO.Stream = IO.File.Create(StylePath)
-    formatter.Serialize(s, Style)
-    s.Close()
+    Using s As IO.Stream = IO.File.Create(StylePath)
+      formatter.Serialize(s, Style)
+      s.Close()
+    End Using
   End Sub
   Public Shared Function Scale(Style As CSButtonStyle, value As Decimal) As CSButtonStyle
 
