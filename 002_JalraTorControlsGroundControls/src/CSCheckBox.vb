@@ -37,8 +37,9 @@ Public Class CSCheckBox
         Set(ByVal value As JalraTor.Language.Text)
             _Language = value
             If _Language IsNot Nothing Then
-                Me.Text = _Language.Text
-                MeToolTip.SetToolTip(Me, _Language.TooltipText)
+                _Text = _Language.Text
+                _TooltipTextText = _Language.TooltipText
+                SetLanguage()
             End If
         End Set
     End Property
@@ -97,13 +98,25 @@ Public Class CSCheckBox
     Sub SetCsStyle()
         Select Case _CheckBoxArt
             Case CheckBoxArt_Enum.Normal
-                Me.Font = JalraTor.Controls.GroundControls.CSGroundControlStyles.CheckBoxStyle.CheckBox_Disabled.Font
-                Me.BackColor = JalraTor.Controls.GroundControls.CSGroundControlStyles.CheckBoxStyle.CheckBox_Disabled.BackColor
-                Me.ForeColor = JalraTor.Controls.GroundControls.CSGroundControlStyles.CheckBoxStyle.CheckBox_Disabled.ForeColor
+                If Enabled Then
+                    Me.Font = JalraTor.Controls.GroundControls.CSGroundControlStyles.CheckBoxStyle.CheckBox_Enabled.Font
+                    Me.BackColor = JalraTor.Controls.GroundControls.CSGroundControlStyles.CheckBoxStyle.CheckBox_Enabled.BackColor
+                    Me.ForeColor = JalraTor.Controls.GroundControls.CSGroundControlStyles.CheckBoxStyle.CheckBox_Enabled.ForeColor
+                Else
+                    Me.Font = JalraTor.Controls.GroundControls.CSGroundControlStyles.CheckBoxStyle.CheckBox_Disabled.Font
+                    Me.BackColor = JalraTor.Controls.GroundControls.CSGroundControlStyles.CheckBoxStyle.CheckBox_Disabled.BackColor
+                    Me.ForeColor = JalraTor.Controls.GroundControls.CSGroundControlStyles.CheckBoxStyle.CheckBox_Disabled.ForeColor
+                End If
             Case CheckBoxArt_Enum.Global
-                Me.Font = JalraTor.Controls.GroundControls.CSGroundControlStyles.CheckBoxStyle.CheckBox_GlobalDisabled.Font
-                Me.BackColor = JalraTor.Controls.GroundControls.CSGroundControlStyles.CheckBoxStyle.CheckBox_GlobalDisabled.BackColor
-                Me.ForeColor = JalraTor.Controls.GroundControls.CSGroundControlStyles.CheckBoxStyle.CheckBox_GlobalDisabled.ForeColor
+                If Enabled Then
+                    Me.Font = JalraTor.Controls.GroundControls.CSGroundControlStyles.CheckBoxStyle.CheckBox_GlobalEnabled.Font
+                    Me.BackColor = JalraTor.Controls.GroundControls.CSGroundControlStyles.CheckBoxStyle.CheckBox_GlobalEnabled.BackColor
+                    Me.ForeColor = JalraTor.Controls.GroundControls.CSGroundControlStyles.CheckBoxStyle.CheckBox_GlobalEnabled.ForeColor
+                Else
+                    Me.Font = JalraTor.Controls.GroundControls.CSGroundControlStyles.CheckBoxStyle.CheckBox_GlobalDisabled.Font
+                    Me.BackColor = JalraTor.Controls.GroundControls.CSGroundControlStyles.CheckBoxStyle.CheckBox_GlobalDisabled.BackColor
+                    Me.ForeColor = JalraTor.Controls.GroundControls.CSGroundControlStyles.CheckBoxStyle.CheckBox_GlobalDisabled.ForeColor
+                End If
         End Select
 
         MeToolTip.BackColor = JalraTor.Controls.GroundControls.CSGroundControlStyles.ToolTipStyle.ToolTipBackColor
