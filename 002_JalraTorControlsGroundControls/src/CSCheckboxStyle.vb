@@ -61,10 +61,11 @@ Public Class CSCheckboxStyle
                 Catch ex As Exception
                 End Try
                 Dim formatter As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter()
-                Dim stream As System.IO.Stream = System.IO.File.Open(StylePath, System.IO.FileMode.Open)
-                Dim obj As CSCheckboxStyle = CType(formatter.Deserialize(stream), CSCheckboxStyle)
-                stream.Close()
-                Return obj
+                Using stream As System.IO.Stream = System.IO.File.Open(StylePath, System.IO.FileMode.Open, System.IO.FileAccess.Read)
+                    Dim obj As CSCheckboxStyle = CType(formatter.Deserialize(stream), CSCheckboxStyle)
+                    stream.Close()
+                    Return obj
+                End Using
             Else
                 Return New CSCheckboxStyle
             End If
@@ -78,9 +79,9 @@ Public Class CSCheckboxStyle
             System.IO.File.Delete(StylePath)
         End If
         Dim formatter As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter()
-        Dim stream As System.IO.Stream = System.IO.File.Create(StylePath)
-        formatter.Serialize(stream, Style)
-        stream.Close()
+        Using stream As System.IO.Stream = System.IO.File.Create(StylePath)
+            formatter.Serialize(stream, Style)
+        End Using
     End Sub
 
     Public Shared Function Scale(ByVal Style As CSCheckboxStyle, ByVal value As Decimal) As CSCheckboxStyle
