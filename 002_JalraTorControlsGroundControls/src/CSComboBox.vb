@@ -328,9 +328,10 @@ Public Class CSComboBoxStyle
                 End Try
 
                 Dim Stylebinary As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter()
-                Dim Style_s As System.IO.Stream = System.IO.File.Open(StylePath, System.IO.FileMode.Open)
-                myTextBoxStyle = CType(Stylebinary.Deserialize(Style_s), CSComboBoxStyle)
-                Style_s.Close()
+                Using Style_s As System.IO.Stream = System.IO.File.Open(StylePath, System.IO.FileMode.Open, System.IO.FileAccess.Read, System.IO.FileShare.Read)
+                    myTextBoxStyle = CType(Stylebinary.Deserialize(Style_s), CSComboBoxStyle)
+                    Style_s.Close()
+                End Using
 
                 Return myTextBoxStyle
             Else
@@ -355,9 +356,10 @@ Public Class CSComboBoxStyle
         End If
 
         Dim Stylebinary As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter()
-        Dim Style_s As System.IO.Stream = System.IO.File.Create(StylePath)
-        Stylebinary.Serialize(Style_s, Style)
-        Style_s.Close()
+        Using Style_s As System.IO.Stream = System.IO.File.Create(StylePath)
+            Stylebinary.Serialize(Style_s, Style)
+            Style_s.Close()
+        End Using
     End Sub
 
     <ComponentModel.Category("Combo"),
