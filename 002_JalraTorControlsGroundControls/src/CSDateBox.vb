@@ -156,9 +156,9 @@ Partial Public Class CSDateBox
                 _IsEmptyNotAllowed = value
                 ' The required icon is shown only on an editable box.
                 If _IsEmptyNotAllowed And Not Me.ReadOnly Then
-                    ' Matches the trimmed text of an empty three-part field with "." as separator,
-                    ' so the required icon appears only when nothing was typed.
-                    If Me.Text.Trim = ".  ." Then
+                    ' Matches a field that holds nothing but its separators, so the required icon
+                    ' appears only when nothing was typed.
+                    If Me.Text.Replace(_Separator, "").Trim = "" Then
                         Me.Controls.Add(_picIsEmptyNotAllowed)
                     Else
                         Me.Controls.Remove(_picIsEmptyNotAllowed)
@@ -197,6 +197,8 @@ Partial Public Class CSDateBox
                 If (_DateBoxWithoutYear) Then
                     ' Two-part day/month mask.
                     Me.Mask = "00/00"
+                Else
+                    Me.Mask = "00/00/0000"
                 End If
                 SetCsStyle()
             End If
@@ -375,7 +377,7 @@ Partial Public Class CSDateBox
 
         _picShowCalendarToolTip.BackColor = CSGroundControlStyles.ToolTipStyle.ToolTipBackColor
         _picShowCalendarToolTip.ForeColor = CSGroundControlStyles.ToolTipStyle.ToolTipForeColor
-        _picShowCalendarToolTip.IsBalloon = JalraTor.Style.StyleSheetOptions.CSStyle.ToolTipShow
+        _picShowCalendarToolTip.IsBalloon = CSGroundControlStyles.ToolTipStyle.ToolTipIsBalloon
         picShowCalendar.BackColor = Color.Transparent
         picShowCalendar.Height = Me.Height
         picShowCalendar.Width = Me.Height
@@ -655,7 +657,7 @@ Partial Public Class CSDateBox
                             ''jetzt dan die Jahreszahl unter Berücksichtigung der UserInfo Jahrhundert auswerten
                             If Me.Text.Split(_Separator)(2).Trim = "" Then
                                 Me.Text = Me.Text + Now.Date.Year.ToString
-                            ElseIf Me.Text.Split(_Separator)(2).Length < 4 Then
+                            ElseIf Me.Text.Split(_Separator)(2).Trim.Length < 4 Then
                                 ' Completes a short year from the leading digits of the current
                                 ' year. Mid(Text, 1, 6) keeps "dd" + separator + "MM" + separator,
                                 ' which holds only because day and month were padded to two digits
@@ -768,16 +770,17 @@ Partial Public Class CSDateBox
             celDateBox.Location = Me.Parent.PointToScreen(Me.Location)
             ' Opens above the box when opening below would run past the working area; otherwise it
             ' is shifted down by the box height to sit below it.
-            If celDateBox.Bottom + Me.Height > Screen.FromPoint(celDateBox.Location).WorkingArea.Height Then
+            If celDateBox.Bottom + Me.Height > Screen.FromPoint(celDateBox.Location).WorkingArea.Bottom Then
                 celDateBox.Top -= celDateBox.Height
             Else
                 celDateBox.Top += Me.Height
             End If
             If celDateBox.ShowDialog = Windows.Forms.DialogResult.OK Then
-                ' Writes the culture's short date format back, and the mask keeps only the digits
-                ' in their positions.
-                Me.Text = celDateBox.SelectedDate.ToShortDateString
+                ' Writes two-digit day and month and a four-digit year with the culture's date
+                ' separator, so each digit lines up with its mask position.
+                Me.Text = celDateBox.SelectedDate.ToString("dd/MM/yyyy")
             End If
+            celDateBox.Dispose()
         End If
     End Sub
 #End Region
