@@ -42,10 +42,10 @@ Imports System.ComponentModel
                 End Try
 
                 Dim bfStyle As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
-                Dim stStyle As System.IO.Stream = System.IO.File.Open(StylePath, IO.FileMode.Open)
-                Dim Style As CSDateBoxStyle = bfStyle.Deserialize(stStyle)
-                stStyle.Close()
-                Return Style
+                Using stStyle As System.IO.Stream = System.IO.File.Open(StylePath, IO.FileMode.Open, IO.FileAccess.Read)
+                    Dim Style As CSDateBoxStyle = bfStyle.Deserialize(stStyle)
+                    Return Style
+                End Using
             Else
                 Return New CSDateBoxStyle
             End If
@@ -59,9 +59,9 @@ Imports System.ComponentModel
             System.IO.File.Delete(StylePath)
         End If
         Dim bfStyle As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
-        Dim stStyle As System.IO.Stream = System.IO.File.Create(StylePath)
-        bfStyle.Serialize(stStyle, Style)
-        stStyle.Close()
+        Using stStyle As System.IO.Stream = System.IO.File.Create(StylePath)
+            bfStyle.Serialize(stStyle, Style)
+        End Using
     End Sub
 
     Public Shared Function Scale(Style As CSDateBoxStyle, ByVal value As Decimal) As CSDateBoxStyle
