@@ -256,6 +256,7 @@ Public Class CSExportInfo
     Private Sub ListViewExportExcel()
         Dim State As Boolean = _ListView.Enabled
         _ListView.Enabled = False
+        Dim myExcel As Microsoft.Office.Interop.Excel.Application = Nothing
 
         Try
             UpdateState(CSlanguage.ExportInfo_CalculatingText, 0, 1)
@@ -264,7 +265,6 @@ Public Class CSExportInfo
             Dim lMaximum As Integer = _ListView.Items.Count - 1
             UpdateState(CSlanguage.ExportInfo_ExportHeaderText, 0, lMaximum)
 
-            Dim myExcel As Microsoft.Office.Interop.Excel.Application
             Dim eAppl As New Microsoft.Office.Interop.Excel.Application
             Dim eWbk As Microsoft.Office.Interop.Excel.Workbook
             Dim eWks As Microsoft.Office.Interop.Excel.Worksheet
@@ -401,9 +401,12 @@ Public Class CSExportInfo
                 ' for the user. On cancel it is never made visible.
                 myExcel.Columns.AutoFit()
                 myExcel.Visible = True
+            Else
+                QuitExcel(myExcel)
             End If
             Me.Close()
         Catch ex As Exception
+            QuitExcel(myExcel)
             Me.Height = 180
             txtError.Text = ex.Message
             lblExportError.Visible = True
@@ -515,12 +518,12 @@ Public Class CSExportInfo
     Private Sub GridViewExportExcel()
         Dim State As Boolean = _GridView.Enabled
         _GridView.Enabled = False
+        Dim myExcel As Microsoft.Office.Interop.Excel.Application = Nothing
         Try
             UpdateState(CSlanguage.ExportInfo_CalculatingText, 0, 1)
             Dim lMaximum As Integer = _GridView.RowCount - 1
             UpdateState(CSlanguage.ExportInfo_ExportHeaderText, 0, lMaximum)
 
-            Dim myExcel As Microsoft.Office.Interop.Excel.Application
             Dim eAppl As New Microsoft.Office.Interop.Excel.Application
             Dim eWbk As Microsoft.Office.Interop.Excel.Workbook
             Dim eWks As Microsoft.Office.Interop.Excel.Worksheet
@@ -601,9 +604,12 @@ Public Class CSExportInfo
             If Not _Cancel Then
                 myExcel.Columns.AutoFit()
                 myExcel.Visible = True
+            Else
+                QuitExcel(myExcel)
             End If
             Me.Close()
         Catch ex As Exception
+            QuitExcel(myExcel)
             Me.Height = 180
             txtError.Text = ex.Message
             lblExportError.Visible = True
@@ -613,6 +619,13 @@ Public Class CSExportInfo
             Application.DoEvents()
         End Try
         _GridView.Enabled = State
+    End Sub
+
+    Private Sub QuitExcel(ByVal Excel As Microsoft.Office.Interop.Excel.Application)
+        If Excel Is Nothing Then Exit Sub
+        Excel.DisplayAlerts = False
+        Excel.Quit()
+        If System.Runtime.InteropServices.Marshal.IsComObject(Excel) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(Excel)
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click

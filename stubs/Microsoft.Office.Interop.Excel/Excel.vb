@@ -53,6 +53,15 @@ Namespace Microsoft.Office.Interop.Excel
             End Set
         End Property
 
+        Public Property DisplayAlerts As Boolean = True
+
+        ''' <summary>
+        ''' Closes every workbook unsaved.
+        ''' </summary>
+        Public Sub Quit()
+            Workbooks.Items.Clear()
+        End Sub
+
         Friend Shared Function NextBookName() As String
             _BookCount += 1
             Return "Book" & _BookCount & "_" & Process.GetCurrentProcess().Id
