@@ -88,8 +88,7 @@ Public Class CSGridStyle
             ' A Nothing or empty path makes File.Exists return False, so the caller gets
             ' defaults rather than an exception.
             If File.Exists(StylePath) Then
-                ' File.Open with only a FileMode opens for read and write, which fails on a
-                ' read-only file. The flag is cleared first so the open can succeed.
+                ' The read-only flag is cleared first; the file itself is opened for reading only.
                 Try
                     Dim fileinfo As New FileInfo(StylePath)
                     If (fileinfo.Attributes And FileAttributes.ReadOnly) Then
@@ -106,11 +105,12 @@ Public Class CSGridStyle
                 ' The binder must be set before Deserialize so that each type in the stream is
                 ' checked against the allowed list.
                 bf.Binder = New StyleBinder
-                Dim str As Stream = File.Open(StylePath, FileMode.Open)
-                ' A file whose root object is another allowed type, such as a Color, fails
-                ' this cast. The outer handler then returns defaults.
-                style = CType(bf.Deserialize(str), CSGridStyle)
-                str.Close()
+                Using str As Stream = File.Open(StylePath, FileMode.Open, FileAccess.Read)
+                    ' A file whose root object is another allowed type, such as a Color, fails
+                    ' this cast. The outer handler then returns defaults.
+                    style = CType(bf.Deserialize(str), CSGridStyle)
+                    str.Close()
+                End Using
                 Return style
             Else
                 Return New CSGridStyle
@@ -133,11 +133,12 @@ Public Class CSGridStyle
         End If
 
         Dim bf As New BinaryFormatter
-        Dim str As Stream = File.Create(StylePath)
-        ' All private fields are written under their field names. Renaming or removing a
-        ' backing field makes older files fail to load, and those loads return defaults.
-        bf.Serialize(str, Style)
-        str.Close()
+        Using str As Stream = File.Create(StylePath)
+            ' All private fields are written under their field names. Renaming or removing a
+            ' backing field makes older files fail to load, and those loads return defaults.
+            bf.Serialize(str, Style)
+            str.Close()
+        End Using
     End Sub
 
     ''' <summary>
