@@ -230,8 +230,12 @@ Public Class CSHtmlControl
         ' On .NET Framework, Encoding.Default is the system ANSI code page. A byte order mark
         ' still takes precedence, because this StreamReader constructor detects it.
         Dim tmp_Read As New System.IO.StreamReader(tmp_FileLoad.SelectedFile, System.Text.Encoding.Default)
-        Dim tmp_Str As String = tmp_Read.ReadToEnd
-        tmp_Read.Close()
+        Dim tmp_Str As String = String.Empty
+        Try
+            tmp_Str = tmp_Read.ReadToEnd
+        Finally
+            tmp_Read.Close()
+        End Try
         tmp_Read = Nothing
         Me.WinFormHtmlEditor1.DocumentHtml = tmp_Str
     End Sub
@@ -245,9 +249,12 @@ Public Class CSHtmlControl
         ' False overwrites an existing file instead of appending. The ANSI code page matches what
         ' Open assumes for files without a byte order mark.
         Dim tmp_Writer As New System.IO.StreamWriter(tmp_SaveLoad.SelectedFile, False, System.Text.Encoding.Default)
-        ' WriteLine adds a line break after the markup.
-        tmp_Writer.WriteLine(Me.WinFormHtmlEditor1.DocumentHtml)
-        tmp_Writer.Close()
+        Try
+            ' WriteLine adds a line break after the markup.
+            tmp_Writer.WriteLine(Me.WinFormHtmlEditor1.DocumentHtml)
+        Finally
+            tmp_Writer.Close()
+        End Try
     End Sub
     Private Sub ToolbarItemOverrider_SymbolButtonClicked(ByVal sender As Object, ByVal e As System.EventArgs)
 
