@@ -19,15 +19,16 @@ Imports System.Runtime.Serialization.Formatters.Binary
                 Dim formatter As New BinaryFormatter
 
                 ' Dateistream erzeugen
-                Dim stream As Stream = File.Open(StylePath, FileMode.Open)
+                Using stream As Stream = File.Open(StylePath, FileMode.Open, FileAccess.Read)
 
-                ' Datei deserialisieren
-                Dim St = DirectCast(formatter.Deserialize(stream), CSHtmlControlStyle)
+                    ' Datei deserialisieren
+                    Dim St = DirectCast(formatter.Deserialize(stream), CSHtmlControlStyle)
 
-                ' Stream schließen
-                stream.Close()
+                    ' Stream schließen
+                    stream.Close()
 
-                Return St
+                    Return St
+                End Using
             Else
                 Return New CSHtmlControlStyle
 
@@ -42,12 +43,13 @@ Imports System.Runtime.Serialization.Formatters.Binary
 
         ' Klasseninstanz erzeugen
         Dim formatter As New BinaryFormatter ' erzeugeeinen neuen BinaryFormatter
-        Dim stream As Stream = File.Create(StylePath) ' erzeugt eine Datei mit dem angegebenen Pfad
+        Using stream As Stream = File.Create(StylePath) ' erzeugt eine Datei mit dem angegebenen Pfad
 
-        formatter.Serialize(stream, Style) ' Serialisiert die Klasse/das Objekt
+            formatter.Serialize(stream, Style) ' Serialisiert die Klasse/das Objekt
 
-        ' Stream schließen
-        stream.Close() 'schließt die Datei
+            ' Stream schließen
+            stream.Close() 'schließt die Datei
+        End Using
     End Sub
 
     <System.ComponentModel.Category("TextProperty"),
