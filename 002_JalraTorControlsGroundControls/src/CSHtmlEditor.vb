@@ -206,11 +206,14 @@ Public Class CSHtmlEditor
   End Sub
   Private Sub Html_MouseDown(sender As Object, e As HtmlElementEventArgs) Handles Html.MouseDown
     MyBase.OnMouseDown(New MouseEventArgs(e.MouseButtonsPressed, 1, e.MousePosition.X, e.MousePosition.Y, 2))
+    RaiseEvent MouseDown(Me, New MouseEventArgs(e.MouseButtonsPressed, 1, e.MousePosition.X, e.MousePosition.Y, 2))
   End Sub
   Private Sub Html_MouseMove(sender As Object, e As HtmlElementEventArgs) Handles Html.MouseMove
     MyBase.OnMouseMove(New MouseEventArgs(e.MouseButtonsPressed, 1, e.MousePosition.X, e.MousePosition.Y, 2))
+    RaiseEvent MouseMove(Me, New MouseEventArgs(e.MouseButtonsPressed, 1, e.MousePosition.X, e.MousePosition.Y, 2))
   End Sub
   Private Sub Html_MouseUp(sender As Object, e As HtmlElementEventArgs) Handles Html.MouseUp
     MyBase.OnMouseUp(New MouseEventArgs(e.MouseButtonsPressed, 1, e.MousePosition.X, e.MousePosition.Y, 2))
+    RaiseEvent MouseUp(Me, New MouseEventArgs(e.MouseButtonsPressed, 1, e.MousePosition.X, e.MousePosition.Y, 2))
   End Sub
 End Class
