@@ -18,9 +18,10 @@ Imports System.IO
         End Try
         'Load the File
         Dim FileReader As New BinaryFormatter()
-        Dim GroudControlFile As Stream = File.Open(StylePath, FileMode.Open)
-        Load = CType(FileReader.Deserialize(GroudControlFile), CSHtmlEditorControlStyle)
-        GroudControlFile.Close()
+        Using GroudControlFile As Stream = File.Open(StylePath, FileMode.Open, FileAccess.Read)
+          Load = CType(FileReader.Deserialize(GroudControlFile), CSHtmlEditorControlStyle)
+          GroudControlFile.Close()
+        End Using
       Else
         Load = New CSHtmlEditorControlStyle
       End If
@@ -35,15 +36,15 @@ Imports System.IO
     End If
     'Write File
     Dim FormatterGroudControlFile As New BinaryFormatter()
-    Dim FileGroudControlFile As Stream = File.Create(StylePath)
-    FormatterGroudControlFile.Serialize(FileGroudControlFile, Style)
-    FileGroudControlFile.Close()
+    Using FileGroudControlFile As Stream = File.Create(StylePath)
+      FormatterGroudControlFile.Serialize(FileGroudControlFile, Style)
+    End Using
   End Sub
 #End Region
 #Region "Button"
   <System.ComponentModel.Category("Button")>
   <System.ComponentModel.Description("Hiermit wählen Sie den Style der Schaltflächen für Kategorie: Funktionen (neu, ändern...) aus.")>
-  Public Property Button_Function As New ButtonStyle With {.Font = New Font("Verdana", CSng("6,75")), _
+  Public Property Button_Function As New ButtonStyle With {.Font = New Font("Verdana", 6.75F), _
                                                         .BackColor = ColorTranslator.FromHtml("#555986"), _
                                                         .ForeColor = Color.White, _
                                                         .TextAlign = ContentAlignment.MiddleCenter, _
@@ -52,7 +53,7 @@ Imports System.IO
 #Region "Label"
   <System.ComponentModel.Category("Label")>
   <System.ComponentModel.Description("Hiermit wählen Sie den Style der Beschriftungsfelder für Kategorie: Beschriftung-Normal aus.")>
-  Public Property Label_CaptionNormal As New TextStyle With {.Font = New Font("Verdana", CSng("6,75")), _
+  Public Property Label_CaptionNormal As New TextStyle With {.Font = New Font("Verdana", 6.75F), _
                                                              .BackColor = Color.Transparent, _
                                                              .ForeColor = ColorTranslator.FromHtml("#474751"), _
                                                              .BorderStyle = BorderStyle.None}
