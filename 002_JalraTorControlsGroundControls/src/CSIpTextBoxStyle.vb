@@ -22,10 +22,13 @@ Public Class CSIpTextBoxStyle
 
 
                 Dim s As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
-                Dim fs As System.IO.Stream = System.IO.File.Open(StylePath, System.IO.FileMode.Open)
-                Dim c As CSIpTextBoxStyle = CType(s.Deserialize(fs), CSIpTextBoxStyle)
-                fs.Close()
-                Return c
+                Dim fs As System.IO.Stream = System.IO.File.Open(StylePath, System.IO.FileMode.Open, System.IO.FileAccess.Read)
+                Try
+                    Dim c As CSIpTextBoxStyle = CType(s.Deserialize(fs), CSIpTextBoxStyle)
+                    Return c
+                Finally
+                    fs.Close()
+                End Try
             Else
                 Dim c As New CSIpTextBoxStyle
                 Return c
@@ -39,9 +42,12 @@ Public Class CSIpTextBoxStyle
         If System.IO.File.Exists(StylePath) Then System.IO.File.Delete(StylePath)
         Dim s As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
         Dim fs As System.IO.Stream = System.IO.File.Create(StylePath)
-        s.Serialize(fs, Style)
+        Try
+            s.Serialize(fs, Style)
 
-        fs.Close()
+        Finally
+            fs.Close()
+        End Try
     End Sub
 
     <System.ComponentModel.Category("TextBox")> _
