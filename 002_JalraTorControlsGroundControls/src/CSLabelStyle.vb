@@ -20,9 +20,12 @@ Public Class CSLabelStyle
 
                 Dim myCSLabelStyle As CSLabelStyle
                 Dim myFormatter As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
-                Dim myStream As IO.Stream = IO.File.Open(StylePath, IO.FileMode.Open)
-                myCSLabelStyle = myFormatter.Deserialize(myStream)
-                myStream.Close()
+                Dim myStream As IO.Stream = IO.File.Open(StylePath, IO.FileMode.Open, IO.FileAccess.Read)
+                Try
+                    myCSLabelStyle = myFormatter.Deserialize(myStream)
+                Finally
+                    myStream.Close()
+                End Try
                 Return myCSLabelStyle
             Else
                 Return New CSLabelStyle
@@ -38,9 +41,9 @@ Public Class CSLabelStyle
             IO.File.Delete(StylePath)
         End If
         Dim myFormatter As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
-        Dim myStream As IO.Stream = IO.File.Create(StylePath)
-        myFormatter.Serialize(myStream, Style)
-        myStream.Close()
+        Using myStream As IO.Stream = IO.File.Create(StylePath)
+            myFormatter.Serialize(myStream, Style)
+        End Using
     End Sub
 
     Public Shared Function Scale(Style As CSLabelStyle, value As Decimal) As CSLabelStyle
@@ -57,7 +60,9 @@ Public Class CSLabelStyle
             Style.Label_Click.Font = New Font(Style.Label_Click.Font.Name, Style.Label_Click.Font.Size * CSng(value), Style.Label_Click.Font.Style)
             Style.Label_MessageBox_Headline.Font = New Font(Style.Label_MessageBox_Headline.Font.Name, Style.Label_MessageBox_Headline.Font.Size * CSng(value), Style.Label_MessageBox_Headline.Font.Style)
             Style.Label_MessageBox_Normal.Font = New Font(Style.Label_MessageBox_Normal.Font.Name, Style.Label_MessageBox_Normal.Font.Size * CSng(value), Style.Label_MessageBox_Normal.Font.Style)
+            Style.Label_Error_Headline.Font = New Font(Style.Label_Error_Headline.Font.Name, Style.Label_Error_Headline.Font.Size * CSng(value), Style.Label_Error_Headline.Font.Style)
             Style.Label_Error_Normal.Font = New Font(Style.Label_Error_Normal.Font.Name, Style.Label_Error_Normal.Font.Size * CSng(value), Style.Label_Error_Normal.Font.Style)
+            Style.Label_Error_Info.Font = New Font(Style.Label_Error_Info.Font.Name, Style.Label_Error_Info.Font.Size * CSng(value), Style.Label_Error_Info.Font.Style)
             Style.Label_Error_Message.Font = New Font(Style.Label_Error_Message.Font.Name, Style.Label_Error_Message.Font.Size * CSng(value), Style.Label_Error_Message.Font.Style)
             Style.Label_Login_Normal.Font = New Font(Style.Label_Login_Normal.Font.Name, Style.Label_Login_Normal.Font.Size * CSng(value), Style.Label_Login_Normal.Font.Style)
             Style.Label_FilterSelection_Normal.Font = New Font(Style.Label_FilterSelection_Normal.Font.Name, Style.Label_FilterSelection_Normal.Font.Size * CSng(value), Style.Label_FilterSelection_Normal.Font.Style)
