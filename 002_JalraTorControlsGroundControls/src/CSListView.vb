@@ -590,7 +590,7 @@ Public Class CSListView
 	Public Sub fncSelectItem()
 		' Any exception during selection is swallowed.
 		Try
-			If ((Not (IsDisposed OrElse Disposing)) AndAlso Items.Count > 0) And (Items.Count >= _SelectedItem) And (_SelectedItem >= 0) Then
+			If ((Not (IsDisposed OrElse Disposing)) AndAlso Items.Count > 0) And (Items.Count > _SelectedItem) And (_SelectedItem >= 0) Then
 				If _ShiftStatus Then SelectedItems.Clear()
 				Items(_SelectedItem).Selected = True
 				Items(_SelectedItem).EnsureVisible()
@@ -732,7 +732,7 @@ Public Class CSListView
 	''' wildcards. Example: "ab*" gives "^ab.*".
 	''' </summary>
 	Private Function GetRegExPatternForCurrentSearchtext(ByVal CurrentSearchText As String) As String
-		Return "^" & CurrentSearchText.Replace("?", ".").Replace("_", ".").Replace("*", ".*").Replace("%", ".*").Replace("(", ".").Replace(")", ".").Replace("[", ".").Replace("]", ".").Replace("|", ".").Replace("$", ".").Replace("+", ".")
+		Return "^" & CurrentSearchText.Replace("\", "\\").Replace("?", ".").Replace("_", ".").Replace("*", ".*").Replace("%", ".*").Replace("(", ".").Replace(")", ".").Replace("[", ".").Replace("]", ".").Replace("|", ".").Replace("$", ".").Replace("+", ".")
 	End Function
 	''' <summary>
 	''' Every invalidation in details view re-subclasses the header. The previous NativeWindow
@@ -824,6 +824,8 @@ Public Class CSListView
 				Else
 					_ReorderDirection.DrawRectangle(New Pen(BackColor), New Rectangle(_RectTemp.Left, _RectTemp.Top, _RectTemp.Width, 1))
 				End If
+				_ReorderDirection.Dispose()
+				_ReorderDirection = Nothing
 			End If
 			' The indicator goes on the bottom edge when the first selected row is above the
 			' target and on the top edge when it is below. A row dropped on itself shows the
@@ -866,8 +868,6 @@ Public Class CSListView
 
 				Exit Sub
 			End If
-
-			MyBase.OnDragOver(e)
 
 			Dim dataStr As String = CStr(e.Data.GetData(_REORDER.GetType()))
 			If (dataStr.CompareTo(_REORDER) = 0) Then
@@ -1056,6 +1056,8 @@ Public Class CSListView
 		'Windows Message
 		If m.Msg = &H203 Then 'WM_LBUTTONDBLCLK
 			_DblClick = True
+		ElseIf m.Msg = &H201 Then 'WM_LBUTTONDOWN
+			_DblClick = False
 		End If
 		MyBase.WndProc(m)
 	End Sub
@@ -1158,7 +1160,9 @@ Public Class CSListView
 	Private Sub Me_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawListViewItemEventArgs) Handles Me.DrawItem
 		If e.Item.Selected Then
 			_RedrawCompleteLine = True
-			e.Graphics.FillRectangle(New Drawing2D.LinearGradientBrush(e.Bounds, CSGroundControlStyles.ListViewStyle.ListView_SelectedItem_BackgroundColor1, CSGroundControlStyles.ListViewStyle.ListView_SelectedItem_BackgroundColor2, Drawing2D.LinearGradientMode.Vertical), e.Bounds)
+			Using selBrush As New Drawing2D.LinearGradientBrush(e.Bounds, CSGroundControlStyles.ListViewStyle.ListView_SelectedItem_BackgroundColor1, CSGroundControlStyles.ListViewStyle.ListView_SelectedItem_BackgroundColor2, Drawing2D.LinearGradientMode.Vertical)
+				e.Graphics.FillRectangle(selBrush, e.Bounds)
+			End Using
 			' Outside details view there are no subitems, so the checkbox, icon, hits and text
 			' are all drawn here. Each step moves StartWidth right past the element before it.
 			If Not View = View.Details Then
@@ -1195,10 +1199,11 @@ Public Class CSListView
 				If SearchText <> "" Then
 					Dim reg = New Regex(GetRegExPatternForCurrentSearchtext(SearchText.ToLower))
 					For Each searchMatch As Match In reg.Matches(e.Item.Text().ToLower)
-						Dim tmpFont = New Font(e.Item.Font, e.Item.Font.Style)
-						Dim beforeMatch = e.Graphics.MeasureString(e.Item.Text.Substring(0, searchMatch.Index), tmpFont)
-						Dim matchBounds = e.Graphics.MeasureString(e.Item.Text.Substring(searchMatch.Index, searchMatch.Length), tmpFont)
-						e.Graphics.FillRectangle(New SolidBrush(CSGroundControlStyles.ListViewStyle.ListViewItem_Hit_SelectedBackcolor), New Rectangle(CInt(tmpBounds.X + StartWidth + beforeMatch.Width), tmpBounds.Y + 1, CInt(matchBounds.Width - StartWidth), tmpBounds.Height - 2))
+						Using tmpFont As New Font(e.Item.Font, e.Item.Font.Style), hitBrush As New SolidBrush(CSGroundControlStyles.ListViewStyle.ListViewItem_Hit_SelectedBackcolor)
+							Dim beforeMatch = e.Graphics.MeasureString(e.Item.Text.Substring(0, searchMatch.Index), tmpFont)
+							Dim matchBounds = e.Graphics.MeasureString(e.Item.Text.Substring(searchMatch.Index, searchMatch.Length), tmpFont)
+							e.Graphics.FillRectangle(hitBrush, New Rectangle(CInt(tmpBounds.X + StartWidth + beforeMatch.Width), tmpBounds.Y + 1, CInt(matchBounds.Width), tmpBounds.Height - 2))
+						End Using
 					Next
 				End If
 
@@ -1210,8 +1215,10 @@ Public Class CSListView
 					If e.Item.ForeColor = JalraTor.Style.StyleSheetOptions.CSStyle.GlobalForeColor_Warning Then
 						tmpFontColor = e.Item.ForeColor
 					End If
-					DrawText(e.Graphics, e.Item.Text, New Font(e.Item.Font, FontStyle.Bold), New SolidBrush(tmpFontColor), tmpBounds.X + StartWidth, tmpBounds.Y + StartHeight, tmpBounds.Width - (StartWidth * 2), tmpBounds.Height - (StartHeight * 2), New StringFormat With {.Alignment = StringAlignment.Near
-						  })
+					Using boldFont As New Font(e.Item.Font, FontStyle.Bold), textBrush As New SolidBrush(tmpFontColor)
+						DrawText(e.Graphics, e.Item.Text, boldFont, textBrush, tmpBounds.X + StartWidth, tmpBounds.Y + StartHeight, tmpBounds.Width - (StartWidth * 2), tmpBounds.Height - (StartHeight * 2), New StringFormat With {.Alignment = StringAlignment.Near
+							  })
+					End Using
 				End If
 			End If
 		Else
@@ -1243,7 +1250,9 @@ Public Class CSListView
 								sf.Alignment = StringAlignment.Center
 						End Select
 						If subItemBounds.Width > 0 And subItemBounds.Height > 0 Then
-							e.Graphics.FillRectangle(New Drawing2D.LinearGradientBrush(subItemBounds, CSGroundControlStyles.ListViewStyle.ListView_SelectedItem_BackgroundColor1, CSGroundControlStyles.ListViewStyle.ListView_SelectedItem_BackgroundColor2, Drawing2D.LinearGradientMode.Vertical), subItemBounds)
+							Using selBrush As New Drawing2D.LinearGradientBrush(subItemBounds, CSGroundControlStyles.ListViewStyle.ListView_SelectedItem_BackgroundColor1, CSGroundControlStyles.ListViewStyle.ListView_SelectedItem_BackgroundColor2, Drawing2D.LinearGradientMode.Vertical)
+								e.Graphics.FillRectangle(selBrush, subItemBounds)
+							End Using
 
 							Dim StartWidth As Integer = 4 'DefMargin!
 							Dim IconStart As Integer = 4 'DefMargin!
@@ -1278,9 +1287,11 @@ Public Class CSListView
 							If SearchText <> "" Then
 								Dim reg = New Regex(GetRegExPatternForCurrentSearchtext(SearchText.ToLower))
 								For Each searchMatch As Match In reg.Matches(subItem.Text.ToLower())
-									Dim beforeMatch = e.Graphics.MeasureString(subItem.Text.Substring(0, searchMatch.Index), New Font(subItem.Font, subItem.Font.Style))
-									Dim matchBounds = e.Graphics.MeasureString(subItem.Text.Substring(searchMatch.Index, searchMatch.Length), New Font(subItem.Font, subItem.Font.Style))
-									e.Graphics.FillRectangle(New SolidBrush(CSGroundControlStyles.ListViewStyle.ListViewItem_Hit_SelectedBackcolor), New Rectangle(CInt(subItemBounds.X + StartWidth + beforeMatch.Width), subItemBounds.Y + 1, CInt(matchBounds.Width - StartWidth), subItemBounds.Height - 2))
+									Using tmpFont As New Font(subItem.Font, subItem.Font.Style), hitBrush As New SolidBrush(CSGroundControlStyles.ListViewStyle.ListViewItem_Hit_SelectedBackcolor)
+										Dim beforeMatch = e.Graphics.MeasureString(subItem.Text.Substring(0, searchMatch.Index), tmpFont)
+										Dim matchBounds = e.Graphics.MeasureString(subItem.Text.Substring(searchMatch.Index, searchMatch.Length), tmpFont)
+										e.Graphics.FillRectangle(hitBrush, New Rectangle(CInt(subItemBounds.X + StartWidth + beforeMatch.Width), subItemBounds.Y + 1, CInt(matchBounds.Width), subItemBounds.Height - 2))
+									End Using
 								Next
 							End If
 
@@ -1294,7 +1305,9 @@ Public Class CSListView
 								End If
 								' The font size is divided by the width scale factor because
 								' the subitem font is already scaled.
-								DrawText(e.Graphics, subItem.Text, New Font(subItem.Font.FontFamily, subItem.Font.Size / AutoScaleValue.Width, FontStyle.Bold), New SolidBrush(tmpFontColor), subItemBounds.X + StartWidth, subItemBounds.Y + StartHeight, subItemBounds.Width - (StartWidth * 2), subItemBounds.Height - (StartHeight * 2), sf)
+								Using boldFont As New Font(subItem.Font.FontFamily, subItem.Font.Size / AutoScaleValue.Width, FontStyle.Bold), textBrush As New SolidBrush(tmpFontColor)
+									DrawText(e.Graphics, subItem.Text, boldFont, textBrush, subItemBounds.X + StartWidth, subItemBounds.Y + StartHeight, subItemBounds.Width - (StartWidth * 2), subItemBounds.Height - (StartHeight * 2), sf)
+								End Using
 
 
 							End If
@@ -1323,7 +1336,9 @@ Public Class CSListView
 					End Select
 
 					If subItemBounds.Width > 0 And subItemBounds.Height > 0 Then
-						e.Graphics.FillRectangle(New SolidBrush(subItem.BackColor), subItemBounds)
+						Using backBrush As New SolidBrush(subItem.BackColor)
+							e.Graphics.FillRectangle(backBrush, subItemBounds)
+						End Using
 
 						Dim StartWidth As Integer = 4 'DefMargin!
 						Dim IconStart As Integer = 4 'DefMargin!
@@ -1360,10 +1375,11 @@ Public Class CSListView
 						If SearchText <> "" Then
 							Dim reg = New Regex(GetRegExPatternForCurrentSearchtext(SearchText.ToLower))
 							For Each searchMatch As Match In reg.Matches(subItem.Text.ToLower)
-								Dim tmpFont = New Font(subItem.Font, FontStyle.Bold)
-								Dim beforeMatch = e.Graphics.MeasureString(subItem.Text.Substring(0, searchMatch.Index), tmpFont)
-								Dim matchBounds = e.Graphics.MeasureString(subItem.Text.Substring(searchMatch.Index, searchMatch.Length), tmpFont)
-								e.Graphics.FillRectangle(New SolidBrush(CSGroundControlStyles.ListViewStyle.ListViewItem_Hit_UnSelectedBackcolor), New Rectangle(CInt(subItemBounds.X + StartWidth + beforeMatch.Width), subItemBounds.Y + 1, CInt(matchBounds.Width - StartWidth), subItemBounds.Height - 2))
+								Using tmpFont As New Font(subItem.Font, FontStyle.Bold), hitBrush As New SolidBrush(CSGroundControlStyles.ListViewStyle.ListViewItem_Hit_UnSelectedBackcolor)
+									Dim beforeMatch = e.Graphics.MeasureString(subItem.Text.Substring(0, searchMatch.Index), tmpFont)
+									Dim matchBounds = e.Graphics.MeasureString(subItem.Text.Substring(searchMatch.Index, searchMatch.Length), tmpFont)
+									e.Graphics.FillRectangle(hitBrush, New Rectangle(CInt(subItemBounds.X + StartWidth + beforeMatch.Width), subItemBounds.Y + 1, CInt(matchBounds.Width), subItemBounds.Height - 2))
+								End Using
 							Next
 						End If
 
@@ -1376,7 +1392,9 @@ Public Class CSListView
 						End If
 
 						If subItemBounds.Width > 0 And subItemBounds.Height > 0 And column.Width > 0 Then
-							DrawText(e.Graphics, subItem.Text, New Font(subItem.Font.FontFamily, subItem.Font.Size / AutoScaleValue.Width, FontStyle.Bold), New SolidBrush(subItem.ForeColor), subItemBounds.X + StartWidth, subItemBounds.Y + StartHeight, subItemBounds.Width - (StartWidth * 2), subItemBounds.Height - (StartHeight * 2), sf)
+							Using boldFont As New Font(subItem.Font.FontFamily, subItem.Font.Size / AutoScaleValue.Width, FontStyle.Bold), textBrush As New SolidBrush(subItem.ForeColor)
+								DrawText(e.Graphics, subItem.Text, boldFont, textBrush, subItemBounds.X + StartWidth, subItemBounds.Y + StartHeight, subItemBounds.Width - (StartWidth * 2), subItemBounds.Height - (StartHeight * 2), sf)
+							End Using
 						End If
 					End If
 				End If
@@ -1445,12 +1463,16 @@ Public Class CSListView
 
 
 			If e.Bounds.Width > 0 And e.Bounds.Height > 0 Then
-				e.Graphics.FillRectangle(New Drawing2D.LinearGradientBrush(e.Bounds, BackgroundColor1, BackgroundColor2, Drawing2D.LinearGradientMode.Vertical), e.Bounds)
-				e.Graphics.DrawRectangle(New Pen(New SolidBrush(BorderColor)), e.Bounds)
+				Using headBrush As New Drawing2D.LinearGradientBrush(e.Bounds, BackgroundColor1, BackgroundColor2, Drawing2D.LinearGradientMode.Vertical), borderPen As New Pen(BorderColor)
+					e.Graphics.FillRectangle(headBrush, e.Bounds)
+					e.Graphics.DrawRectangle(borderPen, e.Bounds)
+				End Using
 				e.Graphics.DrawImage(columnSortImage, ImgAreaStartX, ImgAreaStartY, SortImageWitdh, SortImageHeight)
 
-				DrawText(e.Graphics, column.Text, New Font(FontCSheader, FontStyle.Bold), New SolidBrush(tmpFontColor), TextAreaStartX, TextAreaStartY, TextAreaBoundsWith, TextAreaBoundsHeight, New StringFormat With {.Alignment = StringAlignment.Near
-					  })
+				Using headFont As New Font(FontCSheader, FontStyle.Bold), textBrush As New SolidBrush(tmpFontColor)
+					DrawText(e.Graphics, column.Text, headFont, textBrush, TextAreaStartX, TextAreaStartY, TextAreaBoundsWith, TextAreaBoundsHeight, New StringFormat With {.Alignment = StringAlignment.Near
+						  })
+				End Using
 			End If
 
 		Else
@@ -1468,10 +1490,12 @@ Public Class CSListView
 			Dim TextAreaBoundsWith = e.Bounds.Width - (StartWidth * 2)
 			Dim TextAreaBoundsHeight = e.Bounds.Height - (StartHeight * 2)
 			If e.Bounds.Width > 0 And e.Bounds.Height > 0 Then
-				e.Graphics.FillRectangle(New Drawing2D.LinearGradientBrush(e.Bounds, CSGroundControlStyles.ListViewStyle.ListView_HeaderNormal_BackgroundColor1, CSGroundControlStyles.ListViewStyle.ListView_HeaderNormal_BackgroundColor2, Drawing2D.LinearGradientMode.Vertical), e.Bounds)
-				e.Graphics.DrawRectangle(New Pen(New SolidBrush(CSGroundControlStyles.ListViewStyle.ListView_HeaderNormal_BorderColor)), e.Bounds)
+				Using headBrush As New Drawing2D.LinearGradientBrush(e.Bounds, CSGroundControlStyles.ListViewStyle.ListView_HeaderNormal_BackgroundColor1, CSGroundControlStyles.ListViewStyle.ListView_HeaderNormal_BackgroundColor2, Drawing2D.LinearGradientMode.Vertical), borderPen As New Pen(CSGroundControlStyles.ListViewStyle.ListView_HeaderNormal_BorderColor), textBrush As New SolidBrush(CSGroundControlStyles.ListViewStyle.ListView_HeaderNormal_ForeColor)
+					e.Graphics.FillRectangle(headBrush, e.Bounds)
+					e.Graphics.DrawRectangle(borderPen, e.Bounds)
 
-				DrawText(e.Graphics, column.Text, FontCSheader, New SolidBrush(CSGroundControlStyles.ListViewStyle.ListView_HeaderNormal_ForeColor), TextAreaStartX, TextAreaStartY, TextAreaBoundsWith, TextAreaBoundsHeight, New StringFormat With {.Alignment = StringAlignment.Near})
+					DrawText(e.Graphics, column.Text, FontCSheader, textBrush, TextAreaStartX, TextAreaStartY, TextAreaBoundsWith, TextAreaBoundsHeight, New StringFormat With {.Alignment = StringAlignment.Near})
+				End Using
 			End If
 
 		End If
