@@ -428,10 +428,11 @@ Public Class CSListViewStyle
 				Catch ex As Exception
 				End Try
 				Dim binSerial As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
-				Dim fstream As IO.Stream = System.IO.File.Open(StylePath, IO.FileMode.Open)
-				Dim Style As CSListViewStyle = CType(binSerial.Deserialize(fstream), CSListViewStyle)
-				fstream.Close()
-				Return Style
+				Using fstream As IO.Stream = System.IO.File.Open(StylePath, IO.FileMode.Open, IO.FileAccess.Read)
+					Dim Style As CSListViewStyle = CType(binSerial.Deserialize(fstream), CSListViewStyle)
+					fstream.Close()
+					Return Style
+				End Using
 			Else
 				Return New CSListViewStyle
 			End If
@@ -446,9 +447,10 @@ Public Class CSListViewStyle
 		End If
 		' Serialization in den Stream fstream 
 		Dim binSerial As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
-		Dim fstream As IO.Stream = IO.File.Create(StylePath)
-		binSerial.Serialize(fstream, Style)
-		fstream.Close()
+		Using fstream As IO.Stream = IO.File.Create(StylePath)
+			binSerial.Serialize(fstream, Style)
+			fstream.Close()
+		End Using
 	End Sub
 
 
