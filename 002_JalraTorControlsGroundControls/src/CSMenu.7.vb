@@ -117,7 +117,7 @@ Partial Public Class CSMenu
             'War eine Unterpunkt-Auflistung dieses Menüs hinterlegt, dann die Unterpunkte als Rückgabewert des übergebenen Menüpunktes auswerten
             If Item.SubItems IsNot Nothing AndAlso Item.SubItems.Any Then
                 'Anhand des Gruppen-Indexes die  EOrderGroupen identifizieren und als Gruppen-Index im Submenü-Eintrag als Trenner hinzufügen.
-                Dim ItemGroups = Item.SubItems.GroupBy(Function(i As clsMenuItem) i.GroupIndex)
+                Dim ItemGroups = Item.SubItems.GroupBy(Function(i As clsMenuItem) If(i Is Nothing, Nothing, CObj(i.GroupIndex)))
 
                 ' GroupBy keeps groups in the order each GroupIndex first appears, not sorted.
                 ' For example, indexes 2, 2, 1 give the group [2, 2], then a separator, then
