@@ -1018,7 +1018,6 @@ Partial Public Class CSMenu
                 If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_DataAdministration_SetCostAllocation, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_DataAdministration_SetCostAllocation, MenuSettings, 14))
                 If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_DataAdministration_SetCategoryPriceFrom1To0, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_DataAdministration_SetCategoryPriceFrom1To0, MenuSettings, 14))
                 If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_DataAdministration_SetDocumentNotePriceFromAllToNone, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_DataAdministration_SetDocumentNotePriceFromAllToNone, MenuSettings, 14))
-                If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_DataAdministration_SetDocumentNotePriceFromAllToNone, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_DataAdministration_SetDocumentNotePriceFromAllToNone, MenuSettings, 14))
 
 
                 ' These two entries are alone in groups 15 and 16.
