@@ -10,8 +10,7 @@ Public Class CSMenueStyle
             If System.IO.File.Exists(StylePath) Then
                 Try
                     Dim FI As New IO.FileInfo(StylePath)
-                    ' File.Open with FileMode.Open asks for read and write access, so a
-                    ' read-only style file would fail to open. Failing to clear the flag is
+                    ' The file is opened for reading only. Failing to clear the flag is
                     ' ignored here, and the outer Catch handles the open.
                     If (FI.Attributes And IO.FileAttributes.ReadOnly) Then FI.Attributes = FI.Attributes Xor IO.FileAttributes.ReadOnly
                 Catch ex As Exception
@@ -21,12 +20,13 @@ Public Class CSMenueStyle
                 ' Only the types listed in StyleBinder can be loaded. Any other type in the
                 ' file throws, and the outer Catch returns the default style.
                 bf.Binder = New StyleBinder()
-                Dim fs As System.IO.Stream = System.IO.File.Open(StylePath, IO.FileMode.Open)
-                ' If the file's root object is not a CSMenueStyle (for example a bare Font),
-                ' the conversion throws and the defaults are returned.
-                Dim DF As CSMenueStyle = bf.Deserialize(fs)
-                fs.Close()
-                Return DF
+                Using fs As System.IO.Stream = System.IO.File.Open(StylePath, IO.FileMode.Open, IO.FileAccess.Read)
+                    ' If the file's root object is not a CSMenueStyle (for example a bare Font),
+                    ' the conversion throws and the defaults are returned.
+                    Dim DF As CSMenueStyle = bf.Deserialize(fs)
+                    fs.Close()
+                    Return DF
+                End Using
             Else
                 Return New CSMenueStyle
             End If
@@ -42,9 +42,9 @@ Public Class CSMenueStyle
         If System.IO.File.Exists(StylePath) Then System.IO.File.Delete(StylePath)
 
         Dim bf As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter()
-        Dim fs As System.IO.Stream = System.IO.File.Create(StylePath)
-        bf.Serialize(fs, Style)
-        fs.Close()
+        Using fs As System.IO.Stream = System.IO.File.Create(StylePath)
+            bf.Serialize(fs, Style)
+        End Using
     End Sub
 
 
