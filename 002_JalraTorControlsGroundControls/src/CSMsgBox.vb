@@ -207,7 +207,7 @@ Public Class CSMsgBox
                 _Message_Dis.pnlFunction.Controls.Add(objNObtn)
 
                 objNoAllbtn.Size = New Size(75 * _Message_Dis.CSAutoScaleValue.Width, 19 * _Message_Dis.CSAutoScaleValue.Height)
-                objNoAllbtn.Location = New Point((_Message_Dis.Width / 2) + (16 + (objCancelbtn.Width / 2.5)), 3)
+                objNoAllbtn.Location = New Point((_Message_Dis.Width / 2) + (16 + (objNoAllbtn.Width / 2.5)), 3)
                 objNoAllbtn.ButtonArt = CSButton.ButtonArt_Enum.Functions
                 objNoAllbtn.Language = JalraTor.Language.CSLanguageInit.CSLanguage.btn_MessageBox_NoAll
                 ' Likewise, Ignore stands for no-to-all.
@@ -227,6 +227,10 @@ Public Class CSMsgBox
                         btnFocus = objYesbtn
                     Case Focus_Enum.CsNoFocus
                         btnFocus = objNObtn
+                    Case Focus_Enum.CsYesAllFocus
+                        btnFocus = objYesAllbtn
+                    Case Focus_Enum.CsNoAllFocus
+                        btnFocus = objNoAllbtn
                     Case Focus_Enum.CsNormalFocus, Focus_Enum.CsCancelFocus
                         btnFocus = objCancelbtn
                 End Select
@@ -326,7 +330,9 @@ Public Class CSMsgBox
         End If
         ' The call blocks until the form closes. If the form is closed without a button having set
         ' a result, ShowDialog returns Cancel.
-        Return _Message_Dis.ShowDialog()
+        Dim _Result As DialogResult = _Message_Dis.ShowDialog()
+        _Message_Dis.Dispose()
+        Return _Result
     End Function
 
     ''' <summary>
