@@ -302,7 +302,7 @@ Public Class CSPanel
 
             ' Green is only a starting value. Every path that draws sets the pen colour from
             ' the style first.
-            Dim mypen As New System.Drawing.Pen(Drawing.Color.Green)
+            Using mypen As New System.Drawing.Pen(Drawing.Color.Green)
 
             ' None, BackgroundWithoutFrame and BackgroundWithoutFrame_Highlighted have no case
             ' here, so they never get a drawn frame.
@@ -557,6 +557,7 @@ Public Class CSPanel
 
             End Select
 
+            End Using
 
         Catch ex As Exception
 
