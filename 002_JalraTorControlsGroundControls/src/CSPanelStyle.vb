@@ -24,9 +24,9 @@ Public Class CSPanelStyle
                 End Try
 
                 Dim Formatter = New BinaryFormatter()
-                Dim Stream = File.Open(StylePath, FileMode.Open)
-                Load = CType(Formatter.Deserialize(Stream), CSPanelStyle)
-                Stream.Close()
+                Using Stream = File.Open(StylePath, FileMode.Open, FileAccess.Read)
+                    Load = CType(Formatter.Deserialize(Stream), CSPanelStyle)
+                End Using
 
             Else
 
@@ -46,9 +46,9 @@ Public Class CSPanelStyle
 
         If File.Exists(StylePath) = True Then File.Delete(StylePath)
         Dim Formatter = New BinaryFormatter()
-        Dim Stream = File.Create(StylePath)
-        Formatter.Serialize(Stream, Style)
-        Stream.Close()
+        Using Stream = File.Create(StylePath)
+            Formatter.Serialize(Stream, Style)
+        End Using
 
     End Sub
 
