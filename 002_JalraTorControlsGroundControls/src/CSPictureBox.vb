@@ -232,6 +232,7 @@ Public Class CSPictureBox
             ' SetCsStyle is also reached from property setters that may run during disposal.
             ' Working on a disposed control would throw.
             If Not Me.IsDisposed AndAlso Not Me.Disposing Then
+                Dim l_old As Bitmap() = {Me._picEnabled, Me._picDisabled, Me._picActiv}
 
                 Select Case _PictureBoxType
                     Case enumPictureBoxType.Undock
@@ -297,7 +298,7 @@ Public Class CSPictureBox
                         Me._picActiv = CSGroundControlStyles.PictureBoxStyle.img_DialButton_0.Clicked.Clone
                     Case enumPictureBoxType.Button1
                         Me._picEnabled = CSGroundControlStyles.PictureBoxStyle.img_DialButton_1.Enabled.Clone
-                        Me._picDisabled = CSGroundControlStyles.PictureBoxStyle.img_DialButton_1.Enabled.Clone
+                        Me._picDisabled = CSGroundControlStyles.PictureBoxStyle.img_DialButton_1.Disabled.Clone
                         Me._picActiv = CSGroundControlStyles.PictureBoxStyle.img_DialButton_1.Clicked.Clone
                     Case enumPictureBoxType.Button2
                         Me._picEnabled = CSGroundControlStyles.PictureBoxStyle.img_DialButton_2.Enabled.Clone
@@ -631,6 +632,9 @@ Public Class CSPictureBox
                 Else
                     Me.Image = _picDisabled
                 End If
+                For Each l_bmp As Bitmap In l_old
+                    If l_bmp IsNot Nothing AndAlso l_bmp IsNot Me._picEnabled AndAlso l_bmp IsNot Me._picDisabled AndAlso l_bmp IsNot Me._picActiv AndAlso l_bmp IsNot Me.Image Then l_bmp.Dispose()
+                Next
 
                 ' The tooltip colours and balloon flag are applied again on each call, so
                 ' theme values current at the time the type or state is set are used.
@@ -930,9 +934,10 @@ Public Class CSPictureBox
         ' to disk.
         If Not Me.Image Is Nothing AndAlso Not Me.Image.Height = 1 Then
 
+            Dim l_img As Image = Nothing
             Try
                 ' Works on a copy, so saving does not act on the image the control is showing.
-                Dim l_img As Image = Me.Image.Clone
+                l_img = Me.Image.Clone
                 Dim l_path As String = Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop)
                 ' Adds the separator only when missing, so the folder and file name never join
                 ' without one.
@@ -960,10 +965,12 @@ Public Class CSPictureBox
                     l_path = l_path + ".tiff"
                 ElseIf l_img.RawFormat.Equals(Imaging.ImageFormat.Wmf) Then
                     l_path = l_path + ".wmf"
+                ElseIf l_img.RawFormat.Equals(Imaging.ImageFormat.MemoryBmp) Then
+                    l_path = l_path + ".png"
                 Else
                     'Do Nothing
                 End If
-                l_img.Save(l_path, l_img.RawFormat)
+                l_img.Save(l_path, If(l_img.RawFormat.Equals(Imaging.ImageFormat.MemoryBmp), Imaging.ImageFormat.Png, l_img.RawFormat))
 
                 ' Opens Explorer with the new file selected. The quotes keep a Desktop path
                 ' with spaces in one argument.
@@ -973,6 +980,8 @@ Public Class CSPictureBox
                 ' debugger. Otherwise it is silent and no Explorer window opens.
                 If Debugger.IsAttached Then Debugger.Break()
 
+            Finally
+                If l_img IsNot Nothing Then l_img.Dispose()
             End Try
 
         End If
