@@ -21,10 +21,11 @@ Public Class CSPictureBoxStyle
                 End Try
 
                 Dim _Formatter As New BinaryFormatter()
-                Dim _Stream As Stream = File.Open(StylePath, FileMode.Open)
-                Dim _pictureStyle As CSPictureBoxStyle = DirectCast(_Formatter.Deserialize(_Stream), CSPictureBoxStyle)
-                _Stream.Close()
-                Return _pictureStyle
+                Using _Stream As Stream = File.Open(StylePath, FileMode.Open, FileAccess.Read)
+                    Dim _pictureStyle As CSPictureBoxStyle = DirectCast(_Formatter.Deserialize(_Stream), CSPictureBoxStyle)
+                    _Stream.Close()
+                    Return _pictureStyle
+                End Using
             Else
                 Return New CSPictureBoxStyle()
             End If
@@ -34,14 +35,17 @@ Public Class CSPictureBoxStyle
     End Function
 
     Public Shared Sub Save(ByVal StylePath As String, ByVal Style As CSPictureBoxStyle)
-        If System.IO.File.Exists(StylePath) = True Then
-            System.IO.File.Delete(StylePath)
-        End If
         Dim _Formatter As New BinaryFormatter
-        Dim _Stream As Stream
-        _Stream = File.Create(StylePath)
-        _Formatter.Serialize(_Stream, Style)
-        _Stream.Close()
+        Using _Buffer As New MemoryStream()
+            _Formatter.Serialize(_Buffer, Style)
+            If System.IO.File.Exists(StylePath) = True Then
+                System.IO.File.Delete(StylePath)
+            End If
+            Using _Stream As Stream = File.Create(StylePath)
+                _Buffer.WriteTo(_Stream)
+                _Stream.Close()
+            End Using
+        End Using
     End Sub
 
     Public Sub New()
