@@ -64,6 +64,8 @@ Public Class CSRadioButton
         Set(value As JalraTor.Language.Text)
             _Language = value
             If Not _Language Is Nothing Then
+                _Text = _Language.Text
+                _TooltipTextText = _Language.TooltipText
                 Text = _Language.Text
                 MeToolTip.SetToolTip(Me, _Language.TooltipText)
             End If
