@@ -2,14 +2,14 @@
 Public Class CSRadioButtonStyle
 
     Private _RadioButton_Normal_Enabled As New JalraTor.Style.TextStyle With {
-               .Font = New Font("Verdana", "6,75"),
+               .Font = New Font("Verdana", 6.75F),
                .BackColor = Color.Transparent,
                .ForeColor = Color.FromArgb(71, 71, 81),
                .BorderStyle = BorderStyle.None
            }
 
     Private _RadioButton_Function_Enabled As New JalraTor.Style.TextStyle With {
-            .Font = New Font("Verdana", "6,75"),
+            .Font = New Font("Verdana", 6.75F),
             .BackColor = Color.Transparent,
             .ForeColor = Color.FromArgb(71, 71, 81),
             .BorderStyle = BorderStyle.None
@@ -27,11 +27,12 @@ Public Class CSRadioButtonStyle
                 End Try
 
                 Dim f As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter()
-                Dim s As IO.Stream = IO.File.Open(StylePath, IO.FileMode.Open)
+                Using s As IO.Stream = IO.File.Open(StylePath, IO.FileMode.Open, IO.FileAccess.Read)
 
-                Dim CSStyle As CSRadioButtonStyle = CType(f.Deserialize(s), CSRadioButtonStyle)
-                s.Close()
-                Return CSStyle
+                    Dim CSStyle As CSRadioButtonStyle = CType(f.Deserialize(s), CSRadioButtonStyle)
+                    s.Close()
+                    Return CSStyle
+                End Using
             End If
             Return New CSRadioButtonStyle
         Catch ex As Exception
@@ -42,9 +43,10 @@ Public Class CSRadioButtonStyle
     Public Shared Sub Save(StylePath As String, Style As CSRadioButtonStyle)
         If IO.File.Exists(StylePath) Then IO.File.Delete(StylePath)
         Dim f As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter()
-        Dim s As IO.Stream = IO.File.Create(StylePath)
-        f.Serialize(s, Style)
-        s.Close()
+        Using s As IO.Stream = IO.File.Create(StylePath)
+            f.Serialize(s, Style)
+            s.Close()
+        End Using
     End Sub
 
     Public Shared Function Scale(Style As CSRadioButtonStyle, value As Decimal) As CSRadioButtonStyle
