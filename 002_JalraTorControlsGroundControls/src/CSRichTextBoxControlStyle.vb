@@ -16,11 +16,12 @@ Imports System.IO
                 Catch ex As Exception
                 End Try
                 Dim formatter As New BinaryFormatter()
-                Dim stream As Stream = File.Open(StylePath, FileMode.Open)
-                Dim S As CSRichTextBoxControlStyle = DirectCast(formatter.Deserialize(stream), CSRichTextBoxControlStyle)
-                stream.Close()
+                Using stream As Stream = File.Open(StylePath, FileMode.Open, FileAccess.Read)
+                    Dim S As CSRichTextBoxControlStyle = DirectCast(formatter.Deserialize(stream), CSRichTextBoxControlStyle)
+                    stream.Close()
 
-                Return S
+                    Return S
+                End Using
             Else
                 Return New CSRichTextBoxControlStyle
             End If
@@ -33,18 +34,20 @@ Imports System.IO
             File.Delete(StylePath)
         End If
         Dim formatter As New BinaryFormatter()
-        Dim stream As Stream = File.Create(StylePath)
-        formatter.Serialize(stream, Style)
-        stream.Close()
+        Using stream As Stream = File.Create(StylePath)
+            formatter.Serialize(stream, Style)
+        End Using
     End Sub
 
     Public Shared Function Scale(ByVal Style As CSRichTextBoxControlStyle, ByVal lblvalue As Decimal, ByVal txtvalue As Decimal) As CSRichTextBoxControlStyle
         'ANZEIGE
-        If lblvalue <> 0 And lblvalue <> 1 And txtvalue <> 0 And txtvalue <> 1 Then
+        If lblvalue <> 0 And lblvalue <> 1 Then
             Dim fontLBL As New Font(Style.Label_CaptionNormal.Font.Name, _
                                                       Style.Label_CaptionNormal.Font.Size * Convert.ToSingle(lblvalue), _
                                                      Style.Label_CaptionNormal.Font.Style)
             Style.Label_CaptionNormal.Font = fontLBL
+        End If
+        If txtvalue <> 0 And txtvalue <> 1 Then
             Dim fontTXT As New Font(Style.TextBox_Enabled.Font.Name, _
                                                       Style.TextBox_Enabled.Font.Size * Convert.ToSingle(txtvalue), _
                                                      Style.TextBox_Enabled.Font.Style)
@@ -62,7 +65,7 @@ Imports System.IO
     <System.ComponentModel.Category("Label"), _
     System.ComponentModel.Description("Hiermit wählen Sie den Style der Beschriftungsfelder für Kategorie: Beschriftung-Normal aus.")> _
    Public Property Label_CaptionNormal() As TextStyle = New TextStyle() With _
-                                                              {.Font = New Font("Verdana", "6,75"), _
+                                                              {.Font = New Font("Verdana", 6.75F), _
                                                                .BackColor = Color.Transparent, _
                                                                .ForeColor = Color.FromArgb(71, 71, 81), _
                                                                .BorderStyle = Windows.Forms.BorderStyle.None}
@@ -104,7 +107,7 @@ Public Property Panel_FunctionActive() As PanelStyle = New PanelStyle() With _
     <System.ComponentModel.Category("Button"), _
      System.ComponentModel.Description("Hiermit wählen Sie den Style der Schaltflächen für Kategorie: Funktionen (neu, ändern...) aus.")> _
         Public Property Button_Function() As ButtonStyle = New ButtonStyle() With _
-                                                           {.Font = New Font("Verdana", "6,75"), _
+                                                           {.Font = New Font("Verdana", 6.75F), _
                                                             .BackColor = Color.FromArgb(85, 89, 134), _
                                                             .ForeColor = Color.White, _
                                                             .TextAlign = ContentAlignment.MiddleCenter, _
