@@ -26,9 +26,9 @@ Public Class CSRichTextBoxStyle
                 Catch ex As Exception
                 End Try
                 Dim BinaryStream As BinaryFormatter = New BinaryFormatter
-                Dim FilePath As Stream = File.Open(StylePath, FileMode.Open)
-                Load = BinaryStream.Deserialize(FilePath)
-                FilePath.Close()
+                Using FilePath As Stream = File.Open(StylePath, FileMode.Open, FileAccess.Read)
+                    Load = BinaryStream.Deserialize(FilePath)
+                End Using
             Else
                 Return New CSRichTextBoxStyle
             End If
@@ -38,13 +38,15 @@ Public Class CSRichTextBoxStyle
     End Function
 
     Public Shared Sub Save(ByVal StylePath As String, ByVal Style As CSRichTextBoxStyle)
+        Dim BinaryStream As BinaryFormatter = New BinaryFormatter
+        Dim Buffer As MemoryStream = New MemoryStream
+        BinaryStream.Serialize(Buffer, Style)
         If File.Exists(StylePath) Then
             File.Delete(StylePath)
         End If
-        Dim BinaryStream As BinaryFormatter = New BinaryFormatter
-        Dim FilePath As Stream = File.Create(StylePath)
-        BinaryStream.Serialize(FilePath, Style)
-        FilePath.Close()
+        Using FilePath As Stream = File.Create(StylePath)
+            Buffer.WriteTo(FilePath)
+        End Using
     End Sub
     Public Shared Function Scale(ByVal Style As CSRichTextBoxStyle, ByVal value As Decimal) As CSRichTextBoxStyle
         If value <> 0 And value <> 1 Then
