@@ -24,17 +24,16 @@ Imports System.Runtime.Serialization.Formatters.Binary
                 Try
                     ' Attributes der Datei auf ReadOnly prüfen, dann zurücksetzen.
                     Dim FI As New FileInfo(StylePath)
-                    ' File.Open with only a FileMode asks for read-write access, which fails
-                    ' on a read-only file; a failure to clear the flag is ignored here.
+                    ' The file is opened for reading only; a failure to clear the flag is ignored here.
                     If (FI.Attributes And FileAttributes.ReadOnly) <> 0 Then FI.Attributes = FI.Attributes Xor FileAttributes.ReadOnly
                 Catch ex As Exception
                 End Try
                 Dim bf As New BinaryFormatter
                 bf.Binder = New StyleBinder
-                Dim strIn As Stream = File.Open(StylePath, FileMode.Open)
-                Dim S As CSSplitterStyle = bf.Deserialize(strIn)
-                strIn.Close()
-                Return S
+                Using strIn As Stream = File.Open(StylePath, FileMode.Open, FileAccess.Read)
+                    Dim S As CSSplitterStyle = bf.Deserialize(strIn)
+                    Return S
+                End Using
             Else
                 Return New CSSplitterStyle
             End If
@@ -53,9 +52,9 @@ Imports System.Runtime.Serialization.Formatters.Binary
             File.Delete(StylePath)
         End If
         Dim bf As New BinaryFormatter
-        Dim strIn As Stream = File.Create(StylePath)
-        bf.Serialize(strIn, Style)
-        strIn.Close()
+        Using strIn As Stream = File.Create(StylePath)
+            bf.Serialize(strIn, Style)
+        End Using
     End Sub
 
     ''' <summary>
