@@ -229,11 +229,13 @@ Public Class CSTabControl
         PaintTabBorder(e.Graphics, index, path)
         PaintTabText(e.Graphics, index)
         PaintTabImage(e.Graphics, index)
+        path.Dispose()
     End Sub
 
     Private Sub PaintTabBorder(ByVal graph As Graphics, ByVal index As Integer, ByVal path As GraphicsPath)
         Dim borderPen As New Pen(SystemColors.ControlDark)
         If index = Me.SelectedIndex Then
+            borderPen.Dispose()
             borderPen = New Pen(Me._TabBorderColor)
         End If
         'Zeichnen der Raender
@@ -292,6 +294,8 @@ Public Class CSTabControl
             End If
         End If
         graph.DrawString(text, font, textBrush, paintboundRect, sf)
+        sf.Dispose()
+        If index = Me.SelectedIndex Then textBrush.Dispose()
     End Sub
 
     ''' <summary>
@@ -344,6 +348,7 @@ Public Class CSTabControl
             ' selected tab gets a solid fill instead.
             Dim fillBrush As Brush = New LinearGradientBrush(rec, Me._InactiveCaptionBackgroundColor1, Me._InactiveCaptionBackgroundColor2, LinearGradientMode.Vertical)
             If index = Me.SelectedIndex Then
+                fillBrush.Dispose()
                 fillBrush = New SolidBrush(Me._ActiveCaptionBackgroundColor)
             End If
             graph.FillPath(fillBrush, path)
