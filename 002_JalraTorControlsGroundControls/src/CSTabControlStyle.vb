@@ -61,9 +61,7 @@ Imports System.IO
                 Try
                     'wir versuchen das Read-Only Flag zu entfernen, wenn es gesetzt ist
                     Dim _fileinfo As New IO.FileInfo(StylePath)
-                    ' File.Open with FileMode.Open asks for read and write access, which a
-                    ' read-only file refuses. The flag is known to be set here, so Xor clears only
-                    ' that bit.
+                    ' The flag is known to be set here, so Xor clears only that bit.
                     If (_fileinfo.Attributes And IO.FileAttributes.ReadOnly) Then
                         _fileinfo.Attributes = _fileinfo.Attributes Xor IO.FileAttributes.ReadOnly
                     End If
@@ -75,7 +73,7 @@ Imports System.IO
                 ' The binder restricts which types the file may name. Any other type throws, and
                 ' Load then returns defaults.
                 bf.Binder = New StyleBinder
-                Dim fs As Stream = File.Open(StylePath, FileMode.Open)
+                Dim fs As Stream = File.Open(StylePath, FileMode.Open, FileAccess.Read)
 
                 ' We need the serialized file to point to our
                 ' class so that the deserialisation process
@@ -83,9 +81,11 @@ Imports System.IO
                 ' Note that the return type of
                 '     Deserialize Is type Object
                 Dim Style As CSTabControlStyle
-                Style = CType(bf.Deserialize(fs), CSTabControlStyle)
-
-                fs.Close()
+                Try
+                    Style = CType(bf.Deserialize(fs), CSTabControlStyle)
+                Finally
+                    fs.Close()
+                End Try
                 Return Style
             Else
                 Return New CSTabControlStyle
@@ -102,9 +102,9 @@ Imports System.IO
         ' Any existing file is deleted before the new one is written.
         If System.IO.File.Exists(StylePath) Then System.IO.File.Delete(StylePath)
         Dim bf As New BinaryFormatter ' A BinaryFormatter instance
-        Dim fs As Stream = File.Create(StylePath)
-        bf.Serialize(fs, Style)
-        fs.Close()
+        Using fs As Stream = File.Create(StylePath)
+            bf.Serialize(fs, Style)
+        End Using
     End Sub
 
     ''' <summary>
