@@ -62,8 +62,7 @@ Public Class CSTabPage
 
     Private Sub Me_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         Try
-            Dim _pen As Pen
-            _pen = New Pen(Color.Red)
+            Using _pen As New Pen(Color.Red)
             Select Case CSGroundControlStyles.TabPageStyle.TabPage_BackGroundBorderStyle
                 Case BorderStyle.None
                 Case Else
@@ -77,6 +76,7 @@ Public Class CSTabPage
                         e.Graphics.DrawRectangle(_pen, 0, 0, Me.Width - 1, Me.Height - 1)
                     End If
             End Select
+            End Using
         Catch tx As Exception
             ' The error is logged and then rethrown. Logging failures are swallowed.
             Try
