@@ -47,10 +47,11 @@ Public Class CSTabPageStyle
                 Dim myStyle As CSTabPageStyle
                 Dim BinaryFmt As New BinaryFormatter
                 BinaryFmt.Binder = New StyleBinder
-                Dim reader As Stream = File.Open(StylePath, FileMode.Open)
+                Using reader As Stream = File.Open(StylePath, FileMode.Open, FileAccess.Read)
 
-                myStyle = BinaryFmt.Deserialize(reader)
-                reader.Close()
+                    myStyle = BinaryFmt.Deserialize(reader)
+                    reader.Close()
+                End Using
                 Return myStyle
             Else
                 Return New CSTabPageStyle
@@ -68,10 +69,10 @@ Public Class CSTabPageStyle
         If File.Exists(StylePath) = True Then File.Delete(StylePath)
 
         Dim BinaryFmt As New BinaryFormatter
-        Dim Writer As Stream = File.Create(StylePath)
+        Using Writer As Stream = File.Create(StylePath)
 
-        BinaryFmt.Serialize(Writer, Style)
-        Writer.Close()
+            BinaryFmt.Serialize(Writer, Style)
+        End Using
 
     End Sub
 
