@@ -20,6 +20,9 @@ Public Class CSTextBlockWPF
         Set(value As Boolean)
             If value.Equals(Me._SetToolTipAutomatic) = False Then
                 Me._SetToolTipAutomatic = value
+                If value = False Then
+                    Me.ToolTip = Nothing
+                End If
                 Me.ChangeText()
             End If
         End Set
