@@ -27,6 +27,8 @@ Public Class CSTextBox
     End Property
 
     Private HasParentChange As Boolean = False
+    Private _LayoutForm As ContainerControl = Nothing
+    Private _LayoutHandler As LayoutEventHandler = Nothing
     ''' <summary>
     ''' Hooks the Layout event of the containing form once, so CheckLayout can rescale the font
     ''' when the form lays out. HasParentChange blocks a second hook when the parent changes
@@ -41,9 +43,11 @@ Public Class CSTextBox
             If sender.Parent IsNot Nothing Then
                 Dim CurrentForm As ContainerControl = CSForm.GetContainerControlByBaseControl(sender)
                 If CurrentForm IsNot Nothing Then
-                    AddHandler CurrentForm.Layout, Sub(s, args)
-                                                       CheckLayout()
-                                                   End Sub
+                    _LayoutHandler = Sub(s, args)
+                                         CheckLayout()
+                                     End Sub
+                    AddHandler CurrentForm.Layout, _LayoutHandler
+                    _LayoutForm = CurrentForm
                     HasParentChange = True
                 Else
                     ' No container was found yet, so the box sits in a control tree not
@@ -118,6 +122,8 @@ Public Class CSTextBox
 
     Private _picDoubleControl As New PictureBox With {.SizeMode = PictureBoxSizeMode.Zoom}
     Private _DoubleControl_Msg As String = ""
+    Private _picDoubleControlToolTip As ToolTip = Nothing
+    Private _picIsEmptyNotAllowedToolTip As ToolTip = Nothing
 
     Private _picIsEmptyNotAllowed As New PictureBox With {.SizeMode = PictureBoxSizeMode.Normal}
     Private _IsEmptyNotAllowed_Msg As String = ""
@@ -235,7 +241,7 @@ Public Class CSTextBox
                 ' without typing never alters the amount.
                 If memGrossInput <> TextValueDecimal Then
                     'Eingabe ist Brutto, Netto wird gefordert
-                    setText(Text / ((100 + _SalesTax) / 100))
+                    setText(TextValueDecimal / ((100 + _SalesTax) / 100))
                     ' Focus returns to the box and the configured selection is applied again,
                     ' so the user can go on editing the net value.
                     Me.Focus()
@@ -469,7 +475,7 @@ Public Class CSTextBox
                         Expression = "^(-)?\d+$"
                     Case TextboxArt_Enum.Alpha
                         err_Msg = _ErrorMsg_Alpha
-                        Expression = "[a-zA-Z]"
+                        Expression = "^[a-zA-Z]+$"
 
                     Case TextboxArt_Enum.Number,
                         TextboxArt_Enum.Percent_Allowance,
@@ -490,7 +496,7 @@ Public Class CSTextBox
 
                         err_Msg = _ErrorMsg_Number
                         If CsSharedFunctionLanguage.ci Is Nothing Then
-                            Expression = "^(-)?\d+(\.\d+)?$"
+                            Expression = "^(-)?\d+(,\d+)?$"
                         Else
                             ' The culture's currency decimal separator is escaped so that ","
                             ' or "." is matched literally. With ",", "-12,5" passes while
@@ -500,7 +506,7 @@ Public Class CSTextBox
 
                     Case TextboxArt_Enum.File
                         err_Msg = _ErrorMsg_File
-                        Expression = "[^/\:*?><|""]$"
+                        Expression = "^[^/\\:*?><|""]+$"
 
                     Case TextboxArt_Enum.IBAN
                         err_Msg = _ErrorMsg_IBAN
@@ -896,6 +902,15 @@ Public Class CSTextBox
                 If MeToolTip IsNot Nothing Then MeToolTip.Dispose()
                 MeToolTip = Nothing
 
+                If _LayoutForm IsNot Nothing AndAlso _LayoutHandler IsNot Nothing Then RemoveHandler _LayoutForm.Layout, _LayoutHandler
+                _LayoutForm = Nothing
+                _LayoutHandler = Nothing
+
+                If _picDoubleControlToolTip IsNot Nothing Then _picDoubleControlToolTip.Dispose()
+                _picDoubleControlToolTip = Nothing
+                If _picIsEmptyNotAllowedToolTip IsNot Nothing Then _picIsEmptyNotAllowedToolTip.Dispose()
+                _picIsEmptyNotAllowedToolTip = Nothing
+
                 _Text = Nothing
                 _TooltipTextText = Nothing
 
@@ -915,19 +930,23 @@ Public Class CSTextBox
                 If PicSelection IsNot Nothing AndAlso Not PicSelection.Disposing AndAlso Not PicSelection.IsDisposed Then PicSelection.Dispose()
                 PicSelection = Nothing
 
+                If _picSelectionToolTip IsNot Nothing Then _picSelectionToolTip.Dispose()
                 _picSelectionToolTip = Nothing
 
 
                 If PicGrossInputAllowed IsNot Nothing AndAlso Not PicGrossInputAllowed.Disposing AndAlso Not PicGrossInputAllowed.IsDisposed Then PicGrossInputAllowed.Dispose()
                 PicGrossInputAllowed = Nothing
+                If _PicGrossInputAllowedToolTip IsNot Nothing Then _PicGrossInputAllowedToolTip.Dispose()
                 _PicGrossInputAllowedToolTip = Nothing
 
                 If PicShowInfo IsNot Nothing AndAlso Not PicShowInfo.Disposing AndAlso Not PicShowInfo.IsDisposed Then PicShowInfo.Dispose()
                 PicShowInfo = Nothing
+                If _picShowInfoToolTip IsNot Nothing Then _picShowInfoToolTip.Dispose()
                 _picShowInfoToolTip = Nothing
 
                 If _PicGotoX IsNot Nothing AndAlso Not _PicGotoX.Disposing AndAlso Not _PicGotoX.IsDisposed Then _PicGotoX.Dispose()
                 _PicGotoX = Nothing
+                If _PicGotoX_ToolTip IsNot Nothing Then _PicGotoX_ToolTip.Dispose()
                 _PicGotoX_ToolTip = Nothing
 
                 If _picDoubleControl IsNot Nothing AndAlso Not _picDoubleControl.Disposing AndAlso Not _picDoubleControl.IsDisposed Then _picDoubleControl.Dispose()
@@ -942,10 +961,12 @@ Public Class CSTextBox
                 If _picError IsNot Nothing AndAlso Not _picError.Disposing AndAlso Not _picError.IsDisposed Then _picError.Dispose()
                 _picError = Nothing
 
+                If _picErrorToolTip IsNot Nothing Then _picErrorToolTip.Dispose()
                 _picErrorToolTip = Nothing
 
                 If _picWarning IsNot Nothing AndAlso Not _picWarning.Disposing AndAlso Not _picWarning.IsDisposed Then _picWarning.Dispose()
                 _picWarning = Nothing
+                If _picWarningToolTip IsNot Nothing Then _picWarningToolTip.Dispose()
                 _picWarningToolTip = Nothing
 
             Catch ex As Exception
@@ -972,6 +993,7 @@ Public Class CSTextBox
         If Me.ReadOnly And GotoX Then
             If Me.Text.Length > 0 Then
                 _PicGotoX.Image = CSGroundControlStyles.TextBoxStyle.img_TextBox_GotoX.Enabled
+                If _PicGotoX_ToolTip IsNot Nothing Then _PicGotoX_ToolTip.Dispose()
                 _PicGotoX_ToolTip = New ToolTip
                 _PicGotoX_ToolTip.SetToolTip(_PicGotoX, _PicGotoX_Tooltip_Msg)
             Else
@@ -1067,7 +1089,9 @@ Public Class CSTextBox
             MeToolTip.ForeColor = CSGroundControlStyles.ToolTipStyle.ToolTipForeColor
             MeToolTip.IsBalloon = CSGroundControlStyles.ToolTipStyle.ToolTipIsBalloon
 
+            If _picDoubleControlToolTip IsNot Nothing Then _picDoubleControlToolTip.Dispose()
             Dim Tooltip_DoubleControl As New ToolTip
+            _picDoubleControlToolTip = Tooltip_DoubleControl
             Tooltip_DoubleControl.BackColor = CSGroundControlStyles.ToolTipStyle.ToolTipBackColor
             Tooltip_DoubleControl.ForeColor = CSGroundControlStyles.ToolTipStyle.ToolTipForeColor
             Tooltip_DoubleControl.IsBalloon = CSGroundControlStyles.ToolTipStyle.ToolTipIsBalloon
@@ -1089,7 +1113,9 @@ Public Class CSTextBox
                 Me._PicGotoX.Image = CSGroundControlStyles.TextBoxStyle.img_TextBox_GotoX.Disabled
             End If
 
+            If _picIsEmptyNotAllowedToolTip IsNot Nothing Then _picIsEmptyNotAllowedToolTip.Dispose()
             Dim Tooltip_IsEmpty As New ToolTip
+            _picIsEmptyNotAllowedToolTip = Tooltip_IsEmpty
             Tooltip_IsEmpty.BackColor = CSGroundControlStyles.ToolTipStyle.ToolTipBackColor
             Tooltip_IsEmpty.ForeColor = CSGroundControlStyles.ToolTipStyle.ToolTipForeColor
             Tooltip_IsEmpty.IsBalloon = CSGroundControlStyles.ToolTipStyle.ToolTipIsBalloon
@@ -1223,7 +1249,9 @@ Public Class CSTextBox
                 Or TextBoxArt = TextboxArt_Enum.Dimensions _
                 Or TextBoxArt = TextboxArt_Enum.Dimensions _
                 Or TextBoxArt = TextboxArt_Enum.Dimensions_centimeter _
-                Or TextBoxArt = TextboxArt_Enum.Dimensions_millimeter Then
+                Or TextBoxArt = TextboxArt_Enum.Dimensions_millimeter _
+                Or TextBoxArt = TextboxArt_Enum.Number _
+                Or TextBoxArt = TextboxArt_Enum.Day Then
 
                 If CsSharedFunctionLanguage.ci Is Nothing Then
                     ' Removes spaces, unit and currency texts and the group separator: "."
@@ -1511,7 +1539,7 @@ Public Class CSTextBox
             ' Warns when the box is full and nothing is selected; the base box itself rejects
             ' the extra character. The message ends with the current length.
             If Me.TextLength = Me.MaxLength And Me.MaxLength <> 0 Then
-                If e.KeyChar <> ChrW(Keys.Back) And e.KeyChar <> ChrW(Keys.Back) And Me.SelectionLength = 0 Then
+                If e.KeyChar <> ChrW(Keys.Back) And e.KeyChar <> ChrW(Keys.Escape) And Me.SelectionLength = 0 Then
                     _picErrorToolTip.SetToolTip(_picError, _ErrorMsg_TextTooLarge & Me.TextLength)
                     setControlsAdd(_picError)
                 End If
@@ -1814,6 +1842,7 @@ Public Class CSTextBox
             Dim temp As New RichTextBox
             temp.Rtf = DirectCast(e.Data.GetData("JalraTor.Shared.SharedStructure.CSStructure+clsBoilerPlate"), clsBoilerPlate).Text
             sender.SelectedText = temp.Text
+            temp.Dispose()
             temp = Nothing
         Else
             sender.SelectedText = e.Data.GetData(DataFormats.Text).ToString()
@@ -1917,7 +1946,7 @@ Public Class CSTextBox
     Private Sub picGotoX_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _PicGotoX.MouseClick
         If Me.ReadOnly AndAlso Not Me.Tag Is Nothing AndAlso Me.Tag > 0 Then '0 = ist nicht gesetzt, <0 = nicht vorhanden, >0 vorhanden 
             Me.Focus()
-            RaiseEvent onGotoX(sender, sender.tag)
+            RaiseEvent onGotoX(sender, Me.Tag)
         End If
     End Sub
 #End Region
