@@ -25,9 +25,12 @@ Public Class CSTextBoxPlaceHolderStyle
                 Catch ex As Exception
                 End Try
                 Formatter = New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter()
-                StyleStream = System.IO.File.Open(StylePath, System.IO.FileMode.Open)
-                Result = CType(Formatter.Deserialize(StyleStream), CSTextBoxPlaceHolderStyle)
-                StyleStream.Close()
+                StyleStream = System.IO.File.Open(StylePath, System.IO.FileMode.Open, System.IO.FileAccess.Read, System.IO.FileShare.Read)
+                Try
+                    Result = CType(Formatter.Deserialize(StyleStream), CSTextBoxPlaceHolderStyle)
+                Finally
+                    StyleStream.Close()
+                End Try
                 Return Result
             End If
             Return New CSTextBoxPlaceHolderStyle()
@@ -40,8 +43,11 @@ Public Class CSTextBoxPlaceHolderStyle
         If System.IO.File.Exists(StylePath) Then System.IO.File.Delete(StylePath)
         Dim Formatter As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter()
         Dim StyleStream As System.IO.Stream = System.IO.File.Create(StylePath)
-        Formatter.Serialize(StyleStream, Style)
-        StyleStream.Close()
+        Try
+            Formatter.Serialize(StyleStream, Style)
+        Finally
+            StyleStream.Close()
+        End Try
     End Sub
 
 #Region "TextBox-PlaceHolder"
