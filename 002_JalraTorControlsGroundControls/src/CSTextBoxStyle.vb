@@ -70,11 +70,12 @@ Public Class CSTextBoxStyle
                 End Try
 
                 Dim myFormatter As New BinaryFormatter
-                Dim myStream As Stream = File.Open(StylePath, FileMode.Open)
-                Dim defaultStyle As CSTextBoxStyle = CType(myFormatter.Deserialize(myStream), CSTextBoxStyle)
-                myStream.Close()
+                Using myStream As Stream = File.Open(StylePath, FileMode.Open, FileAccess.Read)
+                    Dim defaultStyle As CSTextBoxStyle = CType(myFormatter.Deserialize(myStream), CSTextBoxStyle)
+                    myStream.Close()
 
-                Load = defaultStyle
+                    Load = defaultStyle
+                End Using
             Else
                 Dim defaultStyle As Object = New CSTextBoxStyle
                 Load = CType(defaultStyle, CSTextBoxStyle)
@@ -93,9 +94,9 @@ Public Class CSTextBoxStyle
         End If
 
         Dim myFormatter As New BinaryFormatter
-        Dim myStream As Stream = File.Create(StylePath)
-        myFormatter.Serialize(myStream, Style)
-        myStream.Close()
+        Using myStream As Stream = File.Create(StylePath)
+            myFormatter.Serialize(myStream, Style)
+        End Using
 
     End Sub
     Shared Function Scale(Style As CSTextBoxStyle, value As Decimal) As CSTextBoxStyle
