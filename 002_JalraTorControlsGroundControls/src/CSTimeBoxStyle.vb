@@ -45,9 +45,10 @@ Public Class CSTimeBoxStyle
                 End Try
 
                 Dim formatter As New BinaryFormatter
-                Dim stream As Stream = File.Open(StylePath, FileMode.Open)
-                NewStyle = CType(formatter.Deserialize(stream), CSTimeBoxStyle)
-                stream.Close()
+                Using stream As Stream = File.Open(StylePath, FileMode.Open, FileAccess.Read)
+                    NewStyle = CType(formatter.Deserialize(stream), CSTimeBoxStyle)
+                    stream.Close()
+                End Using
                 Return NewStyle
 
             Else
@@ -67,9 +68,9 @@ Public Class CSTimeBoxStyle
         End If
 
         Dim formatter As New BinaryFormatter
-        Dim stream As Stream = File.Create(StylePath)
-        formatter.Serialize(stream, Style)
-        stream.Close()
+        Using stream As Stream = File.Create(StylePath)
+            formatter.Serialize(stream, Style)
+        End Using
 
 
     End Sub
