@@ -76,6 +76,8 @@ Public Class CSTimeSelectionControl
             m_BackBrush = Nothing
         End If
 
+        DisposeStyleResources()
+
         MyBase.Dispose(disposing)
     End Sub
 
@@ -95,9 +97,6 @@ Public Class CSTimeSelectionControl
             _ColorSelectionArea = New SolidBrush(Color.FromArgb(80, CSGroundControlStyles.TimeSelectionStyle.TimeBarColorSelectionArea))
             _ColorSelectionAreaFocused = New SolidBrush(Color.FromArgb(80, CSGroundControlStyles.TimeSelectionStyle.TimeBarColorSelectionAreaFocused))
         End If
-
-        _ColorSelectionArea = New SolidBrush(Color.FromArgb(150, CSGroundControlStyles.TimeSelectionStyle.TimeBarColorSelectionArea))
-        _ColorSelectionAreaFocused = New SolidBrush(Color.FromArgb(150, CSGroundControlStyles.TimeSelectionStyle.TimeBarColorSelectionAreaFocused))
     End Sub
 
     Protected Overrides Sub OnPaint(ByVal e As System.Windows.Forms.PaintEventArgs)
@@ -170,6 +169,7 @@ Public Class CSTimeSelectionControl
 
         m_BackRect = New RectangleF(0, 0, CSng(Me.Width), CSng(Me.Height))
         If Me.Width <> 0 And Me.Height <> 0 Then
+            If m_BackBrush IsNot Nothing Then m_BackBrush.Dispose()
             m_BackBrush = New LinearGradientBrush(m_BackRect, _ColorTop, _ColorBottom, 90)
         End If
     End Sub
@@ -254,7 +254,16 @@ Public Class CSTimeSelectionControl
 
 #Region "Private Methoden"
 
+    Private Sub DisposeStyleResources()
+        If _FontForeColor IsNot Nothing Then _FontForeColor.Dispose()
+        If _ColorSeperator IsNot Nothing Then _ColorSeperator.Dispose()
+        If _ColorSubSeperator IsNot Nothing Then _ColorSubSeperator.Dispose()
+        If _ColorSelectionArea IsNot Nothing Then _ColorSelectionArea.Dispose()
+        If _ColorSelectionAreaFocused IsNot Nothing Then _ColorSelectionAreaFocused.Dispose()
+    End Sub
+
     Private Sub Me_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
+        DisposeStyleResources()
         If Enabled = True Then
             _FontForeColor = New SolidBrush(CSGroundControlStyles.TimeSelectionStyle.TimeBarFontForeColorEnabled)
             _ColorSeperator = New Pen(CSGroundControlStyles.TimeSelectionStyle.TimeBarColorSeperatorEnabled)
