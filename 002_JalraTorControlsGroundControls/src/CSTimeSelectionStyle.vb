@@ -13,9 +13,8 @@ Public Class CSTimeSelectionStyle
             If IO.File.Exists(StylePath) Then
                 Try
                     Dim fileInfo = New IO.FileInfo(StylePath)
-                    ' File.Open with only a FileMode asks for read-write access, so a
-                    ' read-only file would fail to open; the flag is cleared first. Errors
-                    ' here are ignored and the open is still attempted.
+                    ' The flag is cleared first. Errors here are ignored and the open, for
+                    ' reading only, is still attempted.
                     If (fileInfo.Attributes And System.IO.FileAttributes.ReadOnly) <> 0 Then
                         ' Xor runs only when the bit is set, so it always clears it.
                         fileInfo.Attributes = fileInfo.Attributes Xor System.IO.FileAttributes.ReadOnly
@@ -25,9 +24,10 @@ Public Class CSTimeSelectionStyle
 
                 Dim ObjectBinaryFormatter As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter()
                 ObjectBinaryFormatter.Binder = New StyleBinder()
-                Dim MStream As System.IO.Stream = System.IO.File.Open(StylePath, System.IO.FileMode.Open)
-                Load = CType(ObjectBinaryFormatter.Deserialize(MStream), CSTimeSelectionStyle)
-                MStream.Close()
+                Using MStream As System.IO.Stream = System.IO.File.Open(StylePath, System.IO.FileMode.Open, System.IO.FileAccess.Read)
+                    Load = CType(ObjectBinaryFormatter.Deserialize(MStream), CSTimeSelectionStyle)
+                    MStream.Close()
+                End Using
             Else
                 Load = New CSTimeSelectionStyle()
             End If
@@ -44,9 +44,9 @@ Public Class CSTimeSelectionStyle
     Public Shared Sub Save(StylePath As String, Style As CSTimeSelectionStyle)
         If IO.File.Exists(StylePath) Then IO.File.Delete(StylePath)
         Dim ObjectBinaryFormatter As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter()
-        Dim MStream As System.IO.Stream = System.IO.File.Create(StylePath)
-        ObjectBinaryFormatter.Serialize(MStream, Style)
-        MStream.Close()
+        Using MStream As System.IO.Stream = System.IO.File.Create(StylePath)
+            ObjectBinaryFormatter.Serialize(MStream, Style)
+        End Using
     End Sub
 
     Private NotInheritable Class StyleBinder
