@@ -13,8 +13,8 @@ Public Class CSToolTipStyle
             If System.IO.File.Exists(StylePath) Then
                 Try
                     Dim Attr As IO.FileInfo = New IO.FileInfo(StylePath)
-                    ' File.Open below asks for read-write access, which a read-only file refuses,
-                    ' so the flag is cleared first; a failure to clear it is ignored.
+                    ' File.Open below asks for read access only; a failure to clear the flag is
+                    ' ignored.
                     If (Attr.Attributes And IO.FileAttributes.ReadOnly) <> 0 Then
                         Attr.Attributes = Attr.Attributes Xor IO.FileAttributes.ReadOnly
                     End If
@@ -26,9 +26,11 @@ Public Class CSToolTipStyle
                 ' The binder makes Deserialize throw for any type but the style and Color, so such
                 ' a file yields the default style.
                 binform.Binder = New StyleBinder()
-                Dim mystream As System.IO.Stream = IO.File.Open(StylePath, IO.FileMode.Open)
-                Dim obj As CSToolTipStyle = DirectCast(binform.Deserialize(mystream), CSToolTipStyle)
-                mystream.Close()
+                Dim obj As CSToolTipStyle
+                Using mystream As System.IO.Stream = IO.File.Open(StylePath, IO.FileMode.Open, IO.FileAccess.Read)
+                    obj = DirectCast(binform.Deserialize(mystream), CSToolTipStyle)
+                    mystream.Close()
+                End Using
 
                 Return obj
             Else
@@ -49,9 +51,9 @@ Public Class CSToolTipStyle
             System.IO.File.Delete(StylePath)
         End If
         Dim binf As BinaryFormatter = New BinaryFormatter()
-        Dim mystream As System.IO.Stream = System.IO.File.Create(StylePath)
-        binf.Serialize(mystream, Style)
-        mystream.Close()
+        Using mystream As System.IO.Stream = System.IO.File.Create(StylePath)
+            binf.Serialize(mystream, Style)
+        End Using
     End Sub
 
     <Category("ToolTip"), Description("Hiermit wählen Sie die Hintergrundfarbe der Tool-Tips aus.")>
