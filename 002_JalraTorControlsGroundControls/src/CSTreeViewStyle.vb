@@ -58,8 +58,7 @@ Public Class CSTreeViewStyle
                 Dim myStyle As CSTreeViewStyle
                 Dim binFormat As New BinaryFormatter
                 binFormat.Binder = New StyleBinder()
-                ' FileMode.Open needs write access, hence the read-only flag is cleared above.
-                Using fStream As System.IO.Stream = File.Open(StylePath, FileMode.Open)
+                Using fStream As System.IO.Stream = File.Open(StylePath, FileMode.Open, FileAccess.Read)
                     myStyle = CType(binFormat.Deserialize(fStream), CSTreeViewStyle)
                 End Using
 
@@ -81,9 +80,9 @@ Public Class CSTreeViewStyle
         End If
 
         Dim binFormat As New BinaryFormatter
-        Dim fStream As System.IO.Stream = File.Create(StylePath)
-        binFormat.Serialize(fStream, Style)
-        fStream.Close()
+        Using fStream As System.IO.Stream = File.Create(StylePath)
+            binFormat.Serialize(fStream, Style)
+        End Using
     End Sub
 
 
