@@ -220,10 +220,11 @@ Partial Public Class CsTextBoxPlaceHolder
     Protected Overrides Sub OnPaint(ByVal e As System.Windows.Forms.PaintEventArgs)
         Try
             MyBase.OnPaint(e)
-            Dim p As New Pen(Color.Red)
+            Using p As New Pen(Color.Red)
 
-            ' The frame is inset two pixels, e.g. at width 100 it spans x = 2 to x = 98.
-            e.Graphics.DrawRectangle(p, 2, 2, Me.Width - 4, Me.Height - 4)
+                ' The frame is inset two pixels, e.g. at width 100 it spans x = 2 to x = 98.
+                e.Graphics.DrawRectangle(p, 2, 2, Me.Width - 4, Me.Height - 4)
+            End Using
         Catch ex As Exception
 
             ' Logging failures are swallowed so the paint exception is always rethrown, never one
