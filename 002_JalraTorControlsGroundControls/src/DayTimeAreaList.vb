@@ -69,18 +69,25 @@ Public Class TimeAreaList
         Me.Sort(New ZeitBereichsComparer)
 
         If Me.Count > 1 Then
-            For i As Integer = Me.Count - 1 To 1 Step -1
+            Dim i As Integer = 1
+            Do While i < Me.Count
                 If Me(i).Start <= Me(i - 1).Ende Then
                     If Me(i).Ende > Me(i - 1).Ende Then
                         Dim span As New TimeSpan(Me(i).Ende.Ticks - Me(i - 1).Start.Ticks)
-                        Me(i - 1).Length = CInt(span.TotalMinutes)
+                        Dim merged As New TimeArea(Me(i - 1).Start, CInt(span.TotalMinutes))
+                        If m_SelectedBereich Is Me(i - 1) Then
+                            m_SelectedBereich = merged
+                        End If
+                        Me(i - 1) = merged
                     End If
                     If m_SelectedBereich Is Me(i) Then
                         m_SelectedBereich = Me(i - 1)
                     End If
                     Me.RemoveAt(i)
+                Else
+                    i += 1
                 End If
-            Next
+            Loop
         End If
     End Sub
 
