@@ -114,10 +114,19 @@ Partial Public Class HTMLControl_SearchDialog
         CsInitializeComponent()
 
         Me.txtSearch.Text = preloadedSearchText
-        onFindNextClicked(Me, New SearchEventArg(preloadedSearchText, Me) With {.Direction = If(Me.radDirectionDown.Checked, SearchEventArg.SearchDirection.Down, SearchEventArg.SearchDirection.Up), .MatchCase = Me.chkMatchCase.Checked, .MatchWholeWordOnly = Me.chkMatchWholeWordOnly.Checked, .SearchFinishedMessageBoxCaption = _msg_Headline, .SearchFinishedMessage = _msg_SearchComplete})
+        _raisePreloadedSearch = True
     End Sub
 
-    Private Sub onDialogClosed(sender As Object, e As EventArgs) Handles Me.FormClosed
+    Private _raisePreloadedSearch As Boolean
+
+    Private Sub SearchDialog_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        If _raisePreloadedSearch Then
+            _raisePreloadedSearch = False
+            onFindNextClicked(Me, New SearchEventArg(Me.txtSearch.Text, Me) With {.Direction = If(Me.radDirectionDown.Checked, SearchEventArg.SearchDirection.Down, SearchEventArg.SearchDirection.Up), .MatchCase = Me.chkMatchCase.Checked, .MatchWholeWordOnly = Me.chkMatchWholeWordOnly.Checked, .SearchFinishedMessageBoxCaption = _msg_Headline, .SearchFinishedMessage = _msg_SearchComplete})
+        End If
+    End Sub
+
+    Private Sub onDialogClosed(sender As Object, e As EventArgs)
         RaiseEvent DialogClosed(sender, e)
     End Sub
 
