@@ -75,7 +75,7 @@ Public Class ListViewItemComparer
                   (IsNumeric(Item1.SubItems(_Col).Text) And
                   Not Item1.SubItems(_Col).Text.EndsWith("-") And Not Item1.SubItems(_Col).Text.EndsWith("+") And Not Item1.SubItems(_Col).Text.StartsWith(")") And Not Item1.SubItems(_Col).Text.StartsWith("(") And Not Item1.SubItems(_Col).Text.EndsWith(")") And Not Item1.SubItems(_Col).Text.EndsWith("(")) And
                   (IsNumeric(Item2.SubItems(_Col).Text) And
-                  Not Item2.SubItems(_Col).Text.EndsWith("-") And Not Item2.SubItems(_Col).Text.EndsWith("+") And Not Item1.SubItems(_Col).Text.StartsWith(")") And Not Item1.SubItems(_Col).Text.StartsWith("(") And Not Item2.SubItems(_Col).Text.EndsWith(")") And Not Item2.SubItems(_Col).Text.EndsWith("(")) Then
+                  Not Item2.SubItems(_Col).Text.EndsWith("-") And Not Item2.SubItems(_Col).Text.EndsWith("+") And Not Item2.SubItems(_Col).Text.StartsWith(")") And Not Item2.SubItems(_Col).Text.StartsWith("(") And Not Item2.SubItems(_Col).Text.EndsWith(")") And Not Item2.SubItems(_Col).Text.EndsWith("(")) Then
         If _Ascending Then
           Return Convert.ToDouble(Item1.SubItems(_Col).Text).CompareTo(Convert.ToDouble(Item2.SubItems(_Col).Text))
         Else
@@ -89,8 +89,8 @@ Public Class ListViewItemComparer
         End If
       End If
     Catch
-      ' Any exception, such as _Col beyond the subitem count, ranks x first.
-      Return -1
+      ' Any exception, such as _Col beyond the subitem count, ranks x and y as equal.
+      Return 0
     End Try
   End Function
 End Class
