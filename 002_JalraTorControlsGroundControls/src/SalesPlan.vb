@@ -294,9 +294,9 @@ Public Class SalesPlan
     End Sub
 
     Private Sub cmnuSet_Opening(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles cmnuSet.Opening
-        ' Only CsReadonly cancels the menu. Display is not checked, so both split items are
-        ' offered in every mode.
-        If CsReadonly Then
+        ' CsReadonly or any mode other than PercentInput cancels the menu, so both split items are
+        ' offered only in PercentInput mode.
+        If CsReadonly Or _Display <> enumDisplay.PercentInput Then
             e.Cancel = True
         Else
             ' All twelve fields are disabled and then enabled again, in this order, before the
