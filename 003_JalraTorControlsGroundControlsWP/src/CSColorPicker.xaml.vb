@@ -30,7 +30,9 @@ Partial Public Class CSColorPicker
             ' the value arrives through a binding, so both stay in step.
             Me._SetValue(ColorProperty, value, NameOf(Color),
             Sub()
-                Me.Picker.SetValue(JalraTor.Controls.GroundControls.WPF.Picker.ColorProperty, value)
+                If Me.Picker IsNot Nothing Then
+                    Me.Picker.SetValue(JalraTor.Controls.GroundControls.WPF.Picker.ColorProperty, value)
+                End If
             End Sub)
         End Set
     End Property
@@ -41,7 +43,9 @@ Partial Public Class CSColorPicker
     Private Shared Sub ColorChanged(sender As DependencyObject, e As DependencyPropertyChangedEventArgs)
         If sender IsNot Nothing AndAlso TypeOf sender Is CSColorPicker Then
             Dim T As CSColorPicker = CType(sender, CSColorPicker)
-            T.Picker.Color = e.NewValue
+            If T.Picker IsNot Nothing Then
+                T.Picker.Color = e.NewValue
+            End If
         End If
     End Sub
 
