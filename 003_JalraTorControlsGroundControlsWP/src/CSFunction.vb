@@ -30,7 +30,7 @@ Public Class CsFunction
          End If
 
          ' Tooltip
-         If lbl.ToolTip = Nothing AndAlso Not String.IsNullOrWhiteSpace(lbl.CsLanguage.TooltipText) Then
+         If lbl.ToolTip Is Nothing AndAlso Not String.IsNullOrWhiteSpace(lbl.CsLanguage.TooltipText) Then
            Dim objTooltipBinding As New System.Windows.Data.Binding("CsLanguage.TooltipText") With {.RelativeSource = New System.Windows.Data.RelativeSource(System.Windows.Data.RelativeSourceMode.Self)}
            lbl.SetBinding(System.Windows.FrameworkElement.ToolTipProperty, objTooltipBinding)
          End If
