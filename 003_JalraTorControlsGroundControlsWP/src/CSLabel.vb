@@ -106,7 +106,7 @@ Public Class CSLabel
                                                                 End If
 
                                                                 ' Same rule for the tooltip, bound to TooltipText.
-                                                                If ToolTip = Nothing AndAlso value IsNot Nothing AndAlso Not String.IsNullOrWhiteSpace(value.TooltipText) Then
+                                                                If ToolTip Is Nothing AndAlso value IsNot Nothing AndAlso Not String.IsNullOrWhiteSpace(value.TooltipText) Then
                                                                     Dim myBinding As New Binding("CsLanguage.TooltipText") With {.RelativeSource = New RelativeSource(RelativeSourceMode.Self)}
                                                                     SetBinding(ToolTipProperty, myBinding)
                                                                 End If
