@@ -416,13 +416,14 @@ Public Class CSGrid
         If IsEffectDefaultNull Then
             _CtrlEffect = Nothing
         Else
-            ' Unlike CSPanel and CSStackPanel, Effect is not assigned here; it is set only when
-            ' CtrlEffect receives a different instance.
+            ' As in CSPanel and CSStackPanel, Effect is assigned here so that raising the radius
+            ' on the current instance shows on the control.
             _CtrlEffect = New System.Windows.Media.Effects.BlurEffect() With
              {
                  .RenderingBias = System.Windows.Media.Effects.RenderingBias.Performance,
                  .Radius = 0
              }
+            Me.Effect = _CtrlEffect
         End If
     End Sub
 
