@@ -16,8 +16,8 @@ Namespace GlobalClasses
 
             If Not Color.StartsWith("#") Then
 
-                Dim fErg As Regex = New Regex("![a-zA-Z0-9]")
-                ' A "#" is added unless the text contains "!" followed by a letter or digit, e.g.
+                Dim fErg As Regex = New Regex("[^a-fA-F0-9]")
+                ' A "#" is added unless the text contains a character that is not a hex digit, e.g.
                 ' "FF0000" becomes "#FF0000".
                 If fErg.Match(Color).Success = False Then Color = "#" & Color
 
