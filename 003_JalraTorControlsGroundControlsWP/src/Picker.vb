@@ -119,10 +119,10 @@ Public Class Picker
     Shared Sub New()
         ' Every channel change goes through ColorValueChanged, whether set in code or by a
         ' binding.
-        AlphaProperty = DependencyProperty.Register(NameOf(Alpha), GetType(Byte), GetType(Picker), New PropertyMetadata(AddressOf ColorValueChanged))
-        RedProperty = DependencyProperty.Register(NameOf(Red), GetType(Byte), GetType(Picker), New PropertyMetadata(AddressOf ColorValueChanged))
-        GreenProperty = DependencyProperty.Register(NameOf(Green), GetType(Byte), GetType(Picker), New PropertyMetadata(AddressOf ColorValueChanged))
-        BlueProperty = DependencyProperty.Register(NameOf(Blue), GetType(Byte), GetType(Picker), New PropertyMetadata(AddressOf ColorValueChanged))
+        AlphaProperty = DependencyProperty.Register(NameOf(Alpha), GetType(Byte), GetType(Picker), New PropertyMetadata(CByte(128), AddressOf ColorValueChanged))
+        RedProperty = DependencyProperty.Register(NameOf(Red), GetType(Byte), GetType(Picker), New PropertyMetadata(CByte(128), AddressOf ColorValueChanged))
+        GreenProperty = DependencyProperty.Register(NameOf(Green), GetType(Byte), GetType(Picker), New PropertyMetadata(CByte(128), AddressOf ColorValueChanged))
+        BlueProperty = DependencyProperty.Register(NameOf(Blue), GetType(Byte), GetType(Picker), New PropertyMetadata(CByte(128), AddressOf ColorValueChanged))
     End Sub
 
     Public Sub New()
