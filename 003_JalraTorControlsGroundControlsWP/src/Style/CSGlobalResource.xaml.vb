@@ -144,7 +144,7 @@ Partial Public Class GlobalResource
             ' The menu header takes its size, colours, family and weight from
             ' Label_HeadlineActive, whose Font must not be Nothing here. No italic key is written
             ' for it.
-            Me("fszMenuItem_Header") = cnvFontSize.ConvertFrom(CStr(LabelStyle.Label_HeadlineActive.Font.Height) & "pt")
+            Me("fszMenuItem_Header") = cnvFontSize.ConvertFrom(CStr(LabelStyle.Label_HeadlineActive.Font.Size) & "pt")
             Me("colMenuItem_HeaderForeground") = ConvertColor(LabelStyle.Label_HeadlineActive.ForeColor)
             Me("colMenuItem_HeaderBackground") = ConvertColor(LabelStyle.Label_HeadlineActive.BackColor)
 
