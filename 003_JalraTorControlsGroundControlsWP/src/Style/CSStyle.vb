@@ -25,7 +25,8 @@ Namespace Style
     ''' </summary>
     <Serializable>
     Public MustInherit Class CSStyle(Of T)
-        Public MustOverride Sub LoadStyle(ByRef Resources As ResourceDictionary)
+        Inherits CSStyle
+        Public MustOverride Overrides Sub LoadStyle(ByRef Resources As ResourceDictionary)
 
         Protected MustOverride Function GetSetters(Style As T) As IEnumerable(Of Setter)
 
@@ -60,7 +61,7 @@ Namespace Style
 
         End Sub
 
-        Public MustOverride Sub Scale(ScaleValue As Single)
+        Public MustOverride Overrides Sub Scale(ScaleValue As Single)
 
     End Class
 
@@ -70,7 +71,8 @@ Namespace Style
     ''' </summary>
     <Serializable>
     Public MustInherit Class CSStyle(Of T, T2)
-        Public MustOverride Sub LoadStyle(ByRef Resources As ResourceDictionary)
+        Inherits CSStyle
+        Public MustOverride Overrides Sub LoadStyle(ByRef Resources As ResourceDictionary)
 
         Protected MustOverride Function GetSetters(Style As T) As IEnumerable(Of Setter)
         Protected MustOverride Function GetSetters(Style As T2) As IEnumerable(Of Setter)
@@ -127,7 +129,7 @@ Namespace Style
 
         End Sub
 
-        Public MustOverride Sub Scale(ScaleValue As Single)
+        Public MustOverride Overrides Sub Scale(ScaleValue As Single)
 
     End Class
 
