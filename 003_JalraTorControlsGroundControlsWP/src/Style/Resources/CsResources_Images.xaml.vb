@@ -20,7 +20,7 @@ Partial Public Class Images
         If CSStyle IsNot Nothing Then
             Dim StyleToBeSet As Type = GetType(JalraTor.Style.StyleSheetOptions)
 
-            For Each Key As Object In Me.Keys
+            For Each Key As Object In New ArrayList(Me.Keys)
                 SetImageSourceAsync(CStr(Key), CType(StyleToBeSet.GetProperty(CStr(Key)).GetValue(CSStyle), Drawing.Image))
             Next
         End If
