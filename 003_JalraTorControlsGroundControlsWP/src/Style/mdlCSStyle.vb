@@ -403,7 +403,7 @@ Public Module mdlCSStyle
         Return New System.Windows.Media.FontFamily(FontFam.Name)
     End Function
     Public Function GetFontStyleByFontStyle(FontStyle As System.Drawing.FontStyle) As System.Windows.FontStyle
-        Select Case FontStyle
+        Select Case FontStyle And System.Drawing.FontStyle.Italic
             Case System.Drawing.FontStyle.Italic
                 Return System.Windows.FontStyles.Italic
             Case Else
