@@ -56,7 +56,7 @@ Namespace Style
             Style.Triggers.Add(FocusedTrigger)
 
             'DISABLED
-            Dim DisabledTrigger As New Trigger() With {.Property = ComboBox.IsReadOnlyProperty, .Value = True}
+            Dim DisabledTrigger As New Trigger() With {.Property = ComboBox.IsEnabledProperty, .Value = False}
             For Each setter In GetSetters(Me.Combo_Disabled)
                 DisabledTrigger.Setters.Add(setter)
             Next
