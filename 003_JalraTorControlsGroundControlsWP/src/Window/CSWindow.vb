@@ -167,10 +167,12 @@ Public Class CSWindow
         Else
 
             If WithHeaderLabelBindingTitle AndAlso _HeaderLabel IsNot Nothing Then
-                ' An existing DataContext is kept. The "Title" path then resolves against that
-                ' object, not against this window.
+                ' An existing DataContext is kept. The "Title" path still resolves against this
+                ' window, which is set as the binding source.
                 If _HeaderLabel.DataContext Is Nothing Then _HeaderLabel.DataContext = Me
-                _HeaderLabel.SetBinding(ContentControl.ContentProperty, "Title")
+                _HeaderLabel.SetBinding(ContentControl.ContentProperty, New System.Windows.Data.Binding("Title") With {.Source = Me})
+            ElseIf _HeaderLabel IsNot Nothing AndAlso System.Windows.Data.BindingOperations.GetBinding(_HeaderLabel, ContentControl.ContentProperty)?.Source Is Me Then
+                System.Windows.Data.BindingOperations.ClearBinding(_HeaderLabel, ContentControl.ContentProperty)
             End If
         End If
     End Sub
