@@ -174,6 +174,7 @@ Partial Class LanguageOptions
     Public Shared Function Load(ByVal LanguagePfad As String) As LanguageOptions
         If File.Exists(LanguagePfad) Then
             Dim Frmt As New BinaryFormatter
+            Frmt.Binder = New LanguageBinder
             Using Strm As Stream = File.Open(LanguagePfad, FileMode.Open)
                 Dim AppOptData As LanguageOptions = DirectCast(Frmt.Deserialize(Strm), LanguageOptions)
                 Return AppOptData
@@ -181,6 +182,21 @@ Partial Class LanguageOptions
         End If
         Return Nothing
     End Function
+
+    Private NotInheritable Class LanguageBinder
+        Inherits System.Runtime.Serialization.SerializationBinder
+
+        Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
+            Dim T As Type = Type.GetType(typeName & ", " & assemblyName, False)
+            If T IsNot Nothing Then
+                Dim E As Type = If(T.IsArray, T.GetElementType(), T)
+                If E.Assembly Is GetType(LanguageOptions).Assembly OrElse E.IsPrimitive OrElse E Is GetType(String) Then
+                    Return T
+                End If
+            End If
+            Throw New System.Runtime.Serialization.SerializationException(typeName)
+        End Function
+    End Class
 
 #Region "CheckBox"
     <CategoryAttribute("CheckBox"), _
