@@ -203,7 +203,7 @@ Partial Public Class LanguageOptions
   ''' VoIP_Account - Konstanten - Telefonie - VoIP-Konto - Passwort-Wiederholung stimmt nicht überein
   ''' </summary>
   ''' <remarks>Platzhalter #return# - für Umbruch</remarks>
-  <System.ComponentModel.Category("Main_User_AdditionalInfo")>
+  <System.ComponentModel.Category("VoIP_Account")>
   <System.ComponentModel.Description("Hier geben Sie die Nachricht für 'Konstanten - Telefonie - VoIP-Konto - Passwort-Wiederholung stimmt nicht überein' ein." & vbNewLine &
                                       "Platzhalter #return# - für Umbruch")>
   <System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
@@ -223,7 +223,7 @@ Partial Public Class LanguageOptions
   ''' VoIP_Account - Konstanten - Telefonie - VoIP-Konto - Name fehlerhaft - darf keine Leerzeichen ernthalten
   ''' </summary>
   ''' <remarks>Platzhalter #return# - für Umbruch</remarks>
-  <System.ComponentModel.Category("Main_User_AdditionalInfo")>
+  <System.ComponentModel.Category("VoIP_Account")>
   <System.ComponentModel.Description("Hier geben Sie die Nachricht für 'Konstanten - Telefonie - VoIP-Konto - Name fehlerhaft - darf keine Leerzeichen ernthalten' ein." & vbNewLine &
                                      "Platzhalter #return# - für Umbruch")>
   <System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
