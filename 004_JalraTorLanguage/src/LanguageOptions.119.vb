@@ -29,7 +29,7 @@ Partial Public Class LanguageOptions
 	''' The message is a plain String. Its description asks editors to write #return# for a line
 	''' break, because the grid's default string editor accepts only one line.
 	''' </summary>
-	<Category("FASAccount"),
+	<Category("VoIP_Connection"),
 	Description("Hier geben Sie die Nachricht für 'Konstanten - Telefonie - VoIP-Anschluss - Bereits Vorhanden' ein." & vbCrLf & "Platzhalter #return# - für Umbruch"),
 	DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
 	Public Overridable Property msg_VoIP_Connection_DoubleRecord() As String
