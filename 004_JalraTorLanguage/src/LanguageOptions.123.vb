@@ -213,20 +213,20 @@ Partial Public Class LanguageOptions
 
 
     ''' <summary>
-    ''' This entry and the POP3 one below are grouped under "RunningChanges_CustomerAgent" in
-    ''' the property grid, not "Global_MailAdjustment", so an editor finds them in that group,
-    ''' away from the other mail-setting captions. The grid groups by exact category string.
+    ''' This entry and the POP3 one below are grouped under "Global_MailAdjustment" in
+    ''' the property grid, so an editor finds them in that group,
+    ''' with the other mail-setting captions. The grid groups by exact category string.
     ''' </summary>
-    <System.ComponentModel.Category("RunningChanges_CustomerAgent")>
+    <System.ComponentModel.Category("Global_MailAdjustment")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung eines RadioButton für 'Global - Mail-Einstellung - Mailempfang-Art - IMAP' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
     Public Overridable Property rad_Global_MailAdjustment_ReceiptType_IMAP As Text
 
     ''' <summary>
-    ''' This shares the RunningChanges_CustomerAgent group with the IMAP entry, so both choices
+    ''' This shares the Global_MailAdjustment group with the IMAP entry, so both choices
     ''' appear together in the grid.
     ''' </summary>
-    <System.ComponentModel.Category("RunningChanges_CustomerAgent")>
+    <System.ComponentModel.Category("Global_MailAdjustment")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung eines RadioButton für 'Global - Mail-Einstellung - Mailempfang-Art - POP3' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
     Public Overridable Property rad_Global_MailAdjustment_ReceiptType_POP3 As Text
