@@ -250,7 +250,7 @@ Partial Public Class LanguageOptions
     ''' This message belongs with the repeated-password field
     ''' (txt_Main_Agent_AdditionalInfo_PasswordResume) and the password field it must match.
     ''' </summary>
-    <Category("Main_User_AdditionalInfo")> _
+    <Category("Main_Agent_AdditionalInfo")> _
     <Description("Hier geben Sie die Nachricht für 'Vertreter - Passwort-Wiederholung stimmt nicht überein' ein." & vbNewLine &
      "Platzhalter #return# - für Umbruch")> _
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)> _
