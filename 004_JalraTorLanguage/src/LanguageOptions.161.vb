@@ -243,7 +243,7 @@ Partial Public Class LanguageOptions
     ''' <remarks>
     ''' Die Beschriftung für 'Haupt - Lieferanten-Zusatz - Kontakt-Information'.
     ''' </remarks>
-    <Category("Main_Customer_AdditionalInfo"),
+    <Category("Main_Distributor_AdditionalInfo"),
      Description("Hier geben Sie die Beschriftung des Labels für 'Haupt - Lieferanten-Zusatz - Kontakt-Information' ein."),
      DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_Main_Distributor_AdditionalInfo_ContactInfo As Text
@@ -644,7 +644,7 @@ Partial Public Class LanguageOptions
     ''' <remarks>
     ''' Die Beschriftung für 'Haupt - Lieferanten-Zusatz - Kontakt-Information'.
     ''' </remarks>
-    <Category("Main_Customer_AdditionalInfo"),
+    <Category("Main_Distributor_AdditionalInfo"),
      Description("Hier geben Sie die Beschriftung des Textfeldes für 'Haupt - Lieferanten-Zusatz - Kontakt-Information' ein."),
      DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property txt_Main_Distributor_AdditionalInfo_ContactInfo As Text
