@@ -628,7 +628,7 @@ Partial Public Class LanguageOptions
     End Property
     Private _lbl_MainType_ArticleAllowance_AllowanceStandard As Text
 
-    <Category("MainType_ArticleAllowance_")>
+    <Category("MainType_ArticleAllowance")>
     <Description("Hier geben Sie die Beschriftung des Labels für 'Stammsatz-Art - Artikel-Art - Rabatt - Staffel - Überschrift' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_MainType_ArticleAllowance_Scale_Headline() As Text
@@ -641,7 +641,7 @@ Partial Public Class LanguageOptions
     End Property
     Private _lbl_MainType_ArticleAllowance_Scale_Headline As Text
 
-    <Category("MainType_ArticleAllowance_")>
+    <Category("MainType_ArticleAllowance")>
     <Description("Hier geben Sie die Beschriftung des Labels für 'Stammsatz-Art - Artikel-Art - Rabatt - Rabatt - Überschrift' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_MainType_ArticleAllowance_Allowance_Headline() As Text
