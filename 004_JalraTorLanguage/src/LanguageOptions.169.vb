@@ -21,11 +21,11 @@ Partial Public Class LanguageOptions
     Public Overridable Property txt_Main_User_AdditionalInfo_CostCentre As Text
 
     ''' <summary>
-    ''' This property carries the category Main_Agent_AdditionalInfo, so the grid lists it in that
-    ''' group and not beside the Main_User_AdditionalInfo fields around it. Changing the string
+    ''' This property carries the category Main_User_AdditionalInfo, so the grid lists it in that
+    ''' group beside the Main_User_AdditionalInfo fields around it. Changing the string
     ''' moves it between groups.
     ''' </summary>
-    <Category("Main_Agent_AdditionalInfo"), Description("Hier geben Sie die Beschriftung des Textfeldes für 'Mitarbeiter-Zusatzinformation - Zwei Faktor Authentifizierung - Mailadresse' ein."), DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
+    <Category("Main_User_AdditionalInfo"), Description("Hier geben Sie die Beschriftung des Textfeldes für 'Mitarbeiter-Zusatzinformation - Zwei Faktor Authentifizierung - Mailadresse' ein."), DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property txt_Main_User_AdditionalInfo_TFAMailAddress As Text
 
     ''' <summary>
