@@ -165,13 +165,13 @@ Partial Public Class LanguageOptions
     ''' category string moves the entry in the grid but leaves the serialized value and the
     ''' property name untouched.
     ''' </summary>
-    <Category("Article"),
+    <Category("PaymentPractice"),
      Description(
          "Hier geben Sie die Beschriftung der Checkbox für 'Zahlung-Art - Eingangs- oder Ausgangszahlart - Eingang' ein."),
      DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property chk_PaymentPractice_Incoming As Text
 
-    <Category("Article"),
+    <Category("PaymentPractice"),
      Description(
          "Hier geben Sie die Beschriftung der Checkbox für 'Zahlung-Art - Eingangs- oder Ausgangszahlart - Ausgang' ein."),
      DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
@@ -182,7 +182,7 @@ Partial Public Class LanguageOptions
     ''' shows the same setting in the column captioned by
     ''' lsv_clm_PaymentPractice_OutgoingRelease.
     ''' </summary>
-    <Category("Article"),
+    <Category("PaymentPractice"),
      Description(
          "Hier geben Sie die Beschriftung der Checkbox für 'Zahlung-Art - Eingangs- oder Ausgangszahlart - Ausgang - Freigabe für Gutschrift anfordern' ein."),
      DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
