@@ -120,7 +120,7 @@ Partial Public Class LanguageOptions
     <Description("Hier geben Sie die Beschriftung des Labels für 'Änderung fortlaufend - Änderung des Lieferanten beim Kunde nach Voreinstellung - Art der Bearbeitung' ein."), Category("RunningChanges_CustomerDistributor"), DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_RunningChanges_CustomerDistributor_EditType As Text
 
-    <Description("Hier geben Sie die Beschriftung des Labels für 'Änderung fortlaufend - Änderung der Kategorie in der Lieferant-Info des Kunden nach Voreinstellung - Info ohne Auswahl' ein."), Category("RunningChanges_CustomerAgent"), DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
+    <Description("Hier geben Sie die Beschriftung des Labels für 'Änderung fortlaufend - Änderung der Kategorie in der Lieferant-Info des Kunden nach Voreinstellung - Info ohne Auswahl' ein."), Category("RunningChanges_CustomerDistributor"), DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_RunningChanges_CustomerDistributor_Category_InfoNone As Text
 
     <Description("Hier geben Sie die Beschriftung des Labels für 'Änderung fortlaufend - Änderung der Kategorie in der Lieferant-Info des Kunden - Info' ein."), Category("RunningChanges_CustomerDistributor"), DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
