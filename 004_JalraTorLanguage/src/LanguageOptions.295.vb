@@ -320,7 +320,7 @@ Partial Public Class LanguageOptions
     ''' <summary>
     ''' Beschriftungen für Kategorie - Info ohne Auswahl
     ''' </summary>
-    <CategoryAttribute("RunningChanges_CustomerAgent"), Description("Hier geben Sie die Beschriftung des Labels für 'Änderung fortlaufend - Änderung der Kategorie in der Verband-Info des Kunden nach Voreinstellung - Info ohne Auswahl' ein."), DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
+    <CategoryAttribute("RunningChanges_CustomerAssociation"), Description("Hier geben Sie die Beschriftung des Labels für 'Änderung fortlaufend - Änderung der Kategorie in der Verband-Info des Kunden nach Voreinstellung - Info ohne Auswahl' ein."), DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_RunningChanges_CustomerAssociation_Category_InfoNone As Text
         Get
             Return Me._lbl_RunningChanges_CustomerAssociation_Category_InfoNone
