@@ -468,7 +468,7 @@ Partial Public Class LanguageOptions
         End Set
     End Property
 
-    <Category("RunningChangesRunningChanges")>
+    <Category("RunningChanges")>
     <Description("Hier geben Sie die Nachricht für 'Änderung fortlaufend - Änderung rückgängig gemacht' ein." & vbCrLf &
                  "Platzhalter #return# - für Umbruch")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
@@ -481,7 +481,7 @@ Partial Public Class LanguageOptions
         End Set
     End Property
 
-    <Category("RunningChanges_BriefCaseFolder")>
+    <Category("RunningChanges")>
     <Description("Hier geben Sie die Nachricht für 'Änderung fortlaufend - Anderungen gespeichert' ein." & vbCrLf &
                  "Platzhalter #return# - für Umbruch")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
