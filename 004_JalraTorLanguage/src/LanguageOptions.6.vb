@@ -234,7 +234,7 @@ Partial Public Class LanguageOptions
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_PostCode_GovernmentDistrict_Headline_Selection As Text
 
-    <Category("CustomsTariffNumber")>
+    <Category("PostCode_GovernmentDistrict")>
     <Description("Hier geben Sie die Beschriftung des Labels für 'PLZ - Regierungsbezirk - Überschrift des Abgleich' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_PostCode_GovernmentDistrict_Headline_Interface As Text
