@@ -80,7 +80,7 @@ Partial Public Class LanguageOptions
     ''' held separately in frm_PostCode_Counties_Interface as a plain String. This one is a Text
     ''' object, so it goes through Content serialization like the other labels.
     ''' </summary>
-    <Category("CustomsTariffNumber")>
+    <Category("PostCode_Counties")>
     <Description("Hier geben Sie die Beschriftung des Labels für 'PLZ - Landkreis - Überschrift des Abgleich' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_PostCode_Counties_Headline_Interface As Text
@@ -265,7 +265,7 @@ Partial Public Class LanguageOptions
     ''' Caption of the heading in the town import (Abgleich) window. The window's own description
     ''' lives in frm_PostCode_City_Interface, declared elsewhere.
     ''' </summary>
-    <Category("CustomsTariffNumber")>
+    <Category("PostCode_City")>
     <Description("Hier geben Sie die Beschriftung des Labels für 'PLZ - Ort - Überschrift des Abgleich' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_PostCode_City_Headline_Interface As Text
