@@ -100,11 +100,11 @@ Partial Public Class LanguageOptions
 #Region "CustomsTariffNumber"
 
   ''' <summary>
-  ''' This property carries the Category "CustomsTariffNumber" and sits inside a region of that
-  ''' name. In the grid it is therefore listed under that group and not with the other
+  ''' This property sits inside a region named "CustomsTariffNumber" but carries the Category
+  ''' "PostCode_Street". In the grid it is therefore listed with the other
   ''' PostCode_Street texts.
   ''' </summary>
-  <ComponentModel.Category("CustomsTariffNumber")>
+  <ComponentModel.Category("PostCode_Street")>
   <ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
   <ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'PLZ - Straße - Überschrift des Abgleich' ein.")>
   Public Overridable Property lbl_PostCode_Street_Headline_Interface As Text
