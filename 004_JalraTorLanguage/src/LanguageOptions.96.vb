@@ -122,7 +122,7 @@ Partial Public Class LanguageOptions
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property msg_Function_Killed As String
 
-    <Category(" Function")>
+    <Category("Function")>
     <Description("Hier geben Sie die Nachricht für 'Funktion - Bereits Vorhanden' ein." & vbNewLine &
                  "Platzhalter #return# - für Umbruch")>
     <DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Content)>
