@@ -440,7 +440,7 @@ Partial Public Class LanguageOptions_English
         End Set
     End Property
 
-    <System.ComponentModel.Category("Group")>
+    <System.ComponentModel.Category("PrivacyInfo")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des List-View-Columns für 'Datenschutz-Information - Matchcode' ein.")>
     <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content)>
     Public Overrides Property lsv_clm_PrivacyInfo_Matchcode As String
