@@ -146,7 +146,7 @@ Partial Public Class LanguageOptions_English
     <ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
     Public Overrides Property msg_Article_PopupInfo_Killed As String
 
-    <ComponentModel.Category("ArticlePopupInfo")>
+    <ComponentModel.Category("Article_PopupInfo")>
     <ComponentModel.Description("Hier geben Sie die Nachricht für 'Artikel - Popup-Information - Doppelte Popup-Information' ein." & vbNewLine &
                                 "Platzhalter #return# - für Umbruch")>
     <ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
