@@ -130,7 +130,7 @@ Partial Public Class LanguageOptions_English
     ''' text. An English message must use those exact spellings, not translated ones, because
     ''' the description names only those forms.
     ''' </summary>
-    <Category("ArticleVariantNote"),
+    <Category("Article_VariantNote"),
     Description("Hier geben Sie die Nachricht ein, das der Datensatz bereits von einem anderen Benutzer gelöscht wurde." & vbNewLine &
                 "Platzhalter #return# - für Umbruch, #Zeit# - für Löschdatum und Zeit, #Benutzer# für den Benutzer, der den Datensatz gelöscht hat.")>
     Public Overrides Property Message_ArticleVariantNoteRecordKilled As String
@@ -190,7 +190,7 @@ Partial Public Class LanguageOptions_English
     DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
     Public Overrides Property lbl_Bank_Headline_Selection As Text
 
-    <Category("CustomsTariffNumber"),
+    <Category("Bank"),
     Description("Hier geben Sie die Beschriftung des Labels für 'Kreditinstitut - Überschrift der Auflistung' ein."),
     DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
     Public Overrides Property lbl_Bank_Headline_Interface As Text
