@@ -347,7 +347,7 @@ Partial Public Class LanguageOptions_English
     System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
     Public Overrides Property lbl_PostCode_City_Headline_Selection As Text
 
-    <System.ComponentModel.Category("CustomsTariffNumber"),
+    <System.ComponentModel.Category("PostCode_City"),
     System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'PLZ - Ort - Überschrift des Abgleich' ein."),
     System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
     Public Overrides Property lbl_PostCode_City_Headline_Interface As Text
