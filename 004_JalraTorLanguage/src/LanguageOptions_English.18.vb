@@ -186,7 +186,7 @@ Partial Public Class LanguageOptions_English : Inherits LanguageOptions
   <ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overrides Property lbl_PostCode_Street_Headline_Selection As Text
 
-  <ComponentModel.Category("CustomsTariffNumber")>
+  <ComponentModel.Category("PostCode_Street")>
   <ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'PLZ - Straße - Überschrift des Abgleich' ein.")>
   <ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
   Public Overrides Property lbl_PostCode_Street_Headline_Interface As Text
