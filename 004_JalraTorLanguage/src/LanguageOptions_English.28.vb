@@ -583,7 +583,7 @@ Partial Public Class LanguageOptions_English
 		End Set
 	End Property
 
-	<Category(" Function"), _
+	<Category("Function"), _
 	Description("Hier geben Sie die Nachricht für 'Funktion - Bereits Vorhanden' ein." & _
 	vbNewLine & "Platzhalter #return# - für Umbruch"), _
 	DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
