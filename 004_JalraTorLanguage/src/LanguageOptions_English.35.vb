@@ -653,7 +653,7 @@ Partial Public Class LanguageOptions_English
         End Set
     End Property
 
-    <System.ComponentModel.Category("Bank")>
+    <System.ComponentModel.Category("CustomsTariffNumber")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Zolltarifnummer - File-Info' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
     Public Overrides Property lbl_CustomsTariffNumber_Interface_FileInfo As Text
