@@ -664,7 +664,7 @@ Partial Public Class LanguageOptions_English : Inherits LanguageOptions
     ''' The category string decides which grid group this entry appears in. Entries share a
     ''' group only when their strings match exactly.
     ''' </summary>
-    <Category("CostCentre"),
+    <Category("Dispatch"),
      Description("Hier geben Sie die Beschriftung des List-View-Columns für 'Versand-Art - Matchcode' ein."),
      DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overrides Property lsv_clm_Dispatch_Matchcode As String
