@@ -214,7 +214,7 @@ Partial Public Class LanguageOptions
     ''' <summary>
     ''' Hier geben Sie die Beschriftung der Checkbox für 'Report - Suchauswahl - Lager - Suche nach Anfangsbestand aktivieren' ein.
     ''' </summary>
-    <System.ComponentModel.Category("Article_FastInput")>
+    <System.ComponentModel.Category("ReportSearch_ArticleStock")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung der Checkbox für 'Report - Suchauswahl - Lager - Suche nach Anfangsbestand aktivieren' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
     Public Overridable Property chk_Report_Article_Stock_SearchFilter_OpeningStock As Text
@@ -222,7 +222,7 @@ Partial Public Class LanguageOptions
     ''' <summary>
     ''' Hier geben Sie die Beschriftung der Checkbox für 'Report - Suchauswahl - Lager - Suche nach Lieferzeit aktivieren' ein.
     ''' </summary>
-    <System.ComponentModel.Category("Article_FastInput")>
+    <System.ComponentModel.Category("ReportSearch_ArticleStock")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung der Checkbox für 'Report - Suchauswahl - Lager - Suche nach Lieferzeit aktivieren' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
     Public Overridable Property chk_Report_Article_Stock_SearchFilter_DeliveryTime As Text
@@ -230,7 +230,7 @@ Partial Public Class LanguageOptions
     ''' <summary>
     ''' Hier geben Sie die Beschriftung der Checkbox für 'Report - Suchauswahl - Lager - Suche nach Meldebestand aktivieren' ein.
     ''' </summary>
-    <System.ComponentModel.Category("Article_FastInput")>
+    <System.ComponentModel.Category("ReportSearch_ArticleStock")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung der Checkbox für 'Report - Suchauswahl - Lager - Suche nach Meldebestand aktivieren' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
     Public Overridable Property chk_Report_Article_Stock_SearchFilter_ReorderLevel As Text
@@ -238,7 +238,7 @@ Partial Public Class LanguageOptions
     ''' <summary>
     ''' Hier geben Sie die Beschriftung der Checkbox für 'Report - Suchauswahl - Lager - Suche nach Maximalbestand aktivieren' ein.
     ''' </summary>
-    <System.ComponentModel.Category("Article_FastInput")>
+    <System.ComponentModel.Category("ReportSearch_ArticleStock")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung der Checkbox für 'Report - Suchauswahl - Lager - Suche nach Maximalbestand aktivieren' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
     Public Overridable Property chk_Report_Article_Stock_SearchFilter_MaximalInventory As Text
@@ -246,7 +246,7 @@ Partial Public Class LanguageOptions
     ''' <summary>
     ''' Hier geben Sie die Beschriftung der Checkbox für 'Report - Suchauswahl - Lager - Suche nach bevorzugte Bestellmenge aktivieren' ein.
     ''' </summary>
-    <System.ComponentModel.Category("Article_FastInput")>
+    <System.ComponentModel.Category("ReportSearch_ArticleStock")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung der Checkbox für 'Report - Suchauswahl - Lager - Suche nach bevorzugte Bestellmenge aktivieren' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
     Public Overridable Property chk_Report_Article_Stock_SearchFilter_PreferentialOrderSize As Text
