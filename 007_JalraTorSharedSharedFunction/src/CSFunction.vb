@@ -114,7 +114,7 @@ Public Class CsFunction
     End Function
 
     Public Shared Function GetHookup(HookUpNumbers As iHookupNumbers) As String
-        Return setHookup(HookUpNumbers?.StatePrefix, HookUpNumbers?.Prefix, HookUpNumbers?.Contact)
+        Return setHookup(If(HookUpNumbers?.StatePrefix, ""), If(HookUpNumbers?.Prefix, ""), HookUpNumbers?.Contact)
     End Function
 
     ''' <summary>
