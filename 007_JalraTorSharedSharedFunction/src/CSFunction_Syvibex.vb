@@ -9,9 +9,9 @@ Public Class CsFunction_Syvibex
     Public Shared Function IsMaterialGroupOkayForUserMaterialGroup(ByVal TargetMaterialGroup As String, ByVal UserMaterialGroups As List(Of String)) As Boolean
         ' A null or empty list, or a blank target, always denies access.
         If UserMaterialGroups?.Count > 0 AndAlso Not String.IsNullOrWhiteSpace(TargetMaterialGroup) Then
-            ' Only the target is trimmed and lowercased, so prefixes must already be lowercase.
+            ' The target is trimmed and lowercased, and each prefix is lowercased as well.
             ' Prefix "ab" allows " AB12", and an empty prefix allows every group.
-            Return UserMaterialGroups.Where(Function(obj) TargetMaterialGroup.Trim.ToLower.StartsWith(obj)).Any
+            Return UserMaterialGroups.Where(Function(obj) TargetMaterialGroup.Trim.ToLower.StartsWith(obj.ToLower)).Any
         End If
 
         Return False
@@ -25,9 +25,9 @@ Public Class CsFunction_Syvibex
     ''' <remarks>Technik</remarks>
     Public Shared Function IsMaterialGroupOkayForUserMaterialGroup(ByVal TargetMaterialGroup As String, ByVal UserMaterialGroups As String) As Boolean
         Dim liste As New List(Of String)
-        ' Empty entries are dropped but the others are not trimmed, so "ab; cd" yields " cd",
-        ' which never matches.
-        If Not String.IsNullOrWhiteSpace(UserMaterialGroups) Then liste = UserMaterialGroups.Split(New String() {";"}, StringSplitOptions.RemoveEmptyEntries).ToList
+        ' Entries are trimmed, so "ab; cd" yields "cd",
+        ' and entries that are empty after trimming are dropped.
+        If Not String.IsNullOrWhiteSpace(UserMaterialGroups) Then liste = UserMaterialGroups.Split(New String() {";"}, StringSplitOptions.RemoveEmptyEntries).Select(Function(s) s.Trim).Where(Function(s) s.Length > 0).ToList
 
         Return IsMaterialGroupOkayForUserMaterialGroup(TargetMaterialGroup, liste)
     End Function
