@@ -65,14 +65,13 @@ Partial Public Class clsCsSharedFunctionLanguage
 
     ''' <summary>
     ''' Every "-1" already in the text at each Replace("-1", 0) becomes "0". The last one runs
-    ''' after all placeholders are filled, so any "-1" in the final message turns into "0",
-    ''' including one inside Matchcode or the template.
+    ''' after all placeholders but Matchcode are filled, so any other "-1" in the message turns
+    ''' into "0", including one inside the template.
     ''' </summary>
     Public Function getDeleteMessageForRecordAssociated(Matchcode As String, tmpStructDataRecords As clsDataRecords) As String
 
         Return MeLanguage.Message_CheckDeleteForRecordAssociatedWith.
             Replace("#return#", vbCrLf).
-            Replace("#Matchcode#", Matchcode).
             Replace("#KonstProgrammDs#", tmpStructDataRecords.WorkflowProgramRecords).
             Replace("#KonstShopDs#", tmpStructDataRecords.WorkflowShopRecords).
             Replace("#KonstUserDs#", tmpStructDataRecords.WorkflowUserRecords).
@@ -97,7 +96,8 @@ Partial Public Class clsCsSharedFunctionLanguage
             Replace("#BestellHVDs#", tmpStructDataRecords.DocumentCommercialAgencyRecords).
             Replace("-1", 0).
             Replace("#BelegBstDs#", tmpStructDataRecords.DocumentBookingRecords).
-            Replace("-1", 0)
+            Replace("-1", 0).
+            Replace("#Matchcode#", Matchcode)
     End Function
 
     ''' <summary>
@@ -166,6 +166,8 @@ Partial Public Class clsCsSharedFunctionLanguage
         ' (Encoding.Unicode).
         Dim tmpStreamReader As New IO.StreamReader(tmpReportFile, If(Old, System.Text.Encoding.Default, System.Text.Encoding.Unicode))
         Dim Line As String = tmpStreamReader.ReadToEnd
+        tmpStreamReader.Close()
+        tmpStreamReader.Dispose()
         tmpStreamReader = Nothing
 
         ReportImportFile.IdKey = -1
@@ -268,7 +270,9 @@ Partial Public Class clsCsSharedFunctionLanguage
         If Not Puffer Is Nothing Then
             If Puffer.Length > 0 Then
                 Dim ms As New IO.MemoryStream(Puffer, 0, Puffer.Length)
-                ByteArrayToImage = Image.FromStream(ms).Clone
+                Using tmpImage As Image = Image.FromStream(ms)
+                    ByteArrayToImage = tmpImage.Clone
+                End Using
                 ms = Nothing
             End If
         End If
@@ -308,8 +312,6 @@ Partial Public Class clsCsSharedFunctionLanguage
             Try
                 Dim tmpMemoryStream As New IO.MemoryStream(Puffer, 0, Puffer.Length, False)
                 ByteArrayToBitmapNotNothing = New Bitmap(tmpMemoryStream)
-                tmpMemoryStream.Close()
-                tmpMemoryStream.Dispose()
                 tmpMemoryStream = Nothing
             Catch ex As Exception
                 ByteArrayToBitmapNotNothing = New Bitmap(16, 16)
@@ -332,8 +334,6 @@ Partial Public Class clsCsSharedFunctionLanguage
                 Dim bArrayImage As Byte() = value.ToArray
                 Dim tmpMemoryStream As New IO.MemoryStream(bArrayImage, 0, bArrayImage.Length, False)
                 ByteArrayToBitmapNotNothing = New Bitmap(tmpMemoryStream)
-                tmpMemoryStream.Close()
-                tmpMemoryStream.Dispose()
                 tmpMemoryStream = Nothing
             Catch ex As Exception
                 ByteArrayToBitmapNotNothing = New Bitmap(16, 16)
@@ -388,9 +388,8 @@ Partial Public Class clsCsSharedFunctionLanguage
             tmpBitmap_Original = Nothing
             Dim tmp_GetBuffer As New System.IO.MemoryStream
             tmpBitmap_Shrink.Save(tmp_GetBuffer, tmpFormat)
-            ' GetBuffer returns the stream's whole internal array, which can be longer than
-            ' the saved data. The unused tail bytes are returned as well.
-            tmpByte = tmp_GetBuffer.GetBuffer
+            ' ToArray returns only the saved data.
+            tmpByte = tmp_GetBuffer.ToArray
             tmp_GetBuffer.Close()
             tmp_GetBuffer.Dispose()
             tmp_GetBuffer = Nothing
@@ -411,12 +410,10 @@ Partial Public Class clsCsSharedFunctionLanguage
 
             Dim tmpBitmap_Original As Bitmap = Nothing
             Dim tmpBitmap_Shrink As Bitmap = Nothing
+            Dim tmpMemoryStream As IO.MemoryStream = Nothing
             Try
-                Dim tmpMemoryStream As New IO.MemoryStream(tmpImageOriginal, 0, tmpImageOriginal.Length, False)
+                tmpMemoryStream = New IO.MemoryStream(tmpImageOriginal, 0, tmpImageOriginal.Length, False)
                 tmpBitmap_Original = New Bitmap(tmpMemoryStream)
-                tmpMemoryStream.Close()
-                tmpMemoryStream.Dispose()
-                tmpMemoryStream = Nothing
             Catch ex As Exception
                 tmpBitmap_Original = Nothing
             End Try
@@ -436,9 +433,12 @@ Partial Public Class clsCsSharedFunctionLanguage
                 End If
                 tmpBitmap_Original.Dispose()
                 tmpBitmap_Original = Nothing
+                tmpMemoryStream.Close()
+                tmpMemoryStream.Dispose()
+                tmpMemoryStream = Nothing
                 Dim tmp_GetBuffer As New System.IO.MemoryStream
                 tmpBitmap_Shrink.Save(tmp_GetBuffer, tmpFormat)
-                tmpByte = tmp_GetBuffer.GetBuffer
+                tmpByte = tmp_GetBuffer.ToArray
                 tmp_GetBuffer.Close()
                 tmp_GetBuffer.Dispose()
                 tmp_GetBuffer = Nothing
@@ -570,7 +570,7 @@ Partial Public Class clsCsSharedFunctionLanguage
             Dim tmp_GetBuffer As New System.IO.MemoryStream
             ' Encodes through a Bitmap copy as PNG, whatever the source image's format.
             tmpBitmap_Original.Save(tmp_GetBuffer, System.Drawing.Imaging.ImageFormat.Png)        '   19.05.2023
-            tmpByte = tmp_GetBuffer.GetBuffer()
+            tmpByte = tmp_GetBuffer.ToArray()
             tmp_GetBuffer.Close()
             tmp_GetBuffer.Dispose()
             tmp_GetBuffer = Nothing
