@@ -390,13 +390,14 @@ Partial Public Class clsCsSharedFunctionLanguage
     End Function
 
     Public Function FileToByteArray(File As String) As Byte()
-        Dim fStream As New System.IO.FileStream(File, IO.FileMode.Open, IO.FileAccess.Read)
+        Using fStream As New System.IO.FileStream(File, IO.FileMode.Open, IO.FileAccess.Read)
         ' VB array bounds are upper bounds, so Length - 1 gives exactly Length bytes, and an
         ' empty file gives an empty array.
         Dim byteArray(fStream.Length - 1) As Byte
         fStream.Read(byteArray, 0, byteArray.Length)
         fStream.Close()
         Return byteArray
+        End Using
     End Function
 
     Public Function GetAgentTypeTitle(AgentType As JalraTor.Shared.SharedStructure.CSStructure.clsMainAgentAdditionalInfo.enumAgentType) As String
