@@ -60,6 +60,8 @@ Namespace ArticleMovement
             RString.ArtDesc1 = ArtDesc1
             RString.ArtDesc2 = ArtDesc2
             RString.ArtDesc3 = ArtDesc3
+            RString.StockAmount = StockAmount
+            RString.StockAlert = StockAlert
             RString.Amount = Amount
             RString.QUIdKey = QUIdKey
             RString.QUMatchcode = QUMatchcode
