@@ -97,7 +97,7 @@ Public Class Contract
             If Me.DatumEingang Is Nothing Then
                 Return Nothing
             Else
-                Return Me.DatumEingang.Value.ToString("dd.MM.yyyy")
+                Return Me.DatumEingang.Value.ToString("dd.MM.yyyy", System.Globalization.CultureInfo.InvariantCulture)
             End If
 
 
@@ -107,10 +107,9 @@ Public Class Contract
             If Not String.IsNullOrWhiteSpace(value) Then
                 Dim DatumTime As Date
 
-                ' Parsed with the current culture. Text that does not parse clears the date rather
-                ' than raising an error, and the written form reads back only where the culture
-                ' accepts it.
-                If Date.TryParse(value, DatumTime) Then
+                ' Parsed as day.month.year first, then with the current culture. Text that does not
+                ' parse clears the date rather than raising an error.
+                If Date.TryParseExact(value, "dd.MM.yyyy", System.Globalization.CultureInfo.InvariantCulture, System.Globalization.DateTimeStyles.None, DatumTime) OrElse Date.TryParse(value, DatumTime) Then
                     Me.DatumEingang = DatumTime
                 Else
                     Me.DatumEingang = Nothing
@@ -148,7 +147,7 @@ Public Class Contract
             If Me.DatumStart Is Nothing Then
                 Return Nothing
             Else
-                Return Me.DatumStart.Value.ToString("dd.MM.yyyy")
+                Return Me.DatumStart.Value.ToString("dd.MM.yyyy", System.Globalization.CultureInfo.InvariantCulture)
             End If
 
 
@@ -157,7 +156,7 @@ Public Class Contract
             If Not String.IsNullOrWhiteSpace(value) Then
                 Dim DatumTime As Date
 
-                If Date.TryParse(value, DatumTime) Then
+                If Date.TryParseExact(value, "dd.MM.yyyy", System.Globalization.CultureInfo.InvariantCulture, System.Globalization.DateTimeStyles.None, DatumTime) OrElse Date.TryParse(value, DatumTime) Then
                     Me.DatumStart = DatumTime
                 Else
                     Me.DatumStart = Nothing
@@ -184,7 +183,7 @@ Public Class Contract
             If Me.DatumEnd Is Nothing Then
                 Return Nothing
             Else
-                Return Me.DatumEnd.Value.ToString("dd.MM.yyyy")
+                Return Me.DatumEnd.Value.ToString("dd.MM.yyyy", System.Globalization.CultureInfo.InvariantCulture)
             End If
 
 
@@ -193,7 +192,7 @@ Public Class Contract
             If Not String.IsNullOrWhiteSpace(value) Then
                 Dim DatumTime As Date
 
-                If Date.TryParse(value, DatumTime) Then
+                If Date.TryParseExact(value, "dd.MM.yyyy", System.Globalization.CultureInfo.InvariantCulture, System.Globalization.DateTimeStyles.None, DatumTime) OrElse Date.TryParse(value, DatumTime) Then
                     Me.DatumEnd = DatumTime
                 Else
                     Me.DatumEnd = Nothing
