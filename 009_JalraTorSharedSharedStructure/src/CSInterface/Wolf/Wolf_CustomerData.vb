@@ -111,7 +111,7 @@ Namespace CSInterface.Wolf
 
         'https://stackoverflow.com/questions/40336260/how-to-exclude-properties-from-xmlserializer
         <XmlElement(ElementName:="Vertreter")>
-        Public ReadOnly Property Agent_FullName As String
+        Public Property Agent_FullName As String
             Get
                 ' Starts empty, so the result is never Nothing; with both parts missing, an empty
                 ' string comes back.
@@ -130,6 +130,8 @@ Namespace CSInterface.Wolf
                 End If
                 Return _Result
             End Get
+            Set(value As String)
+            End Set
         End Property
 
         <XmlIgnore>
@@ -155,7 +157,7 @@ Namespace CSInterface.Wolf
         ''' Same rule as Agent_FullName, built from the last visit's agent parts.
         ''' </summary>
         <XmlElement(ElementName:="BesuchDruch")>
-        Public ReadOnly Property LastVisit_AgentFullName As String
+        Public Property LastVisit_AgentFullName As String
             Get
                 ' Starts empty, so with no last-visit agent the result is an empty string, not
                 ' Nothing.
@@ -172,6 +174,8 @@ Namespace CSInterface.Wolf
                 End If
                 Return _Result
             End Get
+            Set(value As String)
+            End Set
         End Property
 
         <XmlElement(ElementName:="Ansprechpartner")>
