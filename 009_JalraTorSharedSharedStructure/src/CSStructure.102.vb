@@ -91,7 +91,7 @@ Partial Public Class CSStructure
         ''' <summary>
         ''' Each SQL fragment names its column through a table alias, here Bel. The query that
         ''' the fragment is inserted into must define that alias, or the database rejects the
-        ''' statement. The same holds for BelZArt, SubHptVt, ArtSubWgSubWg, SubHptVb and BelMrk
+        ''' statement. The same holds for BelZArt, SubHptLf, SubHptVt, ArtSubWgSubWg, SubHptVb and BelMrk
         ''' below.
         ''' </summary>
         Public ReadOnly Property DocumentSource_SQLSearch() As String
@@ -119,7 +119,7 @@ Partial Public Class CSStructure
 
         Public ReadOnly Property Distributor_SQLSearch() As String
             Get
-                Return getSQLSearchBoxSelectString("SubHptVt.SubHptLf_HptIdKey", clsSQLSelectDefinition_Distributor.Select, clsSQLSelectDefinition_Distributor.Negative, clsSQLSelectDefinition_Distributor.SelectedBlock)
+                Return getSQLSearchBoxSelectString("SubHptLf.SubHptLf_HptIdKey", clsSQLSelectDefinition_Distributor.Select, clsSQLSelectDefinition_Distributor.Negative, clsSQLSelectDefinition_Distributor.SelectedBlock)
             End Get
         End Property
 
