@@ -402,7 +402,7 @@ Partial Public Class CSStructure
         ''' </summary>
         ReadOnly Property SQLStringAgent() As String
             Get
-                Return CSStructure.getSQLSearchBoxSelectString("SubHptVt.SubHptVt_BelIdKey", clsSQLSelectDefinition_Agent.Select, clsSQLSelectDefinition_Agent.Negative, clsSQLSelectDefinition_Agent.SelectedBlock)
+                Return CSStructure.getSQLSearchBoxSelectString("SubHptVt.SubHptVt_HptIdKey", clsSQLSelectDefinition_Agent.Select, clsSQLSelectDefinition_Agent.Negative, clsSQLSelectDefinition_Agent.SelectedBlock)
             End Get
         End Property
 
