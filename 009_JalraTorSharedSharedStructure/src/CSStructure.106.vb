@@ -106,7 +106,7 @@ Partial Public Class CSStructure
         Public Function Clone() As Object Implements System.ICloneable.Clone
             Return New clsReportSearchMain With {
                 .MainSelect = Me.MainSelect,
-                .MainAddress = Me.MainAddress
+                .MainAddress = CType(Me.MainAddress.Clone(), clsReportSearchMainAddress)
                 }
         End Function
     End Class
@@ -620,6 +620,7 @@ Partial Public Class CSStructure
             ' The copy starts from a fresh instance, so any member not assigned below keeps its
             ' field initializer value in the clone rather than the value of Me.
             Dim newclass As New clsSearchFilter
+            newclass.Match = Me.Match
             newclass.SearchFilter = Me.SearchFilter
             newclass.NotOlderThanDays = Me.NotOlderThanDays
             newclass.ShowAll = Me.ShowAll
