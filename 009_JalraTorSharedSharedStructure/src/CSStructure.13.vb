@@ -64,11 +64,10 @@ Partial Public Class CSStructure
             Dim tmpClone As New clsArticleBalanceProvision
             tmpClone.IdKey = IdKey
             tmpClone.ArticleIdKey = ArticleIdKey
-            ' Array.Clone is shallow. The clone gets its own array, but both arrays hold the
-            ' same scale objects, so a change to a scale through one record shows in the
-            ' other. The sub-discount and sub-commission classes copy each entry through
-            ' CloneList instead.
-            tmpClone.clsBalanceProvisionScale = clsBalanceProvisionScale.Clone
+            ' CloneList copies each scale before ToArray, so the clone shares no scale entries
+            ' with the original, as in the sub-discount and sub-commission classes. A Nothing
+            ' array stays Nothing.
+            tmpClone.clsBalanceProvisionScale = If(clsBalanceProvisionScale IsNot Nothing, CloneList(Of clsBalanceProvisionScale)(clsBalanceProvisionScale).ToArray, Nothing)
             tmpClone.clsSaveInfo = If(clsSaveInfo IsNot Nothing, clsSaveInfo.Clone, Nothing)
             Return tmpClone
         End Function
@@ -278,7 +277,7 @@ Partial Public Class CSStructure
 
             ' As in the other builders, soft-deleted rows are excluded in the ON clause, so
             ' the source row survives the LEFT JOIN with NULL columns.
-            tmpStringBuilder.Append("LEFT JOIN C_HauptLieferantSubRabatt As " & prefix & " On " & tmpSourceIdField & " = " & prefix & ".Hpt_IdKey And " & prefix & ".LoeschDat Is NULL ")
+            tmpStringBuilder.Append("LEFT JOIN C_HauptLieferantSubRabatt As " & prefix & " On " & tmpSourceIdField & " = " & prefix & ".HptLfSubRab_HptIdKey And " & prefix & ".LoeschDat Is NULL ")
             tmpStringBuilder.Append(getSqlBlockJoinString(prefix, getSaveInfo))
             Return tmpStringBuilder.ToString
         End Function
@@ -404,7 +403,7 @@ Partial Public Class CSStructure
 
             ' Soft-deleted rows are excluded inside the ON clause, so the source row is kept
             ' even when no live sub-commission row matches.
-            tmpStringBuilder.Append("LEFT JOIN C_HauptLieferantSubProvision AS " & prefix & " ON " & tmpSourceIdField & " = " & prefix & ".Hpt_IdKey AND " & prefix & ".LoeschDat IS NULL ")
+            tmpStringBuilder.Append("LEFT JOIN C_HauptLieferantSubProvision AS " & prefix & " ON " & tmpSourceIdField & " = " & prefix & ".HptLfSubProv_HptIdKey AND " & prefix & ".LoeschDat IS NULL ")
             tmpStringBuilder.Append(getSqlBlockJoinString(prefix, getSaveInfo))
             Return tmpStringBuilder.ToString
         End Function
