@@ -403,7 +403,7 @@ Partial Public Class CSStructure
 			' tmpSourceIdField are inserted verbatim and must be valid SQL aliases and column
 			' references.
 			ReturnValue.Append("LEFT JOIN C_Ticket AS " & prefix & " ON " & tmpSourceIdField & " = " & prefix & ".Tck_IdKey AND " & prefix & ".LoeschDat IS NULL ")
-			ReturnValue.Append(getSqlBlockJoinString(prefix, False))
+			ReturnValue.Append(getSqlBlockJoinString(prefix, getSaveInfo))
 
 			Return ReturnValue.ToString
 		End Function
