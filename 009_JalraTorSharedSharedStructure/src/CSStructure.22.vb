@@ -27,9 +27,9 @@ Partial Public Class CSStructure
 														 clsDTAUSHeader.Währungskennzeichen.PadLeft(1, " "c).Substring(0, 1)
 					' The footer widths add up to 4+1+5+7+13+17+17+13+51 = 128. The amount follows
 					' the same cents rule in a 13-character field, so 1234.56 becomes
-					' "0000000123456", and a negative sum is "-" plus 12 digits. Removing "," only
-					' drops the decimal separator when the current culture writes a comma.
-					' Otherwise the text is taken as it stands.
+					' "0000000123456", and a negative sum is "-" plus 12 digits. The sum is written
+					' with two decimals in the invariant culture and the decimal point is removed,
+					' whatever the current culture.
 					Dim s3 As String = clsDTAUSFooter.SatzLänge.PadRight(4, " "c).Substring(0, 4) &
 														 clsDTAUSFooter.Satzart.PadRight(1, " "c).Substring(0, 1) &
 														 clsDTAUSFooter.X20.PadRight(5, " "c).Substring(0, 5) &
@@ -38,8 +38,8 @@ Partial Public Class CSStructure
 														 clsDTAUSFooter.SummeKontoNr.PadLeft(17, "0"c).Substring(0, 17) &
 														 clsDTAUSFooter.SummeBLZ.PadLeft(17, "0"c).Substring(0, 17) &
 														(If(clsDTAUSFooter.SummeDsEU < 0,
-																"-" & Math.Round((clsDTAUSFooter.SummeDsEU * (-1)), 2, MidpointRounding.AwayFromZero).ToString.Replace(",", "").PadLeft(12, "0"c).Substring(0, 12),
-																Math.Round(clsDTAUSFooter.SummeDsEU, 2, MidpointRounding.AwayFromZero).ToString.Replace(",", "").PadLeft(13, "0"c).Substring(0, 13))) &
+																"-" & Math.Round((clsDTAUSFooter.SummeDsEU * (-1)), 2, MidpointRounding.AwayFromZero).ToString("0.00", System.Globalization.CultureInfo.InvariantCulture).Replace(".", "").PadLeft(12, "0"c).Substring(0, 12),
+																Math.Round(clsDTAUSFooter.SummeDsEU, 2, MidpointRounding.AwayFromZero).ToString("0.00", System.Globalization.CultureInfo.InvariantCulture).Replace(".", "").PadLeft(13, "0"c).Substring(0, 13))) &
 														 clsDTAUSFooter.X20Ende.PadRight(51, " "c).Substring(0, 51)
 					Dim s2 As String = ""
 					' With no record array the result is header plus footer only, 256 characters.
@@ -51,8 +51,8 @@ Partial Public Class CSStructure
 							' with two payments is therefore 128 + 2 × 384 + 128 = 1024
 							' characters. Numeric fields are filled with zeros on the left and
 							' text fields with spaces on the right. The amount is rounded to cents
-							' away from zero and the comma is removed. Under a culture that writes
-							' a decimal comma, 1234.56 becomes "1234,56" and then "00000123456" in
+							' away from zero, written with two decimals in the invariant culture
+							' and the point is removed, so 1234.56 becomes "123456" and then "00000123456" in
 							' the 11-character field. A negative amount gets "-" plus 10 digits,
 							' so -12.34 becomes "-0000001234" and the width stays 11. Zero becomes
 							' "00000000000".
@@ -69,8 +69,8 @@ Partial Public Class CSStructure
 										 clsDTAUSData(i).BLZ.Replace(" ", "").PadLeft(8, "0"c).Substring(0, 8) &
 										 clsDTAUSData(i).KontoNr2.PadLeft(10, "0"c).Substring(0, 10) &
 										(If(clsDTAUSData(i).BetragEU < 0,
-												"-" & Math.Round((clsDTAUSData(i).BetragEU * (-1)), 2, MidpointRounding.AwayFromZero).ToString.Replace(",", "").PadLeft(10, "0"c).Substring(0, 10),
-												Math.Round(clsDTAUSData(i).BetragEU, 2, MidpointRounding.AwayFromZero).ToString.Replace(",", "").PadLeft(11, "0"c).Substring(0, 11))) &
+												"-" & Math.Round((clsDTAUSData(i).BetragEU * (-1)), 2, MidpointRounding.AwayFromZero).ToString("0.00", System.Globalization.CultureInfo.InvariantCulture).Replace(".", "").PadLeft(10, "0"c).Substring(0, 10),
+												Math.Round(clsDTAUSData(i).BetragEU, 2, MidpointRounding.AwayFromZero).ToString("0.00", System.Globalization.CultureInfo.InvariantCulture).Replace(".", "").PadLeft(11, "0"c).Substring(0, 11))) &
 										 clsDTAUSData(i).X20Reserve.PadRight(3, " "c).Substring(0, 3) &
 										 clsDTAUSData(i).ZahlungspflichtName.ToUpper().PadRight(27, " "c).Substring(0, 27) &
 										 clsDTAUSData(i).X20Ende.PadRight(8, " "c).Substring(0, 8) &
