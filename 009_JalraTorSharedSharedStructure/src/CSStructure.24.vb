@@ -466,7 +466,11 @@ Partial Public Class CSStructure
             oClass.ReminderIdKey = Me.ReminderIdKey
             oClass.EventIdKey = Me.EventIdKey
             oClass.DocumentIdKey = Me.DocumentIdKey
+            oClass.TicketIdKey = Me.TicketIdKey
+            oClass.Checklist_IdKey = Me.Checklist_IdKey
+            oClass.Checklist_MatchCode = Me.Checklist_MatchCode
             oClass.MainIdKey = Me.MainIdKey
+            oClass.MainDisplayKey = Me.MainDisplayKey
             oClass.Matchcode = Me.Matchcode
             oClass.CreaterMatchCode = Me.CreaterMatchCode
             oClass.WorkterMatchCode = Me.WorkterMatchCode
