@@ -36,6 +36,8 @@ Partial Public Class CSStructure
             N.Main_Name1 = Me.Main_Name1
             N.Main_Name2 = Me.Main_Name2
             N.Main_Name3 = Me.Main_Name3
+            N.Main_CustomerNr = Me.Main_CustomerNr
+            N.Main_DisplayKey = Me.Main_DisplayKey
 
             N.Delivery_IdKey = Me.Delivery_IdKey
             N.Delivery_MatchCode = Me.Delivery_MatchCode
