@@ -277,10 +277,10 @@ Partial Public Class CSStructure
             If Item Is Nothing Then Return False
             If TypeOf Item Is clsDashboardEntry_CustomerWithBankConnection Then
                 Dim I As clsDashboardEntry_CustomerWithBankConnection = DirectCast(Item, clsDashboardEntry_CustomerWithBankConnection)
-                ' Main_Name1 must not be Nothing on this entry, or CompareTo throws. A Nothing
-                ' name on the other entry always counts as lower, so this returns False. CompareTo
-                ' is culture-sensitive, so the order follows the current culture.
-                Return Me.Main_Name1.CompareTo(I.Main_Name1) < 0
+                ' A Nothing Main_Name1 on either entry sorts first, so a Nothing name on the other
+                ' entry returns False. The comparison is culture-sensitive, so the order follows
+                ' the current culture.
+                Return String.Compare(Me.Main_Name1, I.Main_Name1) < 0
             End If
             Return False
         End Function
@@ -292,7 +292,7 @@ Partial Public Class CSStructure
             ' mirror each other for mixed lists.
             If TypeOf Item Is clsDashboardEntry_Customer Then
                 Dim I As clsDashboardEntry_Customer = DirectCast(Item, clsDashboardEntry_Customer)
-                Return Me.Main_Name1.CompareTo(I.Main_Name1) > 0
+                Return String.Compare(Me.Main_Name1, I.Main_Name1) > 0
             End If
             Return False
         End Function
@@ -402,10 +402,10 @@ Partial Public Class CSStructure
             If Item Is Nothing Then Return False
             If TypeOf Item Is clsDashboardArticleEntry Then
                 Dim I As clsDashboardArticleEntry = DirectCast(Item, clsDashboardArticleEntry)
-                ' Article_Name1 must not be Nothing on this entry, or CompareTo throws. A Nothing
+                ' A Nothing Article_Name1 on either entry sorts first. A Nothing
                 ' name on the other entry sorts first, so this returns False. The comparison is
                 ' culture-sensitive.
-                Return Me.Article_Name1.CompareTo(I.Article_Name1) < 0
+                Return String.Compare(Me.Article_Name1, I.Article_Name1) < 0
             End If
             Return False
         End Function
@@ -416,7 +416,7 @@ Partial Public Class CSStructure
             ' False.
             If TypeOf Item Is clsDashboardArticleEntry Then
                 Dim I As clsDashboardArticleEntry = DirectCast(Item, clsDashboardArticleEntry)
-                Return Me.Article_Name1.CompareTo(I.Article_Name1) > 0
+                Return String.Compare(Me.Article_Name1, I.Article_Name1) > 0
             End If
             Return False
         End Function
