@@ -41,6 +41,10 @@ Partial Public Class CSStructure
 
                 .SetArticle_EKPriceFuture = Me.SetArticle_EKPriceFuture
                 .SetArticle_EKPriceCurrent = Me.SetArticle_EKPriceCurrent
+
+                .SubArticleIdKey = Me.SubArticleIdKey
+                .SubArticleNumber = Me.SubArticleNumber
+                .SubArticleName1 = Me.SubArticleName1
             End With
 
             Return NewClsDashboardArticleEntry_BasePriceChangeSub
@@ -260,6 +264,7 @@ Partial Public Class CSStructure
                 .DocumentIdKey = Me.DocumentIdKey
                 .MainIdKey = Me.MainIdKey
 
+                .Main_DisplayType = Me.Main_DisplayType
                 .Caption = Me.Caption
                 .DocumentDate = Me.DocumentDate
                 .Sum = Me.Sum
@@ -590,6 +595,7 @@ Partial Public Class CSStructure
                 .ImageAsByteArray = Me.ImageAsByteArray
                 .ObjectDate = Me.ObjectDate
                 .ObjectIdKey = Me.ObjectIdKey
+                .Object_DisplayKey = Me.Object_DisplayKey
             End With
 
             Return NewItem
