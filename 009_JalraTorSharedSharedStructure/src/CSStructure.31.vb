@@ -176,7 +176,7 @@ Partial Public Class CSStructure
             ' The LoeschDat check sits in the ON clause, not in WHERE. A deleted detail row
             ' therefore yields NULL columns instead of removing the source row from the
             ' result, and moving the check into WHERE would drop those source rows.
-            Return "LEFT JOIN C_HauptKundeSubVkh AS " & tmpPrefixNoPoint & " ON " & tmpSourceIdField & " = " & tmpPrefixNoPoint & ".HptKdSubVkhMore_HptKdSubVkhIdKey AND " & tmpPrefixNoPoint & ".LoeschDat IS NULL " & getSqlBlockJoinString(tmpPrefixNoPoint, getSaveInfo)
+            Return "LEFT JOIN C_HauptKundeSubVkhMore AS " & tmpPrefixNoPoint & " ON " & tmpSourceIdField & " = " & tmpPrefixNoPoint & ".HptKdSubVkhMore_HptKdSubVkhIdKey AND " & tmpPrefixNoPoint & ".LoeschDat IS NULL " & getSqlBlockJoinString(tmpPrefixNoPoint, getSaveInfo)
         End Function
     End Class
 
