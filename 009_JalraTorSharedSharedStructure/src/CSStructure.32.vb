@@ -191,11 +191,11 @@ Partial Public Class CSStructure
                             Return 0
                     End Select
                 Else
-                    ' CShort rounds half to even, so "2.5" gives 2 and "3.5" gives 4. Numeric text
-                    ' outside -32768 to 32767 throws OverflowException instead of falling back to
+                    ' CInt rounds half to even, so "2.5" gives 2 and "3.5" gives 4. Numeric text
+                    ' outside the Integer range throws OverflowException instead of falling back to
                     ' 0.
                     If IsNumeric(Me.RangeFrom) = True Then
-                        Return CShort(Me.RangeFrom)
+                        Return CInt(Me.RangeFrom)
                     Else
                         Return 0
                     End If
@@ -262,7 +262,7 @@ Partial Public Class CSStructure
                     End Select
                 Else
                     ' The Integer is stored as its decimal text, for example 5 becomes "5". The
-                    ' Numeric getter can read it back as long as it stays within Short range.
+                    ' Numeric getter can read it back.
                     Me.RangeFrom = value
                 End If
             End Set
@@ -330,9 +330,9 @@ Partial Public Class CSStructure
                             Return 0
                     End Select
                 Else
-                    ' Same rounding and Short overflow rules as the RangeFrom getter.
+                    ' Same rounding and overflow rules as the RangeFrom getter.
                     If IsNumeric(Me.RangeTo) = True Then
-                        Return CShort(Me.RangeTo)
+                        Return CInt(Me.RangeTo)
                     Else
                         Return 0
                     End If
