@@ -398,6 +398,7 @@ Partial Public Class CSStructure
             tmpClone.clsDispatch = CType(Me.clsDispatch.Clone, clsDispatch)
 
             tmpClone.active = Me.active
+            tmpClone.memActive = Me.memActive
             tmpClone.MailActive = Me.MailActive
             tmpClone.clsDate_MailActiveFrom = CType(Me.clsDate_MailActiveFrom.Clone, clsCSDate)
             tmpClone.clsDate_MailActiveTo = CType(Me.clsDate_MailActiveTo.Clone, clsCSDate)
