@@ -274,7 +274,7 @@ Partial Public Class CSStructure
         Public ReadOnly Property SourceDate As Date?
             Get
 
-                If Me.BasePayment IsNot Nothing Then
+                If Me.BasePayment IsNot Nothing AndAlso Me.BasePayment.TargetDate.HasValue Then
                     Return Me.BasePayment.TargetDate
                 Else
                     Return Me.TargetDate
