@@ -509,6 +509,9 @@ Partial Public Class CSStructure
             mTmpReturn.clsMailDeliveryAutomatic_Order = CType(Me.clsMailDeliveryAutomatic_Order.Clone, clsMailDeliveryAutomatic)
             mTmpReturn.clsMailDeliveryAutomatic_Delivery = CType(Me.clsMailDeliveryAutomatic_Delivery.Clone, clsMailDeliveryAutomatic)
             mTmpReturn.clsMailDeliveryAutomatic_Bill = CType(Me.clsMailDeliveryAutomatic_Bill.Clone, clsMailDeliveryAutomatic)
+            mTmpReturn.memMailDeliveryAutomatic_Order = Me.memMailDeliveryAutomatic_Order
+            mTmpReturn.memMailDeliveryAutomatic_Delivery = Me.memMailDeliveryAutomatic_Delivery
+            mTmpReturn.memMailDeliveryAutomatic_Bill = Me.memMailDeliveryAutomatic_Bill
 
             Return mTmpReturn
         End Function
