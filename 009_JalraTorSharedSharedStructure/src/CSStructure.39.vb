@@ -113,6 +113,7 @@ Partial Public Class CSStructure
                     datDate = CDate(DateValue)
                 Else
                     datDate = DateTime.MinValue
+                    blnIsTime = False
                 End If
             Catch ex As Exception
 
@@ -181,6 +182,7 @@ Partial Public Class CSStructure
                     datDate = value.Value
                 Else
                     datDate = DateTime.MinValue
+                    blnIsTime = False
                 End If
             End Set
         End Property
@@ -263,8 +265,10 @@ Partial Public Class CSStructure
         End Function
 
         Public Function Clone() As Object Implements ICloneable.Clone
-            ' The clone always has blnIsTime set, because a DateTime's text never ends in "  :".
-            Return New clsCSDate(datDate)
+            ' The clone takes blnIsTime from the original.
+            Dim tmp As New clsCSDate(datDate)
+            tmp.blnIsTime = blnIsTime
+            Return tmp
         End Function
 
         Public Shared Function IsEqual(ByVal Item1 As clsCSDate, ByVal Item2 As clsCSDate) As Boolean
