@@ -107,7 +107,7 @@ Partial Public Class CSStructure
 
         Public Function Clone() As Object Implements ICloneable.Clone
             Dim clsShowStatisticYear As New clsShowStatisticYear
-            clsShowStatisticYear.Year = Me.Year
+            clsShowStatisticYear.Year = DirectCast(Me.Year?.Clone, Boolean())
 
             Clone = clsShowStatisticYear
         End Function
@@ -255,14 +255,14 @@ Partial Public Class CSStructure
         ''' <summary>
         ''' Returns Nothing when Entrys is Nothing or empty, because the getter then ends
         ''' without a Return. If Entrys has items but none has a StartDate, Min runs over an
-        ''' empty sequence of Date and throws InvalidOperationException.
+        ''' empty sequence of Date? and returns Nothing.
         ''' </summary>
         Public ReadOnly Property StartDate As Date?
             Get
                 ' Entrys is only an IEnumerable, so Any and the Where/Min chain each enumerate
                 ' it. A lazy query behind it runs twice on every read of this property.
                 If Entrys IsNot Nothing AndAlso Entrys.Any Then
-                    Return Entrys.Where(Function(obj) obj.StartDate.HasValue).Select(Function(obj) obj.StartDate.Value).Min
+                    Return Entrys.Where(Function(obj) obj.StartDate.HasValue).Select(Function(obj) obj.StartDate).Min
                 End If
             End Get
         End Property
@@ -270,7 +270,7 @@ Partial Public Class CSStructure
         Public ReadOnly Property EndDate As Date?
             Get
                 If Entrys IsNot Nothing AndAlso Entrys.Any Then
-                    Return Entrys.Where(Function(obj) obj.StartDate.HasValue).Select(Function(obj) obj.StartDate.Value).Max
+                    Return Entrys.Where(Function(obj) obj.EndDate.HasValue).Select(Function(obj) obj.EndDate).Max
                 End If
             End Get
         End Property
