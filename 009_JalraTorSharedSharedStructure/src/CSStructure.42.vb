@@ -285,6 +285,7 @@ Partial Public Class CSStructure
             Dim myEMail As New clsEMail
             With myEMail
                 .IdKey = IdKey
+                .PassWord = PassWord
                 .EMail = EMail
                 .PickUpType = PickUpType
                 .ForewardingAddress = ForewardingAddress
