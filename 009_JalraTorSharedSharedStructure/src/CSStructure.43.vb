@@ -9,18 +9,18 @@ Partial Public Class CSStructure
 
         ''' <summary>
         ''' All four report and event-type fields start as Nothing, unlike the settings in
-        ''' clsEventLinking, and Clone calls Clone on each, so they must be assigned before this
-        ''' object is copied.
+        ''' clsEventLinking, and Clone calls Clone on each that is set and copies Nothing as
+        ''' Nothing.
         ''' </summary>
         Public Function Clone() As Object Implements ICloneable.Clone
             Dim RetClass As New clsAutoEventLetter
 
             RetClass.CreateEvent = CreateEvent
 
-            RetClass.clsEventType = clsEventType.Clone
-            RetClass.clsEventType_TemplateAddress = clsEventType_TemplateAddress.Clone
-            RetClass.clsEventType_TemplateCP = clsEventType_TemplateCP.Clone
-            RetClass.clsEventType_TemplateEvent = clsEventType_TemplateEvent.Clone
+            RetClass.clsEventType = clsEventType?.Clone
+            RetClass.clsEventType_TemplateAddress = clsEventType_TemplateAddress?.Clone
+            RetClass.clsEventType_TemplateCP = clsEventType_TemplateCP?.Clone
+            RetClass.clsEventType_TemplateEvent = clsEventType_TemplateEvent?.Clone
 
             RetClass.SaveOriginal = SaveOriginal
 
