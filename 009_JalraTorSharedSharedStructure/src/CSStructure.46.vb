@@ -284,7 +284,7 @@ Partial Public Class CSStructure
             Public Password As String = ""
             Public ShopName As String = ""
             Public AccountID As String = ""
-            Public MetaKey As String = False
+            Public MetaKey As String = ""
             Public Automatic As Boolean = False
 
             ''' <summary>
