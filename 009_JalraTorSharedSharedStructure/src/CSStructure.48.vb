@@ -184,7 +184,7 @@ Partial Public Class CSStructure
             tmpRetObj.UserName = Me.UserName
             tmpRetObj.UserPassword = Me.UserPassword
             tmpRetObj.WithSSL = Me.WithSSL
-            tmpRetObj.TargetMail = Me.TargetMail
+            tmpRetObj._TargetMail_Address = Me._TargetMail_Address
             tmpRetObj.AccountActive = Me.AccountActive
             tmpRetObj.CheckCertificateRevocation = Me.CheckCertificateRevocation
             tmpRetObj.clsSaveInfo = Me.clsSaveInfo.CloneOrNull
@@ -344,6 +344,9 @@ Partial Public Class CSStructure
 
             tmpRetObj.CCAddresses = Me.CCAddresses
             tmpRetObj.BCCAddresses = Me.BCCAddresses
+
+            tmpRetObj.CheckCertificateRevocation = Me.CheckCertificateRevocation
+            tmpRetObj.DeliveryStatusNotificationType = Me.DeliveryStatusNotificationType
 
             ' A clsSaveInfo of Nothing stays Nothing. Otherwise its own Clone result is cast back
             ' to clsSaveInfo.
@@ -538,6 +541,7 @@ Partial Public Class CSStructure
             tmpRetObj.WithSSL = Me.WithSSL
 
             tmpRetObj.clsSaveInfo = Me.clsSaveInfo.CloneOrNull
+            tmpRetObj.CheckCertificateRevocation = Me.CheckCertificateRevocation
 
             Return tmpRetObj
         End Function
