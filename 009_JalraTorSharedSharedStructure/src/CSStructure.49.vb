@@ -143,7 +143,7 @@ Partial Public Class CSStructure
                     Dim RE As New System.Text.RegularExpressions.Regex(pattern)
                     ' The length test uses the trimmed text, but the entry is added untrimmed, so
                     ' surrounding spaces stay in the result.
-                    If strMail.Trim.Length > 0 And Not RE.IsMatch(strMail) Then
+                    If strMail.Trim.Length > 0 And RE.IsMatch(strMail.Trim) Then
                         LS.Add(strMail)
                     End If
                 Next
@@ -161,7 +161,7 @@ Partial Public Class CSStructure
                 For Each strMail As String In strSplit
                     Dim pattern As String = "^([0-9a-zA-Z]([-.\w]*[0-9a-zA-Z])*@([0-9a-zA-Z][-\w]*[0-9a-zA-Z]\.)+[a-zA-Z]{2,9})$"
                     Dim RE As New System.Text.RegularExpressions.Regex(pattern)
-                    If strMail.Trim.Length > 0 And Not RE.IsMatch(strMail) Then
+                    If strMail.Trim.Length > 0 And RE.IsMatch(strMail.Trim) Then
                         LS.Add(strMail)
                     End If
                 Next
@@ -401,7 +401,7 @@ Partial Public Class CSStructure
         Public Layout3 As New clsImage
 
         Public Function Clone() As Object Implements System.ICloneable.Clone
-            Return New clsProgramWorkflowPrintBackGroundImageReport With {.Layout1 = Layout1, .Layout2 = Layout2, .Layout3 = Layout3}
+            Return New clsProgramWorkflowPrintBackGroundImageReport With {.Layout1 = If(Layout1 IsNot Nothing, DirectCast(Layout1.Clone, clsImage), Nothing), .Layout2 = If(Layout2 IsNot Nothing, DirectCast(Layout2.Clone, clsImage), Nothing), .Layout3 = If(Layout3 IsNot Nothing, DirectCast(Layout3.Clone, clsImage), Nothing)}
         End Function
 
     End Class
@@ -496,7 +496,7 @@ Partial Public Class CSStructure
             objClone.MainDisplayKey = Me.MainDisplayKey
             objClone.ShowKey = Me.ShowKey
             objClone.Height = Me.Height
-            objClone.DocumentMainInput = Me.DocumentMainInput
+            objClone.DocumentMainInput = If(Me.DocumentMainInput IsNot Nothing, DirectCast(Me.DocumentMainInput.Clone, clsDocumentMainInput), Nothing)
             ' Nothing stays Nothing; otherwise the clone gets a new array built by CloneList.
             objClone.Field = If(Me.Field IsNot Nothing, CloneList(Me.Field).ToArray, Nothing)
             objClone.SaveChanges = Me.SaveChanges
@@ -593,7 +593,7 @@ Partial Public Class CSStructure
     End Class
     ''' <summary>
     ''' Holds the four permissions twice. The flag value _All is read by the Boolean properties, and
-    ''' the four private Booleans are read by All. Setting All writes only _All. Setting a Boolean
+    ''' the four private Booleans are read by All. Setting All writes _All and the private Booleans. Setting a Boolean
     ''' property writes both its private field and _All.
     ''' </summary>
     Public Class clsAuthorityAbstractEnum
@@ -699,8 +699,8 @@ Partial Public Class CSStructure
 
         ''' <summary>
         ''' Built from the private Booleans, not from _All. With Abstract and Change set it returns
-        ''' 1 + 4 = 5. Set stores into _All only, so a value written here comes back from this
-        ''' getter only after the Boolean properties have been set.
+        ''' 1 + 4 = 5. Set stores into _All and the private Booleans, so a value written here
+        ''' comes back from this getter.
         ''' </summary>
         Public Property All As enumAuthorityAbstract
             Get
@@ -714,6 +714,10 @@ Partial Public Class CSStructure
             End Get
             Set(value As enumAuthorityAbstract)
                 _All = value
+                _Abstract = (value And enumAuthorityAbstract.Abstract) <> enumAuthorityAbstract.None
+                _New = (value And enumAuthorityAbstract.[New]) <> enumAuthorityAbstract.None
+                _Change = (value And enumAuthorityAbstract.Change) <> enumAuthorityAbstract.None
+                _Delete = (value And enumAuthorityAbstract.Delete) <> enumAuthorityAbstract.None
             End Set
         End Property
 
@@ -722,7 +726,7 @@ Partial Public Class CSStructure
         ''' All is copied first, which seeds the clone's _All from this object's private Booleans.
         ''' The four property copies after it then set the clone's private Booleans, which All
         ''' reads, and add or remove flags so the clone's _All ends with this object's flags.
-        ''' Without those four copies the clone's All would read as None.
+        ''' The All copy alone already gives the clone the same flags.
         ''' </summary>
         Public Function Clone() As Object Implements System.ICloneable.Clone
 
