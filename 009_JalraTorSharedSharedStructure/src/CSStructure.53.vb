@@ -1040,9 +1040,9 @@ Partial Public Class CSStructure
             Dim tmp As New clsArticleDocumentLotSum
 
             tmp.ArticleIdKey = ArticleIdKey
-            ' The list reference is assigned, not copied, so the copy and this instance hold the
-            ' same List object.
-            tmp.UsedDocuments = UsedDocuments
+            ' The list is copied into a new List object, so adding or removing documents in the
+            ' copy leaves this instance's list untouched.
+            tmp.UsedDocuments = If(UsedDocuments Is Nothing, Nothing, New List(Of clsDocument)(UsedDocuments))
             tmp.RequestedLot = RequestedLot
             tmp.AvailableLot = AvailableLot
             tmp.StockIdKey = StockIdKey
