@@ -13,9 +13,9 @@ Partial Public Class CSStructure
 
     Public Function Clone() As Object Implements ICloneable.Clone
       Dim o As New clsBriefcaseEventFolder
-      ' The copy shares this Files list instance with the original, so adding or removing files
-      ' through either folder affects both.
-      o.Files = Me.Files
+      ' The copy gets its own list of cloned files, so adding or removing files through one
+      ' folder does not affect the other.
+      o.Files = Me.Files.CloneListOrNull
       o.EventIdKey = EventIdKey
       ' clsCSDate_EventStart has no initializer and is dereferenced here, so it must be set
       ' before Clone is called.
@@ -214,10 +214,10 @@ Partial Public Class CSStructure
 
       C.FolderName = Me.FolderName
 
-      ' Folders and Files are assigned by reference, so the copy and the original share both
-      ' lists and every folder and file in them.
-      C.Folders = Me.Folders
-      C.Files = Me.Files
+      ' Folders and Files are copied into new lists of cloned entries, so the copy does not
+      ' share them with the original.
+      C.Folders = Me.Folders.CloneListOrNull
+      C.Files = Me.Files.CloneListOrNull
 
       ' clsSaveInfo may be Nothing; only a present value is cloned.
       C.clsSaveInfo = If(Me.clsSaveInfo IsNot Nothing, DirectCast(Me.clsSaveInfo.Clone, clsSaveInfo), Nothing)
