@@ -266,11 +266,16 @@ Partial Public Class CSStructure
                     End If
                 Catch ex As Exception
                     GetAssociatedProgram = String.Empty
+                Finally
+                    If BaseKey IsNot Nothing AndAlso BaseKey IsNot Registry.ClassesRoot Then BaseKey.Close()
+                    If SybKey IsNot Nothing AndAlso SybKey IsNot Registry.ClassesRoot Then SybKey.Close()
                 End Try
             End If
         End Function
 
         Public Sub OpenFile(tmpFileName As String)
+            ProcessOpen?.Dispose()
+
             Dim fi As New FileInfo(tmpFileName)
 
             If fi.Exists Then
@@ -323,7 +328,8 @@ Partial Public Class CSStructure
             ' The cast requires this instance to be a MainBriefCaseFileListViewItem.
             RaiseEvent ExitedMainBriefCAseFiles(CType(Me, MainBriefCaseFileListViewItem))
 
-            ProcessOpen = Nothing
+            If ProcessOpen Is tmpProcess Then ProcessOpen = Nothing
+            tmpProcess.Dispose()
         End Sub
     End Class
 
