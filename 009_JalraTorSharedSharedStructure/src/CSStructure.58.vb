@@ -307,8 +307,8 @@ Partial Public Class CSStructure
                 .IdKey = IdKey
                 .ErrorText = ErrorText
                 .State = State
-                .StateUpdate = StateUpdate
-                .ExecuteOn = ExecuteOn
+                .StateUpdate = StateUpdate.Clone()
+                .ExecuteOn = ExecuteOn.Clone()
                 .Result = Result
                 ' As in clsExportInput, a missing clsSaveInfo stays Nothing in the copy.
                 .clsSaveInfo = If(Me.clsSaveInfo IsNot Nothing, Me.clsSaveInfo.Clone(), Nothing)
