@@ -35,8 +35,8 @@ Partial Public Class CSStructure
                 .SubDataIdKey = SubDataIdKey
                 ' LogDate is cloned, so changing the copy's date leaves the original untouched.
                 .LogDate = CType(LogDate.Clone, clsCSDate)
-                .Value_Old = Value_Old.clone
-                .Value_New = Value_New.clone
+                .Value_Old = If(TypeOf Value_Old Is ICloneable, DirectCast(Value_Old, ICloneable).Clone, Value_Old)
+                .Value_New = If(TypeOf Value_New Is ICloneable, DirectCast(Value_New, ICloneable).Clone, Value_New)
             End With
             Return tmpCopy
         End Function
