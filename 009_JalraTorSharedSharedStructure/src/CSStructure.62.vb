@@ -265,6 +265,7 @@ Partial Public Class CSStructure
             tmpNew.clsMainType_ELTADEXSalesPlan_ADM_JU = Me.clsMainType_ELTADEXSalesPlan_ADM_JU.Clone
             tmpNew.clsMainType_ELTADEXSalesPlan_Call_GU = Me.clsMainType_ELTADEXSalesPlan_Call_GU.Clone
             tmpNew.clsMainType_ELTADEXSalesPlan_ADM_GU = Me.clsMainType_ELTADEXSalesPlan_ADM_GU.Clone
+            tmpNew.clsSaveInfo = If(Me.clsSaveInfo Is Nothing, Nothing, Me.clsSaveInfo.Clone)
 
 
             Return tmpNew
