@@ -94,6 +94,7 @@ Partial Public Class CSStructure
             tmp.Checklists = Me.Checklists?.CloneListOrNull
             tmp.Comments = Me.Comments?.CloneListOrNull
             tmp.DataReferences = Me.DataReferences?.CloneListOrNull
+            tmp.Briefcases = Me.Briefcases?.CloneListOrNull
 
             tmp.DoneDate = Me.DoneDate
 
@@ -217,6 +218,7 @@ Partial Public Class CSStructure
             tmp.Index = Me.Index
             tmp.MaxSteps = Me.MaxSteps
             tmp.Time = Me.Time
+            tmp.ArchiveAt = Me.ArchiveAt
             ' A missing clsSaveInfo stays missing in the copy instead of raising an error.
             tmp.clsSaveInfo = If(Me.clsSaveInfo Is Nothing, Nothing, CType(Me.clsSaveInfo.Clone, clsSaveInfo))
             Return tmp
