@@ -95,6 +95,16 @@ Partial Public Class CSStructure
             Next
         End Sub
 
+        Public Function Clone() As Object
+            Dim tmp As clsMainHelpForSaleMore = DirectCast(MemberwiseClone(), clsMainHelpForSaleMore)
+            tmp.clsMainHelpForSaleMoreDefinition = New clsMainHelpForSaleMoreDefinition(9) {}
+            For i As Int16 = 0 To clsMainHelpForSaleMoreDefinition.Count - 1
+                tmp.clsMainHelpForSaleMoreDefinition(i) = DirectCast(clsMainHelpForSaleMoreDefinition(i).Clone, clsMainHelpForSaleMoreDefinition)
+            Next
+            tmp.clsSaveInfo = If(clsSaveInfo Is Nothing, Nothing, DirectCast(clsSaveInfo.Clone, clsSaveInfo))
+            Return tmp
+        End Function
+
         ''' <summary>
         ''' The prefix is used both as the table alias and inside the bracketed column alias.
         ''' With prefix "Vkm", the result reads "Vkm.HptKdSubVkhMore_Anz1 AS

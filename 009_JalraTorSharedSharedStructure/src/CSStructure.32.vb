@@ -82,6 +82,14 @@ Partial Public Class CSStructure
         Public AreaConnected As Boolean = False
         Public AreaActive As Boolean = False
         Public Picture As Byte()
+
+        Public Function Clone() As Object
+            Dim tmp As clsMainHelpForSaleMoreDefinition = DirectCast(MemberwiseClone(), clsMainHelpForSaleMoreDefinition)
+            tmp.clsDepartment = DirectCast(clsDepartment.Clone, clsDepartment)
+            tmp.clsProductType = DirectCast(clsProductType.Clone, clsProductType)
+            tmp.clsAssortment = DirectCast(clsAssortment.Clone, clsAssortment)
+            Return tmp
+        End Function
     End Class
 
     ''' <summary>

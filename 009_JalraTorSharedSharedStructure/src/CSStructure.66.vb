@@ -643,7 +643,7 @@ Partial Public Class CSStructure
             tmp.UserAccess = UserAccess
             tmp.UserAccess_UserName = UserAccess_UserName
             tmp.UserAccess_Password = UserAccess_Password
-
+            tmp.clsMainHelpForSaleMore = DirectCast(clsMainHelpForSaleMore.Clone, clsMainHelpForSaleMore)
             tmp.clsSaveInfo = If(clsSaveInfo Is Nothing, Nothing, DirectCast(clsSaveInfo.Clone, clsSaveInfo))
             Return tmp
         End Function
