@@ -103,6 +103,10 @@ Partial Public Class CSStructure
             tmpClsMaterialGroup.MaterialGroup = MaterialGroup
             tmpClsMaterialGroup.MaterialGroupNumber = MaterialGroupNumber
             tmpClsMaterialGroup.Description = Description
+            tmpClsMaterialGroup.ShopColorBackcolor = ShopColorBackcolor
+            tmpClsMaterialGroup.ShopColorForecolor = ShopColorForecolor
+            tmpClsMaterialGroup.ShopColorBackcolorAlternative = ShopColorBackcolorAlternative
+            tmpClsMaterialGroup.ShopColorForecolorAlternative = ShopColorForecolorAlternative
 
             ' Byte arrays are assigned by reference, so the original and the copy share the
             ' same Icon and Icon_ShopMenu arrays. Writing bytes into one changes the other;
@@ -309,6 +313,7 @@ Partial Public Class CSStructure
             Dim tmpNewNewlstArticleMaterialGroup As List(Of clsArticleMaterialGroup)
 
             tmpClsMaterialGroupSubMaterialGroup.IdKey = IdKey
+            tmpClsMaterialGroupSubMaterialGroup.IdKey_Magento = IdKey_Magento
 
             tmpClsMaterialGroupSubMaterialGroup.ParentIdKey = ParentIdKey
             tmpClsMaterialGroupSubMaterialGroup.SortKey = SortKey
