@@ -167,6 +167,7 @@ Partial Public Class CSStructure
             Dim tmpCloArtRefEbay As New clsArticleRefEbay()
             tmpCloArtRefEbay.IdKey = Me.IdKey
             tmpCloArtRefEbay.ArtIdKey = Me.ArtIdKey
+            tmpCloArtRefEbay.VariIdKey = Me.VariIdKey
             tmpCloArtRefEbay.EbayArtID = Me.EbayArtID
 
             Return tmpCloArtRefEbay
@@ -579,8 +580,8 @@ Partial Public Class CSStructure
             ' original untouched.
             tmpData.clsCsDate_Set = CType(Me.clsCsDate_Set.Clone(), CSStructure.clsCSDate)
 
-            tmpData.CostCentre = CType(Me.CostCentre.Clone(), CSStructure.clsSQLSelectDefinition)
-            tmpData.MaterialGroup = CType(Me.MaterialGroup.Clone(), CSStructure.clsSQLSelectDefinition)
+            tmpData.CostCentre = If(Me.CostCentre Is Nothing, Nothing, CType(Me.CostCentre.Clone(), CSStructure.clsSQLSelectDefinition))
+            tmpData.MaterialGroup = If(Me.MaterialGroup Is Nothing, Nothing, CType(Me.MaterialGroup.Clone(), CSStructure.clsSQLSelectDefinition))
 
             Return tmpData
         End Function
