@@ -250,6 +250,7 @@ Partial Public Class CSStructure
             Dim tmp_clsMailDepot As New clsMailDepot
             tmp_clsMailDepot.IdKey = IdKey
             tmp_clsMailDepot.clsMain_User = clsMain_User.Clone
+            tmp_clsMailDepot.Source = Source
             tmp_clsMailDepot.Title = Title
             tmp_clsMailDepot.IsHtmlText = IsHtmlText
             tmp_clsMailDepot.Text = Text
@@ -264,6 +265,7 @@ Partial Public Class CSStructure
             tmp_clsMailDepot.User_Mail = User_Mail
             tmp_clsMailDepot.User_SignatureTag = User_SignatureTag
             tmp_clsMailDepot.TestMail = TestMail
+            tmp_clsMailDepot.OriginatorDeliveryReportRequested = OriginatorDeliveryReportRequested
             tmp_clsMailDepot.Priority = Priority
             tmp_clsMailDepot.Filter = Filter
             tmp_clsMailDepot.MailCopy_Event = MailCopy_Event
@@ -385,12 +387,22 @@ Partial Public Class CSStructure
             tmp_clsMailAddressDepot.MainIdKey = MainIdKey
             tmp_clsMailAddressDepot.DisplayNameRecipient = DisplayNameRecipient
             tmp_clsMailAddressDepot.AddressIdKey = AddressIdKey
+            tmp_clsMailAddressDepot.ContactPersonIdKey = ContactPersonIdKey
             tmp_clsMailAddressDepot.MailAddress = MailAddress
             tmp_clsMailAddressDepot.CombineSendType = CombineSendType
+            tmp_clsMailAddressDepot.DisplayName = DisplayName
+            tmp_clsMailAddressDepot.AdditonalToAdresses = If(AdditonalToAdresses IsNot Nothing, New List(Of String)(AdditonalToAdresses), Nothing)
             tmp_clsMailAddressDepot.clsPersonalizedOutput = clsPersonalizedOutput.Clone
             tmp_clsMailAddressDepot.clsCSDate_Sent = clsCSDate_Sent.Clone
             tmp_clsMailAddressDepot.Status = Status
             tmp_clsMailAddressDepot.ErrorText = ErrorText
+            If clsMailAddressDepotReplace IsNot Nothing Then
+                For Each tmpReplace As clsMailAddressDepotReplace In clsMailAddressDepotReplace
+                    tmp_clsMailAddressDepot.clsMailAddressDepotReplace.Add(tmpReplace.Clone)
+                Next
+            Else
+                tmp_clsMailAddressDepot.clsMailAddressDepotReplace = Nothing
+            End If
 
             Return tmp_clsMailAddressDepot
         End Function
