@@ -306,7 +306,7 @@ Partial Public Class CSStructure
         ''' row keeps their source row and gets NULL settings.
         ''' </summary>
         Public Shared Function getSqlBlockCompleteJoinString(tmpPrefixNoPoint As String, tmpSourceIdField As String, getSaveInfo As Boolean) As String
-            Return "LEFT JOIN C_HauptUserKonstantenAllgemein_Kanban AS " & tmpPrefixNoPoint & " ON " & tmpSourceIdField & " = " & tmpPrefixNoPoint & ".HptUserKon_HptIdKey AND " & tmpPrefixNoPoint & ".LoeschDat IS NULL " & getSqlBlockJoinString(tmpPrefixNoPoint, getSaveInfo)
+            Return "LEFT JOIN C_HauptUserKonstantenAllgemein_Kanban AS " & tmpPrefixNoPoint & " ON " & tmpSourceIdField & " = " & tmpPrefixNoPoint & ".HptUserKonKBn_HptUserIdKey AND " & tmpPrefixNoPoint & ".LoeschDat IS NULL " & getSqlBlockJoinString(tmpPrefixNoPoint, getSaveInfo)
         End Function
 
         Public Shared Function getSqlBlockJoinString(tmpPrefixNoPoint As String, getSaveInfo As Boolean) As String
