@@ -296,6 +296,7 @@ Partial Public Class CSStructure
             NewClass.AdditionalSelectionTextProcessingContactPerson = Me.AdditionalSelectionTextProcessingContactPerson
             NewClass.AdditionalSelectionNewsletterAddress = Me.AdditionalSelectionNewsletterAddress
             NewClass.AdditionalSelectionNewsletterContactPerson = Me.AdditionalSelectionNewsletterContactPerson
+            NewClass.TestMailAddress = Me.TestMailAddress
             NewClass.AdditionalSelection_Marking_Main = Me.AdditionalSelection_Marking_Main
             NewClass.AdditionalSelection_Marking_Article = Me.AdditionalSelection_Marking_Article
             NewClass.clsEventTemplate = Me.clsEventTemplate.Clone
@@ -303,6 +304,7 @@ Partial Public Class CSStructure
             NewClass.clsMain_Agent = Me.clsMain_Agent.Clone
             NewClass.AcdUser = Me.AcdUser
             NewClass.AcdAdmin = Me.AcdAdmin
+            NewClass.structAcdGroup = Me.structAcdGroup
             NewClass.clsVoIPAccount = Me.clsVoIPAccount.Clone
             NewClass.PhonePopupType = Me.PhonePopupType
             NewClass.ExpandDocumentHistory_CommercialAgency = Me.ExpandDocumentHistory_CommercialAgency
@@ -321,8 +323,10 @@ Partial Public Class CSStructure
             NewClass.LastImageFolder = Me.LastImageFolder
             NewClass.LastSoundfileFolder = Me.LastSoundfileFolder
             NewClass.LastArticlePaperFolder = Me.LastArticlePaperFolder
+            NewClass.LastMainPaperFolder = Me.LastMainPaperFolder
             NewClass.LastImportFolder = Me.LastImportFolder
             NewClass.LastExportFolder = Me.LastExportFolder
+            NewClass.SearchGroup_Main_Address = Me.SearchGroup_Main_Address
             NewClass.SearchGroup_Main_Customer = Me.SearchGroup_Main_Customer
             NewClass.SearchGroup_Main_Distributor = Me.SearchGroup_Main_Distributor
             NewClass.SearchGroup_Main_Agent = Me.SearchGroup_Main_Agent
@@ -380,6 +384,7 @@ Partial Public Class CSStructure
             NewClass.IndividualFiBuPath = Me.IndividualFiBuPath
             NewClass.ArticleListInCustomerHeight = Me.ArticleListInCustomerHeight
             NewClass.ArticleCommissionListInCustomerHeight = Me.ArticleCommissionListInCustomerHeight
+            NewClass.ArticleDocumentPositionListInCustomerHeight = Me.ArticleDocumentPositionListInCustomerHeight
             NewClass.CustomerListInArticleHeight = Me.CustomerListInArticleHeight
             NewClass.CustomerListInAssociationHeight = Me.CustomerListInAssociationHeight
             NewClass.CustomerListInObjectHeight = Me.CustomerListInObjectHeight
@@ -402,6 +407,7 @@ Partial Public Class CSStructure
             NewClass.SEPA_Summarized = Me.SEPA_Summarized
             NewClass.CustomerSubObjectMemo = Me.CustomerSubObjectMemo
             NewClass.CustomerSubAssociationMemo = Me.CustomerSubAssociationMemo
+            NewClass.ShowNoneSetSubArticle = Me.ShowNoneSetSubArticle
             NewClass.clsWorkflowUserBehavior = Me.clsWorkflowUserBehavior.Clone
             ' String.Clone returns the same instance as an Object. Sharing it is harmless because
             ' strings are immutable, but the call throws if AgreementFilter is Nothing.
