@@ -444,6 +444,12 @@ Partial Public Class CSStructure
         Public Function Clone() As Object Implements ICloneable.Clone
             Dim MyCopy As New clsWorkflowUserDashboardOther
 
+            MyCopy.CSNewsIndex = Me.CSNewsIndex
+            MyCopy.CSNewsBackgroundColor = Me.CSNewsBackgroundColor
+            MyCopy.CSNewsDisplayStyle = Me.CSNewsDisplayStyle
+            MyCopy.CSNewsUrl = Me.CSNewsUrl
+            MyCopy.CSNewsUrlSeen = Me.CSNewsUrlSeen
+
             ' Each panel is cloned rather than shared, so edits to the copy's panels stay in the
             ' copy. None of these panel fields may be Nothing when Clone runs.
             MyCopy.clsWfDashboard_Document_CommercialAgency_Current = CType(Me.clsWfDashboard_Document_CommercialAgency_Current.Clone, clsWfDashboard_Document)
