@@ -856,7 +856,7 @@ Partial Public Class CSStructure
             tmpStringBuilder.Append(CSStructure.clsArticle.getSqlBlockCompleteJoinString(CSStructure.enumJOIN.LeftJoin, prefix & "ArtMain", prefix & ".ArtSubArt_ArtIdKey", True, False, False, False, False, False, False, True, True, False, False, False, False, False, True, LanguageIdentifier, False))
             'Erstelle einen Left Join für Sub
             '--------------------------------
-            tmpStringBuilder.Append(CSStructure.clsArticle.getSqlBlockCompleteJoinString(CSStructure.enumJOIN.LeftJoin, prefix & "ArtSub", prefix & ".ArtSubArt_ArtSubArtArtIdKey", True, True, True, True, True, True, True, True, True, True, True, True, False, True, True, LanguageIdentifier, True))
+            tmpStringBuilder.Append(CSStructure.clsArticle.getSqlBlockCompleteJoinString(CSStructure.enumJOIN.LeftJoin, prefix & "ArtSub", prefix & ".ArtSubArt_ArtSubArtArtIdKey", True, True, True, True, True, True, True, True, True, True, True, True, True, True, True, LanguageIdentifier, True))
 
             'SaveInfos
             '---------
