@@ -434,6 +434,7 @@ Partial Public Class CSStructure
                     Or Me.clsSearchMainDocumentFilter.Changed _
                     Or Me.clsSearchMainDocumentBookingFilter.Changed _
                     Or Me.clsSearchMainDocumentIncomingPaymentsFilter.Changed _
+                    Or Me.clsSearchAccountMovementFilter.Changed _
                     Or Me.clsSearchCashRegisterFilter.Changed _
                     Or Me.clsSearchSalesVolumeFilter_Customer.Changed _
                     Or Me.clsSearchCommunicationFilter.Changed _
@@ -442,6 +443,7 @@ Partial Public Class CSStructure
                     Or Me.clsSearchCustomerSubAgentInfo.Changed _
                     Or Me.clsSearchCustomerSubAssociationInfo.Changed _
                     Or Me.clsSearchContactpersonAdditionalInfo.Changed _
+                    Or Me.clsSearchObjectAdditionalInfo.Changed _
                     Or Me.clsSearchEventFilter.Changed _
                     Or Me.clsSearchReminderFilter.Changed _
                     Or Me.clsSearchProvisionFilter.Changed _
@@ -449,7 +451,8 @@ Partial Public Class CSStructure
                     Or Me.clsSearchFilterArticleAdditionalInfo.Changed _
                     Or Me.clsSearchFilterArticleStock.Changed _
                     Or Me.clsSearchMainAgreementFilter.Changed _
-                    Or Me.clsSearchMeetingFilter.Changed
+                    Or Me.clsSearchMeetingFilter.Changed _
+                    Or Me.clsSearchInventoryFilter.Changed
             End Get
         End Property
         ''' <summary>
@@ -472,6 +475,7 @@ Partial Public Class CSStructure
             newClsSearchReportWorkflowCopy.clsSearchMainDocumentFilter = CType(Me.clsSearchMainDocumentFilter.Clone(), clsSearchMainDocumentFilter)
             newClsSearchReportWorkflowCopy.clsSearchMainDocumentBookingFilter = CType(Me.clsSearchMainDocumentBookingFilter.Clone(), clsSearchMainDocumentBookingFilter)
             newClsSearchReportWorkflowCopy.clsSearchMainDocumentIncomingPaymentsFilter = CType(Me.clsSearchMainDocumentIncomingPaymentsFilter.Clone(), clsSearchMainDocumentIncomingPaymentsFilter)
+            newClsSearchReportWorkflowCopy.clsSearchAccountMovementFilter = CType(Me.clsSearchAccountMovementFilter.Clone(), clsSearchAccountMovementFilter)
 
             newClsSearchReportWorkflowCopy.clsSearchCashRegisterFilter = CType(Me.clsSearchCashRegisterFilter.Clone(), clsSearchCashRegisterFilter)
             newClsSearchReportWorkflowCopy.clsSearchSalesVolumeFilter_Customer = CType(Me.clsSearchSalesVolumeFilter_Customer.Clone(), clsSearchSalesVolumeFilter)
@@ -491,6 +495,7 @@ Partial Public Class CSStructure
             newClsSearchReportWorkflowCopy.clsSearchFilterArticleStock = CType(Me.clsSearchFilterArticleStock.Clone(), clsSearchFilterArticleStock)
             newClsSearchReportWorkflowCopy.clsSearchMainAgreementFilter = CType(Me.clsSearchMainAgreementFilter.Clone, clsSearchMainAgreementFilter)
             newClsSearchReportWorkflowCopy.clsSearchMeetingFilter = CType(Me.clsSearchMeetingFilter.Clone, clsSearchMeetingFilter)
+            newClsSearchReportWorkflowCopy.clsSearchInventoryFilter = CType(Me.clsSearchInventoryFilter.Clone(), clsSearchArticleBookingFilter)
             ' Unlike the user settings classes, a missing clsSaveInfo stays Nothing in the copy.
             newClsSearchReportWorkflowCopy.clsSaveInfo = If(Me.clsSaveInfo Is Nothing, Nothing, CType(Me.clsSaveInfo.Clone(), clsSaveInfo))
 
