@@ -154,7 +154,7 @@ Partial Public Class CSStructure
 
 				newClass.ShopCustomerMustLogin = .ShopCustomerMustLogin
 				newClass.ShopCustomerMustSetFree = .ShopCustomerMustSetFree
-				newClass.clsBaseImage_ArticleNewImage = .clsBaseImage_ArticleNewImage
+				newClass.clsBaseImage_ArticleNewImage = .clsBaseImage_ArticleNewImage.Clone
 				newClass.ArticleNewShowPeriod = .ArticleNewShowPeriod
 				newClass.ArticleNewShowPicSize = .ArticleNewShowPicSize
 				newClass.ShowArticlePrice = .ShowArticlePrice
@@ -162,6 +162,7 @@ Partial Public Class CSStructure
 				newClass.ShopDocumentType = .ShopDocumentType
 
 				newClass.clsSMTPMailAdjustment_ALT = .clsSMTPMailAdjustment_ALT.Clone
+				newClass.clsSMTPMailAdjustment = .clsSMTPMailAdjustment.Clone
 
 				newClass.FTPServer = .FTPServer
 				newClass.FTPAccount = .FTPAccount
@@ -170,6 +171,19 @@ Partial Public Class CSStructure
 				newClass.clsShopDesign = .clsShopDesign.Clone
 
 				newClass.Schema = .Schema
+
+				newClass.clsHtmlText_ImprintInfo = .clsHtmlText_ImprintInfo.Clone
+				newClass.clsHtmlText_StandardBusinessConditionsInfo_Standard = .clsHtmlText_StandardBusinessConditionsInfo_Standard.Clone
+				newClass.clsHtmlText_RightOfWithdrawalInfo = .clsHtmlText_RightOfWithdrawalInfo.Clone
+				newClass.clsHtmlText_PrivacyInfo = .clsHtmlText_PrivacyInfo.Clone
+				newClass.clsHtmlText_SupportInfo = .clsHtmlText_SupportInfo.Clone
+				newClass.clsHtmlText_ContactInfo = .clsHtmlText_ContactInfo.Clone
+				newClass.clsHtmlText_DispatchInfo = .clsHtmlText_DispatchInfo.Clone
+				newClass.clsHtmlText_OtherMenuEntry = .clsHtmlText_OtherMenuEntry.Clone
+				newClass.clsHtmlText_IncomingOrders = .clsHtmlText_IncomingOrders.Clone
+				newClass.clsHtmlText_CreditCardEntry = .clsHtmlText_CreditCardEntry.Clone
+				newClass.clsHtmlText_PasswordForgottenEntry = .clsHtmlText_PasswordForgottenEntry.Clone
+				newClass.clsHtmlText_NoArticleFound = .clsHtmlText_NoArticleFound.Clone
 
 				newClass.clsImprintInfo = .clsImprintInfo.Clone
 				newClass.clsStandardBusinessConditionsInfo_Standard = .clsStandardBusinessConditionsInfo_Standard.Clone
