@@ -277,6 +277,7 @@ Partial Public Class CSStructure
             tmp.enumSourceOfDocument = Me.enumSourceOfDocument
             tmp.EbayOrderID = Me.EbayOrderID
             tmp.CollectiveBillNumber = Me.CollectiveBillNumber
+            tmp.AutoPeriod = Me.AutoPeriod
             ' The counters are copied as stored. They are not recomputed from
             ' clsDocumentBriefCase or clsPaymentShedule.
             tmp.CountBriefCase = Me.CountBriefCase
