@@ -161,6 +161,7 @@ Partial Public Class CSStructure
             tmpNewClsEDI.enumEDIOrderType = Me.enumEDIOrderType
             tmpNewClsEDI.RefNumber_CentralisedBuying = Me.RefNumber_CentralisedBuying
             tmpNewClsEDI.RefNumber_StoreNumber = Me.RefNumber_StoreNumber
+            tmpNewClsEDI.enumEDITransportType = Me.enumEDITransportType
             tmpNewClsEDI.DataTransferNumber = Me.DataTransferNumber
             tmpNewClsEDI.enumDeliveryType = Me.enumDeliveryType
             tmpNewClsEDI.DistanceOrderInfo = Me.DistanceOrderInfo
