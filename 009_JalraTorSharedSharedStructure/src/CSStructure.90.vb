@@ -111,7 +111,7 @@ Partial Public Class CSStructure
         Implements ICloneable
 
         Public IdKey As Int64 = -1
-        Public AddressIdentifier As enumAdditionalInfoDisplay = CSStructure.enumAdditionalInfoDisplay.None
+        Public AddressIdentifier As enumAddressIdentifier = CSStructure.enumAddressIdentifier.None
         Public Company1 As String = ""
         Public Company2 As String = ""
         Public Company3 As String = ""
