@@ -671,9 +671,9 @@ Partial Public Class CSStructure
             myClone.OnlinePassword = Me.OnlinePassword
             myClone.OnlinePasswordCrypt = Me.OnlinePasswordCrypt
             myClone.OnlineEMailAddress = Me.OnlineEMailAddress
-            ' The registration confirmation date is shared by reference, unlike the other dates,
-            ' so both copies see changes made to its content.
-            myClone.clsCSDate_OnlineRegistrationConfirmed = Me.clsCSDate_OnlineRegistrationConfirmed
+            ' The registration confirmation date may be Nothing; the copy keeps Nothing in that
+            ' case.
+            myClone.clsCSDate_OnlineRegistrationConfirmed = If(Me.clsCSDate_OnlineRegistrationConfirmed Is Nothing, Nothing, DirectCast(Me.clsCSDate_OnlineRegistrationConfirmed.Clone, clsCSDate))
             myClone.clsCSDate_OnlineAccessDate = DirectCast(Me.clsCSDate_OnlineAccessDate.Clone, clsCSDate)
             myClone.OnlineAccessIp = Me.OnlineAccessIp
             myClone.OnlineUserAuthorisation = Me.OnlineUserAuthorisation
