@@ -176,7 +176,7 @@ Partial Public Class LanguageOptions
         End Set
     End Property
 
-    <Category("ArticlePopupInfo"), Description("Hier geben Sie die Nachricht für 'Artikel - Popup-Information - Doppelte Popup-Information' ein." & vbCrLf & "Platzhalter #return# - für Umbruch"), DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
+    <Category("Article_PopupInfo"), Description("Hier geben Sie die Nachricht für 'Artikel - Popup-Information - Doppelte Popup-Information' ein." & vbCrLf & "Platzhalter #return# - für Umbruch"), DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property msg_Article_PopupInfo_DoubleRecord As String
         Get
             Return _msg_Article_PopupInfo_DoubleRecord

@@ -271,11 +271,10 @@ Partial Public Class LanguageOptions
     Public Overridable Property lsv_PrivacyInfo As Text
 
     ''' <summary>
-    ''' The category "Group" places this column caption under a separate "Group" heading in the
-    ''' property editor, apart from the other PrivacyInfo entries. Moving it there means changing
-    ''' this string only.
+    ''' The category "PrivacyInfo" places this column caption under the PrivacyInfo heading in the
+    ''' property editor, with the other PrivacyInfo entries.
     ''' </summary>
-    <System.ComponentModel.Category("Group"), System.ComponentModel.Description("Hier geben Sie die Beschriftung des List-View-Columns für 'Datenschutz-Information - Matchcode' ein."), System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
+    <System.ComponentModel.Category("PrivacyInfo"), System.ComponentModel.Description("Hier geben Sie die Beschriftung des List-View-Columns für 'Datenschutz-Information - Matchcode' ein."), System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>
     Public Overridable Property lsv_clm_PrivacyInfo_Matchcode As String
 
     <System.ComponentModel.Category("PrivacyInfo"), System.ComponentModel.Description("Hier geben Sie die Nachricht für 'Datenschutz-Information - Löschen' ein." & vbNewLine & "Platzhalter #return# - für Umbruch"), System.ComponentModel.DesignerSerializationVisibility(ComponentModel.DesignerSerializationVisibility.Content)>

@@ -161,7 +161,7 @@ Partial Public Class LanguageOptions
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_Bank_Headline_Selection As Text
 
-    <Category("CustomsTariffNumber")>
+    <Category("Bank")>
     <Description("Hier geben Sie die Beschriftung des Labels für 'Kreditinstitut - Überschrift der Auflistung' ein.")>
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overridable Property lbl_Bank_Headline_Interface As Text

@@ -863,7 +863,7 @@ Partial Public Class LanguageOptions
     ''' <summary>
     ''' Hier geben Sie die Beschriftung des Labels für 'Zolltarifnummer - File-Info' ein. 
     ''' </summary>
-    <Category("Bank")> _
+    <Category("CustomsTariffNumber")> _
     <Description("Hier geben Sie die Beschriftung des Labels für 'Zolltarifnummer - File-Info' ein.")> _
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)> _
     Public Overridable Property lbl_CustomsTariffNumber_Interface_FileInfo As Text

@@ -87,12 +87,12 @@ Partial Public Class LanguageOptions
     End Property
 
     ''' <summary>
-    ''' The category is spelled "ArticleVariantNote" here, without the underscore, so the property
-    ''' grid shows this message in its own group apart from the other Article_VariantNote entries.
+    ''' The category is spelled "Article_VariantNote", so the property grid shows this message
+    ''' with the other Article_VariantNote entries.
     ''' The editor description allows #return# for a line break, #Zeit# for the deletion date and
     ''' time, and #Benutzer# for the user who deleted the record.
     ''' </summary>
-    <CategoryAttribute("ArticleVariantNote"), DescriptionAttribute("Hier geben Sie die Nachricht ein, das der Datensatz bereits von einem anderen Benutzer gelöscht wurde." & vbNewLine & "Platzhalter #return# - für Umbruch, #Zeit# - für Löschdatum und Zeit, #Benutzer# für den Benutzer, der den Datensatz gelöscht hat.")>
+    <CategoryAttribute("Article_VariantNote"), DescriptionAttribute("Hier geben Sie die Nachricht ein, das der Datensatz bereits von einem anderen Benutzer gelöscht wurde." & vbNewLine & "Platzhalter #return# - für Umbruch, #Zeit# - für Löschdatum und Zeit, #Benutzer# für den Benutzer, der den Datensatz gelöscht hat.")>
     Public Overridable Property Message_ArticleVariantNoteRecordKilled As String
         Get
             ' This is a plain pass-through to the field. The placeholders named in the description

@@ -621,12 +621,11 @@ Partial Public Class LanguageOptions_English
     End Property
 
     ''' <summary>
-    ''' The category text here ends in an underscore, unlike 'MainType_ArticleAllowance' on the
-    ''' other entries of this region. The property grid groups entries by exact category text,
-    ''' so this entry and the next one show up in a group of their own. Editing the string moves
-    ''' them to another group.
+    ''' The category text here is 'MainType_ArticleAllowance', as on the other entries of this
+    ''' region. The property grid groups entries by exact category text, so this entry and the
+    ''' next one show up with them. Editing the string moves them to another group.
     ''' </summary>
-    <Category("MainType_ArticleAllowance_"),
+    <Category("MainType_ArticleAllowance"),
     Description("Hier geben Sie die Beschriftung des Labels für 'Stammsatz-Art - Artikel-Art - Rabatt - Staffel - Überschrift' ein."),
     DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overrides Property lbl_MainType_ArticleAllowance_Scale_Headline() As Text
@@ -639,10 +638,9 @@ Partial Public Class LanguageOptions_English
     End Property
 
     ''' <summary>
-    ''' This uses the same category text as the entry above, trailing underscore included, so
-    ''' the two stay grouped together.
+    ''' This uses the same category text as the entry above, so the two stay grouped together.
     ''' </summary>
-    <Category("MainType_ArticleAllowance_"),
+    <Category("MainType_ArticleAllowance"),
     Description("Hier geben Sie die Beschriftung des Labels für 'Stammsatz-Art - Artikel-Art - Rabatt - Rabatt - Überschrift' ein."),
     DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
     Public Overrides Property lbl_MainType_ArticleAllowance_Allowance_Headline() As Text

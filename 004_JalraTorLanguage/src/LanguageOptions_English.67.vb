@@ -151,7 +151,7 @@ Partial Public Class LanguageOptions_English
         End Set
     End Property
 
-    <System.ComponentModel.Category("Main_Customer_AdditionalInfo")>
+    <System.ComponentModel.Category("Main_Distributor_AdditionalInfo")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Labels für 'Haupt - Lieferanten-Zusatz - Kontakt-Information' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
     Overrides Property lbl_Main_Distributor_AdditionalInfo_ContactInfo As Text
@@ -365,7 +365,7 @@ Partial Public Class LanguageOptions_English
         End Set
     End Property
 
-    <System.ComponentModel.Category("Main_Customer_AdditionalInfo")>
+    <System.ComponentModel.Category("Main_Distributor_AdditionalInfo")>
     <System.ComponentModel.Description("Hier geben Sie die Beschriftung des Textfeldes für 'Haupt - Lieferanten-Zusatz - Kontakt-Information' ein.")>
     <System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
     Overrides Property txt_Main_Distributor_AdditionalInfo_ContactInfo As Text
