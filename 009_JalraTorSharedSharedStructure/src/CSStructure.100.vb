@@ -348,6 +348,7 @@ Partial Public Class CSStructure
             Value.clsSearchMainDocumentFilter = Me.clsSearchMainDocumentFilter.Clone
             Value.clsSearchMainDocumentBookingFilter = Me.clsSearchMainDocumentBookingFilter.Clone
             Value.clsSearchMainDocumentIncomingPaymentsFilter = Me.clsSearchMainDocumentIncomingPaymentsFilter.Clone
+            Value.clsSearchAccountMovementFilter = Me.clsSearchAccountMovementFilter.Clone
             Value.clsSearchMainDocumentOpenItemListFilter = Me.clsSearchMainDocumentOpenItemListFilter.Clone
             Value.clsSearchCashRegisterFilter = Me.clsSearchCashRegisterFilter.Clone
             Value.clsSearchSalesVolumeFilter = Me.clsSearchSalesVolumeFilter.Clone

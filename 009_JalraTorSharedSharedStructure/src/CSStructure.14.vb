@@ -19,13 +19,13 @@ Partial Public Class CSStructure
 			' Builds the base LEFT JOIN for this table under the alias given in prefix, then adds
 			' the joins that hang off that alias. With prefix "Sp" and tmpSourceIdField "X.Id" the
 			' first part reads "LEFT JOIN C_HauptVertreterSubProvision AS Sp ON X.Id =
-			' Sp.Hpt_IdKey AND Sp.LoeschDat IS NULL ".
+			' Sp.HptVtSubProv_HptIdKey AND Sp.LoeschDat IS NULL ".
 			Dim tmpSQLBlockString As New System.Text.StringBuilder
 			
 			' The LoeschDat test sits in the ON clause rather than in WHERE. Source rows whose
 			' only match has LoeschDat set are still returned, with the joined columns NULL. Every
 			' fragment ends with a space so the next appended join stays separate.
-			tmpSQLBlockString.Append("LEFT JOIN C_HauptVertreterSubProvision AS " & prefix & " ON " & tmpSourceIdField & " = " & prefix & ".Hpt_IdKey AND " & prefix & ".LoeschDat IS NULL ")
+			tmpSQLBlockString.Append("LEFT JOIN C_HauptVertreterSubProvision AS " & prefix & " ON " & tmpSourceIdField & " = " & prefix & ".HptVtSubProv_HptIdKey AND " & prefix & ".LoeschDat IS NULL ")
 			' This must come after the base join, because the joins it adds refer to columns of
 			' the alias prefix.
 			tmpSQLBlockString.Append(getSqlBlockJoinString(prefix, getSaveInfo))

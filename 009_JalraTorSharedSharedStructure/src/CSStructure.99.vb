@@ -459,7 +459,7 @@ Partial Public Class CSStructure
         End Function
 
         ''' <summary>
-        ''' Joins the holiday entitlement rows whose Hpt_IdKey equals tmpSourceIdField, then
+        ''' Joins the holiday entitlement rows whose HptUserU_HptIdKey equals tmpSourceIdField, then
         ''' adds the save-info joins when requested.
         ''' </summary>
         Public Shared Function getSqlBlockCompleteJoinString(prefix As String, tmpSourceIdField As String, getCostCentre As Boolean, getCustomsTariffNumber As Boolean, _
@@ -470,7 +470,7 @@ Partial Public Class CSStructure
             ' the source row stays in the result even when only deleted entries exist, and
             ' their columns come back as NULL. prefix and tmpSourceIdField are inserted
             ' verbatim, so they must be valid SQL alias and column names.
-            tmpSb.Append("LEFT JOIN C_HauptUserUrlaubAnspruch AS " & prefix & " ON " & tmpSourceIdField & " = " & prefix & ".Hpt_IdKey AND " & prefix & ".LoeschDat IS NULL ")
+            tmpSb.Append("LEFT JOIN C_HauptUserUrlaubAnspruch AS " & prefix & " ON " & tmpSourceIdField & " = " & prefix & ".HptUserU_HptIdKey AND " & prefix & ".LoeschDat IS NULL ")
 
             tmpSb.Append(getSqlBlockJoinString(prefix, getSaveInfo))
 
@@ -578,7 +578,7 @@ Partial Public Class CSStructure
 
             ' As above, the deleted-row filter sits inside the LEFT JOIN so that source rows
             ' without a current entry are kept.
-            tmpSb.Append("LEFT JOIN C_HauptSubHauptArt AS " & prefix & " ON " & tmpSourceIdField & " = " & prefix & ".Hpt_IdKey AND " & prefix & ".LoeschDat IS NULL ")
+            tmpSb.Append("LEFT JOIN C_HauptSubHauptArt AS " & prefix & " ON " & tmpSourceIdField & " = " & prefix & ".HptSubHptArt_HptIdKey AND " & prefix & ".LoeschDat IS NULL ")
 
             tmpSb.Append(getSqlBlockJoinString(prefix, getSaveInfo))
 
