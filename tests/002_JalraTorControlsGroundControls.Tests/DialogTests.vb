@@ -104,4 +104,18 @@ Public Class DialogTests
         Assert.Equal({"show", "send", "report send"}, oEvents)
     End Sub
 
+    <Fact>
+    Public Sub MsgBox_FocusesTheNoToAllButtonWhenAskedTo()
+        TestEnv.Init()
+        Dim oFocused As Control = Nothing
+        TestEnv.WithDialog(Of CSMsgBox, DialogResult)(
+            Sub(oDialog)
+                oFocused = FunctionButtons(oDialog).FirstOrDefault(Function(b) b.Focused)
+                oDialog.Close()
+            End Sub,
+            Function() CSMsgBox.Show("Frage", "Titel", Buttons.CsYesNoCancelAll, CSMsgBox.MsgBoxArt_Enum.CsQuestion, CSMsgBox.Focus_Enum.CsNoAllFocus))
+        Assert.NotNull(oFocused)
+        Assert.Equal(DialogResult.Ignore, DirectCast(oFocused, CSButton).DialogResult)
+    End Sub
+
 End Class

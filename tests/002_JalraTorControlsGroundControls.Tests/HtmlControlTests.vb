@@ -126,4 +126,17 @@ Public Class HtmlControlTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub SearchDialog_ReportsItsClosingOnce()
+        TestEnv.Init()
+        Dim iClosed As Integer = 0
+        Using oDialog As New HTMLControl_SearchDialog()
+            AddHandler oDialog.DialogClosed, Sub(s, e) iClosed += 1
+            oDialog.Show()
+            Application.DoEvents()
+            oDialog.Close()
+        End Using
+        Assert.Equal(1, iClosed)
+    End Sub
+
 End Class

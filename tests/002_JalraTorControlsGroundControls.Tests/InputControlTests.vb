@@ -154,4 +154,71 @@ Public Class InputControlTests
         End Using
     End Sub
 
+    Private Class FocusTextBox
+        Inherits CSTextBox
+        Public Sub Enter()
+            OnGotFocus(EventArgs.Empty)
+        End Sub
+    End Class
+
+    <Fact>
+    Public Sub TextBox_NumberWithGroupSeparatorStaysValidWhileEdited()
+        Using oForm = TestEnv.NewForm()
+            Dim oBox As New FocusTextBox With {.TextBoxArt = CSTextBox.TextboxArt_Enum.Number}
+            oForm.Controls.Add(oBox)
+            oBox.Text = "1234"
+            oBox.Enter()
+            Assert.True(oBox.IsValidValue)
+            Assert.Equal(1234L, oBox.TextValueLong)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DateBox_TakesTheYearAgainAfterBeingWithoutYear()
+        Using oForm = TestEnv.NewForm()
+            Dim oBox As New CSDateBox()
+            oForm.Controls.Add(oBox)
+            oBox.DateBoxWithoutYear = True
+            oBox.DateBoxWithoutYear = False
+            oBox.Text = "15.03.2024"
+            Assert.Equal("15.03.2024", oBox.Text)
+            Assert.True(oBox.IsValidValue)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CheckBox_ShowsTheEnabledStyleAndItsCaptionAsHelpText()
+        Using oForm = TestEnv.NewForm()
+            Dim oBox As New CSCheckBox With {.CheckBoxArt = CSCheckBox.CheckBoxArt_Enum.Normal}
+            oForm.Controls.Add(oBox)
+            Assert.Equal(CSGroundControlStyles.CheckBoxStyle.CheckBox_Enabled.BackColor, oBox.BackColor)
+            Dim oCaption = CSLanguageInit.CSlanguage.chk_HTMLControl_Search_MatchCase
+            oBox.Language = oCaption
+            Dim sHelp As String = Nothing
+            AddHandler oBox.SetHelpText, Sub(t) sHelp = t
+            oBox.Focus()
+            Application.DoEvents()
+            Assert.False(String.IsNullOrEmpty(oCaption.Text))
+            Assert.Equal(oCaption.Text, sHelp)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TimeAreas_MergeEveryAreaALongNewAreaOverlapsAndLeaveTheSourceAlone()
+        TestEnv.Init()
+        Dim dDay As New Date(2024, 3, 15)
+        Dim oList As New TimeAreaList()
+        oList.Add(New TimeArea(dDay.AddHours(9), 60))
+        oList.Add(New TimeArea(dDay.AddHours(11), 30))
+        oList.Add(New TimeArea(dDay.AddHours(8), 4 * 60))
+        Dim oArea As TimeArea = oList.Single()
+        Assert.Equal(dDay.AddHours(8), oArea.Start)
+        Assert.Equal(4 * 60, oArea.Length)
+
+        Dim oSource As New List(Of TimeArea) From {New TimeArea(dDay.AddHours(8), 60), New TimeArea(dDay.AddHours(8.5), 90)}
+        Dim oDayList As New DayTimeAreaList(dDay, oSource)
+        Assert.Equal(120, oDayList.Single().Length)
+        Assert.Equal(60, oSource(0).Length)
+    End Sub
+
 End Class

@@ -80,4 +80,13 @@ Public Class MenuTests
         Assert.Null(CSMenu.GetMenuItemIcon(MenuType.Unknown))
     End Sub
 
+    <Fact>
+    Public Sub GetMenuStruct_ListsEachDataAdministrationEntryOnce()
+        TestEnv.Init()
+        Dim oSettings = Settings()
+        oSettings.IsAdmin = True
+        Dim oItems = CSMenu.GetMenuStruct(MenuType.System_DataAdministration, oSettings).ToList()
+        Assert.Single(oItems, Function(i) i.MenuItemArt = MenuType.System_DataAdministration_SetDocumentNotePriceFromAllToNone)
+    End Sub
+
 End Class

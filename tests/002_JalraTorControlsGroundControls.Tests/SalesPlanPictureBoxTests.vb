@@ -86,4 +86,33 @@ Public Class SalesPlanPictureBoxTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub PictureBox_DialButtonOneShowsItsDisabledImage()
+        Using oForm = TestEnv.NewForm()
+            CSGroundControlStyles.PictureBoxStyle = New CSPictureBoxStyle With {.img_DialButton_1 = TestEnv.NewImageStyle(1, 2, 3)}
+            Try
+                Dim oBox As New CSPictureBox With {.Enabled = False}
+                oForm.Controls.Add(oBox)
+                oBox.PictureBoxType = CSPictureBox.enumPictureBoxType.Button1
+                Assert.Equal(2, oBox.Image.Width)
+            Finally
+                CSGroundControlStyles.PictureBoxStyle = Nothing
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SalesPlan_OffersTheSplitMenuOnlyForPercentInput()
+        Using oForm = TestEnv.NewForm()
+            Dim oPlan As New SalesPlan With {.Display = SalesPlan.enumDisplay.SumShow}
+            oForm.Controls.Add(oPlan)
+            oPlan.ContextMenuStrip.Show(oPlan, New Point(5, 5))
+            Assert.False(oPlan.ContextMenuStrip.Visible)
+            oPlan.Display = SalesPlan.enumDisplay.PercentInput
+            oPlan.ContextMenuStrip.Show(oPlan, New Point(5, 5))
+            Assert.True(oPlan.ContextMenuStrip.Visible)
+            oPlan.ContextMenuStrip.Close()
+        End Using
+    End Sub
+
 End Class

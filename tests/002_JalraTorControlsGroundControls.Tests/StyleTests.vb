@@ -105,6 +105,37 @@ Public Class StyleTests
         Assert.Equal(New CSLabelStyle().Label_CaptionNormal.BackColor, oLabel.Label_CaptionNormal.BackColor)
     End Sub
 
+    <Theory>
+    <MemberData(NameOf(StyleClasses))>
+    Public Sub StyleClass_UnreadableFileGivesTheDefaultsAndCanBeReplaced(TypeName As String)
+        TestEnv.Init()
+        Dim oType = PartTypes().Single(Function(t) t.Name = TypeName)
+        Dim oLoad = oType.GetMethod("Load", BindingFlags.Public Or BindingFlags.Static, Nothing, {GetType(String)}, Nothing)
+        Dim sGood = Path.Combine(TestEnv.Folder, TypeName & ".gut.csstyle")
+        Dim sFile = Path.Combine(TestEnv.Folder, TypeName & ".kaputt.csstyle")
+        Dim oStyle = Activator.CreateInstance(oType)
+        Dim fRead = MarkColor(oStyle)
+        oType.GetMethod("Save", BindingFlags.Public Or BindingFlags.Static, Nothing, {GetType(String), oType}, Nothing).Invoke(Nothing, {sGood, oStyle})
+        File.WriteAllText(sFile, "kein Stil")
+        Assert.NotEqual(fRead(oStyle), fRead(oLoad.Invoke(Nothing, {sFile})))
+        ' The file is not held open: a good copy replaces it and is loaded.
+        File.Copy(sGood, sFile, True)
+        Assert.Equal(fRead(oStyle), fRead(oLoad.Invoke(Nothing, {sFile})))
+    End Sub
+
+    <Fact>
+    Public Sub StyleClass_DefaultFontsKeepTheirSizeUnderAnEnglishCulture()
+        TestEnv.Init()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+        Try
+            Assert.Equal(6.75F, New CSRadioButtonStyle().RadioButton_Normal_Enabled.Font.Size)
+            Assert.Equal(6.75F, New CSRichTextBoxControlStyle().Button_Function.Font.Size)
+            Assert.Equal(6.75F, New CSHtmlEditorControlStyle().Label_CaptionNormal.Font.Size)
+        Finally
+            TestEnv.Init()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub GroundControlStyles_HandsEachControlTheStyleOfItsFile()
         Using oForm = TestEnv.NewForm()
