@@ -45,6 +45,21 @@ Public Class LanguageTests
         End Try
     End Sub
 
+    ' Job 2: a file that holds something other than a language is refused while it is read, before its objects are built.
+    <Fact>
+    Public Sub LoadRefusesAFileOfAnotherType()
+        Dim file = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".cslanguage")
+        Try
+            Using Strm = IO.File.Create(file)
+                Dim Frmt As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
+                Frmt.Serialize(Strm, New List(Of String) From {"Deutsch"})
+            End Using
+            Assert.Throws(Of Runtime.Serialization.SerializationException)(Function() LanguageOptions.Load(file))
+        Finally
+            IO.File.Delete(file)
+        End Try
+    End Sub
+
     ' Job 3: the shipped German file loads, and a caption read through the name other parts use is German.
     <Fact>
     Public Sub GermanFileGivesGermanCaptions()

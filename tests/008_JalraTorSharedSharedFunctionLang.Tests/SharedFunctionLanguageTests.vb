@@ -227,6 +227,20 @@ Public Class SharedFunctionLanguageTests
         End Using
     End Sub
 
+    ' The bytes of an image end where the saved PNG ends (its IEND chunk), with nothing after it.
+    <Fact>
+    Public Sub Job6_Images_BytesEndWithTheSavedImage()
+        Dim PngEnd As Byte() = {&H49, &H45, &H4E, &H44, &HAE, &H42, &H60, &H82}
+        Using Source As New Bitmap(160, 90)
+            Dim Bytes = Fn.ImageToByte(Source)
+            Assert.Equal(PngEnd, Bytes.Skip(Bytes.Length - 8).ToArray())
+            Dim Small = Fn.setImageToMaxSize(Bytes, 80, Imaging.ImageFormat.Png)
+            Assert.Equal(PngEnd, Small.Skip(Small.Length - 8).ToArray())
+            Small = Fn.setImageToMaxSize(CType(Source, Image), 80, Imaging.ImageFormat.Png)
+            Assert.Equal(PngEnd, Small.Skip(Small.Length - 8).ToArray())
+        End Using
+    End Sub
+
     ' --- Job 7: files ---
 
     <Fact>
@@ -245,6 +259,16 @@ Public Class SharedFunctionLanguageTests
         Report = Fn.ReportImportFile(Label, False)
         Assert.False(Report.Template)
         Assert.Equal("[Label description]X", Report.clsReportVolume.Volume)
+    End Sub
+
+    ' A report file that was imported can be written again at once, e.g. to export the report anew.
+    <Fact>
+    Public Sub Job7_ReportImportFile_LeavesTheFileFree()
+        Dim FileName = IO.Path.Combine(TempDir, "report.lst")
+        IO.File.WriteAllText(FileName, "{Report-AgreementReport}{Verträge}{Alle Verträge}{yes}[List description]", System.Text.Encoding.Unicode)
+        Fn.ReportImportFile(FileName, False)
+        IO.File.WriteAllText(FileName, "{Report-AgreementReport}{Verträge 2}{Alle Verträge}{yes}[List description]", System.Text.Encoding.Unicode)
+        Assert.Equal("Verträge 2", Fn.ReportImportFile(FileName, False).ReportName)
     End Sub
 
     <Fact>
@@ -375,6 +399,14 @@ Public Class SharedFunctionLanguageTests
         Dim Records As New clsDataRecords With {.CustomerRecords = 3, .DocumentBillingRecords = 12}
         Assert.Equal("MEIER ist verknüpft:" & vbCrLf & "Kunden: 3, Artikel: 0, Belege: 12",
                      Fn.getDeleteMessageForRecordAssociated("MEIER", Records))
+    End Sub
+
+    ' A matchcode that holds "-1" stands in the message as it is; only the counts' -1 become 0.
+    <Fact>
+    Public Sub Job10_DeleteMessage_KeepsTheMatchcode()
+        Lang.Message_CheckDeleteForRecordAssociatedWith = "#Matchcode# ist verknüpft: Kunden: #KundeDs#"
+        Dim Records As New clsDataRecords With {.CustomerRecords = -1}
+        Assert.Equal("MEIER-1 ist verknüpft: Kunden: 0", Fn.getDeleteMessageForRecordAssociated("MEIER-1", Records))
     End Sub
 
     ' The shipped German language, as the start loads it, gives a status text and the delete message with its counts.
