@@ -199,6 +199,12 @@ Public Class ConvertTests
     End Sub
 
     <Fact>
+    Public Sub OfficeAndArchiveTypes()
+        Assert.Equal("application/mspowerpoint", CsFunction_Convert.ConvertExtensionToContentType(".ppt"))
+        Assert.Equal("application/vnd.ms-cab-compressed", CsFunction_Convert.ConvertExtensionToContentType("cab"))
+    End Sub
+
+    <Fact>
     Public Sub ProtocolEntriesByPrefix()
         Assert.Equal("Datensatz gelöscht", CsFunction_Convert.GetTaskNameForProtocolEntry("Delete"))
         Assert.Equal("Fehler bei ""Lizenz aktualisieren""", CsFunction_Convert.GetTaskNameForProtocolEntry("Error-Licence_UpdateLicence"))
@@ -256,6 +262,12 @@ Public Class RightsAndCustomerRuleTests
         Assert.False(CsFunction_Syvibex.IsMaterialGroupOkayForUserMaterialGroup("AB1", ""))
         Assert.False(CsFunction_Syvibex.IsMaterialGroupOkayForUserMaterialGroup(" ", "ab"))
         Assert.False(CsFunction_Syvibex.IsMaterialGroupOkayForUserMaterialGroup("AB1", CType(Nothing, List(Of String))))
+    End Sub
+
+    <Fact>
+    Public Sub MaterialGroupRightsIgnoreCaseAndSpaces()
+        Assert.True(CsFunction_Syvibex.IsMaterialGroupOkayForUserMaterialGroup("ab12", "AB"))
+        Assert.True(CsFunction_Syvibex.IsMaterialGroupOkayForUserMaterialGroup("CD7", "ab; cd"))
     End Sub
 
     <Fact>
