@@ -239,6 +239,23 @@ Public Class DorlazaTests
     End Sub
 
     <Fact>
+    Public Sub Interfaces_EvrevoDateReadsDayFirstUnderEnglishCulture()
+        Threading.Thread.CurrentThread.CurrentCulture = New CultureInfo("en-US")
+        Dim c As New CSInterface.DORLAZA.Evrevo.Contract With {.Str_DatumEingang = "05.03.2024"}
+        Assert.Equal(New Date?(#2024-03-05#), c.DatumEingang)
+        Assert.Equal("05.03.2024", c.Str_DatumEingang)
+    End Sub
+
+    <Fact>
+    Public Sub ColumnModel_SourceDateFallsBackToOwnDate()
+        Dim row As New clsAgreementSubProvisionPaymentWithAgreementInfos With {.TargetDate = #2024-03-10#, .BasePayment = New clsAgreementSubProvisionPayment}
+        Dim col As New clsColumnInfoProvisionPayment(enumColumnTypePayment.SourceDate, "Ursprung")
+        Assert.Equal(CObj(#2024-03-10#), col.GetValue(row, Nothing))
+        row.BasePayment.TargetDate = #2024-01-10#
+        Assert.Equal(CObj(#2024-01-10#), col.GetValue(row, Nothing))
+    End Sub
+
+    <Fact>
     Public Sub StatisticAgreement_CloneKeepsSales()
         Dim a As New Statistic.clsStatisticDashboard_Agreement With {.BillingCounts = 4, .MonthSales = 10D, .YearSales = 120D, .FullSales = 480D}
         Dim c = DirectCast(a.Clone, Statistic.clsStatisticDashboard_Agreement)

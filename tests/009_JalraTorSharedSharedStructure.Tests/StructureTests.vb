@@ -296,4 +296,28 @@ Public Class StructureTests
         Assert.Equal(New Long() {4, 5}, def.GetSelectedBlockAsLong.ToArray)
     End Sub
 
+    <Fact>
+    Public Sub TicketInput_CopyRecipientsKeepValidAddresses()
+        Dim input As New clsDefaultCustomerPortale_TicketInput With {.MailAddress_Copy_MailToCustomer_Input = "info@firma.de; service@firma.de;kein Mail"}
+        Assert.Equal(New String() {"info@firma.de", " service@firma.de"}, input.MailAddress_Copy_MailToCustomer)
+        input.MailAddress_Copy_MailFromCustomer_Input = "info@firma.de"
+        Assert.Equal(New String() {"info@firma.de"}, input.MailAddress_Copy_MailFromCusFrommer)
+    End Sub
+
+    <Fact>
+    Public Sub Authority_AllReadsBackWhatWasSet()
+        Dim rights As New clsAuthorityAbstractEnum
+        rights.All = clsAuthorityAbstractEnum.enumAuthorityAbstract.Abstract Or clsAuthorityAbstractEnum.enumAuthorityAbstract.Change
+        Assert.Equal(clsAuthorityAbstractEnum.enumAuthorityAbstract.Abstract Or clsAuthorityAbstractEnum.enumAuthorityAbstract.Change, rights.All)
+        Assert.True(rights.Change)
+        Assert.False(rights.Delete)
+    End Sub
+
+    <Fact>
+    Public Sub KanbanUserSettings_JoinUsesTheUserKeyColumn()
+        Dim join = clsWorkflowUserKanban.getSqlBlockCompleteJoinString("HptUserKonKBn", "Hpt.Hpt_IdKey", False)
+        Assert.StartsWith("LEFT JOIN C_HauptUserKonstantenAllgemein_Kanban AS HptUserKonKBn ON Hpt.Hpt_IdKey = HptUserKonKBn.HptUserKonKBn_HptUserIdKey AND ", join)
+        Assert.Contains("HptUserKonKBn.HptUserKonKBn_HptUserIdKey", clsWorkflowUserKanban.getSqlFieldsString("HptUserKonKBn"))
+    End Sub
+
 End Class
