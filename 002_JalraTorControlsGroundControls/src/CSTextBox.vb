@@ -496,7 +496,7 @@ Public Class CSTextBox
 
                         err_Msg = _ErrorMsg_Number
                         If CsSharedFunctionLanguage.ci Is Nothing Then
-                            Expression = "^(-)?\d+(,\d+)?$"
+                            Expression = "^(-)?\d+(\" & Globalization.CultureInfo.CurrentCulture.NumberFormat.CurrencyDecimalSeparator & "\d+)?$"
                         Else
                             ' The culture's currency decimal separator is escaped so that ","
                             ' or "." is matched literally. With ",", "-12,5" passes while
