@@ -407,12 +407,30 @@ Partial Public Class CSStructure
             clsTempMainAgentAdditionalInfo.clsCSDate_SalesManagerFrom = CType(Me.clsCSDate_SalesManagerFrom.Clone(), clsCSDate)
 
             clsTempMainAgentAdditionalInfo.TeamLeader_CancelationLimit = Me.TeamLeader_CancelationLimit
+            clsTempMainAgentAdditionalInfo.TeamLeader_CancelationPercent = Me.TeamLeader_CancelationPercent
+            clsTempMainAgentAdditionalInfo.TeamLeader_CancelationBalance = Me.TeamLeader_CancelationBalance
             clsTempMainAgentAdditionalInfo.TeamLeader_AdvanceLimit = Me.TeamLeader_AdvanceLimit
 
             clsTempMainAgentAdditionalInfo.SalesManager_CancelationLimit = Me.SalesManager_CancelationLimit
             clsTempMainAgentAdditionalInfo.SalesManager_AdvanceLimit = Me.SalesManager_AdvanceLimit
 
             clsTempMainAgentAdditionalInfo.AgentType = Me.AgentType
+            clsTempMainAgentAdditionalInfo.clsCSDate_ELTADEX_Provision_StartDate = CType(Me.clsCSDate_ELTADEX_Provision_StartDate.Clone(), clsCSDate)
+            clsTempMainAgentAdditionalInfo.ELTADEX_Provision_Advance_PeriodFrom = Me.ELTADEX_Provision_Advance_PeriodFrom
+            clsTempMainAgentAdditionalInfo.ELTADEX_Provision_Advance_MaxMonth = Me.ELTADEX_Provision_Advance_MaxMonth
+            clsTempMainAgentAdditionalInfo.ELTADEX_Provision_Advance_Limit = Me.ELTADEX_Provision_Advance_Limit
+            clsTempMainAgentAdditionalInfo.ELTADEX_Provision_PeriodFrom = Me.ELTADEX_Provision_PeriodFrom
+            clsTempMainAgentAdditionalInfo.ELTADEX_Boni_Month = Me.ELTADEX_Boni_Month
+            clsTempMainAgentAdditionalInfo.ELTADEX_Boni_One_Time = Me.ELTADEX_Boni_One_Time
+            clsTempMainAgentAdditionalInfo.ELTADEX_Boni_fiftyfifty = Me.ELTADEX_Boni_fiftyfifty
+            clsTempMainAgentAdditionalInfo.ELTADEX_Boni_Quarter = Me.ELTADEX_Boni_Quarter
+            clsTempMainAgentAdditionalInfo.ELTADEX_Boni_HalfYearly = Me.ELTADEX_Boni_HalfYearly
+            clsTempMainAgentAdditionalInfo.ELTADEX_Boni_Yearly = Me.ELTADEX_Boni_Yearly
+            clsTempMainAgentAdditionalInfo.ELTADEX_CancelationReserve = Me.ELTADEX_CancelationReserve
+            clsTempMainAgentAdditionalInfo.ELTADEX_CancelationReserve_Limit = Me.ELTADEX_CancelationReserve_Limit
+            clsTempMainAgentAdditionalInfo.ELTADEX_Provision_BookFlat = Me.ELTADEX_Provision_BookFlat
+            clsTempMainAgentAdditionalInfo.ELTADEX_Provision_ProductionFlat = Me.ELTADEX_Provision_ProductionFlat
+            clsTempMainAgentAdditionalInfo.ELTADEX_Provision_FlatOverSum = Me.ELTADEX_Provision_FlatOverSum
 
             clsTempMainAgentAdditionalInfo.ELTADEX_Provision_Advance_Percent = Me.ELTADEX_Provision_Advance_Percent
             clsTempMainAgentAdditionalInfo.ELTADEX_Provision_AdvanceRenewal_Percent = Me.ELTADEX_Provision_AdvanceRenewal_Percent
@@ -542,6 +560,8 @@ Partial Public Class CSStructure
             Dim clsTempMainAgentAdditionalInfo_ELTADEXProvision As clsMainAgentAdditionalInfo_ELTADEXProvision = New clsMainAgentAdditionalInfo_ELTADEXProvision
             clsTempMainAgentAdditionalInfo_ELTADEXProvision.IdKey = Me.IdKey
             clsTempMainAgentAdditionalInfo_ELTADEXProvision.MainIdKey = Me.MainIdKey
+            clsTempMainAgentAdditionalInfo_ELTADEXProvision.enumELTADEXProvisionType = Me.enumELTADEXProvisionType
+            clsTempMainAgentAdditionalInfo_ELTADEXProvision.clsCSDate_ELTADEX_Provision_StartDate = CType(Me.clsCSDate_ELTADEX_Provision_StartDate.Clone(), clsCSDate)
 
             clsTempMainAgentAdditionalInfo_ELTADEXProvision.ELTADEX_Provision_Advance_PeriodFrom = Me.ELTADEX_Provision_Advance_PeriodFrom
             clsTempMainAgentAdditionalInfo_ELTADEXProvision.ELTADEX_Provision_Advance_Percent = Me.ELTADEX_Provision_Advance_Percent
