@@ -641,13 +641,13 @@ Partial Public Class CSStructure
         End With
         End Function
         ''' <summary>
-        ''' Joins A_Haupt under the alias prefix itself and then adds the audit joins built on
+        ''' Joins B_Bilder under the alias prefix itself and then adds the audit joins built on
         ''' that same alias. tmpSourceIdField must be a qualified column already in scope.
         ''' </summary>
         Public Shared Function getSqlBlockCompleteJoinString(ByVal prefix As String, ByVal tmpSourceIdField As String, ByVal getSaveInfo As Boolean) As String
             Dim tmpStringBuilder As New System.Text.StringBuilder : With tmpStringBuilder
-            'Für Hauptadresse:
-            .Append("LEFT JOIN A_Haupt AS " & prefix & " ON " & tmpSourceIdField & " = " & prefix & ".Hpt_IdKey AND " & prefix & ".LoeschDat IS NULL ")
+            'Für Bilder:
+            .Append("LEFT JOIN B_Bilder AS " & prefix & " ON " & tmpSourceIdField & " = " & prefix & ".Bld_HptIdKey AND " & prefix & ".LoeschDat IS NULL ")
             .Append(getSqlBlockJoinString(prefix, getSaveInfo))
             Return .ToString
         End With
