@@ -358,6 +358,14 @@ Partial Public Class CSStructure
             tmpClone.Holidays = Holidays
             tmpClone.Info = Info
 
+            tmpClone.clsWorkingHours_Monday = clsWorkingHours_Monday.Clone
+            tmpClone.clsWorkingHours_Tuesday = clsWorkingHours_Tuesday.Clone
+            tmpClone.clsWorkingHours_Wednesday = clsWorkingHours_Wednesday.Clone
+            tmpClone.clsWorkingHours_Thursday = clsWorkingHours_Thursday.Clone
+            tmpClone.clsWorkingHours_Friday = clsWorkingHours_Friday.Clone
+            tmpClone.clsWorkingHours_Saturday = clsWorkingHours_Saturday.Clone
+            tmpClone.clsWorkingHours_Sunday = clsWorkingHours_Sunday.Clone
+
             tmpClone.RemainingHoliday = RemainingHoliday
             tmpClone.AdditionalHoliday = AdditionalHoliday
 
@@ -672,7 +680,7 @@ Partial Public Class CSStructure
 
         Public Overrides Function Equals(obj As Object) As Boolean
 
-            Dim tmpResult As Boolean = True
+            Dim tmpResult As Boolean = TypeOf obj Is clsMainPaper
 
             If obj IsNot Nothing AndAlso TypeOf obj Is clsMainPaper Then
                 Dim tmpObj As clsMainPaper = obj
