@@ -160,7 +160,7 @@ Partial Public Class CSStructure
                     Else
                         ' Positive OR: a single ANY sub-select whose WHERE lists the values
                         ' joined by OR. Its closing brackets are added after the trim.
-                        getSQLSearchBoxSubSelectString = "( " & tmpRelationField & " = ANY ( SELECT " & tmpRelationSubField & " FROM " & tmpRelationSubTable & " WHERE " & tmpRelationSubTable & ".LoeschDat IS NULL AND "
+                        getSQLSearchBoxSubSelectString = "( " & tmpRelationField & " = ANY ( SELECT " & tmpRelationSubField & " FROM " & tmpRelationSubTable & " WHERE " & tmpRelationSubTable & ".LoeschDat IS NULL AND ( "
                         For i As Long = 0 To tmpArray.GetUpperBound(0) - 1
                             getSQLSearchBoxSubSelectString = getSQLSearchBoxSubSelectString & tmpField & " = " & getSqlSubSelectValue(tmpArray(i)) & " OR "
                         Next
@@ -168,8 +168,8 @@ Partial Public Class CSStructure
                         If getSQLSearchBoxSubSelectString.EndsWith("OR ") Then
                             getSQLSearchBoxSubSelectString = Mid(getSQLSearchBoxSubSelectString, 1, getSQLSearchBoxSubSelectString.Length - 3)
 
-                            ' Closes both the sub-select and the outer group, hence " ) ) ".
-                            getSQLSearchBoxSubSelectString = getSQLSearchBoxSubSelectString & " ) ) "
+                            ' Closes the value group, the sub-select and the outer group, hence " ) ) ) ".
+                            getSQLSearchBoxSubSelectString = getSQLSearchBoxSubSelectString & " ) ) ) "
                         Else
                             ' With no values, the result is "<> ANY" over all non-deleted
                             ' sub-rows rather than "".

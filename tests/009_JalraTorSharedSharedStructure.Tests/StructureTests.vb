@@ -21,7 +21,7 @@ Public Class StructureTests
 
     <Fact>
     Public Sub SearchBox_SubSelectWritesNumbersBareAndTextQuoted()
-        Assert.Equal("( h.Id = ANY ( SELECT T.HptId FROM T WHERE T.LoeschDat IS NULL AND t.Kat = 7 OR t.Kat = 'O''B'  ) ) ",
+        Assert.Equal("( h.Id = ANY ( SELECT T.HptId FROM T WHERE T.LoeschDat IS NULL AND ( t.Kat = 7 OR t.Kat = 'O''B'  ) ) ) ",
                      CSStructure.getSQLSearchBoxSubSelectString("t.Kat", "h.Id", "T", "T.HptId", True, False, Operator_Enum.OR, "7;O'B;"))
         Assert.Equal("( h.Id = ANY ( SELECT T.HptId FROM T WHERE T.LoeschDat IS NULL AND t.Kat = 7 ) AND h.Id = ANY ( SELECT T.HptId FROM T WHERE T.LoeschDat IS NULL AND t.Kat = 8 )  ) ",
                      CSStructure.getSQLSearchBoxSubSelectString("t.Kat", "h.Id", "T", "T.HptId", True, False, Operator_Enum.AND, "7;8;"))
