@@ -344,7 +344,7 @@ Partial Public Class CSStructure
             ' This subquery counts the non-deleted attached files of the event. Its alias
             ' CountDocument is fixed rather than built from prefix, so two event blocks in one
             ' SELECT would both produce a column of that name.
-            sbdSql.Append("( SELECT COUNT(HptAktDat_IdKey) FROM C_HauptAktenkofferDatei WHERE HptAktDat_EIdKey = E.E_IdKey AND LoeschDat IS NULL ) AS CountDocument, ")
+            sbdSql.Append("( SELECT COUNT(HptAktDat_IdKey) FROM C_HauptAktenkofferDatei WHERE HptAktDat_EIdKey = " & prefix & ".E_IdKey AND LoeschDat IS NULL ) AS CountDocument, ")
 
             ' One getMainAdditional flag drives all five optional main blocks, so they are loaded
             ' either all together or not at all.
