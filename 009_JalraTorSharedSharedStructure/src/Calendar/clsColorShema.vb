@@ -82,6 +82,7 @@ Namespace Calendar
         ''' reference, not copied.
         ''' </summary>
         Public Sub SetColors(ByVal ColorListBackground As List(Of clsColor), ByVal ColorListForeground As List(Of clsColor))
+            _ColorsPending = False
             Dim GradientBrush As New Windows.Media.LinearGradientBrush
             ' The gradient runs from the bottom (offset 0) to the top (offset 1).
             GradientBrush.StartPoint = New Windows.Point(0.5, 1)
@@ -131,6 +132,9 @@ Namespace Calendar
 
         Public Sub New()
             SetColors(New List(Of clsColor), New List(Of clsColor))
+            ' The lists may still be filled after construction (XmlSerializer), so the brushes are
+            ' rebuilt from them on first read.
+            _ColorsPending = True
         End Sub
 
         Public Sub New(ByVal ColorListBackground As List(Of clsColor), ByVal ColorListForeground As List(Of clsColor))
@@ -155,6 +159,7 @@ Namespace Calendar
         Private _Background As Windows.Media.Brush
         Private _Foreground As Windows.Media.Brush
         Private _Background_LinearGradientBrush As Windows.Media.LinearGradientBrush
+        Private _ColorsPending As Boolean
 
         Public Function Clone() As Object Implements ICloneable.Clone
             ' The copy gets the initial defaults, not this instance's Default_ values. It also
@@ -170,9 +175,11 @@ Namespace Calendar
         <Xml.Serialization.SoapIgnore()>
         Public Property Background As Windows.Media.Brush
             Get
+                If _ColorsPending Then SetColors(ColorListBackground, ColorListForeground)
                 Return _Background
             End Get
             Set(ByVal value As Windows.Media.Brush)
+                If _ColorsPending Then SetColors(ColorListBackground, ColorListForeground)
                 _Background = value
             End Set
         End Property
@@ -181,9 +188,11 @@ Namespace Calendar
         <Xml.Serialization.SoapIgnore()>
         Public Property Foreground As Windows.Media.Brush
             Get
+                If _ColorsPending Then SetColors(ColorListBackground, ColorListForeground)
                 Return _Foreground
             End Get
             Set(ByVal value As Windows.Media.Brush)
+                If _ColorsPending Then SetColors(ColorListBackground, ColorListForeground)
                 _Foreground = value
             End Set
         End Property
