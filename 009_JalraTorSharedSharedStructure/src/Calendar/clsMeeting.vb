@@ -278,6 +278,7 @@ Public Class clsMeeting
         ' Unlike ColorShema, a missing MeetingType stays Nothing in the copy rather than getting a
         ' default.
         tmpMeeting.MeetingType = If(Me.MeetingType IsNot Nothing, Me.MeetingType.Clone(), Nothing)
+        tmpMeeting.Association = If(Me.Association IsNot Nothing, Me.Association.Clone(), Nothing)
 
         tmpMeeting.Title = Me.Title
 
