@@ -61,6 +61,7 @@ Public Class clsUserFilter
             .IsSelected = IsSelected
             .Type = Type
             .Target_IdKey = Target_IdKey
+            .Target_Name = Target_Name
             .Main_IdKey = Main_IdKey
 
         End With
