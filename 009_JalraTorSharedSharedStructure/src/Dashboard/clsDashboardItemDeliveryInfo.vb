@@ -62,7 +62,7 @@ Namespace Dashboard
             If Not Item Is Nothing Then
                 If TypeOf Item Is clsDashboardItemDeliveryInfo Then
                     With CType(Item, clsDashboardItemDeliveryInfo)
-                        tmp = tmp = CSStructureExtension.IsLower(Document_Date, .Document_Date)
+                        tmp = CSStructureExtension.IsLower(Document_Date, .Document_Date)
                     End With
                 Else
 
@@ -81,7 +81,7 @@ Namespace Dashboard
             If Not Item Is Nothing Then
                 If TypeOf Item Is clsDashboardItemDeliveryInfo Then
                     With CType(Item, clsDashboardItemDeliveryInfo)
-                        tmp = tmp = CSStructureExtension.IsUpper(Document_Date, .Document_Date)
+                        tmp = CSStructureExtension.IsUpper(Document_Date, .Document_Date)
                     End With
                 Else
 
