@@ -118,7 +118,7 @@ Namespace Dashboard
             If Not Item Is Nothing Then
                 If TypeOf Item Is clsDashboardItemOrderInfo Then
                     With CType(Item, clsDashboardItemOrderInfo)
-                        tmp = tmp = CSStructureExtension.IsLower(Document_Date, .Document_Date)
+                        tmp = CSStructureExtension.IsLower(Document_Date, .Document_Date)
                     End With
                 Else
 
@@ -137,7 +137,7 @@ Namespace Dashboard
             If Not Item Is Nothing Then
                 If TypeOf Item Is clsDashboardItemOrderInfo Then
                     With CType(Item, clsDashboardItemOrderInfo)
-                        tmp = tmp = CSStructureExtension.IsUpper(Document_Date, .Document_Date)
+                        tmp = CSStructureExtension.IsUpper(Document_Date, .Document_Date)
                     End With
                 Else
 
