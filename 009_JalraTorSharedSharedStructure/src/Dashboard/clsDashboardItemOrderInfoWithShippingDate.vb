@@ -37,6 +37,7 @@ Namespace Dashboard
       NewItem.Document_ShippingTransferInfo = Me.Document_ShippingTransferInfo
       NewItem.Document_ShippingDayRequestedAt = Me.Document_ShippingDayRequestedAt
       NewItem.Address = Me.Address.CloneListOrNull
+      NewItem.Items = Me.Items.CloneListOrNull
 
       NewItem.Main_MatchCode = Me.Main_MatchCode
 
