@@ -642,7 +642,10 @@ Namespace Excel.Statistic.DORLAZA
                 ._Teamleader_HoldbackReserves_Limit = Me._Teamleader_HoldbackReserves_Limit,
                 ._Teamleader_HoldbackReserves_Percent = Me._Teamleader_HoldbackReserves_Percent,
                 .IsSalesManagerCalculation = Me.IsSalesManagerCalculation,
-                .IsTeamLeaderCalculation = Me.IsTeamLeaderCalculation
+                .IsTeamLeaderCalculation = Me.IsTeamLeaderCalculation,
+                .LastCalculateDate = Me.LastCalculateDate,
+                .LastCalculateDate_TeamLeader = Me.LastCalculateDate_TeamLeader,
+                .LastCalculateDate_SalesManager = Me.LastCalculateDate_SalesManager
             }
 
             Return xResult
