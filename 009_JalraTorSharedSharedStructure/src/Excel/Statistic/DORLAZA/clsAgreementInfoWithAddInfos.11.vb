@@ -112,13 +112,15 @@ Namespace Excel.Statistic.DORLAZA
 
         End Function
         Public Function GetAdvanceCalMonthByAgent1AtLastDateToTargetDate(ByVal TargetDate As Date?) As Integer
-            Return Me.GetAdvanceCalMonthByAgent1AtDate(Me.GetLastDateToTargetDate(TargetDate))
+            Dim LastIntervalDate = Me.GetLastDateToTargetDate(TargetDate)
+            If TargetDate.HasValue AndAlso Not LastIntervalDate.HasValue AndAlso Me.Agent1_YearInterVal IsNot Nothing Then Return 0
+            Return Me.GetAdvanceCalMonthByAgent1AtDate(LastIntervalDate)
         End Function
         ''' <summary>
         ''' Needs an exact interval start date, so a date inside an interval gives 0. A Nothing date
-        ''' takes the no-target branch and returns the full month count, not 0. That includes the
-        ''' Nothing passed on from GetLastDateToTargetDate when no interval starts on or before the
-        ''' target or the dictionary is empty.
+        ''' takes the no-target branch and returns the full month count, not 0. The
+        ''' AtLastDateToTargetDate functions return 0 themselves when a target date is given but no
+        ''' interval starts on or before it.
         ''' </summary>
         Public Function GetAdvanceCalMonthByAgent1AtDate(ByVal TargetDate As Date?) As Integer
             Dim out As Integer
@@ -157,6 +159,7 @@ Namespace Excel.Statistic.DORLAZA
         Public Function GetAdvanceByAgent1AtLastDateToTargetDate(ByVal TargetDate As Date?) As Decimal
             Dim LastIntervalDate = Me.GetLastDateToTargetDate(TargetDate)
 
+            If TargetDate.HasValue AndAlso Not LastIntervalDate.HasValue AndAlso Me.Agent1_YearInterVal IsNot Nothing Then Return 0
             Return Me.GetAdvanceByAgent1AtDate(LastIntervalDate)
         End Function
         ''' <summary>
@@ -222,6 +225,7 @@ Namespace Excel.Statistic.DORLAZA
         Public Function GetAdvanceByMonthReductionByAgent1AtLastDateToTargetDate(ByVal TargetDate As Date?) As Decimal
             Dim LastIntervalDate = Me.GetLastDateToTargetDate(TargetDate)
 
+            If TargetDate.HasValue AndAlso Not LastIntervalDate.HasValue AndAlso Me.Agent1_YearInterVal IsNot Nothing Then Return 0
             Return Me.GetAdvanceByMonthReductionByAgent1AtDate(LastIntervalDate)
         End Function
         ''' <summary>
@@ -311,6 +315,7 @@ Namespace Excel.Statistic.DORLAZA
         Public Function GetAdvanceByMonthWithProvisionReductionDisplayByAgent1AtLastDateToTargetDate(ByVal TargetDate As Date?) As Decimal
             Dim LastIntervalDate = Me.GetLastDateToTargetDate(TargetDate)
 
+            If TargetDate.HasValue AndAlso Not LastIntervalDate.HasValue AndAlso Me.Agent1_YearInterVal IsNot Nothing Then Return 0
             Return Me.GetAdvanceByMonthWithProvisionReductionDisplayByAgent1AtTargetDate(LastIntervalDate)
         End Function
         ''' <summary>
