@@ -87,11 +87,11 @@ Namespace Excel.Statistic.DORLAZA
                     Dim newList As List(Of clsAgreementSubProvisionPayment) =
                         CSStructureExtension.CloneListOrNull(Me.ListAppendAgreementMovements)
 
-                    For Each _NewElem In value
-                        ' Uses the same match rule as the getter, so an entry with no target agent
-                        ' is treated as the found element. Only the first match is changed for
-                        ' each new element.
-                        _FoundElem = (From obj In newList
+                    ' Uses the same match rule as the getter, so an entry with no target agent
+                    ' is treated as a found element. Each new element is paired with the match
+                    ' at the same position, in the order the getter returns them.
+                    Dim _Matches As List(Of clsAgreementSubProvisionPayment) =
+                                     (From obj In newList
                                       Where obj.Agent_IdKey = Agent.IdKey AndAlso
                                           obj.PaymentType = PaymentType AndAlso
                                           obj.MainType = MainType AndAlso
@@ -103,7 +103,11 @@ Namespace Excel.Statistic.DORLAZA
                                           obj.TargetAgent_IdKey Is Nothing OrElse
                                           obj.TargetAgent_IdKey = 0
                                           )
-                                      Select obj).FirstOrDefault
+                                      Select obj).ToList
+                    Dim _Index As Integer = 0
+                    For Each _NewElem In value
+                        _FoundElem = _Matches.ElementAtOrDefault(_Index)
+                        _Index += 1
 
                         If _FoundElem IsNot Nothing Then
 
@@ -128,9 +132,7 @@ Namespace Excel.Statistic.DORLAZA
                                     If _NewElem.TargetDate Is Nothing Then
                                         '-> Wenn das Datum gelöscht wird, dann löschen wir das gesamte Element
                                         newList.Remove(_FoundElem)
-                                        If Me.DoSave_ListAppendAgreementMovements AndAlso newList.Count = 0 Then
-                                            Me.DoSave_ListAppendAgreementMovements = False
-                                        End If
+                                        Me.DoSave_ListAppendAgreementMovements = True
                                     ElseIf Not DateTime.Equals(_FoundElem.TargetDate, _NewElem.TargetDate) Then
                                         _FoundElem.TargetDate = _NewElem.TargetDate
                                         Me.DoSave_ListAppendAgreementMovements = True
