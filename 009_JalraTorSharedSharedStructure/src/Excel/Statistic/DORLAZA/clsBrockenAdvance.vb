@@ -335,12 +335,14 @@ Namespace Excel.Statistic.DORLAZA
             myClone.CalculateProvPercent = CalculateProvPercent
             myClone.CalculateSplitBillingsCount = CalculateSplitBillingsCount
             myClone.CalculateUpcommingProv = CalculateUpcommingProv
+            myClone.CalculateUpcommingProvReduction = CalculateUpcommingProvReduction
             myClone.CustomerCare = CustomerCare
             myClone.LastCalculateDate = LastCalculateDate
             myClone.NettoValue = NettoValue
             myClone.PayedAdvance = PayedAdvance
             myClone.PayedAdvanceAdditional = PayedAdvanceAdditional
             myClone.PayedAdvanceStorno = PayedAdvanceStorno
+            myClone.PayedAdvanceStorno_Holdback = PayedAdvanceStorno_Holdback
             myClone.PayedProv = PayedProv
             myClone.PayedProvAdditonal = PayedProvAdditonal
             myClone.PayedProvStorno = PayedProvStorno
