@@ -214,7 +214,7 @@ Namespace Excel.Statistic.DORLAZA
                     Return (From obj As clsAgreementInfoWithAddInfos In Items Select obj.Agent1_AdvanceMaxFullSales).Sum
                 Case enumColumnTypeAgreement.Agent1_AdvanceMaxFullSalesDisplay
                     ' The footer is the sum of the column, capped by an agent advance limit only
-                    ' when exactly one limit entry is collected below.
+                    ' when the limit entries collected below all belong to exactly one agent.
                     Dim ColumnValue = (From obj As clsAgreementInfoWithAddInfos In Items Select obj.Agent1_AdvanceMaxFullSalesDisplay).Sum
 
                     ' The limit taken depends on Agent1's role. A plain agent uses AdvanceLimit, a
@@ -236,18 +236,18 @@ Namespace Excel.Statistic.DORLAZA
                     If Not ValueListAgentTeamleader Is Nothing AndAlso ValueListAgentTeamleader.Any Then FooterValueList.AddRange(ValueListAgentTeamleader)
                     If Not ValueListAgentSalesmanager Is Nothing AndAlso ValueListAgentSalesmanager.Any Then FooterValueList.AddRange(ValueListAgentSalesmanager)
 
-                    ' The cap applies only when exactly one entry exists, and the smaller of sum
-                    ' and limit is returned. Example: sum 1200 with limit 1000 gives 1000; sum 800
-                    ' with limit 1000 gives 800.
-                    If FooterValueList.Count = 1 Then
+                    ' The cap applies only when the entries belong to exactly one agent, and the
+                    ' smaller of sum and limit is returned. Example: sum 1200 with limit 1000 gives
+                    ' 1000; sum 800 with limit 1000 gives 800.
+                    If FooterValueList.Select(Function(x) x.IdKey).Distinct.Count = 1 Then
                         If CDec(ColumnValue) > CDec(FooterValueList.FirstOrDefault.Value) Then
                             Return CDec(FooterValueList.FirstOrDefault.Value)
                         Else
                             Return CDec(ColumnValue)
                         End If
                     Else
-                        ' With no limit, or with more than one entry, the plain sum is returned
-                        ' uncapped.
+                        ' With no limit, or with entries of more than one agent, the plain sum is
+                        ' returned uncapped.
                         Return CDec(ColumnValue)
                     End If
 
@@ -273,7 +273,7 @@ Namespace Excel.Statistic.DORLAZA
                     If Not ValueListAgentTeamleader Is Nothing AndAlso ValueListAgentTeamleader.Any Then FooterValueList.AddRange(ValueListAgentTeamleader)
                     If Not ValueListAgentSalesmanager Is Nothing AndAlso ValueListAgentSalesmanager.Any Then FooterValueList.AddRange(ValueListAgentSalesmanager)
 
-                    If FooterValueList.Count = 1 Then
+                    If FooterValueList.Select(Function(x) x.IdKey).Distinct.Count = 1 Then
                         If CDec(ColumnValue) > CDec(FooterValueList.FirstOrDefault.Value) Then
                             Return CDec(FooterValueList.FirstOrDefault.Value)
                         Else
@@ -305,7 +305,7 @@ Namespace Excel.Statistic.DORLAZA
                     If Not ValueListAgentTeamleader Is Nothing AndAlso ValueListAgentTeamleader.Any Then FooterValueList.AddRange(ValueListAgentTeamleader)
                     If Not ValueListAgentSalesmanager Is Nothing AndAlso ValueListAgentSalesmanager.Any Then FooterValueList.AddRange(ValueListAgentSalesmanager)
 
-                    If FooterValueList.Count = 1 Then
+                    If FooterValueList.Select(Function(x) x.IdKey).Distinct.Count = 1 Then
                         If CDec(ColumnValue) > CDec(FooterValueList.FirstOrDefault.Value) Then
                             Return CDec(FooterValueList.FirstOrDefault.Value)
                         Else
@@ -322,10 +322,10 @@ Namespace Excel.Statistic.DORLAZA
                     Return (From obj As clsAgreementInfoWithAddInfos In Items Select obj.GetAdvanceByMonthReductionByAgent1AtLastDateToTargetDate(TargetDate)).Sum
                 Case enumColumnTypeAgreement.GetAdvanceByMonthReductionByAgent1AtDate
                     Return (From obj As clsAgreementInfoWithAddInfos In Items Select obj.GetAdvanceByMonthReductionByAgent1AtDate(TargetDate)).Sum
-                ' This footer sums Agent1_AdvanceMaxFullSales_Reduction, while the cell in
-                ' GetValue shows Agent1_AdvanceMaxFullSales_WithProvisionReduction.
+                ' This footer sums Agent1_AdvanceMaxFullSales_WithProvisionReduction, the value
+                ' the cell in GetValue shows.
                 Case enumColumnTypeAgreement.Agent1_AdvanceMaxFullSales_WithProvisionReduction
-                    Return (From obj As clsAgreementInfoWithAddInfos In Items Select obj.Agent1_AdvanceMaxFullSales_Reduction).Sum
+                    Return (From obj As clsAgreementInfoWithAddInfos In Items Select obj.Agent1_AdvanceMaxFullSales_WithProvisionReduction).Sum
                 ' Same single-limit capping rule as the other Display advance footers.
                 Case enumColumnTypeAgreement.Agent1_AdvanceMaxFullSales_WithProvisionReductionDisplay
                     Dim ColumnValue = (From obj As clsAgreementInfoWithAddInfos In Items Select obj.Agent1_AdvanceMaxFullSales_WithProvisionReductionDisplay).Sum
@@ -341,7 +341,7 @@ Namespace Excel.Statistic.DORLAZA
                     If Not ValueListAgentTeamleader Is Nothing AndAlso ValueListAgentTeamleader.Any Then FooterValueList.AddRange(ValueListAgentTeamleader)
                     If Not ValueListAgentSalesmanager Is Nothing AndAlso ValueListAgentSalesmanager.Any Then FooterValueList.AddRange(ValueListAgentSalesmanager)
 
-                    If FooterValueList.Count = 1 Then
+                    If FooterValueList.Select(Function(x) x.IdKey).Distinct.Count = 1 Then
                         If CDec(ColumnValue) > CDec(FooterValueList.FirstOrDefault.Value) Then
                             Return CDec(FooterValueList.FirstOrDefault.Value)
                         Else
@@ -366,7 +366,7 @@ Namespace Excel.Statistic.DORLAZA
                     If Not ValueListAgentTeamleader Is Nothing AndAlso ValueListAgentTeamleader.Any Then FooterValueList.AddRange(ValueListAgentTeamleader)
                     If Not ValueListAgentSalesmanager Is Nothing AndAlso ValueListAgentSalesmanager.Any Then FooterValueList.AddRange(ValueListAgentSalesmanager)
 
-                    If FooterValueList.Count = 1 Then
+                    If FooterValueList.Select(Function(x) x.IdKey).Distinct.Count = 1 Then
                         If CDec(ColumnValue) > CDec(FooterValueList.FirstOrDefault.Value) Then
                             Return CDec(FooterValueList.FirstOrDefault.Value)
                         Else
@@ -391,7 +391,7 @@ Namespace Excel.Statistic.DORLAZA
                     If Not ValueListAgentTeamleader Is Nothing AndAlso ValueListAgentTeamleader.Any Then FooterValueList.AddRange(ValueListAgentTeamleader)
                     If Not ValueListAgentSalesmanager Is Nothing AndAlso ValueListAgentSalesmanager.Any Then FooterValueList.AddRange(ValueListAgentSalesmanager)
 
-                    If FooterValueList.Count = 1 Then
+                    If FooterValueList.Select(Function(x) x.IdKey).Distinct.Count = 1 Then
                         If CDec(ColumnValue) > CDec(FooterValueList.FirstOrDefault.Value) Then
                             Return CDec(FooterValueList.FirstOrDefault.Value)
                         Else
