@@ -82,7 +82,7 @@ Namespace Excel.Statistic.DORLAZA
 
                 Case enumColumnInfo_OPAS.GetToPayValue : Return If(TargetDate IsNot Nothing, Item?.GetToPayValue(TargetDate), Item?.GetToPayValue(Now))
                 Case enumColumnInfo_OPAS.GetToPayValueAdditional : Return If(TargetDate IsNot Nothing, Item?.GetToPayValueAdditional(TargetDate), Item?.GetToPayValueAdditional(Now))
-                Case enumColumnInfo_OPAS.GetToPayValueAdditionalIncNeg : Return If(TargetDate IsNot Nothing, Item?.GetToPayValueAdditional(TargetDate), Item?.GetToPayValueAdditional(Now))
+                Case enumColumnInfo_OPAS.GetToPayValueAdditionalIncNeg : Return If(TargetDate IsNot Nothing, Item?.GetToPayValueAdditionalIncNeg(TargetDate), Item?.GetToPayValueAdditionalIncNeg(Now))
 
                 Case enumColumnInfo_OPAS.GetPayedValue : Return If(TargetDate IsNot Nothing, Item?.GetPayedValue(TargetDate), Item?.GetPayedValue(Now))
                 Case enumColumnInfo_OPAS.GetOpenSum : Return If(TargetDate IsNot Nothing, Item?.GetOpenSum(TargetDate), Item?.GetOpenSum(Now))
