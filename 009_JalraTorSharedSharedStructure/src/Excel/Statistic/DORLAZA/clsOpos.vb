@@ -234,8 +234,8 @@ Namespace Excel.Statistic.DORLAZA
 
 			' The booked-up amount is subtracted here only when its date passes the same check
 			' used for the dunning stages.
-			If TargetDate.IsDateExistAndLowerTargetDate(DunningDate_BookedUp) Then
-				Result -= DunningValue_BookedUp
+			If TargetDate.IsDateExistAndLowerTargetDate(DunningDate_BookedUp) AndAlso DunningValue_BookedUp IsNot Nothing Then
+				Result -= DunningValue_BookedUp.Value
 			End If
 
 			Return Result
