@@ -148,7 +148,7 @@ Namespace Excel
             If Addresses IsNot Nothing AndAlso Addresses.Count > 0 Then
                 If Addresses.Count > 10 Then
                     For i As Integer = 0 To Addresses.Count - 1 Step 10
-                        results.Add(New clsRangeFormatMultiRange(Addresses.Skip(i).Take(10).ToList, NumberFormat, IsBold, BackgroundColor, FontColor, BorderTop, WrapText, HorizontalAlignment, VerticalAlignment, IsStrikethrough))
+                        results.Add(New clsRangeFormatMultiRange(Addresses.Skip(i).Take(10).ToList, NumberFormat, IsBold, BackgroundColor, FontColor, BorderTop, WrapText, HorizontalAlignment, VerticalAlignment, IsStrikethrough) With {.BorderTop = Me.BorderTop, .BorderBottom = Me.BorderBottom, .BorderLeft = Me.BorderLeft, .BorderRight = Me.BorderRight, .DoMerge = Me.DoMerge})
                     Next
                 Else
                     results.Add(Me)
