@@ -72,6 +72,7 @@ Namespace Statistic
 
             objNew.StartRange = Me.StartRange
             objNew.EndRange = Me.EndRange
+            objNew.Index = Me.Index
             Return objNew
         End Function
     End Class
