@@ -26,6 +26,8 @@ Namespace Statistic
                     Dim list = _Entrys.Where(Function(f) f.Value.HasValue).Select(Function(s) s.Value.Value)
                     If list.Any Then
                         Me.Value = list.Sum
+                    Else
+                        Me.Value = 0
                     End If
                 End If
             End Set
