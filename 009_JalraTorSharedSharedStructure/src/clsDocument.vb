@@ -284,10 +284,10 @@ Partial Public Class CSStructure
             tmpString.Append(If(getMain, clsMainCustomerAdditionalInfo.getSqlBlockCompleteJoinString("HptKdZ", prefix & ".Bel_HptIdKey", False), ""))
 
             'Seeing From'
-            tmpString.Append(If(getSeeingFrom, clsMain.getSqlBlockCompleteJoinString(prefix & "ShopGesehenVon", prefix & ".Bel_HptIdKey", enumAddressIdentifier.None, False, False, False, False, False, False, False), ""))
+            tmpString.Append(If(getSeeingFrom, clsMain.getSqlBlockCompleteJoinString(prefix & "ShopGesehenVon", prefix & ".Bel_ShopGesehenVonHptUserIdKey", enumAddressIdentifier.None, False, False, False, False, False, False, False), ""))
 
             'ComputerInfo'
-            tmpString.Append(If(getComputerInfo, CSStructure.clsWorkflowComputer.getSqlBlockCompleteJoinString(prefix & "Com", prefix & ".Bel_HptIdKey", False, False), ""))
+            tmpString.Append(If(getComputerInfo, CSStructure.clsWorkflowComputer.getSqlBlockCompleteJoinString(prefix & "Com", prefix & ".Bel_NeuComIdKey", False, False), ""))
 
             'SaveInfo'
             tmpString.Append(If(getSaveInfo, "LEFT JOIN A_Haupt AS " & prefix & "Neu ON " & prefix & ".NeuHptUserIdKey = " & prefix & "Neu.Hpt_IdKey AND " & prefix & "Neu.LoeschDat IS NULL " & "LEFT JOIN A_Haupt AS " & prefix & "Ae ON " & prefix & ".AeHptUserIdKey = " & prefix & "Ae.Hpt_IdKey AND " & prefix & "Ae.LoeschDat IS NULL ", ""))
