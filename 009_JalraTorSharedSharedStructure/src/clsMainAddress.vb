@@ -380,6 +380,7 @@ Partial Public Class CSStructure
             clsProvisionCalculation.Agent3CalculationType = Me.Agent3CalculationType
             clsProvisionCalculation.Agent3ProvisionPercent = Me.Agent3ProvisionPercent
             clsProvisionCalculation.Agent3ProvisionSum = Me.Agent3ProvisionSum
+            clsProvisionCalculation.ProvisionCharacter = Me.ProvisionCharacter
 
             ' The New instance above has already built 11 fresh scales, and this line replaces
             ' them. If the source array is Nothing, the copy gets Nothing rather than those
