@@ -394,7 +394,7 @@ Partial Public Class CSStructure
 		''' </summary>
 		Public Function Clone() As Object Implements ICloneable.Clone
 			Dim newObject As New clsBriefcaseDocumentFolder
-			newObject.Files = Files
+			newObject.Files = Files.CloneListOrNull
 			newObject.DocumentIdKey = DocumentIdKey
 			newObject.DocumentSource = DocumentSource
 			newObject.DocumentType = DocumentType
@@ -421,7 +421,7 @@ Partial Public Class CSStructure
 		''' </summary>
 		Public Function Clone() As Object Implements ICloneable.Clone
 			Dim newObject As New clsBriefcaseDocumentCollectiveBillFolder
-			newObject.Files = Files
+			newObject.Files = Files.CloneListOrNull
 			newObject.CollectiveBillNumber = CollectiveBillNumber
 			Return newObject
 		End Function
@@ -446,7 +446,7 @@ Partial Public Class CSStructure
 		''' </summary>
 		Public Function Clone() As Object Implements ICloneable.Clone
 			Dim newObject As New clsBriefcaseInwardGoodsMovementFolder
-			newObject.Files = Files
+			newObject.Files = Files.CloneListOrNull
 			newObject.InwardGoodsMovementIdKey = InwardGoodsMovementIdKey
 			newObject.clsCSDate_Date = CType(clsCSDate_Date.Clone, clsCSDate)
 			newObject.clsCSDate_DeliveryDate = CType(clsCSDate_DeliveryDate.Clone, clsCSDate)
