@@ -618,6 +618,7 @@ Partial Public Class CSStructure
                 .Margin_Right = Me.Margin_Right
                 .Margin_Top = Me.Margin_Top
                 .MaterialGroupIdKey = Me.MaterialGroupIdKey
+                .ProducerIdKey = Me.ProducerIdKey
 
                 .Padding = Me.Padding
                 .Padding_Bottom = Me.Padding_Bottom
