@@ -75,6 +75,7 @@ Partial Public Class CSStructure
         Public Shared Function getSqlBlockCompleteJoinString(prefix As String, tmpSourceIdField As String, getSaveInfo As Boolean) As String
             Dim tmpStr As New System.Text.StringBuilder
 
+            tmpStr.Append("LEFT JOIN D_VoIPTelefonKonfigurationTasten AS " & prefix & " ON " & tmpSourceIdField & " = " & prefix & ".VTelKonT_IdKey AND " & prefix & ".LoeschDat IS NULL ")
             tmpStr.Append(getSqlBlockJoinString(prefix, getSaveInfo))
 
             Return tmpStr.ToString
