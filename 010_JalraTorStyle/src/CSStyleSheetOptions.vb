@@ -254,9 +254,10 @@ Partial Public Class StyleSheetOptions
                 End Try
 
                 Dim b As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
-                Dim s As System.IO.Stream = File.Open(StylePfad, FileMode.Open)
-                rtn = DirectCast(b.Deserialize(s), StyleSheetOptions)
-                s.Close()
+                Using s As System.IO.Stream = File.Open(StylePfad, FileMode.Open)
+                    rtn = DirectCast(b.Deserialize(s), StyleSheetOptions)
+                    s.Close()
+                End Using
 
                 Return rtn
             Else
@@ -276,9 +277,10 @@ Partial Public Class StyleSheetOptions
         End If
 
         Dim b As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
-        Dim s As System.IO.Stream = File.Create(StylePath)
-        b.Serialize(s, Style)
-        s.Close()
+        Using s As System.IO.Stream = File.Create(StylePath)
+            b.Serialize(s, Style)
+            s.Close()
+        End Using
     End Sub
 
 End Class
