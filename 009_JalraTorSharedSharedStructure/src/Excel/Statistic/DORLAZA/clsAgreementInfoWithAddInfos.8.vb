@@ -315,17 +315,19 @@ Namespace Excel.Statistic.DORLAZA
                     ' Works on a copy of the list and assigns it back through the property setter,
                     ' which also clears the cached Agent1 lists so they are filtered again.
                     _NewAgreementMovements = Me.ListAppendAgreementMovements.CloneListOrNull
-                    For Each Movement In value
-                        ' Every entry of value is matched against the same key. If several are
-                        ' passed, the first unmatched one is added and the later ones update that
-                        ' new entry, so the last value wins. The branch for an empty list below
-                        ' adds all of them instead.
-                        Dim _Filtered = (From x In _NewAgreementMovements
+                    ' Every entry of value is matched against the same key, the getter's filter.
+                    ' Each entry is paired with the match at the same position, in the order the
+                    ' getter returns them; entries beyond the matches are added.
+                    Dim _FilteredList = (From x In _NewAgreementMovements
                                          Where x.Agent_IdKey = Agent.IdKey AndAlso
                                                x.PaymentType = PaymentType AndAlso
                                                x.MainType = MainType AndAlso
                                                x.TargetAgent_IdKey = Target_Agent?.IdKey AndAlso
-                                               x.TargetAgentType = Target_Agent_Type).Select(Function(obj) obj).FirstOrDefault
+                                               x.TargetAgentType = Target_Agent_Type).Select(Function(obj) obj).ToList
+                    Dim _Index As Integer = 0
+                    For Each Movement In value
+                        Dim _Filtered = _FilteredList.ElementAtOrDefault(_Index)
+                        _Index += 1
 
                         If Not _Filtered Is Nothing Then
                             Select Case setMode

@@ -104,16 +104,19 @@ Namespace Excel.Statistic.DORLAZA
                 ' ListAppendAgreementMovements, whose setter resets both filtered caches.
                 If _ListAppendAgreementMovements IsNot Nothing AndAlso _ListAppendAgreementMovements.Count > 0 Then
                     Dim newList As List(Of clsAgreementSubProvisionPayment) = _ListAppendAgreementMovements.CloneListOrNull
-                    For Each obj In value
-                        ' Rows are matched by agent, payment type, main type and target, not by
-                        ' row identity, so every incoming row resolves to the first matching
-                        ' entry.
-                        Dim oldObj As clsAgreementSubProvisionPayment = (From bobj In newList
+                    ' Rows are matched by agent, payment type, main type and target, not by row
+                    ' identity. Each incoming row is paired with the match at the same position, in
+                    ' the order the getter returns them.
+                    Dim oldObjs As List(Of clsAgreementSubProvisionPayment) = (From bobj In newList
                                                                          Where (bobj.TargetAgent_IdKey = Target_Agent?.IdKey AndAlso bobj.TargetAgentType = Target_Agent_Type OrElse bobj.TargetAgent_IdKey Is Nothing OrElse bobj.TargetAgent_IdKey = 0) AndAlso
                                                                         bobj.Agent_IdKey = Agent.IdKey AndAlso
                                                                         bobj.PaymentType = PaymentType AndAlso
                                                                         bobj.MainType = MainType
-                                                                         Select bobj).FirstOrDefault
+                                                                         Select bobj).ToList
+                    Dim objIndex As Integer = 0
+                    For Each obj In value
+                        Dim oldObj As clsAgreementSubProvisionPayment = oldObjs.ElementAtOrDefault(objIndex)
+                        objIndex += 1
                         If oldObj IsNot Nothing Then
                             Select Case setMode
                                 Case enumSetMode.Value
@@ -128,13 +131,10 @@ Namespace Excel.Statistic.DORLAZA
                                     End If
                                 Case enumSetMode.TargetDate
                                     ' A date edit that clears the date removes the entry instead
-                                    ' of storing Nothing. If that empties the list, the pending
-                                    ' save flag is cleared again.
+                                    ' of storing Nothing.
                                     If obj.TargetDate Is Nothing Then
                                         newList.Remove(oldObj)
-                                        If _DoSave_ListAppendAgreementMovements AndAlso newList.Count = 0 Then
-                                            _DoSave_ListAppendAgreementMovements = False
-                                        End If
+                                        _DoSave_ListAppendAgreementMovements = True
                                     Else
                                         If Not Object.Equals(oldObj.TargetDate, obj.TargetDate) Then
                                             oldObj.TargetDate = obj.TargetDate
@@ -193,8 +193,7 @@ Namespace Excel.Statistic.DORLAZA
             End If
         End Sub
         ''' <summary>
-        ''' Set by the merge whenever an amount, note or date changes or an entry is added. Cleared
-        ''' only when removing by date empties the list.
+        ''' Set by the merge whenever an amount, note or date changes or an entry is added or removed.
         ''' </summary>
         Public Property DoSave_ListAppendAgreementMovements As Boolean
 
