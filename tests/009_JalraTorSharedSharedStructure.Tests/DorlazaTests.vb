@@ -265,4 +265,38 @@ Public Class DorlazaTests
         Assert.Equal(480D, c.FullSales)
     End Sub
 
+    <Fact>
+    Public Sub Advance_NothingBeforeTheFirstInterval()
+        Dim a As New clsAgreementInfoWithAddInfos With {.StartDate = #2024-03-10#, .RunTime = 12,
+            .Agent1 = New clsAgentWithAddInfos With {.AgentGroup = clsMainAgentAdditionalInfo.enumAgentGroup.CommercialAgent}}
+        Assert.Equal(12, a.GetAdvanceCalMonthByAgent1AtLastDateToTargetDate(#2024-05-01#))
+        Assert.Equal(0, a.GetAdvanceCalMonthByAgent1AtLastDateToTargetDate(#2024-02-15#))
+        Assert.Equal(0D, a.GetAdvanceByAgent1AtLastDateToTargetDate(#2024-02-15#))
+    End Sub
+
+    <Fact>
+    Public Sub OpenItems_ToPayValueWithBookedUpDateButNoAmount()
+        Dim o As New clsOpos With {.Document_Type = enumDocumentType.Bill, .SumTotal = 100D, .DunningDate_BookedUp = #2024-02-01#}
+        Assert.Equal(100D, o.GetToPayValue(#2024-03-01#))
+    End Sub
+
+    <Fact>
+    Public Sub FocusBoniStorno_EachEditedRowKeepsItsOwnEntryAndARemovalIsSaved()
+        Dim f As New clsBrockenFocusBoni With {.Agent = New clsAgentWithAddInfos With {.IdKey = 4}, .Agent_IdKey = 4}
+        f.ListAppendAgreementMovements = New List(Of clsAgreementSubProvisionPayment) From {
+            New clsAgreementSubProvisionPayment With {.Agent_IdKey = 4, .PaymentType = enumAgreementSubProvisionPaymentType.FocusBoni_Canceled, .Value = 10D, .TargetDate = #2024-01-01#},
+            New clsAgreementSubProvisionPayment With {.Agent_IdKey = 4, .PaymentType = enumAgreementSubProvisionPaymentType.FocusBoni_Canceled, .Value = 20D, .TargetDate = #2024-02-01#}}
+        Dim rows = f.ListAppendPaymentMovements_PayedFocusBoniStorno.CloneListOrNull
+        rows(0).Value = 11D
+        rows(1).Value = 21D
+        f.ListAppendPaymentMovements_PayedFocusBoniStorno = rows
+        Assert.Equal(New Decimal() {11D, 21D}, f.ListAppendAgreementMovements.Select(Function(x) x.Value).ToArray)
+
+        f.DoSave_ListAppendAgreementMovements = False
+        rows(1).TargetDate = Nothing
+        f.ListAppendPaymentMovements_PayedFocusBoniStorno_Date = rows
+        Assert.Equal(New Decimal() {11D}, f.ListAppendAgreementMovements.Select(Function(x) x.Value).ToArray)
+        Assert.True(f.DoSave_ListAppendAgreementMovements)
+    End Sub
+
 End Class

@@ -320,4 +320,35 @@ Public Class StructureTests
         Assert.Contains("HptUserKonKBn.HptUserKonKBn_HptUserIdKey", clsWorkflowUserKanban.getSqlFieldsString("HptUserKonKBn"))
     End Sub
 
+    <Fact>
+    Public Sub TableSql_JoinsUseTheirOwnTableAndKey()
+        Assert.StartsWith("LEFT JOIN B_Bilder AS Bld ON Hpt.Hpt_IdKey = Bld.Bld_HptIdKey AND ", clsMainImage.getSqlBlockCompleteJoinString("Bld", "Hpt.Hpt_IdKey", False))
+        Assert.StartsWith("LEFT JOIN D_VoIPTelefonKonfigurationTasten AS T ON K.Id = T.VTelKonT_IdKey AND ", clsVoIPKeyboardConfig.getSqlBlockCompleteJoinString("T", "K.Id", False))
+        Assert.Contains("HptAktDat_EIdKey = Ev.E_IdKey ", clsEvent.getSqlBlockFieldsString("Ev", False, False, False, False, False, False))
+        Dim doc = clsDocument.getSqlBlockJoinString("Bel", "x", enumAddressIdentifier.None, False, True, True, False)
+        Assert.Contains("ON Bel.Bel_ShopGesehenVonHptUserIdKey = BelShopGesehenVon.Hpt_IdKey", doc)
+        Assert.Contains("ON Bel.Bel_NeuComIdKey = BelCom.", doc)
+    End Sub
+
+    <Fact>
+    Public Sub Copies_AgentSettingsKeepCommissionAndWorkingHours()
+        Dim info As New clsMainAgentAdditionalInfo With {.TeamLeader_CancelationPercent = 5D, .ELTADEX_Boni_Month = 50D}
+        Dim copy = DirectCast(info.Clone, clsMainAgentAdditionalInfo)
+        Assert.Equal(5D, copy.TeamLeader_CancelationPercent)
+        Assert.Equal(50D, copy.ELTADEX_Boni_Month)
+        Dim work As New clsMainUserEmploymentInfo
+        work.clsWorkingHours_Monday.TimeFrom = "08:00"
+        Assert.Equal("08:00", DirectCast(work.Clone, clsMainUserEmploymentInfo).clsWorkingHours_Monday.TimeFrom)
+    End Sub
+
+    <Fact>
+    Public Sub Dashboard_DeliveryAndOrderInfoOrderByDocumentDate()
+        Dim older As New Dashboard.clsDashboardItemDeliveryInfo With {.Document_Date = #2024-01-01#}
+        Dim newer As New Dashboard.clsDashboardItemDeliveryInfo With {.Document_Date = #2024-02-01#}
+        Assert.True(older.IsLower(newer))
+        Assert.True(newer.IsUpper(older))
+        Dim firstOrder As New Dashboard.clsDashboardItemOrderInfo With {.Document_Date = #2024-01-01#}
+        Assert.True(firstOrder.IsLower(New Dashboard.clsDashboardItemOrderInfo With {.Document_Date = #2024-02-01#}))
+    End Sub
+
 End Class
