@@ -62,6 +62,7 @@ Public NotInheritable Class SmtpTestServer
             Loop
         Catch ex As SocketException
         Catch ex As ObjectDisposedException
+        Catch ex As InvalidOperationException ' stopped before the loop began to listen
         End Try
     End Sub
 
