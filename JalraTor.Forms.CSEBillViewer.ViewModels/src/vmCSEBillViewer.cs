@@ -93,46 +93,46 @@ namespace JalraTor.Forms.CSEBillViewer.ViewModels
                     if (_BackgroundImageSource == null)
                     {
                         System.Windows.Media.GeometryGroup elementGeometryGroup = new System.Windows.Media.GeometryGroup();
-                        System.Windows.Media.GeometryGroup oGeometry1 = new System.Windows.Media.GeometryGroup();
-                        System.Windows.Media.GeometryGroup oGeometry3 = new System.Windows.Media.GeometryGroup();
+                        System.Windows.Media.GeometryGroup oGeometryC = new System.Windows.Media.GeometryGroup();
+                        System.Windows.Media.GeometryGroup oCStem = new System.Windows.Media.GeometryGroup();
 
                         // C
-                        System.Windows.Media.GeometryGroup oGeometry5 = new System.Windows.Media.GeometryGroup();
-                        System.Windows.Media.GeometryGroup oGeometry6 = new System.Windows.Media.GeometryGroup();
+                        System.Windows.Media.GeometryGroup oCTail = new System.Windows.Media.GeometryGroup();
+                        System.Windows.Media.GeometryGroup oCBar = new System.Windows.Media.GeometryGroup();
 
                         // S
-                        System.Windows.Media.GeometryGroup oGeometry7 = new System.Windows.Media.GeometryGroup();
-                        System.Windows.Media.GeometryGroup oGeometry8 = new System.Windows.Media.GeometryGroup();
-                        System.Windows.Media.GeometryGroup oGeometry9 = new System.Windows.Media.GeometryGroup();
+                        System.Windows.Media.GeometryGroup oSStem = new System.Windows.Media.GeometryGroup();
+                        System.Windows.Media.GeometryGroup oSTail = new System.Windows.Media.GeometryGroup();
+                        System.Windows.Media.GeometryGroup oSBar = new System.Windows.Media.GeometryGroup();
 
 
                         // C
-                        oGeometry3.Children.Add(new System.Windows.Media.RectangleGeometry(new System.Windows.Rect(130, 55, 40, 180), 0, 0, new System.Windows.Media.SkewTransform(0, 20, 15, 27)));
-                        oGeometry5.Children.Add(new System.Windows.Media.RectangleGeometry(new System.Windows.Rect(210, 193, 40, 40), 0, 0, new System.Windows.Media.SkewTransform(0, 20, 15, 27)));
-                        oGeometry6.Children.Add(new System.Windows.Media.RectangleGeometry(new System.Windows.Rect(170, 55, 80, 40), 0, 0, new System.Windows.Media.SkewTransform(0, 20, 15, 27)));
+                        oCStem.Children.Add(new System.Windows.Media.RectangleGeometry(new System.Windows.Rect(130, 55, 40, 180), 0, 0, new System.Windows.Media.SkewTransform(0, 20, 15, 27)));
+                        oCTail.Children.Add(new System.Windows.Media.RectangleGeometry(new System.Windows.Rect(210, 193, 40, 40), 0, 0, new System.Windows.Media.SkewTransform(0, 20, 15, 27)));
+                        oCBar.Children.Add(new System.Windows.Media.RectangleGeometry(new System.Windows.Rect(170, 55, 80, 40), 0, 0, new System.Windows.Media.SkewTransform(0, 20, 15, 27)));
 
                         // S
-                        oGeometry7.Children.Add(new System.Windows.Media.RectangleGeometry(new System.Windows.Rect(330, 225, 40, 180), 0, 0, new System.Windows.Media.SkewTransform(0, -20, 15, 27)));
-                        oGeometry8.Children.Add(new System.Windows.Media.RectangleGeometry(new System.Windows.Rect(250, 225, 40, 40), 0, 0, new System.Windows.Media.SkewTransform(0, -20, 15, 27)));
-                        oGeometry9.Children.Add(new System.Windows.Media.RectangleGeometry(new System.Windows.Rect(250, 365, 80, 40), 0, 0, new System.Windows.Media.SkewTransform(0, -20, 15, 27)));
+                        oSStem.Children.Add(new System.Windows.Media.RectangleGeometry(new System.Windows.Rect(330, 225, 40, 180), 0, 0, new System.Windows.Media.SkewTransform(0, -20, 15, 27)));
+                        oSTail.Children.Add(new System.Windows.Media.RectangleGeometry(new System.Windows.Rect(250, 225, 40, 40), 0, 0, new System.Windows.Media.SkewTransform(0, -20, 15, 27)));
+                        oSBar.Children.Add(new System.Windows.Media.RectangleGeometry(new System.Windows.Rect(250, 365, 80, 40), 0, 0, new System.Windows.Media.SkewTransform(0, -20, 15, 27)));
 
                         // Combine S
-                        System.Windows.Media.GeometryGroup oSblack = new System.Windows.Media.GeometryGroup();
-                        oSblack.Children.Add(oGeometry7);
-                        oSblack.Children.Add(oGeometry8);
-                        oSblack.Children.Add(oGeometry9);
-                        oGeometry1.Children.Add(oGeometry3); // C
-                        oGeometry1.Children.Add(oGeometry5); // C
-                        oGeometry1.Children.Add(oGeometry6); // C
-                        elementGeometryGroup.Children.Add(oGeometry1);
-                        elementGeometryGroup.Children.Add(oSblack);
+                        System.Windows.Media.GeometryGroup oGeometryS = new System.Windows.Media.GeometryGroup();
+                        oGeometryS.Children.Add(oSStem);
+                        oGeometryS.Children.Add(oSTail);
+                        oGeometryS.Children.Add(oSBar);
+                        oGeometryC.Children.Add(oCStem); // C
+                        oGeometryC.Children.Add(oCTail); // C
+                        oGeometryC.Children.Add(oCBar); // C
+                        elementGeometryGroup.Children.Add(oGeometryC);
+                        elementGeometryGroup.Children.Add(oGeometryS);
 
                         System.Windows.Media.GeometryDrawing gBlack = new System.Windows.Media.GeometryDrawing();
-                        gBlack.Geometry = oGeometry1;
+                        gBlack.Geometry = oGeometryC;
                         gBlack.Brush = new System.Windows.Media.SolidColorBrush(System.Windows.Media.Colors.Black);
 
                         System.Windows.Media.GeometryDrawing gOrange = new System.Windows.Media.GeometryDrawing();
-                        gOrange.Geometry = oSblack;
+                        gOrange.Geometry = oGeometryS;
                         // The orange geometry is added after the black one, so it is drawn on top
                         // where they overlap.
                         gOrange.Brush = new System.Windows.Media.SolidColorBrush(System.Windows.Media.Color.FromArgb(255, 253, 137, 31));
@@ -153,46 +153,46 @@ namespace JalraTor.Forms.CSEBillViewer.ViewModels
                     if (_BackgroundImageSource == null)
                     {
                         System.Windows.Media.GeometryGroup elementGeometryGroup = new System.Windows.Media.GeometryGroup();
-                        System.Windows.Media.GeometryGroup oGeometry1 = new System.Windows.Media.GeometryGroup();
-                        System.Windows.Media.GeometryGroup oGeometry3 = new System.Windows.Media.GeometryGroup();
+                        System.Windows.Media.GeometryGroup oGeometryC = new System.Windows.Media.GeometryGroup();
+                        System.Windows.Media.GeometryGroup oCStem = new System.Windows.Media.GeometryGroup();
 
                         // C
-                        System.Windows.Media.GeometryGroup oGeometry5 = new System.Windows.Media.GeometryGroup();
-                        System.Windows.Media.GeometryGroup oGeometry6 = new System.Windows.Media.GeometryGroup();
+                        System.Windows.Media.GeometryGroup oCTail = new System.Windows.Media.GeometryGroup();
+                        System.Windows.Media.GeometryGroup oCBar = new System.Windows.Media.GeometryGroup();
 
                         // S
-                        System.Windows.Media.GeometryGroup oGeometry7 = new System.Windows.Media.GeometryGroup();
-                        System.Windows.Media.GeometryGroup oGeometry8 = new System.Windows.Media.GeometryGroup();
-                        System.Windows.Media.GeometryGroup oGeometry9 = new System.Windows.Media.GeometryGroup();
+                        System.Windows.Media.GeometryGroup oSStem = new System.Windows.Media.GeometryGroup();
+                        System.Windows.Media.GeometryGroup oSTail = new System.Windows.Media.GeometryGroup();
+                        System.Windows.Media.GeometryGroup oSBar = new System.Windows.Media.GeometryGroup();
 
 
                         // C
-                        oGeometry3.Children.Add(new System.Windows.Media.RectangleGeometry(new System.Windows.Rect(130, 55, 40, 180), 0, 0, new System.Windows.Media.SkewTransform(0, 20, 15, 27)));
-                        oGeometry5.Children.Add(new System.Windows.Media.RectangleGeometry(new System.Windows.Rect(210, 193, 40, 40), 0, 0, new System.Windows.Media.SkewTransform(0, 20, 15, 27)));
-                        oGeometry6.Children.Add(new System.Windows.Media.RectangleGeometry(new System.Windows.Rect(170, 55, 80, 40), 0, 0, new System.Windows.Media.SkewTransform(0, 20, 15, 27)));
+                        oCStem.Children.Add(new System.Windows.Media.RectangleGeometry(new System.Windows.Rect(130, 55, 40, 180), 0, 0, new System.Windows.Media.SkewTransform(0, 20, 15, 27)));
+                        oCTail.Children.Add(new System.Windows.Media.RectangleGeometry(new System.Windows.Rect(210, 193, 40, 40), 0, 0, new System.Windows.Media.SkewTransform(0, 20, 15, 27)));
+                        oCBar.Children.Add(new System.Windows.Media.RectangleGeometry(new System.Windows.Rect(170, 55, 80, 40), 0, 0, new System.Windows.Media.SkewTransform(0, 20, 15, 27)));
 
                         // S
-                        oGeometry7.Children.Add(new System.Windows.Media.RectangleGeometry(new System.Windows.Rect(330, 225, 40, 180), 0, 0, new System.Windows.Media.SkewTransform(0, -20, 15, 27)));
-                        oGeometry8.Children.Add(new System.Windows.Media.RectangleGeometry(new System.Windows.Rect(250, 225, 40, 40), 0, 0, new System.Windows.Media.SkewTransform(0, -20, 15, 27)));
-                        oGeometry9.Children.Add(new System.Windows.Media.RectangleGeometry(new System.Windows.Rect(250, 365, 80, 40), 0, 0, new System.Windows.Media.SkewTransform(0, -20, 15, 27)));
+                        oSStem.Children.Add(new System.Windows.Media.RectangleGeometry(new System.Windows.Rect(330, 225, 40, 180), 0, 0, new System.Windows.Media.SkewTransform(0, -20, 15, 27)));
+                        oSTail.Children.Add(new System.Windows.Media.RectangleGeometry(new System.Windows.Rect(250, 225, 40, 40), 0, 0, new System.Windows.Media.SkewTransform(0, -20, 15, 27)));
+                        oSBar.Children.Add(new System.Windows.Media.RectangleGeometry(new System.Windows.Rect(250, 365, 80, 40), 0, 0, new System.Windows.Media.SkewTransform(0, -20, 15, 27)));
 
                         // Combine S
-                        System.Windows.Media.GeometryGroup oSblack = new System.Windows.Media.GeometryGroup();
-                        oSblack.Children.Add(oGeometry7);
-                        oSblack.Children.Add(oGeometry8);
-                        oSblack.Children.Add(oGeometry9);
-                        oGeometry1.Children.Add(oGeometry3); // C
-                        oGeometry1.Children.Add(oGeometry5); // C
-                        oGeometry1.Children.Add(oGeometry6); // C
-                        elementGeometryGroup.Children.Add(oGeometry1);
-                        elementGeometryGroup.Children.Add(oSblack);
+                        System.Windows.Media.GeometryGroup oGeometryS = new System.Windows.Media.GeometryGroup();
+                        oGeometryS.Children.Add(oSStem);
+                        oGeometryS.Children.Add(oSTail);
+                        oGeometryS.Children.Add(oSBar);
+                        oGeometryC.Children.Add(oCStem); // C
+                        oGeometryC.Children.Add(oCTail); // C
+                        oGeometryC.Children.Add(oCBar); // C
+                        elementGeometryGroup.Children.Add(oGeometryC);
+                        elementGeometryGroup.Children.Add(oGeometryS);
 
                         System.Windows.Media.GeometryDrawing gBlack = new System.Windows.Media.GeometryDrawing();
-                        gBlack.Geometry = oGeometry1;
+                        gBlack.Geometry = oGeometryC;
                         gBlack.Brush = new System.Windows.Media.SolidColorBrush(System.Windows.Media.Colors.Black);
 
                         System.Windows.Media.GeometryDrawing gOrange = new System.Windows.Media.GeometryDrawing();
-                        gOrange.Geometry = oSblack;
+                        gOrange.Geometry = oGeometryS;
                         gOrange.Brush = new System.Windows.Media.SolidColorBrush(System.Windows.Media.Color.FromArgb(255, 253, 137, 31));
 
                         System.Windows.Media.DrawingGroup groupDrawing = new System.Windows.Media.DrawingGroup();
@@ -386,7 +386,7 @@ namespace JalraTor.Forms.CSEBillViewer.ViewModels
 
         // memberswhat to display
         private bool _IsStandalone = true;
-        private string _tmpFilePath = string.Empty;
+        private string _FilePathToLoad = string.Empty;
         private byte[] _FileContent = null;
         private bool _DocumentLoaded = false;
         private bool _IsPdf = false;
@@ -411,10 +411,10 @@ namespace JalraTor.Forms.CSEBillViewer.ViewModels
         private System.Windows.Media.ImageSource _BackgroundImageSource = null;
 
         // konstruktor
-        public vmCSEBillViewer(string tmpFilePath)
+        public vmCSEBillViewer(string filePath)
         {
             // Stored only; CheckLoadableContent reads it later.
-            _tmpFilePath = tmpFilePath;
+            _FilePathToLoad = filePath;
             Init();
             CurrentWidth = "400";
         }
@@ -432,20 +432,20 @@ namespace JalraTor.Forms.CSEBillViewer.ViewModels
         {
             try
             {
-                if (!string.IsNullOrEmpty(_tmpFilePath))
+                if (!string.IsNullOrEmpty(_FilePathToLoad))
                 {
                     wv2Visible = true;
-                    FileInfo oInfo = new FileInfo(_tmpFilePath);
+                    FileInfo oInfo = new FileInfo(_FilePathToLoad);
                     _DocumentLoaded = false;
                     if (oInfo.Extension.ToLower() == ".xml")
                     {
                         //  xml
-                        CurrentFilePath = _tmpFilePath;
-                        ExtractedXmlPath = _tmpFilePath;
+                        CurrentFilePath = _FilePathToLoad;
+                        ExtractedXmlPath = _FilePathToLoad;
                         // PerformTransformation completes before this returns. IsPdf and
                         // DisplayAllButtons are therefore raised after DocumentLoaded became true,
                         // and bindings re-read them with the loaded state. Keep this order.
-                        PerformTransformation(_tmpFilePath, AppDomain.CurrentDomain.BaseDirectory + @"\xsl\xrechnung-html.xsl");
+                        PerformTransformation(_FilePathToLoad, AppDomain.CurrentDomain.BaseDirectory + @"\xsl\xrechnung-html.xsl");
                         //pdf oder html button ausblenden
                         IsPdf = false;
                         DisplayAllButtons = true;
@@ -453,12 +453,12 @@ namespace JalraTor.Forms.CSEBillViewer.ViewModels
                     else
                     {
                         // original verison
-                        CurrentFilePath = _tmpFilePath;
+                        CurrentFilePath = _FilePathToLoad;
                         // Cleared first so a PDF without invoice data leaves no XML path from an
                         // earlier file.
                         ExtractedXmlPath = string.Empty;
                         // extract xml from pdf               
-                        string filePath = ExtractXmlFromPDF(_tmpFilePath);
+                        string filePath = ExtractXmlFromPDF(_FilePathToLoad);
                         if (!string.IsNullOrEmpty(filePath))
                         {
                             PerformTransformation(filePath, AppDomain.CurrentDomain.BaseDirectory + @"\xsl\xrechnung-html.xsl");
@@ -473,7 +473,7 @@ namespace JalraTor.Forms.CSEBillViewer.ViewModels
                         IsPdf = true;
                     }
                     // Cleared so a second call does not load the same file again.
-                    _tmpFilePath = "";
+                    _FilePathToLoad = "";
                 }
                 else if (_FileContent != null)
                 {
@@ -547,9 +547,9 @@ namespace JalraTor.Forms.CSEBillViewer.ViewModels
                 // before the file name.
                 proc.FileName = AppDomain.CurrentDomain.BaseDirectory + @"CSEBillViewer.exe";
                 proc.Arguments = "/RemoveContext";
-                System.Diagnostics.Process oP = System.Diagnostics.Process.Start(proc);
+                System.Diagnostics.Process oProcess = System.Diagnostics.Process.Start(proc);
                 // Waits for the elevated process so the registry check below sees its result.
-                oP.WaitForExit();
+                oProcess.WaitForExit();
                 CheckContextMenuEntry();
             }
             catch (Exception ex)
@@ -601,8 +601,8 @@ namespace JalraTor.Forms.CSEBillViewer.ViewModels
                 proc.WorkingDirectory = Environment.CurrentDirectory;
                 proc.FileName = AppDomain.CurrentDomain.BaseDirectory + @"CSEBillViewer.exe";
                 proc.Arguments = "/InstallContext";
-                System.Diagnostics.Process oP = System.Diagnostics.Process.Start(proc);
-                oP.WaitForExit();
+                System.Diagnostics.Process oProcess = System.Diagnostics.Process.Start(proc);
+                oProcess.WaitForExit();
                 CheckContextMenuEntry();
             }
             catch (Exception ex)
@@ -784,7 +784,6 @@ namespace JalraTor.Forms.CSEBillViewer.ViewModels
         /// </summary>
         private string WriteFileToDisk(byte[] FileContent)
         {
-            string returnValue = string.Empty;
             string fileName = Guid.NewGuid().ToString() + ".xml";
             string savePath = string.Empty;
             savePath = AppDomain.CurrentDomain.BaseDirectory + @"\Temp";
@@ -793,8 +792,7 @@ namespace JalraTor.Forms.CSEBillViewer.ViewModels
                 Directory.CreateDirectory(savePath);
             }
             File.WriteAllBytes(savePath + @"\" + fileName, FileContent);
-            returnValue = savePath + @"\" + fileName;
-            return returnValue;
+            return savePath + @"\" + fileName;
         }
 
         /// <summary>
@@ -879,7 +877,7 @@ namespace JalraTor.Forms.CSEBillViewer.ViewModels
                     _transformer.ApplyTemplates(input, _serializer);
 
                     ms.Position = 0;
-                    string HtmlOutput = new StreamReader(ms).ReadToEnd();
+                    string IntermediateXml = new StreamReader(ms).ReadToEnd();
 
                     _compiler = _processor.NewXsltCompiler();
                     _compiler.BaseUri = new Uri(xsltPathfinal);
@@ -889,7 +887,7 @@ namespace JalraTor.Forms.CSEBillViewer.ViewModels
 
                     // The intermediate result is parsed by the same builder, so its base URI is
                     // still the original input file.
-                    input = _builder.Build(new StringReader(HtmlOutput));                   
+                    input = _builder.Build(new StringReader(IntermediateXml));                   
                     _transformer.GlobalContextItem = input;
 
                     var msfinal = new MemoryStream();

@@ -8,7 +8,7 @@ Public Class StartTests
     Private Shared ReadOnly Folder As String = IO.Path.GetDirectoryName(GetType(StartTests).Assembly.Location)
 
     <Fact>
-    Public Sub Job1_MainWindowShowsTheMenuInGerman()
+    Public Sub MainWindowShowsTheMenuInGerman()
         Program.Init(Folder)
         Assert.Equal("Ok", CSLanguageInit.CSlanguage.btn_MessageBox_OK.Normal.Text)
         Assert.Same(CSLanguageInit.CSlanguage, CsSharedFunctionLanguageInit.CsSharedFunctionLanguage.MeLanguage)
@@ -24,7 +24,7 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub Job2_ErrorDialogShowsTheReportAndSendsIt()
+    Public Sub ErrorDialogShowsTheReportAndSendsIt()
         Program.Init(Folder)
         Dim Failure As Exception
         Try
