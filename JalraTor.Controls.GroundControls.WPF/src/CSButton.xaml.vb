@@ -57,13 +57,13 @@ Partial Public Class CSButton
     ''' </summary>
     Public ReadOnly Property CSButtonDataContext As CSButtonDataContext
         Get
-            Dim _dc As CSButtonDataContext = Nothing
+            Dim ButtonDataContext As CSButtonDataContext = Nothing
 
-            Dim _result As Object = TryFindResource("dat")
-            If _result IsNot Nothing AndAlso TypeOf _result Is CSButtonDataContext Then
-                _dc = _result
+            Dim FoundResource As Object = TryFindResource("dat")
+            If FoundResource IsNot Nothing AndAlso TypeOf FoundResource Is CSButtonDataContext Then
+                ButtonDataContext = FoundResource
             End If
-            CSButtonDataContext = _dc
+            CSButtonDataContext = ButtonDataContext
 
         End Get
     End Property
@@ -160,22 +160,22 @@ Partial Public Class CSButton
     ''' </summary>
     Private Shared Sub Property_Changed(d As DependencyObject, e As DependencyPropertyChangedEventArgs)
         If TypeOf d Is CSButton Then
-            Dim _cs As CSButton = CType(d, CSButton)
+            Dim ChangedButton As CSButton = CType(d, CSButton)
 
-            Dim _dc As CSButtonDataContext = _cs.CSButtonDataContext
-            If _dc Is Nothing Then
+            Dim ButtonDataContext As CSButtonDataContext = ChangedButton.CSButtonDataContext
+            If ButtonDataContext Is Nothing Then
                 Exit Sub
             Else
-                _dc.ButtonArt = _cs.ButtonArt
-                _dc.ExistingRecords = _cs.ExistingRecords
-                _dc.ButtonOptionActiveClick = _cs.ButtonOptionActiveClick
-                _dc.Text = _cs.Text
-                _dc.ExistingRecordsShow = _cs.ExistingRecordsShow
+                ButtonDataContext.ButtonArt = ChangedButton.ButtonArt
+                ButtonDataContext.ExistingRecords = ChangedButton.ExistingRecords
+                ButtonDataContext.ButtonOptionActiveClick = ChangedButton.ButtonOptionActiveClick
+                ButtonDataContext.Text = ChangedButton.Text
+                ButtonDataContext.ExistingRecordsShow = ChangedButton.ExistingRecordsShow
 
-                _dc.CsToolTip = _cs.CsToolTip
+                ButtonDataContext.CsToolTip = ChangedButton.CsToolTip
 
-                _dc.CsLanguage = _cs.CsLanguage
-                _dc.LanguageAlternative = _cs.LanguageAlternative
+                ButtonDataContext.CsLanguage = ChangedButton.CsLanguage
+                ButtonDataContext.LanguageAlternative = ChangedButton.LanguageAlternative
 
             End If
 

@@ -70,9 +70,9 @@ Public Class CSCalendar
     ''' </summary>
     Private Shared Sub VisibleDate_Changed(d As System.Windows.DependencyObject, e As System.Windows.DependencyPropertyChangedEventArgs)
         If TypeOf d Is CSCalendar Then
-            Dim ld As CSCalendar = CType(d, CSCalendar)
+            Dim Calendar As CSCalendar = CType(d, CSCalendar)
 
-            Call CSCalendar.ChangeDisplayInfo(ld)
+            Call CSCalendar.ChangeDisplayInfo(Calendar)
         End If
     End Sub
 
@@ -258,7 +258,6 @@ Public Class CSCalendar
                 ' shows the year just left.
                 Me.DisplayDecade = Me.DisplayYear - Me.DisplayYear Mod 10
             Case Else
-                Dim MondAndNew As Boolean = False
                 If DoMoveRight = True Then
                     ' Wraps December to January of the next year. The branch below wraps
                     ' January to December of the previous year.
@@ -341,9 +340,9 @@ Public Class CSCalendar
 
     Private Shared Sub ChangedDisplayMode(d As System.Windows.DependencyObject, e As System.Windows.DependencyPropertyChangedEventArgs)
         If TypeOf d Is CSCalendar Then
-            Dim ld As CSCalendar = CType(d, CSCalendar)
+            Dim Calendar As CSCalendar = CType(d, CSCalendar)
 
-            Call CSCalendar.ChangeDisplayInfo(ld)
+            Call CSCalendar.ChangeDisplayInfo(Calendar)
         End If
     End Sub
 
@@ -351,12 +350,12 @@ Public Class CSCalendar
     ''' Rebuilds only the collection that belongs to the current mode. The other two collections
     ''' keep their last contents until their mode is shown again.
     ''' </summary>
-    Private Shared Sub ChangeDisplayInfo(ld As CSCalendar)
-        If ld.IsChangingDisplayInfos = False Then
-            Select Case ld.DisplayMode
+    Private Shared Sub ChangeDisplayInfo(Calendar As CSCalendar)
+        If Calendar.IsChangingDisplayInfos = False Then
+            Select Case Calendar.DisplayMode
                 Case enumCSCalendarDisplayMode.Decade
                     ' For DisplayDecade 2020 the header reads "2020 - 2029".
-                    ld.DisplayHeader = CStr(ld.DisplayDecade) & " - " & CStr(ld.DisplayDecade + 9)
+                    Calendar.DisplayHeader = CStr(Calendar.DisplayDecade) & " - " & CStr(Calendar.DisplayDecade + 9)
 
                     Dim MyStartYear, MyEndYear, MyActualYear As Integer
                     Dim MyActualItems As ObjectModel.ObservableCollection(Of vcCalendarSelectItem)
@@ -366,8 +365,8 @@ Public Class CSCalendar
                     ' Sixteen cells, three years before the decade and three after, for
                     ' example 2017 to 2032 for 2020. New Date throws if a year falls outside 1
                     ' to 9999.
-                    MyStartYear = ld.DisplayDecade - 3
-                    MyEndYear = ld.DisplayDecade + 12
+                    MyStartYear = Calendar.DisplayDecade - 3
+                    MyEndYear = Calendar.DisplayDecade + 12
 
                     For MyActualYear = MyStartYear To MyEndYear
                         Dim MyItem As New vcCalendarSelectItem
@@ -380,11 +379,11 @@ Public Class CSCalendar
                         MyActualItems.Add(MyItem)
                     Next
 
-                    ld.DisplayItemsYear = MyActualItems
+                    Calendar.DisplayItemsYear = MyActualItems
                 Case enumCSCalendarDisplayMode.Year
                     ' The Integer year is converted to String by the implicit conversion of
                     ' the assignment.
-                    ld.DisplayHeader = ld.DisplayYear
+                    Calendar.DisplayHeader = Calendar.DisplayYear
 
                     Dim MyActualMonth As Integer
                     Dim MyActualItems As ObjectModel.ObservableCollection(Of vcCalendarSelectItem)
@@ -399,9 +398,9 @@ Public Class CSCalendar
                         Dim MyDate As Date
 
                         If MyActualMonth <= 12 Then
-                            MyDate = New Date(ld.DisplayYear, MyActualMonth, 1)
+                            MyDate = New Date(Calendar.DisplayYear, MyActualMonth, 1)
                         Else
-                            MyDate = New Date(ld.DisplayYear + 1, MyActualMonth - 12, 1)
+                            MyDate = New Date(Calendar.DisplayYear + 1, MyActualMonth - 12, 1)
                         End If
 
                         MyItem.DisplayText = Ci.DateTimeFormat.GetAbbreviatedMonthName(MyDate.Month)
@@ -412,17 +411,17 @@ Public Class CSCalendar
                         MyActualItems.Add(MyItem)
                     Next
 
-                    ld.DisplayItemsMonth = MyActualItems
+                    Calendar.DisplayItemsMonth = MyActualItems
                 Case Else
                     ' Outside month 1 to 12 or year 1951 to 9998, nothing is rebuilt, and the
                     ' previous header, weeks and days stay visible. The upper bound keeps
                     ' AddMonths and AddDays below the largest valid Date.
-                    If ld.DisplayMonth >= 1 And ld.DisplayMonth <= 12 And ld.DisplayYear > 1950 And ld.DisplayYear < 9999 Then
-                        ld.DisplayHeader = System.Globalization.CultureInfo.GetCultureInfo("de-de").DateTimeFormat.GetMonthName(ld.DisplayMonth) & " " & CStr(ld.DisplayYear)
+                    If Calendar.DisplayMonth >= 1 And Calendar.DisplayMonth <= 12 And Calendar.DisplayYear > 1950 And Calendar.DisplayYear < 9999 Then
+                        Calendar.DisplayHeader = System.Globalization.CultureInfo.GetCultureInfo("de-de").DateTimeFormat.GetMonthName(Calendar.DisplayMonth) & " " & CStr(Calendar.DisplayYear)
 
-                        Dim FirstDate As New Date(ld.DisplayYear, ld.DisplayMonth, 1)
+                        Dim FirstDate As New Date(Calendar.DisplayYear, Calendar.DisplayMonth, 1)
 
-                        Dim LastDate As Date = New Date(ld.DisplayYear, ld.DisplayMonth, 1)
+                        Dim LastDate As Date = New Date(Calendar.DisplayYear, Calendar.DisplayMonth, 1)
                         LastDate = LastDate.AddMonths(1)
                         LastDate = LastDate.AddDays(-1)
 
@@ -443,12 +442,12 @@ Public Class CSCalendar
 
                         ' Each row takes its week number from its own Monday: offsets 0, 7,
                         ' ..., 35. The result is stored as text in a String property.
-                        ld.DisplayWeek1 = JalraTor.[Shared].SharedFunction.Calendar.[Date].mdlDate.GetWeekOfYear(FirstDate.AddDays(0)).Week
-                        ld.DisplayWeek2 = JalraTor.[Shared].SharedFunction.Calendar.[Date].mdlDate.GetWeekOfYear(FirstDate.AddDays(7)).Week
-                        ld.DisplayWeek3 = JalraTor.[Shared].SharedFunction.Calendar.[Date].mdlDate.GetWeekOfYear(FirstDate.AddDays(14)).Week
-                        ld.DisplayWeek4 = JalraTor.[Shared].SharedFunction.Calendar.[Date].mdlDate.GetWeekOfYear(FirstDate.AddDays(21)).Week
-                        ld.DisplayWeek5 = JalraTor.[Shared].SharedFunction.Calendar.[Date].mdlDate.GetWeekOfYear(FirstDate.AddDays(28)).Week
-                        ld.DisplayWeek6 = JalraTor.[Shared].SharedFunction.Calendar.[Date].mdlDate.GetWeekOfYear(FirstDate.AddDays(35)).Week
+                        Calendar.DisplayWeek1 = JalraTor.[Shared].SharedFunction.Calendar.[Date].mdlDate.GetWeekOfYear(FirstDate.AddDays(0)).Week
+                        Calendar.DisplayWeek2 = JalraTor.[Shared].SharedFunction.Calendar.[Date].mdlDate.GetWeekOfYear(FirstDate.AddDays(7)).Week
+                        Calendar.DisplayWeek3 = JalraTor.[Shared].SharedFunction.Calendar.[Date].mdlDate.GetWeekOfYear(FirstDate.AddDays(14)).Week
+                        Calendar.DisplayWeek4 = JalraTor.[Shared].SharedFunction.Calendar.[Date].mdlDate.GetWeekOfYear(FirstDate.AddDays(21)).Week
+                        Calendar.DisplayWeek5 = JalraTor.[Shared].SharedFunction.Calendar.[Date].mdlDate.GetWeekOfYear(FirstDate.AddDays(28)).Week
+                        Calendar.DisplayWeek6 = JalraTor.[Shared].SharedFunction.Calendar.[Date].mdlDate.GetWeekOfYear(FirstDate.AddDays(35)).Week
 
                         MyActualItems = New ObjectModel.ObservableCollection(Of vcCalendarSelectItem)
 
@@ -459,13 +458,13 @@ Public Class CSCalendar
                                               .ItemType = enumCSCalendarDisplayMode.Month,
                                               .TargetDate = MyActualDay,
                                               .IsCurrentDate = (MyActualDay.Date = Now.Date),
-                                              .IsVisibleDate = ld.VisibleDate.Contains(MyActualDay.Date)
+                                              .IsVisibleDate = Calendar.VisibleDate.Contains(MyActualDay.Date)
                                               })
 
                             MyActualDay = MyActualDay.AddDays(1)
                         End While
 
-                        ld.DisplayItems = MyActualItems
+                        Calendar.DisplayItems = MyActualItems
 
                     End If
             End Select

@@ -42,9 +42,9 @@ Partial Public Class CSColorPicker
 #Region "Private Methods"
     Private Shared Sub ColorChanged(sender As DependencyObject, e As DependencyPropertyChangedEventArgs)
         If sender IsNot Nothing AndAlso TypeOf sender Is CSColorPicker Then
-            Dim T As CSColorPicker = CType(sender, CSColorPicker)
-            If T.Picker IsNot Nothing Then
-                T.Picker.Color = e.NewValue
+            Dim ChangedColorPicker As CSColorPicker = CType(sender, CSColorPicker)
+            If ChangedColorPicker.Picker IsNot Nothing Then
+                ChangedColorPicker.Picker.Color = e.NewValue
             End If
         End If
     End Sub

@@ -74,7 +74,6 @@ Public Class CSLabel
         Set(value As enumLabelArt)
             ' The handler does no work; change notification comes from _SetValue.
             _SetValue(LabelArtProperty, value, onChanged:=Sub()
-                                                              Dim tmp = False
                                                               ' onChanged handler can be null if not needed
                                                           End Sub)
         End Set
@@ -127,7 +126,6 @@ Public Class CSLabel
         End Get
         Set(value As Boolean)
             _SetValue(HeadlineActivProperty, value, onChanged:=Sub()
-                                                                   Dim tmp = False
                                                                    ' onChanged handler can be null if not needed
                                                                End Sub)
         End Set
@@ -142,7 +140,6 @@ Public Class CSLabel
         End Get
         Set(value As Boolean)
             _SetValue(CaptionActivProperty, value, onChanged:=Sub()
-                                                                  Dim tmp = False
                                                                   ' onChanged handler can be null if not needed
                                                               End Sub)
         End Set

@@ -19,16 +19,16 @@ Public Class CSSharedPanel
     ''' </summary>
     Public Shared Sub BackGroundActivChangedHandler(ByVal sender As DependencyObject, ByVal e As DependencyPropertyChangedEventArgs)
         If TypeOf sender Is CSPanel Then
-            Dim BP As CSPanel = CType(sender, CSPanel)
+            Dim ChangedPanel As CSPanel = CType(sender, CSPanel)
             ' SetCsStyle reads only GridArt and FunctionActiv, not BackGroundActiv, so a change
             ' here reapplies the current style.
-            BP.SetCsStyle()
+            ChangedPanel.SetCsStyle()
         ElseIf TypeOf sender Is CSStackPanel Then
-            Dim BP As CSStackPanel = CType(sender, CSStackPanel)
-            BP.SetCsStyle()
+            Dim ChangedStackPanel As CSStackPanel = CType(sender, CSStackPanel)
+            ChangedStackPanel.SetCsStyle()
         ElseIf TypeOf sender Is CSGrid Then
-            Dim BP As CSGrid = CType(sender, CSGrid)
-            BP.SetCsStyle()
+            Dim ChangedGrid As CSGrid = CType(sender, CSGrid)
+            ChangedGrid.SetCsStyle()
         End If
     End Sub
 End Class
@@ -72,7 +72,7 @@ Public Class CSPanel
     ''' Private, so iFadeBlur.IsEnabled is reachable only through the interface; it forwards to
     ''' UIElement.IsEnabled.
     ''' </summary>
-    Private Property IsEnabledAlsObject As Boolean Implements iFadeBlur.IsEnabled
+    Private Property iFadeBlur_IsEnabled As Boolean Implements iFadeBlur.IsEnabled
         Get
             Return Me.IsEnabled
         End Get
@@ -82,7 +82,7 @@ Public Class CSPanel
         End Set
     End Property
 
-    Private _FunctionActive As Boolean = False
+    Private _FunctionActiv As Boolean = False
     ''' <summary>
     ''' Schaltet vom Non-Active in den Active Zustand und umgekehrt
     ''' </summary>
@@ -93,11 +93,11 @@ Public Class CSPanel
         Set(value As Boolean)
             ' No equality check here, unlike GridArt: every assignment restyles, even with the
             ' same value.
-            _FunctionActive = value
+            _FunctionActiv = value
             SetCsStyle()
         End Set
         Get
-            Return _FunctionActive
+            Return _FunctionActiv
         End Get
     End Property
 
@@ -149,55 +149,55 @@ Public Class CSPanel
     End Property
     Public Sub SetCsStyle()
         ' Panel_Normal covers None and every value not listed below.
-        Dim Style As String = "Panel_Normal"
+        Dim strStyleKey As String = "Panel_Normal"
 
         ' The same key table is repeated in CSStackPanel and CSGrid; a new enumGridArt value needs
         ' an entry in all three.
         Select Case _GridArt
             Case enumGridArt.Options
-                Style = "Panel_OptionNormal"
+                strStyleKey = "Panel_OptionNormal"
             Case enumGridArt.Functions
                 ' Only the two Functions types depend on FunctionActiv; all other types ignore it.
-                If _FunctionActive Then
-                    Style = "Panel_FunctionActive"
+                If _FunctionActiv Then
+                    strStyleKey = "Panel_FunctionActive"
                 Else
-                    Style = "Panel_FunctionNormal"
+                    strStyleKey = "Panel_FunctionNormal"
                 End If
 
             Case enumGridArt.Functions_Highlighted
-                If _FunctionActive Then
-                    Style = "Panel_FunctionHighlightedActive"
+                If _FunctionActiv Then
+                    strStyleKey = "Panel_FunctionHighlightedActive"
                 Else
-                    Style = "Panel_FunctionHighlightedNormal"
+                    strStyleKey = "Panel_FunctionHighlightedNormal"
                 End If
 
             Case enumGridArt.Background
-                Style = "Panel_BackGroundNormal"
+                strStyleKey = "Panel_BackGroundNormal"
             Case enumGridArt.Background_Highlighted
-                Style = "Panel_BackGroundHighlighted"
+                strStyleKey = "Panel_BackGroundHighlighted"
             ' The frameless variants use the same keys as the framed ones.
             Case enumGridArt.BackgroundWithoutFrame
-                Style = "Panel_BackGroundNormal"
+                strStyleKey = "Panel_BackGroundNormal"
             Case enumGridArt.BackgroundWithoutFrame_Highlighted
-                Style = "Panel_BackGroundHighlighted"
+                strStyleKey = "Panel_BackGroundHighlighted"
             Case enumGridArt.GlobalBackground
-                Style = "Panel_BackGroundGlobal"
+                strStyleKey = "Panel_BackGroundGlobal"
             Case enumGridArt.LoginBackground
-                Style = "Panel_BackGroundLogin"
+                strStyleKey = "Panel_BackGroundLogin"
             Case enumGridArt.ErrorBackground
-                Style = "Panel_BackGroundError"
+                strStyleKey = "Panel_BackGroundError"
             Case enumGridArt.ErrorFunctions
-                Style = "Panel_FunctionError"
+                strStyleKey = "Panel_FunctionError"
             Case enumGridArt.MessageBoxBackground
-                Style = "Panel_BackGroundMessageBox"
+                strStyleKey = "Panel_BackGroundMessageBox"
             Case enumGridArt.MessageBoxFunctions
 
-                Style = "Panel_FunctionMessageBox"
+                strStyleKey = "Panel_FunctionMessageBox"
             Case Else
 
         End Select
 
-        mdlCSStyle.GetStyle(Of JalraTor.Controls.GroundControls.WPF.CSPanel)(Style, Me)
+        mdlCSStyle.GetStyle(Of JalraTor.Controls.GroundControls.WPF.CSPanel)(strStyleKey, Me)
     End Sub
 End Class
 #End Region ' 1.CS-Panel
@@ -207,7 +207,7 @@ Public Class CSStackPanel
     Inherits StackPanel
     Implements iFadeBlur
 
-    Private _FunctionActive As Boolean = False
+    Private _FunctionActiv As Boolean = False
     ''' <summary>
     ''' Schaltet vom Non-Active in den Active Zustand und umgekehrt
     ''' </summary>
@@ -216,11 +216,11 @@ Public Class CSStackPanel
     <Category("JalraTor")>
     Public Property FunctionActiv As Boolean
         Set(value As Boolean)
-            _FunctionActive = value
+            _FunctionActiv = value
             SetCsStyle()
         End Set
         Get
-            Return _FunctionActive
+            Return _FunctionActiv
         End Get
     End Property
 
@@ -288,7 +288,7 @@ Public Class CSStackPanel
         End Set
     End Property
 
-    Private Property IsEnabledAlsObject As Boolean Implements iFadeBlur.IsEnabled
+    Private Property iFadeBlur_IsEnabled As Boolean Implements iFadeBlur.IsEnabled
         Get
             Return Me.IsEnabled
         End Get
@@ -306,49 +306,49 @@ Public Class CSStackPanel
     ''' Without a modifier this Sub is Public, which lets the shared callback reach it.
     ''' </summary>
     Sub SetCsStyle()
-        Dim Style As String = "Panel_Normal"
+        Dim strStyleKey As String = "Panel_Normal"
         Select Case _GridArt
             Case enumGridArt.Options
-                Style = "Panel_OptionNormal"
+                strStyleKey = "Panel_OptionNormal"
             Case enumGridArt.Functions
-                If _FunctionActive Then
-                    Style = "Panel_FunctionActive"
+                If _FunctionActiv Then
+                    strStyleKey = "Panel_FunctionActive"
                 Else
-                    Style = "Panel_FunctionNormal"
+                    strStyleKey = "Panel_FunctionNormal"
                 End If
 
             Case enumGridArt.Functions_Highlighted
-                If _FunctionActive Then
-                    Style = "Panel_FunctionHighlightedActive"
+                If _FunctionActiv Then
+                    strStyleKey = "Panel_FunctionHighlightedActive"
                 Else
-                    Style = "Panel_FunctionHighlightedNormal"
+                    strStyleKey = "Panel_FunctionHighlightedNormal"
                 End If
 
             Case enumGridArt.Background
-                Style = "Panel_BackGroundNormal"
+                strStyleKey = "Panel_BackGroundNormal"
             Case enumGridArt.Background_Highlighted
-                Style = "Panel_BackGroundHighlighted"
+                strStyleKey = "Panel_BackGroundHighlighted"
             Case enumGridArt.BackgroundWithoutFrame
-                Style = "Panel_BackGroundNormal"
+                strStyleKey = "Panel_BackGroundNormal"
             Case enumGridArt.BackgroundWithoutFrame_Highlighted
-                Style = "Panel_BackGroundHighlighted"
+                strStyleKey = "Panel_BackGroundHighlighted"
             Case enumGridArt.GlobalBackground
-                Style = "Panel_BackGroundGlobal"
+                strStyleKey = "Panel_BackGroundGlobal"
             Case enumGridArt.LoginBackground
-                Style = "Panel_BackGroundLogin"
+                strStyleKey = "Panel_BackGroundLogin"
             Case enumGridArt.ErrorBackground
-                Style = "Panel_BackGroundError"
+                strStyleKey = "Panel_BackGroundError"
             Case enumGridArt.ErrorFunctions
-                Style = "Panel_FunctionError"
+                strStyleKey = "Panel_FunctionError"
             Case enumGridArt.MessageBoxBackground
-                Style = "Panel_BackGroundMessageBox"
+                strStyleKey = "Panel_BackGroundMessageBox"
             Case enumGridArt.MessageBoxFunctions
-                Style = "Panel_FunctionMessageBox"
+                strStyleKey = "Panel_FunctionMessageBox"
             Case Else
 
         End Select
 
-        mdlCSStyle.GetStyle(Of JalraTor.Controls.GroundControls.WPF.CSStackPanel)(Style, Me)
+        mdlCSStyle.GetStyle(Of JalraTor.Controls.GroundControls.WPF.CSStackPanel)(strStyleKey, Me)
     End Sub
 
 End Class
@@ -399,7 +399,7 @@ Public Class CSGrid
     End Property
 
 
-    Private Property IsEnabledAlsObject As Boolean Implements iFadeBlur.IsEnabled
+    Private Property iFadeBlur_IsEnabled As Boolean Implements iFadeBlur.IsEnabled
         Get
             Return Me.IsEnabled
         End Get
@@ -427,7 +427,7 @@ Public Class CSGrid
         End If
     End Sub
 
-    Private _FunctionActive As Boolean = False
+    Private _FunctionActiv As Boolean = False
     ''' <summary>
     ''' Schaltet vom Non-Active in den Active Zustand und umgekehrt
     ''' </summary>
@@ -436,11 +436,11 @@ Public Class CSGrid
     <Category("JalraTor")>
     Public Property FunctionActiv As Boolean
         Set(value As Boolean)
-            _FunctionActive = value
+            _FunctionActiv = value
             SetCsStyle()
         End Set
         Get
-            Return _FunctionActive
+            Return _FunctionActiv
         End Get
     End Property
     Public Shared ReadOnly BackGroundActivProperty As DependencyProperty =
@@ -482,51 +482,51 @@ Public Class CSGrid
     End Property
 
     Public Sub SetCsStyle()
-        Dim Style As String = "Panel_Normal"
+        Dim strStyleKey As String = "Panel_Normal"
         Select Case _GridArt
             Case enumGridArt.Options
-                Style = "Panel_OptionNormal"
+                strStyleKey = "Panel_OptionNormal"
             Case enumGridArt.Functions
-                If _FunctionActive Then
-                    Style = "Panel_FunctionActive"
+                If _FunctionActiv Then
+                    strStyleKey = "Panel_FunctionActive"
                 Else
-                    Style = "Panel_FunctionNormal"
+                    strStyleKey = "Panel_FunctionNormal"
                 End If
 
             Case enumGridArt.Functions_Highlighted
-                If _FunctionActive Then
-                    Style = "Panel_FunctionHighlightedActive"
+                If _FunctionActiv Then
+                    strStyleKey = "Panel_FunctionHighlightedActive"
                 Else
-                    Style = "Panel_FunctionHighlightedNormal"
+                    strStyleKey = "Panel_FunctionHighlightedNormal"
                 End If
 
             Case enumGridArt.Background
-                Style = "Panel_BackGroundNormal"
+                strStyleKey = "Panel_BackGroundNormal"
             Case enumGridArt.Background_Highlighted
-                Style = "Panel_BackGroundHighlighted"
+                strStyleKey = "Panel_BackGroundHighlighted"
             Case enumGridArt.BackgroundWithoutFrame
-                Style = "Panel_BackGroundNormal"
+                strStyleKey = "Panel_BackGroundNormal"
             Case enumGridArt.BackgroundWithoutFrame_Highlighted
-                Style = "Panel_BackGroundHighlighted"
+                strStyleKey = "Panel_BackGroundHighlighted"
             Case enumGridArt.GlobalBackground
-                Style = "Panel_BackGroundGlobal"
+                strStyleKey = "Panel_BackGroundGlobal"
             Case enumGridArt.LoginBackground
-                Style = "Panel_BackGroundLogin"
+                strStyleKey = "Panel_BackGroundLogin"
             Case enumGridArt.ErrorBackground
-                Style = "Panel_BackGroundError"
+                strStyleKey = "Panel_BackGroundError"
             Case enumGridArt.ErrorFunctions
-                Style = "Panel_FunctionError"
+                strStyleKey = "Panel_FunctionError"
             Case enumGridArt.MessageBoxBackground
-                Style = "Panel_BackGroundMessageBox"
+                strStyleKey = "Panel_BackGroundMessageBox"
             Case enumGridArt.MessageBoxFunctions
 
-                Style = "Panel_FunctionMessageBox"
+                strStyleKey = "Panel_FunctionMessageBox"
             Case Else
 
         End Select
 
         ' Same key table as CSPanel and CSStackPanel; keep all three in step.
-        mdlCSStyle.GetStyle(Of CSGrid)(Style, Me)
+        mdlCSStyle.GetStyle(Of CSGrid)(strStyleKey, Me)
     End Sub
 End Class
 #End Region '3. CSGrid

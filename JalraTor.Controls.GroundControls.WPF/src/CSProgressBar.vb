@@ -4,7 +4,7 @@ Imports System.Windows.Controls
 Public Class CSProgressBar
     Inherits ProgressBar
 
-    Private lblPercnet As Label
+    Private lblPercent As Label
 
 
     Public Sub New()
@@ -29,15 +29,15 @@ Public Class CSProgressBar
     ''' </summary>
     Private Sub CSProgressBar_ValueChanged(sender As Object, e As RoutedPropertyChangedEventArgs(Of Double)) Handles MyBase.ValueChanged
         If ShowPercentageValue Then
-            If lblPercnet Is Nothing Then
-                lblPercnet = New Label
+            If lblPercent Is Nothing Then
+                lblPercent = New Label
             End If
 
-            lblPercnet.Content = Percent(Value, Maximum)
+            lblPercent.Content = Percent(Value, Maximum)
 
         Else
-            If lblPercnet IsNot Nothing Then
-                lblPercnet = Nothing
+            If lblPercent IsNot Nothing Then
+                lblPercent = Nothing
             End If
 
         End If

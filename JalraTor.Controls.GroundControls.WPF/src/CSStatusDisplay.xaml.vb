@@ -8,7 +8,7 @@ Partial Public Class CSStatusDisplay
     ''' <summary>
     ''' Pattern for the count labels, e.g. 3 and 9 give "3 / 9".
     ''' </summary>
-    Private Const strFroamt_xFromY =
+    Private Const strFormat_xFromY =
         "{0} / {1}"
 
     Private _WithWindowsTaskbar As Boolean =
@@ -176,7 +176,7 @@ Partial Public Class CSStatusDisplay
         ' the label reads "150 / 200". The next call shows 150.
         If intSingleValue <= pgbSingleInfo.Maximum Then pgbSingleInfo.Value = intSingleValue
         lblSingleInfo.Content = strSingleInfo
-        lblSingleInfoRec.Content = String.Format(strFroamt_xFromY, intSingleValue, intSingleMaxValue)
+        lblSingleInfoRec.Content = String.Format(strFormat_xFromY, intSingleValue, intSingleMaxValue)
         pgbSingleInfo.Maximum = intSingleMaxValue
 
         ' The taskbar follows the overall job (absolute values), never the current item. It is
@@ -193,7 +193,7 @@ Partial Public Class CSStatusDisplay
 
         If intAbsoluteValue <= pgbAbsoluteInfo.Maximum Then pgbAbsoluteInfo.Value = intAbsoluteValue
         lblAbsoluteInfo.Content = strAbsoluteInfo
-        lblAbsoluteInfoRec.Content = String.Format(strFroamt_xFromY, intAbsoluteValue, intAbsoluteMaxValue)
+        lblAbsoluteInfoRec.Content = String.Format(strFormat_xFromY, intAbsoluteValue, intAbsoluteMaxValue)
         pgbAbsoluteInfo.Maximum = intAbsoluteMaxValue
     End Sub
 
@@ -211,7 +211,7 @@ Partial Public Class CSStatusDisplay
 
         If intSingleValue <= pgbSingleInfo.Maximum Then pgbSingleInfo.Value = intSingleValue
         lblSingleInfo.Content = strSingleInfo
-        lblSingleInfoRec.Content = String.Format(strFroamt_xFromY, intSingleValue, intSingleMaxValue)
+        lblSingleInfoRec.Content = String.Format(strFormat_xFromY, intSingleValue, intSingleMaxValue)
         pgbSingleInfo.Maximum = intSingleMaxValue
     End Sub
 
@@ -241,7 +241,7 @@ Partial Public Class CSStatusDisplay
 
         If intAbsoluteValue <= pgbAbsoluteInfo.Maximum Then pgbAbsoluteInfo.Value = intAbsoluteValue
         lblAbsoluteInfo.Content = strAbsoluteInfo
-        lblAbsoluteInfoRec.Content = String.Format(strFroamt_xFromY, intAbsoluteValue, intAbsoluteMaxValue)
+        lblAbsoluteInfoRec.Content = String.Format(strFormat_xFromY, intAbsoluteValue, intAbsoluteMaxValue)
         pgbAbsoluteInfo.Maximum = intAbsoluteMaxValue
     End Sub
 

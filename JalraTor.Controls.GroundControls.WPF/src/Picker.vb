@@ -14,7 +14,7 @@ Public Class Picker
     ''' Guard against re-entry: while one side is being written, callbacks triggered from the other
     ''' side return at once, so Color and the channels don't set each other endlessly.
     ''' </summary>
-    Private IsChangeingColor As Boolean = False
+    Private IsChangingColor As Boolean = False
 #End Region
 
 #Region "Public Properties"
@@ -33,43 +33,43 @@ Public Class Picker
 
     Private Shared Sub ColorChanged(sender As DependencyObject, e As DependencyPropertyChangedEventArgs)
         If sender IsNot Nothing AndAlso TypeOf sender Is Picker Then
-            Dim T As Picker = CType(sender, Picker)
-            If T.IsChangeingColor = False Then
-                T.IsChangeingColor = True
+            Dim ChangedPicker As Picker = CType(sender, Picker)
+            If ChangedPicker.IsChangingColor = False Then
+                ChangedPicker.IsChangingColor = True
                 ' Splits the color into channels, e.g. #80FF0000 gives Alpha 128, Red 255, Green
                 ' 0, Blue 0.
-                Dim Color As Color = T.Color
+                Dim Color As Color = ChangedPicker.Color
 
-                T._SetValue(AlphaProperty, Color.A, AlphaProperty.Name, Nothing)
-                T._SetValue(RedProperty, Color.R, RedProperty.Name, Nothing)
-                T._SetValue(GreenProperty, Color.G, GreenProperty.Name, Nothing)
-                T._SetValue(BlueProperty, Color.B, BlueProperty.Name, Nothing)
+                ChangedPicker._SetValue(AlphaProperty, Color.A, AlphaProperty.Name, Nothing)
+                ChangedPicker._SetValue(RedProperty, Color.R, RedProperty.Name, Nothing)
+                ChangedPicker._SetValue(GreenProperty, Color.G, GreenProperty.Name, Nothing)
+                ChangedPicker._SetValue(BlueProperty, Color.B, BlueProperty.Name, Nothing)
 
                 ' Color is announced only after all four channels are written, so listeners see a
                 ' matching set.
-                T.OnNotifyPropertyChangedChanged(ColorProperty.Name)
+                ChangedPicker.OnNotifyPropertyChangedChanged(ColorProperty.Name)
 
-                T.IsChangeingColor = False
+                ChangedPicker.IsChangingColor = False
             End If
         End If
     End Sub
 
     Private Shared Sub ColorValueChanged(sender As DependencyObject, e As DependencyPropertyChangedEventArgs)
         If sender IsNot Nothing AndAlso TypeOf sender Is Picker Then
-            Dim T As Picker = CType(sender, Picker)
-            If T.IsChangeingColor = False Then
-                T.IsChangeingColor = True
+            Dim ChangedPicker As Picker = CType(sender, Picker)
+            If ChangedPicker.IsChangingColor = False Then
+                ChangedPicker.IsChangingColor = True
 
                 ' Rebuilds Color from the four channels, e.g. raising Red to 255 on the default
                 ' grey gives #80FF8080.
-                T._SetValue(ColorProperty, Color.FromArgb(T.Alpha, T.Red, T.Green, T.Blue), ColorProperty.Name, Nothing)
+                ChangedPicker._SetValue(ColorProperty, Color.FromArgb(ChangedPicker.Alpha, ChangedPicker.Red, ChangedPicker.Green, ChangedPicker.Blue), ColorProperty.Name, Nothing)
 
-                T.OnNotifyPropertyChangedChanged(AlphaProperty.Name)
-                T.OnNotifyPropertyChangedChanged(RedProperty.Name)
-                T.OnNotifyPropertyChangedChanged(GreenProperty.Name)
-                T.OnNotifyPropertyChangedChanged(BlueProperty.Name)
+                ChangedPicker.OnNotifyPropertyChangedChanged(AlphaProperty.Name)
+                ChangedPicker.OnNotifyPropertyChangedChanged(RedProperty.Name)
+                ChangedPicker.OnNotifyPropertyChangedChanged(GreenProperty.Name)
+                ChangedPicker.OnNotifyPropertyChangedChanged(BlueProperty.Name)
 
-                T.IsChangeingColor = False
+                ChangedPicker.IsChangingColor = False
             End If
         End If
     End Sub

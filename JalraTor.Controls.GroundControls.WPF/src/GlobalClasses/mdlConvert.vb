@@ -16,10 +16,10 @@ Namespace GlobalClasses
 
             If Not Color.StartsWith("#") Then
 
-                Dim fErg As Regex = New Regex("[^a-fA-F0-9]")
+                Dim fNonHexDigit As Regex = New Regex("[^a-fA-F0-9]")
                 ' A "#" is added unless the text contains a character that is not a hex digit, e.g.
                 ' "FF0000" becomes "#FF0000".
-                If fErg.Match(Color).Success = False Then Color = "#" & Color
+                If fNonHexDigit.Match(Color).Success = False Then Color = "#" & Color
 
             End If
 

@@ -19,12 +19,12 @@ Public Class CSColorConverter
         Try
             If value IsNot Nothing Then
                 If TypeOf value Is Color AndAlso targetType.Equals(GetType(String)) Then
-                    Dim alabel As Color = value
+                    Dim ColorValue As Color = value
                     ' Color.ToString gives the #AARRGGBB form, e.g. "#FF0000FF" for opaque blue.
-                    retVal = alabel.ToString
+                    retVal = ColorValue.ToString
                 ElseIf TypeOf value Is String AndAlso targetType.Equals(GetType(Color)) Then
-                    Dim alabel As String = value
-                    retVal = ColorConverter.ConvertFromString(alabel)
+                    Dim ColorText As String = value
+                    retVal = ColorConverter.ConvertFromString(ColorText)
                 Else
                     ' Unsupported pairs only stop an attached debugger; no exception reaches the
                     ' binding.
@@ -45,14 +45,14 @@ Public Class CSColorConverter
         Try
             If value IsNot Nothing Then
                 If TypeOf value Is Color AndAlso targetType.Equals(GetType(String)) Then
-                    Dim alabel As Color = value
-                    retVal = alabel.ToString
+                    Dim ColorValue As Color = value
+                    retVal = ColorValue.ToString
                 ElseIf TypeOf value Is String AndAlso targetType.Equals(GetType(Color)) Then
-                    Dim alabel As String = value
+                    Dim ColorText As String = value
                     ' Blank or whitespace text is ignored here, so the source keeps its current
                     ' color.
-                    If Not String.IsNullOrWhiteSpace(alabel) Then
-                        retVal = ColorConverter.ConvertFromString(alabel)
+                    If Not String.IsNullOrWhiteSpace(ColorText) Then
+                        retVal = ColorConverter.ConvertFromString(ColorText)
                     End If
                 Else
                     If Debugger.IsAttached Then

@@ -137,7 +137,7 @@ Partial Public Class GlobalResource
     ''' again overwrites earlier values instead of throwing. A style argument may be Nothing, which
     ''' leaves its keys untouched.
     ''' </summary>
-    Public Sub LoadStyle(TaretType As Type, ButtonStyle As CSButtonStyle, CheckboxStyle As CSCheckboxStyle, ComboBoxStyle As CSComboBoxStyle, LabelStyle As CSLabelStyle, ListViewStyle As CSListViewStyle, OverlayIconStyle As CSOverlayIconStyle, PanelStyle As CSGridStyle, TabControlStyle As CSTabControlStyle, BaseStyle As JalraTor.Style.StyleSheetOptions)
+    Public Sub LoadStyle(TargetType As Type, ButtonStyle As CSButtonStyle, CheckboxStyle As CSCheckboxStyle, ComboBoxStyle As CSComboBoxStyle, LabelStyle As CSLabelStyle, ListViewStyle As CSListViewStyle, OverlayIconStyle As CSOverlayIconStyle, PanelStyle As CSGridStyle, TabControlStyle As CSTabControlStyle, BaseStyle As JalraTor.Style.StyleSheetOptions)
         Dim cnvFontSize As New LengthConverter
 
         If LabelStyle IsNot Nothing Then

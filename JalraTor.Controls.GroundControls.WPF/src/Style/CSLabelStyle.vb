@@ -195,7 +195,7 @@ Namespace Style
             ' The style holds triggers only and has no base setters. A CSLabel whose LabelArt
             ' matches none of the triggers below keeps its own local or inherited colours and
             ' font.
-            Dim Str As System.Windows.Style = New System.Windows.Style(GetType(CSLabel))
+            Dim ImplicitStyle As System.Windows.Style = New System.Windows.Style(GetType(CSLabel))
             '--> Trigger um Captions darzustellen
             Dim TRMultiCaptionActive As MultiTrigger = New MultiTrigger
             ' Each caption and headline kind is split into a pair with the Boolean condition True
@@ -207,20 +207,20 @@ Namespace Style
             ' The setters are taken from the property values at the moment of loading, so this
             ' property must be set before the first load into a given dictionary.
             For Each Setter In GetSetters(Label_CaptionActive) : TRMultiCaptionActive.Setters.Add(Setter) : Next
-            Str.Triggers.Add(TRMultiCaptionActive)
+            ImplicitStyle.Triggers.Add(TRMultiCaptionActive)
 
             Dim TRMultiCaption As MultiTrigger = New MultiTrigger
             TRMultiCaption.Conditions.Add(New Condition With {.Property = CSLabel.LabelArtProperty, .Value = enumLabelArt.Caption})
             TRMultiCaption.Conditions.Add(New Condition With {.Property = CSLabel.CaptionActivProperty, .Value = False})
             For Each Setter In GetSetters(Label_CaptionNormal) : TRMultiCaption.Setters.Add(Setter) : Next
-            Str.Triggers.Add(TRMultiCaption)
+            ImplicitStyle.Triggers.Add(TRMultiCaption)
 
             ' ImportantCaption has a single trigger and ignores CaptionActiv, so an important
             ' caption looks the same whether active or not.
-            Dim TRMulitImportantHeadline As MultiTrigger = New MultiTrigger
-            TRMulitImportantHeadline.Conditions.Add(New Condition With {.Property = CSLabel.LabelArtProperty, .Value = enumLabelArt.ImportantCaption})
-            For Each Setter In GetSetters(Label_CaptionImportant) : TRMulitImportantHeadline.Setters.Add(Setter) : Next
-            Str.Triggers.Add(TRMulitImportantHeadline)
+            Dim TRMultiImportantCaption As MultiTrigger = New MultiTrigger
+            TRMultiImportantCaption.Conditions.Add(New Condition With {.Property = CSLabel.LabelArtProperty, .Value = enumLabelArt.ImportantCaption})
+            For Each Setter In GetSetters(Label_CaptionImportant) : TRMultiImportantCaption.Setters.Add(Setter) : Next
+            ImplicitStyle.Triggers.Add(TRMultiImportantCaption)
 
             '--> Trigger um Headline darzustellen
             Dim TRMultiHeadlineActive As MultiTrigger = New MultiTrigger
@@ -228,13 +228,13 @@ Namespace Style
             TRMultiHeadlineActive.Conditions.Add(New Condition With {.Property = CSLabel.HeadlineActivProperty, .Value = True})
 
             For Each Setter In GetSetters(Label_HeadlineActive) : TRMultiHeadlineActive.Setters.Add(Setter) : Next
-            Str.Triggers.Add(TRMultiHeadlineActive)
+            ImplicitStyle.Triggers.Add(TRMultiHeadlineActive)
 
             Dim TRMultiHeadline As MultiTrigger = New MultiTrigger
             TRMultiHeadline.Conditions.Add(New Condition With {.Property = CSLabel.LabelArtProperty, .Value = enumLabelArt.Headline})
             TRMultiHeadline.Conditions.Add(New Condition With {.Property = CSLabel.HeadlineActivProperty, .Value = False})
             For Each Setter In GetSetters(Label_Headline) : TRMultiHeadline.Setters.Add(Setter) : Next
-            Str.Triggers.Add(TRMultiHeadline)
+            ImplicitStyle.Triggers.Add(TRMultiHeadline)
 
             ' Id labels reuse the headline styles and switch on HeadlineActiv, not on a property
             ' of their own, so any change to Label_Headline or Label_HeadlineActive also changes
@@ -244,13 +244,13 @@ Namespace Style
             TRMultiIDActive.Conditions.Add(New Condition With {.Property = CSLabel.HeadlineActivProperty, .Value = True})
 
             For Each Setter In GetSetters(Label_HeadlineActive) : TRMultiIDActive.Setters.Add(Setter) : Next
-            Str.Triggers.Add(TRMultiIDActive)
+            ImplicitStyle.Triggers.Add(TRMultiIDActive)
 
             Dim TRMultiID As MultiTrigger = New MultiTrigger
             TRMultiID.Conditions.Add(New Condition With {.Property = CSLabel.LabelArtProperty, .Value = enumLabelArt.Id})
             TRMultiID.Conditions.Add(New Condition With {.Property = CSLabel.HeadlineActivProperty, .Value = False})
             For Each Setter In GetSetters(Label_Headline) : TRMultiID.Setters.Add(Setter) : Next
-            Str.Triggers.Add(TRMultiID)
+            ImplicitStyle.Triggers.Add(TRMultiID)
 
 
             '--> Trigger um Headline darzustellen
@@ -261,57 +261,57 @@ Namespace Style
             TRMultiHeadlineHighlightActive.Conditions.Add(New Condition With {.Property = CSLabel.HeadlineActivProperty, .Value = True})
 
             For Each Setter In GetSetters(Label_HeadlineHighlightedActive) : TRMultiHeadlineHighlightActive.Setters.Add(Setter) : Next
-            Str.Triggers.Add(TRMultiHeadlineHighlightActive)
+            ImplicitStyle.Triggers.Add(TRMultiHeadlineHighlightActive)
 
             Dim TRMultiHeadlineHighlight As MultiTrigger = New MultiTrigger
             TRMultiHeadlineHighlight.Conditions.Add(New Condition With {.Property = CSLabel.LabelArtProperty, .Value = enumLabelArt.Headline_Highlighted})
             TRMultiHeadlineHighlight.Conditions.Add(New Condition With {.Property = CSLabel.HeadlineActivProperty, .Value = False})
             For Each Setter In GetSetters(Label_HeadlineHighlighted) : TRMultiHeadlineHighlight.Setters.Add(Setter) : Next
-            Str.Triggers.Add(TRMultiHeadlineHighlight)
+            ImplicitStyle.Triggers.Add(TRMultiHeadlineHighlight)
 
             '--> Trigger um Layer darzustellen
             Dim TRMultiLayer As MultiTrigger = New MultiTrigger
             TRMultiLayer.Conditions.Add(New Condition With {.Property = CSLabel.LabelArtProperty, .Value = enumLabelArt.Layer})
             For Each Setter In GetSetters(Label_Layer) : TRMultiLayer.Setters.Add(Setter) : Next
-            Str.Triggers.Add(TRMultiLayer)
+            ImplicitStyle.Triggers.Add(TRMultiLayer)
 
             '--> Trigger um Caption bei Messagebox / ToolTipp darzustellen 
             Dim TRMessageboxCaption As MultiTrigger = New MultiTrigger
             TRMessageboxCaption.Conditions.Add(New Condition With {.Property = CSLabel.LabelArtProperty, .Value = enumLabelArt.MessageBoxHeadline})
             For Each Setter In GetSetters(Label_MessageBox_Headline) : TRMessageboxCaption.Setters.Add(Setter) : Next
-            Str.Triggers.Add(TRMessageboxCaption)
+            ImplicitStyle.Triggers.Add(TRMessageboxCaption)
             Dim TRMessageboxMsg As MultiTrigger = New MultiTrigger
             TRMessageboxMsg.Conditions.Add(New Condition With {.Property = CSLabel.LabelArtProperty, .Value = enumLabelArt.MessageBoxMsg})
             For Each Setter In GetSetters(Label_MessageBox_Normal) : TRMessageboxMsg.Setters.Add(Setter) : Next
-            Str.Triggers.Add(TRMessageboxMsg)
+            ImplicitStyle.Triggers.Add(TRMessageboxMsg)
 
             '--> Trigger um Errorformular darzustellen
-            Dim TRMulitErrorHeadline As MultiTrigger = New MultiTrigger
-            TRMulitErrorHeadline.Conditions.Add(New Condition With {.Property = CSLabel.LabelArtProperty, .Value = enumLabelArt.ErrorHeadline})
-            For Each Setter In GetSetters(Label_Error_Headline) : TRMulitErrorHeadline.Setters.Add(Setter) : Next
-            Str.Triggers.Add(TRMulitErrorHeadline)
+            Dim TRMultiErrorHeadline As MultiTrigger = New MultiTrigger
+            TRMultiErrorHeadline.Conditions.Add(New Condition With {.Property = CSLabel.LabelArtProperty, .Value = enumLabelArt.ErrorHeadline})
+            For Each Setter In GetSetters(Label_Error_Headline) : TRMultiErrorHeadline.Setters.Add(Setter) : Next
+            ImplicitStyle.Triggers.Add(TRMultiErrorHeadline)
 
             Dim TRMultiErrorMsg As MultiTrigger = New MultiTrigger
             TRMultiErrorMsg.Conditions.Add(New Condition With {.Property = CSLabel.LabelArtProperty, .Value = enumLabelArt.ErrorMsg})
             For Each Setter In GetSetters(Label_Error_Message) : TRMultiErrorMsg.Setters.Add(Setter) : Next
-            Str.Triggers.Add(TRMultiErrorMsg)
+            ImplicitStyle.Triggers.Add(TRMultiErrorMsg)
 
             Dim TRMultiErrorCaption As MultiTrigger = New MultiTrigger
             TRMultiErrorCaption.Conditions.Add(New Condition With {.Property = CSLabel.LabelArtProperty, .Value = enumLabelArt.ErrorCaption})
             For Each Setter In GetSetters(Label_Error_Normal) : TRMultiErrorCaption.Setters.Add(Setter) : Next
-            Str.Triggers.Add(TRMultiErrorCaption)
+            ImplicitStyle.Triggers.Add(TRMultiErrorCaption)
 
             '--> Trigger Login
             Dim TRMultiLogin As MultiTrigger = New MultiTrigger
             TRMultiLogin.Conditions.Add(New Condition With {.Property = CSLabel.LabelArtProperty, .Value = enumLabelArt.LoginCaption})
             For Each Setter In GetSetters(Label_Login_Normal) : TRMultiLogin.Setters.Add(Setter) : Next
-            Str.Triggers.Add(TRMultiLogin)
+            ImplicitStyle.Triggers.Add(TRMultiLogin)
 
             '--> Filter-Überschriften
             Dim TRMultiFilterHeadline As MultiTrigger = New MultiTrigger
             TRMultiFilterHeadline.Conditions.Add(New Condition With {.Property = CSLabel.LabelArtProperty, .Value = enumLabelArt.FilterHeadliner})
             For Each Setter In GetSetters(Label_FilterSelection_Normal) : TRMultiFilterHeadline.Setters.Add(Setter) : Next
-            Str.Triggers.Add(TRMultiFilterHeadline)
+            ImplicitStyle.Triggers.Add(TRMultiFilterHeadline)
 
             '--> Trigger um optischen Trenner
             Dim TRMultiSeperator As MultiTrigger = New MultiTrigger
@@ -320,13 +320,13 @@ Namespace Style
             ' its background. This TextStyle is created anew on each load from SeperatorColor
             ' alone and no Font is set on it, so Scale has no effect on separators.
             For Each Setter In GetSetters(New TextStyle With {.BackColor = SeperatorColor, .ForeColor = SeperatorColor}) : TRMultiSeperator.Setters.Add(Setter) : Next
-            Str.Triggers.Add(TRMultiSeperator)
+            ImplicitStyle.Triggers.Add(TRMultiSeperator)
 
             '--> Trigger um Klickbare Beschriftungen darzustellen
-            Dim TR As MultiTrigger = New MultiTrigger
-            TR.Conditions.Add(New Condition With {.Property = CSLabel.LabelArtProperty, .Value = enumLabelArt.Click})
-            For Each Setter In GetSetters(Label_Click) : TR.Setters.Add(Setter) : Next
-            Str.Triggers.Add(TR)
+            Dim TRMultiClick As MultiTrigger = New MultiTrigger
+            TRMultiClick.Conditions.Add(New Condition With {.Property = CSLabel.LabelArtProperty, .Value = enumLabelArt.Click})
+            For Each Setter In GetSetters(Label_Click) : TRMultiClick.Setters.Add(Setter) : Next
+            ImplicitStyle.Triggers.Add(TRMultiClick)
 
             '--> MouseOver-Filter
             Dim TRMultiMouseOver As MultiTrigger = New MultiTrigger
@@ -339,11 +339,11 @@ Namespace Style
             ' The colour is turned into a brush here, because Foreground takes a brush rather than
             ' a Drawing.Color.
             TRMultiMouseOver.Setters.Add(New Setter(CSLabel.ForegroundProperty, mdlCSStyle.GetBrushByColor(Label_Click_MouseOverForeColor)))
-            Str.Triggers.Add(TRMultiMouseOver)
+            ImplicitStyle.Triggers.Add(TRMultiMouseOver)
 
             ' Because the key is the type, this becomes the implicit style for CSLabel controls in
             ' the scope of this dictionary, and they need no explicit Style reference.
-            Resources.Add(GetType(CSLabel), Str)
+            Resources.Add(GetType(CSLabel), ImplicitStyle)
 
         End Sub
 

@@ -361,8 +361,7 @@ Public Class CSListViewStyle
     ''' without a check.
     ''' </summary>
     Protected Overrides Function GetSetters(Style As JalraTor.Style.ItemStyle) As IEnumerable(Of Setter)
-        Dim ret As New List(Of Setter)
-        Return ret
+        Return New List(Of Setter)
     End Function
 
     ''' <summary>

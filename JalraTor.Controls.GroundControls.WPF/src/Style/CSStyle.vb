@@ -174,23 +174,23 @@ Namespace Style
         ''' Builds setters for use inside triggers. Each call creates new Setter objects, so no
         ''' setter is shared between triggers.
         ''' </summary>
-        Protected Function _GetSetters(Stlye As JalraTor.Style.ButtonStyle) As IEnumerable(Of Setter)
+        Protected Function _GetSetters(Style As JalraTor.Style.ButtonStyle) As IEnumerable(Of Setter)
             Dim _Setters As New List(Of Setter)
 
-            _Setters.Add(New Setter() With {.Property = CSButton.FontFamilyProperty, .Value = GetFontFamilyByFontFamily(Stlye.Font.FontFamily)})
-            _Setters.Add(New Setter() With {.Property = CSButton.FontSizeProperty, .Value = GetFontSizeByFontSize(Stlye.Font.Size)})
+            _Setters.Add(New Setter() With {.Property = CSButton.FontFamilyProperty, .Value = GetFontFamilyByFontFamily(Style.Font.FontFamily)})
+            _Setters.Add(New Setter() With {.Property = CSButton.FontSizeProperty, .Value = GetFontSizeByFontSize(Style.Font.Size)})
             ' Font.Bold maps to Bold and everything else to Normal, so in-between weights cannot
             ' come from a drawing font.
-            _Setters.Add(New Setter() With {.Property = CSButton.FontWeightProperty, .Value = If(Stlye.Font.Bold, FontWeights.Bold, FontWeights.Normal)})
-            _Setters.Add(New Setter() With {.Property = CSButton.FontStyleProperty, .Value = GetFontStyleByFontStyle(Stlye.Font.Style)})
+            _Setters.Add(New Setter() With {.Property = CSButton.FontWeightProperty, .Value = If(Style.Font.Bold, FontWeights.Bold, FontWeights.Normal)})
+            _Setters.Add(New Setter() With {.Property = CSButton.FontStyleProperty, .Value = GetFontStyleByFontStyle(Style.Font.Style)})
 
-            _Setters.Add(New Setter() With {.Property = CSButton.BackgroundProperty, .Value = GetBrushByColor(Stlye.BackColor)})
-            _Setters.Add(New Setter() With {.Property = CSButton.ForegroundProperty, .Value = GetBrushByColor(Stlye.ForeColor)})
+            _Setters.Add(New Setter() With {.Property = CSButton.BackgroundProperty, .Value = GetBrushByColor(Style.BackColor)})
+            _Setters.Add(New Setter() With {.Property = CSButton.ForegroundProperty, .Value = GetBrushByColor(Style.ForeColor)})
 
             ' One TextAlign value feeds both axes. For example, TopLeft gives top vertical and
             ' left horizontal content alignment.
-            _Setters.Add(New Setter() With {.Property = CSButton.VerticalContentAlignmentProperty, .Value = GetVerticalContentAlignmentByTextAlign(Stlye.TextAlign)})
-            _Setters.Add(New Setter() With {.Property = CSButton.HorizontalContentAlignmentProperty, .Value = GetHorizontalContentAlignmentByTextAlign(Stlye.TextAlign)})
+            _Setters.Add(New Setter() With {.Property = CSButton.VerticalContentAlignmentProperty, .Value = GetVerticalContentAlignmentByTextAlign(Style.TextAlign)})
+            _Setters.Add(New Setter() With {.Property = CSButton.HorizontalContentAlignmentProperty, .Value = GetHorizontalContentAlignmentByTextAlign(Style.TextAlign)})
 
             Return _Setters
         End Function
@@ -199,22 +199,22 @@ Namespace Style
         ''' Used for keyed styles added through AddStyle. These stand alone, so padding and margin
         ''' are included here, unlike in _GetSetters.
         ''' </summary>
-        Protected Overrides Function GetSetters(Stlye As JalraTor.Style.ButtonStyle) As IEnumerable(Of Setter)
+        Protected Overrides Function GetSetters(Style As JalraTor.Style.ButtonStyle) As IEnumerable(Of Setter)
             Dim _Setters As New List(Of Setter)
 
             _Setters.Add(New Setter() With {.Property = CSButton.PaddingProperty, .Value = New Thickness(5, 2.5, 5, 2.5)})
             _Setters.Add(New Setter() With {.Property = CSButton.MarginProperty, .Value = New Thickness(5)})
 
-            _Setters.Add(New Setter() With {.Property = CSButton.FontFamilyProperty, .Value = GetFontFamilyByFontFamily(Stlye.Font.FontFamily)})
-            _Setters.Add(New Setter() With {.Property = CSButton.FontSizeProperty, .Value = GetFontSizeByFontSize(Stlye.Font.Size)})
-            _Setters.Add(New Setter() With {.Property = CSButton.FontWeightProperty, .Value = If(Stlye.Font.Bold, FontWeights.Bold, FontWeights.Normal)})
-            _Setters.Add(New Setter() With {.Property = CSButton.FontStyleProperty, .Value = GetFontStyleByFontStyle(Stlye.Font.Style)})
+            _Setters.Add(New Setter() With {.Property = CSButton.FontFamilyProperty, .Value = GetFontFamilyByFontFamily(Style.Font.FontFamily)})
+            _Setters.Add(New Setter() With {.Property = CSButton.FontSizeProperty, .Value = GetFontSizeByFontSize(Style.Font.Size)})
+            _Setters.Add(New Setter() With {.Property = CSButton.FontWeightProperty, .Value = If(Style.Font.Bold, FontWeights.Bold, FontWeights.Normal)})
+            _Setters.Add(New Setter() With {.Property = CSButton.FontStyleProperty, .Value = GetFontStyleByFontStyle(Style.Font.Style)})
 
-            _Setters.Add(New Setter() With {.Property = CSButton.BackgroundProperty, .Value = GetBrushByColor(Stlye.BackColor)})
-            _Setters.Add(New Setter() With {.Property = CSButton.ForegroundProperty, .Value = GetBrushByColor(Stlye.ForeColor)})
+            _Setters.Add(New Setter() With {.Property = CSButton.BackgroundProperty, .Value = GetBrushByColor(Style.BackColor)})
+            _Setters.Add(New Setter() With {.Property = CSButton.ForegroundProperty, .Value = GetBrushByColor(Style.ForeColor)})
 
-            _Setters.Add(New Setter() With {.Property = CSButton.VerticalContentAlignmentProperty, .Value = GetVerticalContentAlignmentByTextAlign(Stlye.TextAlign)})
-            _Setters.Add(New Setter() With {.Property = CSButton.HorizontalContentAlignmentProperty, .Value = GetHorizontalContentAlignmentByTextAlign(Stlye.TextAlign)})
+            _Setters.Add(New Setter() With {.Property = CSButton.VerticalContentAlignmentProperty, .Value = GetVerticalContentAlignmentByTextAlign(Style.TextAlign)})
+            _Setters.Add(New Setter() With {.Property = CSButton.HorizontalContentAlignmentProperty, .Value = GetHorizontalContentAlignmentByTextAlign(Style.TextAlign)})
 
             Return _Setters
         End Function

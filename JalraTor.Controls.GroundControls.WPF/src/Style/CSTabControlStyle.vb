@@ -125,14 +125,14 @@ Namespace Style
     Public Overrides Sub LoadStyle(ByRef Resources As ResourceDictionary)
       ' A Nothing dictionary is ignored and nothing is added.
       If Resources IsNot Nothing Then
-        Dim objBaseStyeItem As System.Windows.Style
+        Dim objBaseStyleItem As System.Windows.Style
         Dim objTabStyle As System.Windows.Style, objTabItemTemplate As ControlTemplate
         Dim objTabItemGrid As FrameworkElementFactory, objTabItemContentPresenter As FrameworkElementFactory
         Dim objTabItemTriggerDisabled As Trigger, objTabItemTriggerEnabled As Trigger
         Dim objTemplateSetter As Setter
 
         ' ControlTemplate: TabItem erzeugen
-        objBaseStyeItem = New System.Windows.Style()
+        objBaseStyleItem = New System.Windows.Style()
         ' --- Style: TabItem erzeugen
         objTabStyle = New System.Windows.Style(GetType(CSTabItem))
         ' The template setter is created first, but its Value is only assigned once the template
@@ -186,11 +186,11 @@ Namespace Style
         objTemplateSetter.Value = objTabItemTemplate
         ' ------ TemplateSetter dem Style hinzufügen
         objTabStyle.Setters.Add(objTemplateSetter)
-        ' --- Style objTabStyle dem objBaseStyeItem hinzufügen
-        objBaseStyeItem.Resources.Add(GetType(CSTabItem), objTabStyle)
+        ' --- Style objTabStyle dem objBaseStyleItem hinzufügen
+        objBaseStyleItem.Resources.Add(GetType(CSTabItem), objTabStyle)
         ' BaseStyle der Ressource hinzufügen
         ' Control "Default" aufnehmen, was vom Namen abhängt
-        Resources.Add(ResourceKey_TabControl, objBaseStyeItem)
+        Resources.Add(ResourceKey_TabControl, objBaseStyleItem)
       End If
     End Sub
 

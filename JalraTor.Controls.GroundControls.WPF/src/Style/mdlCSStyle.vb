@@ -88,7 +88,7 @@ Public Module mdlCSStyle
             Return _AppStartPath
         End Get
     End Property
-    Private ReadOnly Property getStypePath As String
+    Private ReadOnly Property getStylePath As String
         Get
             Dim StylePath As String = ""
             Try
@@ -125,7 +125,7 @@ Public Module mdlCSStyle
     Public ReadOnly Property ButtonStyle As CSButtonStyle
         Get
             If _ButtonStyle Is Nothing Then
-                Dim p = getStypePath & "\CSButtonStyle_WPF.csstyle"
+                Dim p = getStylePath & "\CSButtonStyle_WPF.csstyle"
                 If System.IO.File.Exists(p) = True Then
                     _ButtonStyle = Load(Of CSButtonStyle)(p)
 
@@ -142,7 +142,7 @@ Public Module mdlCSStyle
     Public ReadOnly Property CheckboxStyle As CSCheckboxStyle
         Get
             If _CheckboxStyle Is Nothing Then
-                Dim p = getStypePath & "\CSCheckBoxStyle_WPF.csstyle"
+                Dim p = getStylePath & "\CSCheckBoxStyle_WPF.csstyle"
                 If System.IO.File.Exists(p) = True Then
                     _CheckboxStyle = Load(Of CSCheckboxStyle)(p)
                 Else
@@ -161,7 +161,7 @@ Public Module mdlCSStyle
     Public ReadOnly Property ComboBoxStyle As CSComboBoxStyle
         Get
             If _ComboBoxStyle Is Nothing Then
-                Dim p = getStypePath & "\CSComboBoxStyle_WPF.csstyle"
+                Dim p = getStylePath & "\CSComboBoxStyle_WPF.csstyle"
                 If System.IO.File.Exists(p) = True Then
                     _ComboBoxStyle = Load(Of CSComboBoxStyle)(p)
                 Else
@@ -179,7 +179,7 @@ Public Module mdlCSStyle
     Public ReadOnly Property LabelStyle As CSLabelStyle
         Get
             If _LabelStyle Is Nothing Then
-                Dim p = getStypePath & "\CSLabelStyle_WPF.csstyle"
+                Dim p = getStylePath & "\CSLabelStyle_WPF.csstyle"
                 If System.IO.File.Exists(p) = True Then
                     _LabelStyle = Load(Of CSLabelStyle)(p)
                 Else
@@ -197,7 +197,7 @@ Public Module mdlCSStyle
     Public ReadOnly Property ListViewStyle As CSListViewStyle
         Get
             If _ListViewStyle Is Nothing Then
-                Dim p = getStypePath & "\CSListViewStyle_Wpf.csstyle"
+                Dim p = getStylePath & "\CSListViewStyle_Wpf.csstyle"
                 If System.IO.File.Exists(p) = True Then
                     _ListViewStyle = Load(Of CSListViewStyle)(p)
                 Else
@@ -214,7 +214,7 @@ Public Module mdlCSStyle
     Public ReadOnly Property OverlayIconStyle As CSOverlayIconStyle
         Get
             If _OverlayIconStyle Is Nothing Then
-                Dim p = getStypePath & "\CSOverlayIconStyle.csstyle"
+                Dim p = getStylePath & "\CSOverlayIconStyle.csstyle"
                 _OverlayIconStyle = Load(Of CSOverlayIconStyle)(p)
             End If
             Return _OverlayIconStyle
@@ -224,7 +224,7 @@ Public Module mdlCSStyle
     Public ReadOnly Property PanelStyle As CSGridStyle
         Get
             If _PanelStyle Is Nothing Then
-                Dim p = getStypePath & "\CSGridStyle_WPF.csstyle"
+                Dim p = getStylePath & "\CSGridStyle_WPF.csstyle"
                 If System.IO.File.Exists(p) = True Then
                     _PanelStyle = Load(Of CSGridStyle)(p)
 
@@ -241,14 +241,14 @@ Public Module mdlCSStyle
     Public ReadOnly Property TabControlStyle As CSTabControlStyle
         Get
             If _TabControlStyle Is Nothing Then
-                Dim p = getStypePath & "\CSTabControlStyle_WPF.csstyle"
+                Dim p = getStylePath & "\CSTabControlStyle_WPF.csstyle"
                 If System.IO.File.Exists(p) = True Then
                     _TabControlStyle = Load(Of CSTabControlStyle)(p)
 
                 Else
-                    Dim lStyle As JalraTor.Controls.GroundControls.CSTabControlStyle = CSGroundControlStyles.TabControlStyle
-                    Dim perr As Exception = Nothing
-                    _TabControlStyle = mdlConvert.ConvertStyleToWpfStyle(lStyle, perr)
+                    Dim OldStyle As JalraTor.Controls.GroundControls.CSTabControlStyle = CSGroundControlStyles.TabControlStyle
+                    Dim P_ex As Exception = Nothing
+                    _TabControlStyle = mdlConvert.ConvertStyleToWpfStyle(OldStyle, P_ex)
                 End If
 
             End If
@@ -336,8 +336,8 @@ Public Module mdlCSStyle
         Try
             If System.IO.File.Exists(StylePath) = True Then
                 Try
-                    Dim filefile As New System.IO.FileInfo(StylePath)
-                    If (filefile.Attributes And IO.FileAttributes.ReadOnly) <> 0 Then filefile.Attributes = filefile.Attributes Xor IO.FileAttributes.ReadOnly
+                    Dim StyleFile As New System.IO.FileInfo(StylePath)
+                    If (StyleFile.Attributes And IO.FileAttributes.ReadOnly) <> 0 Then StyleFile.Attributes = StyleFile.Attributes Xor IO.FileAttributes.ReadOnly
                 Catch ex As Exception
 
                 End Try
@@ -395,9 +395,9 @@ Public Module mdlCSStyle
     End Function
     Public Function GetFontSizeByFontSize(FontSize As Single) As Double
         If FontSize > 0 Then
-            Return Convert.ToDouble(FontSize * (1.0 + (1.0 / 3.0)))
+            Return FontSize * (1.0 + (1.0 / 3.0))
         End If
-        Return Convert.ToDouble(10.0 + (2.0 / 3.0))
+        Return 10.0 + (2.0 / 3.0)
     End Function
     Public Function GetFontFamilyByFontFamily(FontFam As System.Drawing.FontFamily) As System.Windows.Media.FontFamily
         Return New System.Windows.Media.FontFamily(FontFam.Name)

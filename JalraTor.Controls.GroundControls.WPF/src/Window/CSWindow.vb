@@ -403,9 +403,9 @@ Public Class CSWindow
     ''' Acts only when the top of the element's logical tree is a CSWindow; otherwise nothing
     ''' happens and no error is raised.
     ''' </summary>
-    Public Shared Sub StartLoading(controll As FrameworkElement, TargetControl As Panel, Optional FadeBlurControls As IEnumerable(Of iFadeBlur) = Nothing)
-        If Not controll Is Nothing Then
-            Dim w = GetMaxParent(controll)
+    Public Shared Sub StartLoading(Element As FrameworkElement, TargetControl As Panel, Optional FadeBlurControls As IEnumerable(Of iFadeBlur) = Nothing)
+        If Not Element Is Nothing Then
+            Dim w = GetMaxParent(Element)
             If Not w Is Nothing AndAlso TypeOf w Is CSWindow Then
                 Dim caWindow = CType(w, CSWindow)
                 ' Clearing CtrlEffect also sets the window's Effect to Nothing, so the zero-radius
@@ -419,9 +419,9 @@ Public Class CSWindow
             End If
         End If
     End Sub
-    Public Shared Sub StartLoading(controll As FrameworkElement, TargetControl As CSGrid, Optional FadeBlurControls As IEnumerable(Of iFadeBlur) = Nothing)
-        If Not controll Is Nothing Then
-            Dim w = GetMaxParent(controll)
+    Public Shared Sub StartLoading(Element As FrameworkElement, TargetControl As CSGrid, Optional FadeBlurControls As IEnumerable(Of iFadeBlur) = Nothing)
+        If Not Element Is Nothing Then
+            Dim w = GetMaxParent(Element)
             If Not w Is Nothing AndAlso TypeOf w Is CSWindow Then
                 Dim caWindow = CType(w, CSWindow)
                 caWindow.CtrlEffect = Nothing
@@ -432,9 +432,9 @@ Public Class CSWindow
         End If
     End Sub
 
-    Public Shared Sub EndLoading(controll As FrameworkElement, TargetControl As Panel)
-        If Not controll Is Nothing Then
-            Dim w = GetMaxParent(controll)
+    Public Shared Sub EndLoading(Element As FrameworkElement, TargetControl As Panel)
+        If Not Element Is Nothing Then
+            Dim w = GetMaxParent(Element)
             If Not w Is Nothing AndAlso TypeOf w Is CSWindow Then
                 Dim caWindow = CType(w, CSWindow)
                 ' The target is set again here so the panel is removed from the given target, even
@@ -444,9 +444,9 @@ Public Class CSWindow
             End If
         End If
     End Sub
-    Public Shared Sub EndLoading(controll As FrameworkElement, TargetControl As CSGrid)
-        If Not controll Is Nothing Then
-            Dim w = GetMaxParent(controll)
+    Public Shared Sub EndLoading(Element As FrameworkElement, TargetControl As CSGrid)
+        If Not Element Is Nothing Then
+            Dim w = GetMaxParent(Element)
             If Not w Is Nothing AndAlso TypeOf w Is CSWindow Then
                 Dim caWindow = CType(w, CSWindow)
                 caWindow.LoadingTarget = TargetControl
@@ -489,10 +489,10 @@ Public Class CSWindow
     ''' Returns Nothing unless the element sits in a CSWindow. Otherwise it creates the window's
     ''' panel on first access.
     ''' </summary>
-    Public Shared Function GetLoadingPanel(ByVal controll As FrameworkElement) As Global.JalraTor.Controls.GroundControls.WPF.CSStatusDisplay
+    Public Shared Function GetLoadingPanel(ByVal Element As FrameworkElement) As Global.JalraTor.Controls.GroundControls.WPF.CSStatusDisplay
         Dim ReturnValue As Global.JalraTor.Controls.GroundControls.WPF.CSStatusDisplay = Nothing
-        If Not controll Is Nothing Then
-            Dim w = GetMaxParent(controll)
+        If Not Element Is Nothing Then
+            Dim w = GetMaxParent(Element)
             If Not w Is Nothing AndAlso TypeOf w Is CSWindow Then
                 Dim caWindow = CType(w, CSWindow)
                 ReturnValue = caWindow.LoadingPanel

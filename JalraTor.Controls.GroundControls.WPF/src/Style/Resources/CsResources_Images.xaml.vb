@@ -7,7 +7,7 @@ Partial Public Class Images
         Me.InitializeComponent()
     End Sub
 
-    Private Sub SetImageSourceAsync(Key As String, Image As Drawing.Image)
+    Private Sub SetImageSource(Key As String, Image As Drawing.Image)
         Dim ImgSource As Media.ImageSource = CsFunction.ImageToImageSource(Image)
         Me(Key) = ImgSource
     End Sub
@@ -21,7 +21,7 @@ Partial Public Class Images
             Dim StyleToBeSet As Type = GetType(JalraTor.Style.StyleSheetOptions)
 
             For Each Key As Object In New ArrayList(Me.Keys)
-                SetImageSourceAsync(CStr(Key), CType(StyleToBeSet.GetProperty(CStr(Key)).GetValue(CSStyle), Drawing.Image))
+                SetImageSource(CStr(Key), CType(StyleToBeSet.GetProperty(CStr(Key)).GetValue(CSStyle), Drawing.Image))
             Next
         End If
     End Sub

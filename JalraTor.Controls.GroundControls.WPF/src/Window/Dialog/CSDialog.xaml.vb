@@ -99,14 +99,14 @@ Namespace Window.Dialog
                 If Buttons IsNot Nothing AndAlso Buttons.Count > 0 Then
                     ' OrderBy is stable, so buttons with equal PositionIndex keep their order in
                     ' Buttons.
-                    For Each myX In Buttons.Where(Function(obj) obj.Position = enumDialogButtonPosition.Left).OrderBy(Function(obj) obj.PositionIndex)
-                        spnlFooterLeft.Children.Add(myX.GetNewButton)
+                    For Each DialogButton In Buttons.Where(Function(obj) obj.Position = enumDialogButtonPosition.Left).OrderBy(Function(obj) obj.PositionIndex)
+                        spnlFooterLeft.Children.Add(DialogButton.GetNewButton)
                     Next
-                    For Each myX In Buttons.Where(Function(obj) obj.Position = enumDialogButtonPosition.Center).OrderBy(Function(obj) obj.PositionIndex)
-                        spnlFooterCenter.Children.Add(myX.GetNewButton)
+                    For Each DialogButton In Buttons.Where(Function(obj) obj.Position = enumDialogButtonPosition.Center).OrderBy(Function(obj) obj.PositionIndex)
+                        spnlFooterCenter.Children.Add(DialogButton.GetNewButton)
                     Next
-                    For Each myX In Buttons.Where(Function(obj) obj.Position = enumDialogButtonPosition.Right).OrderBy(Function(obj) obj.PositionIndex)
-                        spnlFooterRight.Children.Add(myX.GetNewButton)
+                    For Each DialogButton In Buttons.Where(Function(obj) obj.Position = enumDialogButtonPosition.Right).OrderBy(Function(obj) obj.PositionIndex)
+                        spnlFooterRight.Children.Add(DialogButton.GetNewButton)
                     Next
                 End If
             End If

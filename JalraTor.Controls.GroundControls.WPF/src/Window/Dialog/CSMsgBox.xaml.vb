@@ -251,24 +251,24 @@ Partial Public Class CSMsgBox : Inherits CSWindow : Implements INotifyPropertyCh
         Me.Close()
     End Sub
 
-    Private _Focus As enumFocus = enumFocus.CsNormalFocus
+    Private _CsFocus As enumFocus = enumFocus.CsNormalFocus
     Public Property CsFocus As enumFocus
         Get
-            Return _Focus
+            Return _CsFocus
         End Get
         Set(value As enumFocus)
             ' Focus is only applied when the value changes and the centre footer panel, where
             ' the buttons stand, already holds buttons. Otherwise only the stored value is updated.
-            If Not Equals(_Focus, value) Then
-                _Focus = value
+            If Not Equals(_CsFocus, value) Then
+                _CsFocus = value
                 If spnlFooterCenter IsNot Nothing AndAlso spnlFooterCenter.Children.Count > 0 Then
-                    If Not _Focus = enumFocus.CsNoFocus Then
+                    If Not _CsFocus = enumFocus.CsNoFocus Then
                         ' The first button whose Tag matches gets focus. Buttons without an
                         ' enumDialogResult Tag are skipped.
                         For Each oButton In spnlFooterCenter.Children.OfType(Of CSButton)()
                             If oButton.Tag IsNot Nothing AndAlso TypeOf (oButton.Tag) Is enumDialogResult Then
                                 Dim eResult As enumDialogResult = CType(oButton.Tag, enumDialogResult)
-                                Select Case _Focus
+                                Select Case _CsFocus
                                     Case enumFocus.CsCancelFocus
                                         If eResult = enumDialogResult.Cancel Then
                                             oButton.Focus()
@@ -378,7 +378,7 @@ Partial Public Class CSMsgBox : Inherits CSWindow : Implements INotifyPropertyCh
         ' which buttons exist.
         Me.MsgBoxButtonsStyle = MsgBoxButtonsStyle
         Me.MsgBoxStyle = MsgBoxStyle
-        ' Passing CsNormalFocus here changes nothing, since _Focus already starts as CsNormalFocus
+        ' Passing CsNormalFocus here changes nothing, since _CsFocus already starts as CsNormalFocus
         ' and the setter only acts on a different value.
         Me.CsFocus = CsFocus
     End Sub

@@ -56,24 +56,24 @@ Namespace Window.Dialog
             grdMessage.RowDefinitions.Add(New RowDefinition() With {.Height = New GridLength(1, GridUnitType.Star)})
             ' The checkbox row starts at zero pixels high, so the checkbox takes no space unless
             ' the row is sized some other way.
-            Dim adv As New RowDefinition() With {.Height = New GridLength(0, GridUnitType.Pixel)}
-            Dim sty As System.Windows.Style = New System.Windows.Style(GetType(RowDefinition))
-            Dim tg As DataTrigger = New DataTrigger() With {.Value = True}
-            tg.Binding = New Binding("WithCheckbox") With {.RelativeSource = New RelativeSource(RelativeSourceMode.FindAncestor) With {.AncestorType = GetType(_CSMsgBox)}}
+            Dim CheckboxRow As New RowDefinition() With {.Height = New GridLength(0, GridUnitType.Pixel)}
+            Dim CheckboxRowStyle As System.Windows.Style = New System.Windows.Style(GetType(RowDefinition))
+            Dim WithCheckboxTrigger As DataTrigger = New DataTrigger() With {.Value = True}
+            WithCheckboxTrigger.Binding = New Binding("WithCheckbox") With {.RelativeSource = New RelativeSource(RelativeSourceMode.FindAncestor) With {.AncestorType = GetType(_CSMsgBox)}}
             Dim setter As New Setter(RowDefinition.HeightProperty, New GridLength(0, GridUnitType.Auto))
-            tg.Setters.Add(setter)
-            sty.Triggers.Clear()
-            sty.Triggers.Add(tg)
-            adv.Style = sty
+            WithCheckboxTrigger.Setters.Add(setter)
+            CheckboxRowStyle.Triggers.Clear()
+            CheckboxRowStyle.Triggers.Add(WithCheckboxTrigger)
+            CheckboxRow.Style = CheckboxRowStyle
 
-            grdMessage.RowDefinitions.Add(adv)
+            grdMessage.RowDefinitions.Add(CheckboxRow)
 
             sv.Content = lblMessage
             grdMessage.Children.Add(sv)
             grdMessage.Children.Add(cbxMessage)
 
             Dim ac As Action(Of Object) = AddressOf ButtonClick
-            Dim bu As New List(Of clsDialogButton)
+            Dim DialogButtons As New List(Of clsDialogButton)
 
             ' Each button's Tag carries the enumDialogResult that ButtonClick hands back.
             ' PositionIndex sets the left-to-right order. An unmatched style leaves the list
@@ -81,17 +81,17 @@ Namespace Window.Dialog
             Select Case MsgBoxButtonsStyle
 
                 Case enumMsgBoxButtonsArt.CsOk
-                    bu.Add(New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 0, .Tag = enumDialogResult.OK, .Text = JalraTor.Language.CSLanguageInit.CSlanguage.btn_MessageBox_OK.Normal.Text, .AcSender = ac})
+                    DialogButtons.Add(New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 0, .Tag = enumDialogResult.OK, .Text = JalraTor.Language.CSLanguageInit.CSlanguage.btn_MessageBox_OK.Normal.Text, .AcSender = ac})
                 Case enumMsgBoxButtonsArt.CsOkCancel
-                    bu.Add(New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 0, .Tag = enumDialogResult.OK, .Text = JalraTor.Language.CSLanguageInit.CSlanguage.btn_MessageBox_OK.Normal.Text, .AcSender = ac})
-                    bu.Add(New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 1, .Tag = enumDialogResult.Cancel, .Text = JalraTor.Language.CSLanguageInit.CSlanguage.btn_MessageBox_Cancel.Normal.Text, .AcSender = ac})
+                    DialogButtons.Add(New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 0, .Tag = enumDialogResult.OK, .Text = JalraTor.Language.CSLanguageInit.CSlanguage.btn_MessageBox_OK.Normal.Text, .AcSender = ac})
+                    DialogButtons.Add(New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 1, .Tag = enumDialogResult.Cancel, .Text = JalraTor.Language.CSLanguageInit.CSlanguage.btn_MessageBox_Cancel.Normal.Text, .AcSender = ac})
                 Case enumMsgBoxButtonsArt.CsYesNo
-                    bu.Add(New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 0, .Tag = enumDialogResult.Yes, .Text = JalraTor.Language.CSLanguageInit.CSlanguage.btn_MessageBox_Yes.Normal.Text, .AcSender = ac})
-                    bu.Add(New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 1, .Tag = enumDialogResult.No, .Text = JalraTor.Language.CSLanguageInit.CSlanguage.btn_MessageBox_No.Normal.Text, .AcSender = ac})
+                    DialogButtons.Add(New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 0, .Tag = enumDialogResult.Yes, .Text = JalraTor.Language.CSLanguageInit.CSlanguage.btn_MessageBox_Yes.Normal.Text, .AcSender = ac})
+                    DialogButtons.Add(New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 1, .Tag = enumDialogResult.No, .Text = JalraTor.Language.CSLanguageInit.CSlanguage.btn_MessageBox_No.Normal.Text, .AcSender = ac})
                 Case enumMsgBoxButtonsArt.CsYesNoCancel
-                    bu.Add(New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 0, .Tag = enumDialogResult.Yes, .Text = JalraTor.Language.CSLanguageInit.CSlanguage.btn_MessageBox_Yes.Normal.Text, .AcSender = ac})
-                    bu.Add(New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 1, .Tag = enumDialogResult.No, .Text = JalraTor.Language.CSLanguageInit.CSlanguage.btn_MessageBox_No.Normal.Text, .AcSender = ac})
-                    bu.Add(New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 2, .Tag = enumDialogResult.Cancel, .Text = JalraTor.Language.CSLanguageInit.CSlanguage.btn_MessageBox_Cancel.Normal.Text, .AcSender = ac})
+                    DialogButtons.Add(New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 0, .Tag = enumDialogResult.Yes, .Text = JalraTor.Language.CSLanguageInit.CSlanguage.btn_MessageBox_Yes.Normal.Text, .AcSender = ac})
+                    DialogButtons.Add(New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 1, .Tag = enumDialogResult.No, .Text = JalraTor.Language.CSLanguageInit.CSlanguage.btn_MessageBox_No.Normal.Text, .AcSender = ac})
+                    DialogButtons.Add(New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 2, .Tag = enumDialogResult.Cancel, .Text = JalraTor.Language.CSLanguageInit.CSlanguage.btn_MessageBox_Cancel.Normal.Text, .AcSender = ac})
                 ' Five buttons need the wider 480 window.
                 Case enumMsgBoxButtonsArt.CsYesNoCancelAll
                     WWidth = 480
@@ -99,22 +99,22 @@ Namespace Window.Dialog
 
                     ' Yes-All and No-All have no result values of their own. Callers must read
                     ' Retry as Yes-All and Ignore as No-All.
-                    bu.Add(New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 0, .Tag = enumDialogResult.Retry, .Text = JalraTor.Language.CSLanguageInit.CSlanguage.btn_MessageBox_YesAll.Normal.Text, .AcSender = ac})
-                    bu.Add(New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 1, .Tag = enumDialogResult.Yes, .Text = JalraTor.Language.CSLanguageInit.CSlanguage.btn_MessageBox_Yes.Normal.Text, .AcSender = ac})
-                    bu.Add(New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 2, .Tag = enumDialogResult.No, .Text = JalraTor.Language.CSLanguageInit.CSlanguage.btn_MessageBox_No.Normal.Text, .AcSender = ac})
-                    bu.Add(New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 3, .Tag = enumDialogResult.Ignore, .Text = JalraTor.Language.CSLanguageInit.CSlanguage.btn_MessageBox_NoAll.Normal.Text, .AcSender = ac})
-                    bu.Add(New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 4, .Tag = enumDialogResult.Cancel, .Text = JalraTor.Language.CSLanguageInit.CSlanguage.btn_MessageBox_Cancel.Normal.Text, .AcSender = ac})
+                    DialogButtons.Add(New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 0, .Tag = enumDialogResult.Retry, .Text = JalraTor.Language.CSLanguageInit.CSlanguage.btn_MessageBox_YesAll.Normal.Text, .AcSender = ac})
+                    DialogButtons.Add(New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 1, .Tag = enumDialogResult.Yes, .Text = JalraTor.Language.CSLanguageInit.CSlanguage.btn_MessageBox_Yes.Normal.Text, .AcSender = ac})
+                    DialogButtons.Add(New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 2, .Tag = enumDialogResult.No, .Text = JalraTor.Language.CSLanguageInit.CSlanguage.btn_MessageBox_No.Normal.Text, .AcSender = ac})
+                    DialogButtons.Add(New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 3, .Tag = enumDialogResult.Ignore, .Text = JalraTor.Language.CSLanguageInit.CSlanguage.btn_MessageBox_NoAll.Normal.Text, .AcSender = ac})
+                    DialogButtons.Add(New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 4, .Tag = enumDialogResult.Cancel, .Text = JalraTor.Language.CSLanguageInit.CSlanguage.btn_MessageBox_Cancel.Normal.Text, .AcSender = ac})
                 Case enumMsgBoxButtonsArt.CsCancelRetryIgnore
-                    bu.Add(New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 0, .Tag = enumDialogResult.Cancel, .Text = JalraTor.Language.CSLanguageInit.CSlanguage.btn_MessageBox_Cancel.Normal.Text, .AcSender = ac})
-                    bu.Add(New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 1, .Tag = enumDialogResult.Retry, .Text = JalraTor.Language.CSLanguageInit.CSlanguage.btn_MessageBox_Retry.Normal.Text, .AcSender = ac})
-                    bu.Add(New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 2, .Tag = enumDialogResult.Ignore, .Text = JalraTor.Language.CSLanguageInit.CSlanguage.btn_MessageBox_Ignore.Normal.Text, .AcSender = ac})
+                    DialogButtons.Add(New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 0, .Tag = enumDialogResult.Cancel, .Text = JalraTor.Language.CSLanguageInit.CSlanguage.btn_MessageBox_Cancel.Normal.Text, .AcSender = ac})
+                    DialogButtons.Add(New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 1, .Tag = enumDialogResult.Retry, .Text = JalraTor.Language.CSLanguageInit.CSlanguage.btn_MessageBox_Retry.Normal.Text, .AcSender = ac})
+                    DialogButtons.Add(New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 2, .Tag = enumDialogResult.Ignore, .Text = JalraTor.Language.CSLanguageInit.CSlanguage.btn_MessageBox_Ignore.Normal.Text, .AcSender = ac})
 
                 ' Edit is reported as Yes and Delete as No, so callers of this style must map them
                 ' back.
                 Case enumMsgBoxButtonsArt.CsEditDeleteCancel
-                    bu.Add(New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 0, .Tag = enumDialogResult.Yes, .Text = JalraTor.Language.CSLanguageInit.CSlanguage.btn_MessageBox_Edit.Normal.Text, .AcSender = ac})
-                    bu.Add(New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 1, .Tag = enumDialogResult.No, .Text = JalraTor.Language.CSLanguageInit.CSlanguage.btn_MessageBox_Delete.Normal.Text, .AcSender = ac})
-                    bu.Add(New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 2, .Tag = enumDialogResult.Cancel, .Text = JalraTor.Language.CSLanguageInit.CSlanguage.btn_MessageBox_Cancel.Normal.Text, .AcSender = ac})
+                    DialogButtons.Add(New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 0, .Tag = enumDialogResult.Yes, .Text = JalraTor.Language.CSLanguageInit.CSlanguage.btn_MessageBox_Edit.Normal.Text, .AcSender = ac})
+                    DialogButtons.Add(New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 1, .Tag = enumDialogResult.No, .Text = JalraTor.Language.CSLanguageInit.CSlanguage.btn_MessageBox_Delete.Normal.Text, .AcSender = ac})
+                    DialogButtons.Add(New clsDialogButton With {.Position = enumDialogButtonPosition.Center, .PositionIndex = 2, .Tag = enumDialogResult.Cancel, .Text = JalraTor.Language.CSLanguageInit.CSlanguage.btn_MessageBox_Cancel.Normal.Text, .AcSender = ac})
 
             End Select
 
@@ -148,7 +148,7 @@ Namespace Window.Dialog
             grdContent.Children.Add(grdMessage)
 
             ' Assigned last, after the content grid is filled and the window is sized.
-            Buttons = bu
+            Buttons = DialogButtons
 
         End Sub
 
