@@ -7,7 +7,7 @@ Public Module mdlFunctions_Convert
 	''' On failure this returns Nothing and puts the reason in retEx. The byte array is stored
 	''' by reference, not copied.
 	''' </summary>
-	Public Function CreateSmtpMailAttachment(ByVal FileBytes() As Byte, ByVal DisplayName As String, ByVal MineType As String, Optional ByRef retEx As Exception = Nothing) As clsSmtpMailAttachment
+	Public Function CreateSmtpMailAttachment(ByVal FileBytes() As Byte, ByVal DisplayName As String, ByVal MimeType As String, Optional ByRef retEx As Exception = Nothing) As clsSmtpMailAttachment
 		Dim ret As clsSmtpMailAttachment = Nothing
 		Try
 			If FileBytes IsNot Nothing AndAlso FileBytes.Length > 0 Then
@@ -15,7 +15,7 @@ Public Module mdlFunctions_Convert
 					ret = New clsSmtpMailAttachmentByte() With {
 						.DisplayName = DisplayName,
 						.FileBytes = FileBytes,
-						.MineType = MineType
+						.MineType = MimeType
 					}
 				Else
 					retEx = New ArgumentException("DisplayName")
@@ -34,7 +34,7 @@ Public Module mdlFunctions_Convert
 	''' Writes the bytes to TargetDir\FileName and returns an attachment pointing at that file.
 	''' A file of the same name is replaced. Nothing here deletes the written file later.
 	''' </summary>
-	Public Function CreateSmtpMailAttachment(ByVal TargetDir As String, ByVal FileBytes() As Byte, ByVal FileName As String, ByVal DisplayName As String, ByVal MineType As String, Optional ByRef retEx As Exception = Nothing) As clsSmtpMailAttachment
+	Public Function CreateSmtpMailAttachment(ByVal TargetDir As String, ByVal FileBytes() As Byte, ByVal FileName As String, ByVal DisplayName As String, ByVal MimeType As String, Optional ByRef retEx As Exception = Nothing) As clsSmtpMailAttachment
 		Dim ret As clsSmtpMailAttachment = Nothing
 		Try
 			If Not String.IsNullOrWhiteSpace(TargetDir) Then
@@ -52,7 +52,7 @@ Public Module mdlFunctions_Convert
 						ret = New clsSmtpMailAttachmentFile() With {
 							.DisplayName = DisplayName,
 							.FilePath = TargetFileInfo.FullName,
-							.MineType = MineType
+							.MineType = MimeType
 						}
 					Else
 						retEx = New ArgumentException("FileName")
@@ -148,19 +148,19 @@ Public Module mdlFunctions_Convert
 	Public Function GetAttachment(ByVal Item As iSmtpMailAttachment) As MimeKit.MimePart
 		Dim ReturnValue As MimeKit.MimePart = Nothing
 		If Item IsNot Nothing Then
-			Dim MineType As String = ""
-			Dim MineSubType As String = ""
+			Dim MediaType As String = ""
+			Dim MediaSubtype As String = ""
 			If Not String.IsNullOrWhiteSpace(Item.MineType) AndAlso Item.MineType.Contains("/") Then
 				' Empty pieces are dropped, so "text/" yields one part and falls back. "a/b/c"
 				' yields three parts and also falls back.
-				Dim MineTypeParts = Item.MineType.Split(New String() {"/"}, StringSplitOptions.RemoveEmptyEntries)
-				If MineTypeParts.Length = 2 Then
-					MineType = MineTypeParts(0)
-					MineSubType = MineTypeParts(1)
+				Dim MimeTypeParts = Item.MineType.Split(New String() {"/"}, StringSplitOptions.RemoveEmptyEntries)
+				If MimeTypeParts.Length = 2 Then
+					MediaType = MimeTypeParts(0)
+					MediaSubtype = MimeTypeParts(1)
 				End If
 			End If
-			If Not String.IsNullOrWhiteSpace(MineType) AndAlso Not String.IsNullOrWhiteSpace(MineSubType) Then
-				ReturnValue = New MimeKit.MimePart(MineType, MineSubType)
+			If Not String.IsNullOrWhiteSpace(MediaType) AndAlso Not String.IsNullOrWhiteSpace(MediaSubtype) Then
+				ReturnValue = New MimeKit.MimePart(MediaType, MediaSubtype)
 			Else
 				' The parameterless MimePart uses application/octet-stream.
 				ReturnValue = New MimeKit.MimePart()

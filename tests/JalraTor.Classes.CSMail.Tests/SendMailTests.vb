@@ -36,7 +36,7 @@ Public Class SendMailTests
     End Function
 
     <Fact>
-    Public Sub Job1_SendMail_FullMessage_ArrivesWithAllParts()
+    Public Sub SendMail_FullMessage_ArrivesWithAllParts()
         Dim srv = Server("login@test.example")
         srv.CCAddresses = "srvcc1@test.example; srvcc2@test.example"
         srv.BCCAddresses = "srvbcc@test.example"
@@ -44,7 +44,7 @@ Public Class SendMailTests
         Dim msg As New clsSmtpMessage("Betreff Ä", "<p>Hallo</p>", New clsSmtpMailAddress("to@test.example", "To Person"))
         msg.Addresses_CC.Add(New clsSmtpMailAddress("cc@test.example"))
         msg.Addresses_BCC.Add(New clsSmtpMailAddress("bcc@test.example"))
-        msg.Addresses_ReplayToList.Add(New clsSmtpMailAddress("reply@test.example", "Reply"))
+        msg.Addresses_ReplyToList.Add(New clsSmtpMailAddress("reply@test.example", "Reply"))
         msg.MessagePriority = enumMessagePriority.Urgent
         msg.Attachment.Add(CreateSmtpMailAttachment(New Byte() {1, 2, 3, 4}, "data.bin", "application/pdf"))
         Dim sentResponse As String = Nothing
@@ -82,7 +82,7 @@ Public Class SendMailTests
     End Sub
 
     <Fact>
-    Public Sub Job1_SendMail_PlainWithoutUserAndDsn_IsBareTextUnauthenticated()
+    Public Sub SendMail_PlainWithoutUserAndDsn_IsBareTextUnauthenticated()
         Dim msg As New clsSmtpMessage("Plain", "Nur Text", New clsSmtpMailAddress("to@test.example")) With {.IsHtml = False}
         Dim ex As Exception = Nothing
 
@@ -99,7 +99,7 @@ Public Class SendMailTests
     End Sub
 
     <Fact>
-    Public Sub Job1_SendMailCreateFile_WritesTheSentMessageAsEml()
+    Public Sub SendMailCreateFile_WritesTheSentMessageAsEml()
         IO.Directory.CreateDirectory(TempDir)
         Dim eml = IO.Path.Combine(TempDir, "copy.eml")
         Dim ex As Exception = Nothing
@@ -113,7 +113,7 @@ Public Class SendMailTests
     End Sub
 
     <Fact>
-    Public Sub Job2_SendMail_FromStrings()
+    Public Sub SendMail_FromStrings()
         Dim ex As Exception = Nothing
 
         Assert.True(SendMail(" from@test.example ", "Von", "to@test.example", "An", "String-Mail", "<b>x</b>",
@@ -130,7 +130,7 @@ Public Class SendMailTests
 
 #Disable Warning BC40000
     <Fact>
-    Public Sub Job3_ObsoleteSendMail_ConvertsClientMessageAndAttachments()
+    Public Sub ObsoleteSendMail_ConvertsClientMessageAndAttachments()
         Dim client As New Net.Mail.SmtpClient("127.0.0.1", Smtp.Port)
         Dim mail As New Net.Mail.MailMessage(New Net.Mail.MailAddress("old@test.example", "Alt"), New Net.Mail.MailAddress("to@test.example")) With {
             .Subject = "Alt-Mail", .Body = "alt", .IsBodyHtml = False, .Priority = Net.Mail.MailPriority.Low}
@@ -161,7 +161,7 @@ Public Class SendMailTests
 #Enable Warning BC40000
 
     <Fact>
-    Public Sub Job4_CreateSmtpMailAttachment_FromBytesAndFromWrittenFile_AreSent()
+    Public Sub CreateSmtpMailAttachment_FromBytesAndFromWrittenFile_AreSent()
         Dim ex As Exception = Nothing
         Dim fromBytes = CreateSmtpMailAttachment(New Byte() {1, 2}, "b.bin", "application/octet-stream", ex)
         Dim fromFile = CreateSmtpMailAttachment(TempDir, New Byte() {5, 6, 7}, "f.dat", "Datei.dat", "image/png", ex)
@@ -184,7 +184,7 @@ Public Class SendMailTests
     End Sub
 
     <Fact>
-    Public Sub Job4_CreateSmtpMailAttachment_MissingInput_ReturnsNothingAndReason()
+    Public Sub CreateSmtpMailAttachment_MissingInput_ReturnsNothingAndReason()
         Dim ex As Exception = Nothing
         Assert.Null(CreateSmtpMailAttachment(New Byte() {}, "a", "text/plain", ex))
         Assert.Equal("FileBytes", ex.Message)
@@ -205,7 +205,7 @@ Public Class SendMailTests
 
     <Theory>
     <MemberData(NameOf(RefusedCases))>
-    Public Sub Job5_Checks_RefuseBlankServerSubjectOrNoRecipient_NothingSent(host As String, subject As String, withTo As Boolean, reason As String)
+    Public Sub Checks_RefuseBlankServerSubjectOrNoRecipient_NothingSent(host As String, subject As String, withTo As Boolean, reason As String)
         Dim srv = Server()
         srv.Server = host
         Dim msg As New clsSmtpMessage(subject, "x")

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Part 005: the licence check stays closed (every file refused, none can be made that passes)
+''' JalraTor.Classes.Licence: the licence check stays closed (every file refused, none can be made that passes)
 ''' and the customer checks answer by licence-number prefix. Paths are joined with "\" as the
 ''' code writes them; run under MONO_IOMAP=all.
 ''' </summary>
@@ -28,7 +28,7 @@ Public Class LicenceTests
         Return Lic
     End Function
 
-    ' Job 1: a file whose fields hold the plain number (what a pass-through cipher would accept),
+    ' A file whose fields hold the plain number (what a pass-through cipher would accept),
     ' with and without the version header, and a missing file are all refused.
     <Theory>
     <InlineData("header")>
@@ -46,7 +46,7 @@ Public Class LicenceTests
         Assert.Equal(PribeDex.LicenseType.NotValid, PribeDex.isLicenceValid(LicPath))
     End Sub
 
-    ' Job 2: blank, wrong length and missing numbers give Nothing without throwing.
+    ' Blank, wrong length and missing numbers give Nothing without throwing.
     <Theory>
     <InlineData(Nothing)>
     <InlineData("  ")>
@@ -56,7 +56,7 @@ Public Class LicenceTests
         Assert.Null(PribeDex.getLicenceByNameViaFile(LicenceNumber))
     End Sub
 
-    ' Job 2: a licence file in <assembly dir>\Lizenz is found, refused, and gives Nothing.
+    ' A licence file in <assembly dir>\Lizenz is found, refused, and gives Nothing.
     <Fact>
     Public Sub GetLicenceByNameViaFile_RefusedFile_GivesNothing()
         Dim LicDir As String = Path.GetDirectoryName(GetType(PribeDex).Assembly.Location) & "\Lizenz"
@@ -70,7 +70,7 @@ Public Class LicenceTests
         End Try
     End Sub
 
-    ' Job 3: the licence-data overload writes the 14.0 format, 49 encrypted fields, and the
+    ' The licence-data overload writes the 14.0 format, 49 encrypted fields, and the
     ' file it writes is refused like any other.
     <Fact>
     Public Sub CreateLicenceFile_LicenceData_WritesCurrentFormatThatIsRefused()
@@ -85,7 +85,7 @@ Public Class LicenceTests
         Assert.Equal(PribeDex.LicenseType.NotValid, PribeDex.isLicenceValid(LicPath))
     End Sub
 
-    ' Job 3: the contract overload writes the same format from an agreement; refused as well.
+    ' The contract overload writes the same format from an agreement; refused as well.
     <Fact>
     Public Sub CreateLicenceFile_Agreement_WritesCurrentFormatThatIsRefused()
         Dim Software As New CSStructure.clsMainAgreementSoftwareInfo
@@ -125,7 +125,7 @@ Public Class LicenceTests
         Assert.Equal("", PribeDex.GetTempKey("0000001AB"))
     End Sub
 
-    ' Job 4: prefix checks as CSMenu calls them; lower-case letters match, blank gives False.
+    ' Prefix checks as CSMenu calls them; lower-case letters match, blank gives False.
     <Fact>
     Public Sub CustomerChecks_MatchByPrefix()
         Assert.True(mdlConst.IsCsBLicense("0000001b"))

@@ -1,6 +1,6 @@
 Public Class StyleSheetTests
 
-    ' Job 1: a new style sheet holds the default style, with a value in every entry.
+    ' A new style sheet holds the default style, with a value in every entry.
     <Fact>
     Public Sub NewStyleHasValueInEveryEntry()
         Dim style As New StyleSheetOptions()
@@ -14,7 +14,7 @@ Public Class StyleSheetTests
         Assert.True(style.ToolTipShow)
     End Sub
 
-    ' Job 2: Save writes a style sheet and Load reads it back with the same values.
+    ' Save writes a style sheet and Load reads it back with the same values.
     <Fact>
     Public Sub SaveThenLoadGivesSameValues()
         Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "010_" & Guid.NewGuid().ToString("N") & ".csstyle")
@@ -45,7 +45,7 @@ Public Class StyleSheetTests
         End Try
     End Sub
 
-    ' Job 2: a missing or unreadable file gives the default style.
+    ' A missing or unreadable file gives the default style.
     <Fact>
     Public Sub LoadOfMissingOrUnreadableFileGivesDefaultStyle()
         Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "010_" & Guid.NewGuid().ToString("N") & ".csstyle")
@@ -60,7 +60,7 @@ Public Class StyleSheetTests
         End Try
     End Sub
 
-    ' Job 3: LoadStyle reads <StartupPath>\Setup\CSBin\CsStyle\CsStyle.csstyle, or the variant folder
+    ' LoadStyle reads <StartupPath>\Setup\CSBin\CsStyle\CsStyle.csstyle, or the variant folder
     ' that StyleIndividual.ini names, and gives the default style without a file.
     <Fact>
     Public Sub LoadStyleReadsBaseOrVariantFolder()

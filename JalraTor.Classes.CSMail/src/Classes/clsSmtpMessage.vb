@@ -14,7 +14,7 @@ Namespace Classes
 		''' caller's sequence are not seen. Passing Nothing throws, because ToList needs a source.
 		''' Reads return the public ToAddresses list itself.
 		''' </summary>
-		Private Property __ToAdresses As IEnumerable(Of iSmtpMailAddress) Implements iSmtpMailMessage.Adresses_To, iPop3MailMessage.Adresses_To
+		Private Property __Addresses_To As IEnumerable(Of iSmtpMailAddress) Implements iSmtpMailMessage.Addresses_To, iPop3MailMessage.Addresses_To
 			Get
 				Return ToAddresses
 			End Get
@@ -69,13 +69,13 @@ Namespace Classes
 			End Set
 		End Property
 
-		Public Property Addresses_ReplayToList As New List(Of iSmtpMailAddress)
-		Private Property __Addresses_ReplayToList As IEnumerable(Of iSmtpMailAddress) Implements iSmtpMailMessage.Addresses_ReplayToList, iPop3MailMessage.Addresses_ReplayToList
+		Public Property Addresses_ReplyToList As New List(Of iSmtpMailAddress)
+		Private Property __Addresses_ReplyToList As IEnumerable(Of iSmtpMailAddress) Implements iSmtpMailMessage.Addresses_ReplyToList, iPop3MailMessage.Addresses_ReplyToList
 			Get
-				Return Addresses_ReplayToList
+				Return Addresses_ReplyToList
 			End Get
 			Set(value As IEnumerable(Of iSmtpMailAddress))
-				Addresses_ReplayToList = value.ToList()
+				Addresses_ReplyToList = value.ToList()
 			End Set
 		End Property
 
