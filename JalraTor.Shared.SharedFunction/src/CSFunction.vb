@@ -159,18 +159,16 @@ Public Class CsFunction
         Try
             If tmpFormatString IsNot Nothing Then
 
-                Dim tmpPoolString = tmpFormatString.Split("\")
+                Dim tmpFormatParts = tmpFormatString.Split("\")
 
-                Dim StringSplitter As String = ""
+                Dim FieldSeparator As String = ""
 
-                If tmpPoolString.Length > 1 Then
-                    StringSplitter = tmpPoolString(1)
+                If tmpFormatParts.Length > 1 Then
+                    FieldSeparator = tmpFormatParts(1)
                 End If
 
 
-                Dim tmpSplitString = tmpPoolString(0).Split(";")
-
-                Dim tmpCounter As Integer = 0
+                Dim tmpSplitString = tmpFormatParts(0).Split(";")
 
                 For Each tmpString As String In tmpSplitString
 
@@ -183,8 +181,8 @@ Public Class CsFunction
 
                     ' The separator only goes between fields once some text exists, so empty
                     ' leading fields never produce a leading separator.
-                    If result.Trim.Length > 0 AndAlso StringSplitter.Length > 0 AndAlso tmpStringFormatInfo.Length > 0 Then
-                        result = result & StringSplitter
+                    If result.Trim.Length > 0 AndAlso FieldSeparator.Length > 0 AndAlso tmpStringFormatInfo.Length > 0 Then
+                        result = result & FieldSeparator
                     End If
 
                     Select Case CType(tmpStringFormatInfo(0), enumMatchCodeFormat)
@@ -453,8 +451,7 @@ Public Class CsFunction
 
             ' Must follow the count update because it reads Agreement.BillingCounts; month and
             ' year sales in turn depend on FullSales.
-            Dim FullSales = GetFullSales(Agreement.AgreementMode, Agreement.PositionFullSales, Agreement.BillingCounts, Agreement.BillingMode)
-            Agreement.FullSales = FullSales
+            Agreement.FullSales = GetFullSales(Agreement.AgreementMode, Agreement.PositionFullSales, Agreement.BillingCounts, Agreement.BillingMode)
 
             Dim MonthSales As Decimal = GetMonthSales(Agreement.FullSales, Agreement.RunTime, retEx)
             If retEx IsNot Nothing Then

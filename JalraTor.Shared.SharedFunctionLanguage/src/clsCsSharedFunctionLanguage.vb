@@ -4,7 +4,7 @@ Imports JalraTor.Shared.SharedStructure.CSStructure
 Partial Public Class clsCsSharedFunctionLanguage
 
     ''' <summary>
-    ''' The process-wide language, CSLanguageInit.CSlanguage (the same object as 004's ZenbeTix),
+    ''' The process-wide language, CSLanguageInit.CSlanguage (the same object as JalraTor.Language's ZenbeTix),
     ''' so the lookups reading MeLanguage and those reading CSlanguage give the same captions.
     ''' </summary>
     Public Property MeLanguage As LanguageOptions
@@ -176,10 +176,10 @@ Partial Public Class clsCsSharedFunctionLanguage
             Return rvalue
         End If
 
-        Dim prvalue As Double = 0
+        Dim checkValue As Double = 0
         Dim StateCodeNumber As Long = 0
-        Dim pString As String
-        Dim LastCheckPoints As String
+        Dim checkNumber As String
+        Dim CheckDigits As String
 
         ' A country outside these four passes through unpadded and still gets check digits
         ' below. The length test runs on the value as passed in, before spaces and hyphens are
@@ -222,17 +222,17 @@ Partial Public Class clsCsSharedFunctionLanguage
 
             ' Order matters for the checksum: bank code, account number, country digits, then
             ' "00" in place of the check digits.
-            pString = BankCodeNumber & AccountNumber & StateCodeNumber & "00"
+            checkNumber = BankCodeNumber & AccountNumber & StateCodeNumber & "00"
             ' Two-step mod 97 keeps every number inside Int64. The first 12 digits are reduced
             ' to a remainder of at most two digits, and that remainder is put in front of the
             ' rest. For DE, 18 BBAN digits plus 4 country digits plus "00" make 24 digits, and
             ' the second step works on at most 14 of them.
-            prvalue = 98 - Convert.ToInt64(Convert.ToInt64((CStr(pString.Substring(0, 12) Mod 97D) + pString.Substring(12))) Mod 97)
+            checkValue = 98 - Convert.ToInt64(Convert.ToInt64((CStr(checkNumber.Substring(0, 12) Mod 97D) + checkNumber.Substring(12))) Mod 97)
             ' 98 minus a remainder from 0 to 96 gives 2 to 98. Padding turns a single digit
             ' into two, so a result of 7 is written "07".
-            LastCheckPoints = prvalue.ToString.PadLeft(2, "0")
+            CheckDigits = checkValue.ToString.PadLeft(2, "0")
 
-            rvalue = StateIdentifier.ToUpper & LastCheckPoints & BankCodeNumber & AccountNumber
+            rvalue = StateIdentifier.ToUpper & CheckDigits & BankCodeNumber & AccountNumber
         Else
             Return rvalue
         End If
@@ -252,7 +252,7 @@ Partial Public Class clsCsSharedFunctionLanguage
 
             Dim CountryCodeNumber As Long = 0
             Dim NumberBuild As String
-            Dim prvalue As Double
+            Dim checkValue As Double
             Dim checkchar() As String = {"A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"}
 
 
@@ -274,11 +274,11 @@ Partial Public Class clsCsSharedFunctionLanguage
             NumberBuild = IBAN.Substring(4, IBAN.Length - 4) & CountryCodeNumber & "00"
             ' Same two-step mod 97 as in getIBAN. Letters after the check digits, or a
             ' remainder too long for Int64, throw inside the Try, and the Catch returns False.
-            prvalue = 98 - Convert.ToInt64(Convert.ToInt64((CStr(NumberBuild.Substring(0, 12) Mod 97D) + NumberBuild.Substring(12))) Mod 97)
+            checkValue = 98 - Convert.ToInt64(Convert.ToInt64((CStr(NumberBuild.Substring(0, 12) Mod 97D) + NumberBuild.Substring(12))) Mod 97)
 
             ' Under late binding the two-character string is compared as a number, so "07"
             ' matches a computed 7.
-            If IBAN.Substring(2, 2) = prvalue Then
+            If IBAN.Substring(2, 2) = checkValue Then
                 Return True
             Else
                 Return False
@@ -401,7 +401,6 @@ Partial Public Class clsCsSharedFunctionLanguage
     End Function
 
     Public Function GetAgentTypeTitle(AgentType As JalraTor.Shared.SharedStructure.CSStructure.clsMainAgentAdditionalInfo.enumAgentType) As String
-        Dim retStr As String = String.Empty
         Select Case AgentType
             Case clsMainAgentAdditionalInfo.enumAgentType.Agent
                 Return MeLanguage.enum_AgentType_Agent
@@ -416,8 +415,7 @@ Partial Public Class clsCsSharedFunctionLanguage
         ' An enum value not handled above stops in the debugger when one is attached.
         ' Otherwise the caller gets an empty string.
         If (Debugger.IsAttached) Then Debugger.Break()
-        retStr = String.Empty
-        Return retStr
+        Return String.Empty
     End Function
 
     Public Function getMailTypeFromEnum(value As JalraTor.Shared.SharedStructure.CSStructure.enumMailType) As String

@@ -5,7 +5,7 @@ Imports JalraTor.Shared.SharedStructure.CSStructure
 Imports Xunit
 
 ''' <summary>
-''' The jobs of clsCsSharedFunctionLanguage, through the process-wide instance the other parts use.
+''' What clsCsSharedFunctionLanguage does, through the process-wide instance the other parts use.
 ''' Each test starts from a fresh language object with only the captions it reads.
 ''' </summary>
 Public Class SharedFunctionLanguageTests
@@ -25,10 +25,10 @@ Public Class SharedFunctionLanguageTests
         IO.Directory.Delete(TempDir, True)
     End Sub
 
-    ' --- Job 1: session state ---
+    ' --- session state ---
 
     <Fact>
-    Public Sub Job1_SessionState_LanguageIsOneObjectUnderBothNames()
+    Public Sub SessionState_LanguageIsOneObjectUnderBothNames()
         Assert.Same(Lang, CSLanguageInit.CSlanguage)
         Assert.Same(Lang, ZenbeTixInit.ZenbeTix)
         ' getPriorityFromEnum reads CSLanguageInit.CSlanguage, getStatisticCharacterStringFromEnum reads MeLanguage.
@@ -46,10 +46,10 @@ Public Class SharedFunctionLanguageTests
         Assert.Same(Fn.MeLanguage, CSLanguageInit.CSlanguage)
     End Sub
 
-    ' --- Job 2: captions for enums and flags ---
+    ' --- captions for enums and flags ---
 
     <Fact>
-    Public Sub Job2_Captions_ComeFromTheLanguageAndReverseLookupFindsTheEnum()
+    Public Sub Captions_ComeFromTheLanguageAndReverseLookupFindsTheEnum()
         Lang.des_Main_Document_Type_Bill = "Rechnung"
         Lang.des_Main_Document_Type_CashCancellation = "Kassenbeleg-Retoure"
         Assert.Equal("Rechnung", Fn.getDocumentTypeFromEnum(enumDocumentType.Bill))
@@ -60,8 +60,8 @@ Public Class SharedFunctionLanguageTests
     End Sub
 
     <Fact>
-    Public Sub Job2_Captions_MembersNamedBy009()
-        ' the ticket states are 009's (a nested copy used to hide them)
+    Public Sub Captions_MembersNamedBySharedStructure()
+        ' the ticket states are SharedStructure's (a nested copy used to hide them)
         Lang.rad_Ticket_State_InProcess = New Text("In Bearbeitung")
         Assert.Equal("In Bearbeitung", Fn.getTicketStateFromEnum(enumTicketState.Open_InProcess))
         Assert.Equal("-", Fn.getTicketStateFromEnum(enumTicketState.None))
@@ -83,11 +83,11 @@ Public Class SharedFunctionLanguageTests
         Lang.enum_Global_StatisticMap_DisplayType_Plz5 = New Text("PLZ 5-stellig")
         Assert.Equal("PLZ 5-stellig", Fn.getStatisticDisplayType(JalraTor.Shared.SharedStructure.Statistic.enumDisplayType.Plz5).Text)
         Lang.lsv_itm_HolidayGroup_HolidayType_Cti = "Telefonie"
-        Assert.Equal("Telefonie", Fn.getHolydayTypeFromEnum(enumSpecialDayType.Telephony))
+        Assert.Equal("Telefonie", Fn.getHolidayTypeFromEnum(enumSpecialDayType.Telephony))
     End Sub
 
     <Fact>
-    Public Sub Job2_FixedTexts_UserWorkStateAgentGroupAndMainKeys()
+    Public Sub FixedTexts_UserWorkStateAgentGroupAndMainKeys()
         Assert.Equal("In Arbeit", Fn.GetTextFromEnum(JalraTor.Shared.SharedStructure.User.enumUserWorkState.AtWorking))
         Assert.Equal("In Pause", Fn.GetTextFromEnum(JalraTor.Shared.SharedStructure.User.enumUserWorkState.InBreack, True))
         Assert.Equal("Außerhaus", Fn.GetTextFromEnum(JalraTor.Shared.SharedStructure.User.enumUserWorkState.None, True))
@@ -102,10 +102,10 @@ Public Class SharedFunctionLanguageTests
         Assert.Null(User.mdlUser.GetMainHptIdkeyName(CType(-99, enumMainHptIdkey)))
     End Sub
 
-    ' --- Job 3: IBAN ---
+    ' --- IBAN ---
 
     <Fact>
-    Public Sub Job3_Iban_BuildCheckAndSplit()
+    Public Sub Iban_BuildCheckAndSplit()
         Dim Iban = Fn.getIBAN("de", "37040044", "532013000")
         Assert.Equal("DE89370400440532013000", Iban)
         Assert.True(Fn.checkIBAN(Iban))
@@ -115,7 +115,7 @@ Public Class SharedFunctionLanguageTests
     End Sub
 
     <Fact>
-    Public Sub Job3_Iban_RejectsWrongInput()
+    Public Sub Iban_RejectsWrongInput()
         Assert.Equal("", Fn.getIBAN("DE", "3704004", "532013000"))      ' bank code not 8 digits
         Assert.Equal("", Fn.getIBAN("DE", " ", "532013000"))
         Assert.False(Fn.checkIBAN("DE88370400440532013000"))            ' wrong check digits
@@ -126,10 +126,10 @@ Public Class SharedFunctionLanguageTests
         Assert.Equal("", Fn.GetBankCodeNumberByIBAN("DE89 3704 0044 0532 0130 00")) ' spaced: length differs
     End Sub
 
-    ' --- Job 4: numbers ---
+    ' --- numbers ---
 
     <Fact>
-    Public Sub Job4_Numbers_DigitsFormatAndPercentages()
+    Public Sub Numbers_DigitsFormatAndPercentages()
         Dim Digits As New clsWorkflowProgramNumDigits With {.NumDigitsAfterDecimalForCurrency = 3, .NumDigitsAfterDecimalForVolume = 4}
         Assert.Equal(3S, Fn.getDigitsFormat(Digits, clsCsSharedFunctionLanguage.TextboxArt_Enum.Currency_Euro))
         Assert.Equal(4S, Fn.getDigitsFormat(Digits, clsCsSharedFunctionLanguage.TextboxArt_Enum.Volume_millimeter))
@@ -150,10 +150,10 @@ Public Class SharedFunctionLanguageTests
         Assert.Equal(25.0, Fn.getPercentValue(12.5, 200))
     End Sub
 
-    ' --- Job 5: dates ---
+    ' --- dates ---
 
     <Fact>
-    Public Sub Job5_DueDate_FromPaymentPractice()
+    Public Sub DueDate_FromPaymentPractice()
         Dim Practice As New clsDocumentPaymentPractice
         Practice.clsPaymentPractice.CashDiscountPeriod1 = 10
         Practice.clsPaymentPractice.CashDiscountPeriod2 = 20
@@ -173,22 +173,22 @@ Public Class SharedFunctionLanguageTests
     End Sub
 
     <Fact>
-    Public Sub Job5_NextContact_NextMultipleOfTheFrequency()
+    Public Sub NextContact_NextMultipleOfTheFrequency()
         Dim Past = Fn.getNextContact(New clsCSDate(Date.Today.AddDays(-10)), 7)
         Assert.Equal(Date.Today.AddDays(4), Past.DateTimeValue.Value.Date)
         Dim Future = Fn.getNextContact(New clsCSDate(Date.Today.AddDays(3)), 7)
         Assert.Equal(Date.Today.AddDays(10), Future.DateTimeValue.Value.Date)
         Assert.False(Fn.getNextContact(New clsCSDate(Date.Today), 0).IsDateValue)
         Assert.False(Fn.getNextContact(New clsCSDate, 7).IsDateValue)
-        ' the Date? form hands on to 007's CsFunction with the same rule
+        ' the Date? form hands on to SharedFunction's CsFunction with the same rule
         Assert.Equal(Date.Today.AddDays(4), Fn.getNextContact(CType(Date.Today.AddDays(-10), Date?), 7).Value.Date)
         Assert.Null(Fn.getNextContact(CType(Nothing, Date?), 7))
     End Sub
 
-    ' --- Job 6: images ---
+    ' --- images ---
 
     <Fact>
-    Public Sub Job6_ConvertToColor_HtmlAndBgr()
+    Public Sub ConvertToColor_HtmlAndBgr()
         Assert.Equal(Color.FromArgb(255, 128, 0).ToArgb(), Fn.ConvertToColor("#FF8000").ToArgb())
         Assert.Equal(Color.FromArgb(0, 0, 255).ToArgb(), Fn.ConvertToColor("16711680").ToArgb())
         Assert.Equal(Color.FromArgb(255, 0, 0).ToArgb(), Fn.ConvertToColor("255").ToArgb())
@@ -196,7 +196,7 @@ Public Class SharedFunctionLanguageTests
     End Sub
 
     <Fact>
-    Public Sub Job6_Images_BytesRoundTripAndShrink()
+    Public Sub Images_BytesRoundTripAndShrink()
         Dim Bytes As Byte()
         Using Source As New Bitmap(160, 90)
             Source.SetPixel(5, 5, Color.Red)
@@ -229,7 +229,7 @@ Public Class SharedFunctionLanguageTests
 
     ' The bytes of an image end where the saved PNG ends (its IEND chunk), with nothing after it.
     <Fact>
-    Public Sub Job6_Images_BytesEndWithTheSavedImage()
+    Public Sub Images_BytesEndWithTheSavedImage()
         Dim PngEnd As Byte() = {&H49, &H45, &H4E, &H44, &HAE, &H42, &H60, &H82}
         Using Source As New Bitmap(160, 90)
             Dim Bytes = Fn.ImageToByte(Source)
@@ -241,10 +241,10 @@ Public Class SharedFunctionLanguageTests
         End Using
     End Sub
 
-    ' --- Job 7: files ---
+    ' --- files ---
 
     <Fact>
-    Public Sub Job7_ReportImportFile_ReadsHeaderAndListDescription()
+    Public Sub ReportImportFile_ReadsHeaderAndListDescription()
         Dim FileName = IO.Path.Combine(TempDir, "report.lst")
         IO.File.WriteAllText(FileName, "{Report-AgreementReport}{Verträge}{Alle Verträge}{yes}" & vbCrLf & "[Variables]" & vbCrLf & "[List description]" & vbCrLf & "Objects=3", System.Text.Encoding.Unicode)
         Dim Report = Fn.ReportImportFile(FileName, False)
@@ -263,7 +263,7 @@ Public Class SharedFunctionLanguageTests
 
     ' A report file that was imported can be written again at once, e.g. to export the report anew.
     <Fact>
-    Public Sub Job7_ReportImportFile_LeavesTheFileFree()
+    Public Sub ReportImportFile_LeavesTheFileFree()
         Dim FileName = IO.Path.Combine(TempDir, "report.lst")
         IO.File.WriteAllText(FileName, "{Report-AgreementReport}{Verträge}{Alle Verträge}{yes}[List description]", System.Text.Encoding.Unicode)
         Fn.ReportImportFile(FileName, False)
@@ -272,7 +272,7 @@ Public Class SharedFunctionLanguageTests
     End Sub
 
     <Fact>
-    Public Sub Job7_Files_BytesNamesAndFilters()
+    Public Sub Files_BytesNamesAndFilters()
         Dim FileName = IO.Path.Combine(TempDir, "data.bin")
         IO.File.WriteAllBytes(FileName, New Byte() {0, 1, 2, 255})
         Assert.Equal(New Byte() {0, 1, 2, 255}, Fn.FileToByteArray(FileName))
@@ -288,10 +288,10 @@ Public Class SharedFunctionLanguageTests
         Assert.Equal({"PDF-Dateien|pdf"}, Fn.getPdfFilter())
     End Sub
 
-    ' --- Job 8: system report ---
+    ' --- system report ---
 
     <Fact>
-    Public Sub Job8_SysInfo_ReportsLicenceErrorAndThisMachine()
+    Public Sub SysInfo_ReportsLicenceErrorAndThisMachine()
         Fn.VersionInfo = "9.8.7"
         Fn.clsLicenceData.clsAddress_Licence.Company1 = "Muster GmbH"
         Dim Report As String
@@ -316,7 +316,7 @@ Public Class SharedFunctionLanguageTests
     End Sub
 
     <Fact>
-    Public Sub Job8_SysInfo_WithoutLoginOrError()
+    Public Sub SysInfo_WithoutLoginOrError()
         Fn.clsLicenceData.clsAddress_Licence.Company1 = Nothing
         Dim Report = Fn.getCsSysInfo().ToString()
         Assert.Contains("Login-Vorgang nicht stattgefunden", Report)
@@ -325,10 +325,10 @@ Public Class SharedFunctionLanguageTests
         Assert.Contains("Computername: ", Report)
     End Sub
 
-    ' --- Job 9: automatic mails ---
+    ' --- automatic mails ---
 
     <Fact>
-    Public Sub Job9_SendAutoMail_ErrorReportAndWordReachTheServer()
+    Public Sub SendAutoMail_ErrorReportAndWordReachTheServer()
         Using Smtp As New SmtpTestServer
             Fn.AutoMailSmtpHost = "127.0.0.1"
             Fn.AutoMailSmtpPort = Smtp.Port
@@ -362,7 +362,7 @@ Public Class SharedFunctionLanguageTests
     End Sub
 
     <Fact>
-    Public Sub Job9_SendAutoMail_NoServerGivesFalse()
+    Public Sub SendAutoMail_NoServerGivesFalse()
         Dim Port As Integer
         Using Smtp As New SmtpTestServer
             Port = Smtp.Port
@@ -379,10 +379,10 @@ Public Class SharedFunctionLanguageTests
         End Using
     End Function
 
-    ' --- Job 10: SQL and texts ---
+    ' --- SQL and texts ---
 
     <Fact>
-    Public Sub Job10_LastContactSql_FromTheChosenDocumentTypes()
+    Public Sub LastContactSql_FromTheChosenDocumentTypes()
         Dim Agency As New clsDocumentContactEvaluation With {.Offering = True}
         Dim Billing As New clsDocumentContactEvaluation
         Assert.Equal("AND ( ( Bel.Bel_GrundBelegArt = 2 AND Bel_BelegArt = 1 )  )", Fn.getLastContactSubSqlString(Agency, Billing))
@@ -394,7 +394,7 @@ Public Class SharedFunctionLanguageTests
     End Sub
 
     <Fact>
-    Public Sub Job10_DeleteMessage_FillsTheCounts()
+    Public Sub DeleteMessage_FillsTheCounts()
         Lang.Message_CheckDeleteForRecordAssociatedWith = "#Matchcode# ist verknüpft:#return#Kunden: #KundeDs#, Artikel: #ArtikelDs#, Belege: #BelegFktDs#"
         Dim Records As New clsDataRecords With {.CustomerRecords = 3, .DocumentBillingRecords = 12}
         Assert.Equal("MEIER ist verknüpft:" & vbCrLf & "Kunden: 3, Artikel: 0, Belege: 12",
@@ -403,7 +403,7 @@ Public Class SharedFunctionLanguageTests
 
     ' A matchcode that holds "-1" stands in the message as it is; only the counts' -1 become 0.
     <Fact>
-    Public Sub Job10_DeleteMessage_KeepsTheMatchcode()
+    Public Sub DeleteMessage_KeepsTheMatchcode()
         Lang.Message_CheckDeleteForRecordAssociatedWith = "#Matchcode# ist verknüpft: Kunden: #KundeDs#"
         Dim Records As New clsDataRecords With {.CustomerRecords = -1}
         Assert.Equal("MEIER-1 ist verknüpft: Kunden: 0", Fn.getDeleteMessageForRecordAssociated("MEIER-1", Records))
@@ -411,7 +411,7 @@ Public Class SharedFunctionLanguageTests
 
     ' The shipped German language, as the start loads it, gives a status text and the delete message with its counts.
     <Fact>
-    Public Sub Job10_GermanLanguage_StatusTextAndDeleteMessage()
+    Public Sub GermanLanguage_StatusTextAndDeleteMessage()
         Fn.MeLanguage = LanguageOptions.Load(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(SharedFunctionLanguageTests).Assembly.Location), "Setup", "CSBin", "CsLanguage", "Deutsch.cslanguage"))
         Assert.NotEqual("", Fn.getStatusText(JalraTor.Shared.SharedStructure.Validate.Dorlaza.enumValidateDorlazaWeekArticleState.NoSalesInfo).Text)
         Dim Message = Fn.getDeleteMessageForRecordAssociated("MEIER", New clsDataRecords With {.CustomerRecords = 3, .DocumentBillingRecords = 12, .DocumentCommercialAgencyRecords = 5})
@@ -421,7 +421,7 @@ Public Class SharedFunctionLanguageTests
     End Sub
 
     <Fact>
-    Public Sub Job10_ReportGroups_MapBothWays()
+    Public Sub ReportGroups_MapBothWays()
         For Each Group In {"Report-MainReport", "Report-DTAReport", "Report-Document CollectivBillPrint", "Report-Label_Main", "Report-Constant_Stock", "Report-AgreementReport", "Report-ArticleBooking"}
             Assert.Equal(Group, Fn.getReportGroupFromEnumMainDisplayKey(Fn.getMainDisplayKeyFromReportGroupString(Group)))
         Next

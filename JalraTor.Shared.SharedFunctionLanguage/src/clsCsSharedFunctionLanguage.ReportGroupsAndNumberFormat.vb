@@ -15,53 +15,53 @@ Partial Public Class clsCsSharedFunctionLanguage
    Public Function getMainDisplayKeyFromReportGroupString(ReportGroup As String) As JalraTor.Shared.SharedStructure.CSStructure.enumMainDisplayKey
 
       Select Case ReportGroup
-         Case "Report-MainReport" : Return 100
-         Case "Report-AddressReport" : Return 101
-         Case "Report-ContactPersonReport" : Return 102
-         Case "Report-ArticleReport" : Return 110
-         Case "Report-ArticleSerialNumberReport" : Return 111
-         Case "Report-EventReport" : Return 120
-         Case "Report-ReminderReport" : Return 121
-         Case "Report-DTAReport" : Return 1101
+         Case "Report-MainReport" : Return CSStructure.enumMainDisplayKey.Report_Main
+         Case "Report-AddressReport" : Return CSStructure.enumMainDisplayKey.Report_MainAddress
+         Case "Report-ContactPersonReport" : Return CSStructure.enumMainDisplayKey.Report_MainContactPerson
+         Case "Report-ArticleReport" : Return CSStructure.enumMainDisplayKey.Report_Article
+         Case "Report-ArticleSerialNumberReport" : Return CSStructure.enumMainDisplayKey.Report_ArticleSerialNumber
+         Case "Report-EventReport" : Return CSStructure.enumMainDisplayKey.Report_ActionEvent
+         Case "Report-ReminderReport" : Return CSStructure.enumMainDisplayKey.Report_ActionReminder
+         Case "Report-DTAReport" : Return CSStructure.enumMainDisplayKey.Report_ActionDataMediumExchange
          ' Both this name and "Report-DTAReport" give 1101, and the reverse lookup turns 1101 back
          ' into "Report-DTAReport" only, so this name does not round-trip.
          Case "Report-ArticleProductionReport" : Return 1101
-         Case "Report-Document" : Return 122
-         Case "Report-Document CollectivBillPrint" : return 1122
-         Case "Report-DocumentBooking" : return 134
-         Case "Report-DocumentReport" : Return 125
-         Case "Report-DocumentBookingReport" : Return 135
-         Case "Report-DocumentIncomingPaymentsReport" : Return 126
-         Case "Report-AccountMovement" : Return 171
-         Case "Report-DocumentPositionReport" : Return 136
-         Case "Report-DocumentPositionBookingReport" : Return 137
-         Case "Report-DunningLetter" : Return 128
-         Case "Report-CashpointDocumentReport" : Return 132
-         Case "Report-CashpointReport" : Return 133
+         Case "Report-Document" : Return CSStructure.enumMainDisplayKey.Report_Document
+         Case "Report-Document CollectivBillPrint" : return CSStructure.enumMainDisplayKey.Report_Document_CollectiveBillPrint
+         Case "Report-DocumentBooking" : return CSStructure.enumMainDisplayKey.Report_DocumentBooking
+         Case "Report-DocumentReport" : Return CSStructure.enumMainDisplayKey.Report_DocumentReport
+         Case "Report-DocumentBookingReport" : Return CSStructure.enumMainDisplayKey.Report_DocumentBookingReport
+         Case "Report-DocumentIncomingPaymentsReport" : Return CSStructure.enumMainDisplayKey.Report_DocumentIncomingPaymentsReport
+         Case "Report-AccountMovement" : Return CSStructure.enumMainDisplayKey.Report_AccountMovement
+         Case "Report-DocumentPositionReport" : Return CSStructure.enumMainDisplayKey.Report_DocumentPositionReport
+         Case "Report-DocumentPositionBookingReport" : Return CSStructure.enumMainDisplayKey.Report_DocumentPositionBookingReport
+         Case "Report-DunningLetter" : Return CSStructure.enumMainDisplayKey.Report_DunningLetter
+         Case "Report-CashpointDocumentReport" : Return CSStructure.enumMainDisplayKey.Report_CashRegister
+         Case "Report-CashpointReport" : Return CSStructure.enumMainDisplayKey.Report_CashRegisterReport
 
-         Case "Report-Label_Main" : Return 151
-         Case "Report-MainAddress" : Return 152
+         Case "Report-Label_Main" : Return CSStructure.enumMainDisplayKey.Report_Label_Main
+         Case "Report-MainAddress" : Return CSStructure.enumMainDisplayKey.Report_Label_MainAddress
          ' Shares 152 with "Report-MainAddress"; the reverse lookup returns "Report-MainAddress",
          ' so a label group read back comes out under the other name.
-         Case "Report-Label_MainAddress" : Return 152
-         Case "Report-Label_MainContactPerson" : Return 153
-         Case "Report-Label_Article" : Return 154
-         Case "Report-Label_ArticleSerialNumber" : Return 155
+         Case "Report-Label_MainAddress" : Return CSStructure.enumMainDisplayKey.Report_Label_MainAddress
+         Case "Report-Label_MainContactPerson" : Return CSStructure.enumMainDisplayKey.Report_Label_MainContactPerson
+         Case "Report-Label_Article" : Return CSStructure.enumMainDisplayKey.Report_Label_Article
+         Case "Report-Label_ArticleSerialNumber" : Return CSStructure.enumMainDisplayKey.Report_Label_ArticleSerialNumber
 
-         Case "Report-Constant_Bonus" : Return 4001
-         Case "Report-Label_Constant_Bonus" : Return 4002
-         Case "Report-Constant_Stock" : Return 4011
-         Case "Report-Label_Constant_Stock" : Return 4012
+         Case "Report-Constant_Bonus" : Return CSStructure.enumMainDisplayKey.Report_Constant_Bonus
+         Case "Report-Label_Constant_Bonus" : Return CSStructure.enumMainDisplayKey.Report_Label_Constant_Bonus
+         Case "Report-Constant_Stock" : Return CSStructure.enumMainDisplayKey.Report_Constant_Stock
+         Case "Report-Label_Constant_Stock" : Return CSStructure.enumMainDisplayKey.Report_Label_Constant_Stock
 
-         Case "Report-Label_Document" : Return 160
-         Case "Report-Label_DocumentPosition" : Return 162
-         Case "Report-Label_DocumentPositionSerialNumber" : Return 161
+         Case "Report-Label_Document" : Return CSStructure.enumMainDisplayKey.Report_Label_Document
+         Case "Report-Label_DocumentPosition" : Return CSStructure.enumMainDisplayKey.Report_Label_DocumentPosition
+         Case "Report-Label_DocumentPositionSerialNumber" : Return CSStructure.enumMainDisplayKey.Report_Label_DocumentPositionSerialNumber
 
-         Case "Report-ProvisionReport" : Return 127
-         Case "Report-AgreementReport" : Return 129
-         Case "Report-Meeting" : Return 1111
-         Case "Report-ArticleBooking" : Return 1112
-         Case Else : Return 0
+         Case "Report-ProvisionReport" : Return CSStructure.enumMainDisplayKey.Report_ProvisionReport
+         Case "Report-AgreementReport" : Return CSStructure.enumMainDisplayKey.Report_MainAgreement
+         Case "Report-Meeting" : Return CSStructure.enumMainDisplayKey.Report_Meeting
+         Case "Report-ArticleBooking" : Return CSStructure.enumMainDisplayKey.Report_ArticleBooking
+         Case Else : Return CSStructure.enumMainDisplayKey.None
       End Select
 
    End Function
@@ -73,48 +73,48 @@ Partial Public Class clsCsSharedFunctionLanguage
    Public Function getReportGroupFromEnumMainDisplayKey(MainDisplayKey As JalraTor.Shared.SharedStructure.CSStructure.enumMainDisplayKey) As String
 
       Select Case MainDisplayKey
-         Case 100 : Return "Report-MainReport"
-         Case 101 : Return "Report-AddressReport"
-         Case 102 : Return "Report-ContactPersonReport"
-         Case 110 : Return "Report-ArticleReport"
-         Case 111 : Return "Report-ArticleSerialNumberReport"
-         Case 120 : Return "Report-EventReport"
-         Case 121 : Return "Report-ReminderReport"
-         Case 1101 : Return "Report-DTAReport"
-         Case 1122 : Return "Report-Document CollectivBillPrint"
-         Case 134 : Return "Report-DocumentBooking"
-         Case 125 : Return "Report-DocumentReport"
-         Case 135 : Return "Report-DocumentBookingReport"
-         Case 136 : Return "Report-DocumentPositionReport"
-         Case 137 : Return "Report-DocumentPositionBookingReport"
-         Case 126 : Return "Report-DocumentIncomingPaymentsReport"
-         Case 171 : Return "Report-AccountMovement"
-         Case 122 : Return "Report-Document"
-         Case 127 : Return "Report-ProvisionReport"
+         Case CSStructure.enumMainDisplayKey.Report_Main : Return "Report-MainReport"
+         Case CSStructure.enumMainDisplayKey.Report_MainAddress : Return "Report-AddressReport"
+         Case CSStructure.enumMainDisplayKey.Report_MainContactPerson : Return "Report-ContactPersonReport"
+         Case CSStructure.enumMainDisplayKey.Report_Article : Return "Report-ArticleReport"
+         Case CSStructure.enumMainDisplayKey.Report_ArticleSerialNumber : Return "Report-ArticleSerialNumberReport"
+         Case CSStructure.enumMainDisplayKey.Report_ActionEvent : Return "Report-EventReport"
+         Case CSStructure.enumMainDisplayKey.Report_ActionReminder : Return "Report-ReminderReport"
+         Case CSStructure.enumMainDisplayKey.Report_ActionDataMediumExchange : Return "Report-DTAReport"
+         Case CSStructure.enumMainDisplayKey.Report_Document_CollectiveBillPrint : Return "Report-Document CollectivBillPrint"
+         Case CSStructure.enumMainDisplayKey.Report_DocumentBooking : Return "Report-DocumentBooking"
+         Case CSStructure.enumMainDisplayKey.Report_DocumentReport : Return "Report-DocumentReport"
+         Case CSStructure.enumMainDisplayKey.Report_DocumentBookingReport : Return "Report-DocumentBookingReport"
+         Case CSStructure.enumMainDisplayKey.Report_DocumentPositionReport : Return "Report-DocumentPositionReport"
+         Case CSStructure.enumMainDisplayKey.Report_DocumentPositionBookingReport : Return "Report-DocumentPositionBookingReport"
+         Case CSStructure.enumMainDisplayKey.Report_DocumentIncomingPaymentsReport : Return "Report-DocumentIncomingPaymentsReport"
+         Case CSStructure.enumMainDisplayKey.Report_AccountMovement : Return "Report-AccountMovement"
+         Case CSStructure.enumMainDisplayKey.Report_Document : Return "Report-Document"
+         Case CSStructure.enumMainDisplayKey.Report_ProvisionReport : Return "Report-ProvisionReport"
          ' 138 has no forward entry here, yet it is read back as the dunning letter group, the
          ' same as 128.
-         Case 128, 138 : Return "Report-DunningLetter"
-         Case 132 : Return "Report-CashpointDocumentReport"
-         Case 133 : Return "Report-CashpointReport"
+         Case CSStructure.enumMainDisplayKey.Report_DunningLetter, CSStructure.enumMainDisplayKey.Report_DunningLetter_Auto : Return "Report-DunningLetter"
+         Case CSStructure.enumMainDisplayKey.Report_CashRegister : Return "Report-CashpointDocumentReport"
+         Case CSStructure.enumMainDisplayKey.Report_CashRegisterReport : Return "Report-CashpointReport"
 
-         Case 151 : Return "Report-Label_Main"
-         Case 152 : Return "Report-MainAddress"
-         Case 153 : Return "Report-Label_MainContactPerson"
-         Case 154 : Return "Report-Label_Article"
-         Case 155 : Return "Report-Label_ArticleSerialNumber"
+         Case CSStructure.enumMainDisplayKey.Report_Label_Main : Return "Report-Label_Main"
+         Case CSStructure.enumMainDisplayKey.Report_Label_MainAddress : Return "Report-MainAddress"
+         Case CSStructure.enumMainDisplayKey.Report_Label_MainContactPerson : Return "Report-Label_MainContactPerson"
+         Case CSStructure.enumMainDisplayKey.Report_Label_Article : Return "Report-Label_Article"
+         Case CSStructure.enumMainDisplayKey.Report_Label_ArticleSerialNumber : Return "Report-Label_ArticleSerialNumber"
 
-         Case 4001 : Return "Report-Constant_Bonus"
-         Case 4002 : Return "Report-Label_Constant_Bonus"
-         Case 4011 : Return "Report-Constant_Stock"
-         Case 4012 : Return "Report-Label_Constant_Stock"
+         Case CSStructure.enumMainDisplayKey.Report_Constant_Bonus : Return "Report-Constant_Bonus"
+         Case CSStructure.enumMainDisplayKey.Report_Label_Constant_Bonus : Return "Report-Label_Constant_Bonus"
+         Case CSStructure.enumMainDisplayKey.Report_Constant_Stock : Return "Report-Constant_Stock"
+         Case CSStructure.enumMainDisplayKey.Report_Label_Constant_Stock : Return "Report-Label_Constant_Stock"
 
-         Case 160 : Return "Report-Label_Document"
-         Case 162 : Return "Report-Label_DocumentPosition"
-         Case 161 : Return "Report-Label_DocumentPositionSerialNumber"
+         Case CSStructure.enumMainDisplayKey.Report_Label_Document : Return "Report-Label_Document"
+         Case CSStructure.enumMainDisplayKey.Report_Label_DocumentPosition : Return "Report-Label_DocumentPosition"
+         Case CSStructure.enumMainDisplayKey.Report_Label_DocumentPositionSerialNumber : Return "Report-Label_DocumentPositionSerialNumber"
 
-         Case 129 : Return "Report-AgreementReport"
-         Case 1111 : Return "Report-Meeting"
-         Case 1112 : Return "Report-ArticleBooking"
+         Case CSStructure.enumMainDisplayKey.Report_MainAgreement : Return "Report-AgreementReport"
+         Case CSStructure.enumMainDisplayKey.Report_Meeting : Return "Report-Meeting"
+         Case CSStructure.enumMainDisplayKey.Report_ArticleBooking : Return "Report-ArticleBooking"
 
          Case Else : Return ""
       End Select
@@ -185,7 +185,7 @@ Partial Public Class clsCsSharedFunctionLanguage
 #Region "*** Grunddaten ***"
 
    Public Function getPercentage(Value As Double, GroundValue As Double) As Double
-      getPercentage = CDbl(Value) * 100
+      getPercentage = Value * 100
       ' With GroundValue zero the result is forced to 0, so a caller cannot tell "zero share" from
       ' "no base". The multiplication by 100 runs first, so Value 25 with GroundValue 200 gives
       ' 2500 / 200 = 12.5.

@@ -90,7 +90,7 @@ Partial Public Class clsCsSharedFunctionLanguage
 
 	End Enum
 
-#If False Then ' enumTicketState is 009's CSStructure.enumTicketState (same members and values); this copy hid it and stays out of the build.
+#If False Then ' enumTicketState is SharedStructure's CSStructure.enumTicketState (same members and values); this copy hid it and stays out of the build.
 	''' <summary>
 	''' Values step by ten, and stored numbers depend on them, so renumbering changes the meaning of
 	''' existing data.
@@ -323,7 +323,7 @@ Partial Public Class clsCsSharedFunctionLanguage
 		returnString.AppendLine("   Minor: " + CStr(CSystemInfo.OSVersion().minor))
 		returnString.AppendLine("   Servicepack Major: " + CStr(CSystemInfo.OSVersion().servicepackmajor))
 		returnString.AppendLine("   Servicepack Minor: " + CStr(CSystemInfo.OSVersion().servicepackminor))
-		returnString.AppendLine("   Type: " + CStr(CSystemInfo.OSVersion().type))
+		returnString.AppendLine("   Type: " + CSystemInfo.OSVersion().type)
 
 		returnString.AppendLine("PageFileSize: " + CStr(CSystemInfo.PageFileSize()))
 		returnString.AppendLine("WindowsDirectory: " + CSystemInfo.WindowsDirectory())

@@ -159,13 +159,13 @@ Partial Public Class clsCsSharedFunctionLanguage
 
     Public Function ReportImportFile(tmpReportFile As String, Old As Boolean) As clsReport
 
-        Dim Str As String
+        Dim ReportGroup As String
         ReportImportFile = New clsReport
 
         ' Old selects the system ANSI code page. Otherwise the file is read as UTF-16
         ' (Encoding.Unicode).
         Dim tmpStreamReader As New IO.StreamReader(tmpReportFile, If(Old, System.Text.Encoding.Default, System.Text.Encoding.Unicode))
-        Dim Line As String = tmpStreamReader.ReadToEnd
+        Dim FileText As String = tmpStreamReader.ReadToEnd
         tmpStreamReader.Close()
         tmpStreamReader.Dispose()
         tmpStreamReader = Nothing
@@ -175,21 +175,21 @@ Partial Public Class clsCsSharedFunctionLanguage
         ' The first four {...} groups are the file group string, report name, description and
         ' template flag, in that order. A file with fewer than four "{" throws
         ' IndexOutOfRangeException.
-        Str = Line.Split(CChar("{"))(1).Split(CChar("}"))(0)        '   ---------------------------File name
-        ReportImportFile.ReportName = Line.Split(CChar("{"))(2).Split(CChar("}"))(0)        '   ---------------------------Report name
-        ReportImportFile.ReportDescription = Line.Split(CChar("{"))(3).Split(CChar("}"))(0)
-        Dim tmpTemplate As String = Line.Split(CChar("{"))(4).Split(CChar("}"))(0)
+        ReportGroup = FileText.Split(CChar("{"))(1).Split(CChar("}"))(0)        '   ---------------------------Report group
+        ReportImportFile.ReportName = FileText.Split(CChar("{"))(2).Split(CChar("}"))(0)        '   ---------------------------Report name
+        ReportImportFile.ReportDescription = FileText.Split(CChar("{"))(3).Split(CChar("}"))(0)
+        Dim tmpTemplate As String = FileText.Split(CChar("{"))(4).Split(CChar("}"))(0)
 
         ' The volume is everything from the marker to the end of the file, marker included.
         ' "[List description]" wins if both are present, and Volume is left untouched if
         ' neither is.
-        If Line.Contains("[List description]") Then        '   ---------------------------Report volume
-            ReportImportFile.clsReportVolume.Volume = Line.Substring(Line.IndexOf("[List description]"))
-        ElseIf Line.Contains("[Label description]") Then
-            ReportImportFile.clsReportVolume.Volume = Line.Substring(Line.IndexOf("[Label description]"))
+        If FileText.Contains("[List description]") Then        '   ---------------------------Report volume
+            ReportImportFile.clsReportVolume.Volume = FileText.Substring(FileText.IndexOf("[List description]"))
+        ElseIf FileText.Contains("[Label description]") Then
+            ReportImportFile.clsReportVolume.Volume = FileText.Substring(FileText.IndexOf("[Label description]"))
         End If
 
-        ReportImportFile.MainDisplayKey = getMainDisplayKeyFromReportGroupString(Str)
+        ReportImportFile.MainDisplayKey = getMainDisplayKeyFromReportGroupString(ReportGroup)
 
         ' Only the exact lowercase text "yes" sets the template flag.
         If tmpTemplate = "yes" Then
@@ -386,13 +386,13 @@ Partial Public Class clsCsSharedFunctionLanguage
             End If
             tmpBitmap_Original.Dispose()
             tmpBitmap_Original = Nothing
-            Dim tmp_GetBuffer As New System.IO.MemoryStream
-            tmpBitmap_Shrink.Save(tmp_GetBuffer, tmpFormat)
+            Dim tmpSaveStream As New System.IO.MemoryStream
+            tmpBitmap_Shrink.Save(tmpSaveStream, tmpFormat)
             ' ToArray returns only the saved data.
-            tmpByte = tmp_GetBuffer.ToArray
-            tmp_GetBuffer.Close()
-            tmp_GetBuffer.Dispose()
-            tmp_GetBuffer = Nothing
+            tmpByte = tmpSaveStream.ToArray
+            tmpSaveStream.Close()
+            tmpSaveStream.Dispose()
+            tmpSaveStream = Nothing
             tmpBitmap_Shrink.Dispose()
             tmpBitmap_Shrink = Nothing
             Return tmpByte
@@ -436,12 +436,12 @@ Partial Public Class clsCsSharedFunctionLanguage
                 tmpMemoryStream.Close()
                 tmpMemoryStream.Dispose()
                 tmpMemoryStream = Nothing
-                Dim tmp_GetBuffer As New System.IO.MemoryStream
-                tmpBitmap_Shrink.Save(tmp_GetBuffer, tmpFormat)
-                tmpByte = tmp_GetBuffer.ToArray
-                tmp_GetBuffer.Close()
-                tmp_GetBuffer.Dispose()
-                tmp_GetBuffer = Nothing
+                Dim tmpSaveStream As New System.IO.MemoryStream
+                tmpBitmap_Shrink.Save(tmpSaveStream, tmpFormat)
+                tmpByte = tmpSaveStream.ToArray
+                tmpSaveStream.Close()
+                tmpSaveStream.Dispose()
+                tmpSaveStream = Nothing
                 tmpBitmap_Shrink.Dispose()
                 tmpBitmap_Shrink = Nothing
                 Return tmpByte
@@ -567,13 +567,13 @@ Partial Public Class clsCsSharedFunctionLanguage
         Else
             Dim tmpByte() As Byte
             Dim tmpBitmap_Original As Bitmap = New Bitmap(pImage)
-            Dim tmp_GetBuffer As New System.IO.MemoryStream
+            Dim tmpSaveStream As New System.IO.MemoryStream
             ' Encodes through a Bitmap copy as PNG, whatever the source image's format.
-            tmpBitmap_Original.Save(tmp_GetBuffer, System.Drawing.Imaging.ImageFormat.Png)        '   19.05.2023
-            tmpByte = tmp_GetBuffer.ToArray()
-            tmp_GetBuffer.Close()
-            tmp_GetBuffer.Dispose()
-            tmp_GetBuffer = Nothing
+            tmpBitmap_Original.Save(tmpSaveStream, System.Drawing.Imaging.ImageFormat.Png)        '   19.05.2023
+            tmpByte = tmpSaveStream.ToArray()
+            tmpSaveStream.Close()
+            tmpSaveStream.Dispose()
+            tmpSaveStream = Nothing
             tmpBitmap_Original.Dispose()
             tmpBitmap_Original = Nothing
             Return tmpByte

@@ -63,7 +63,6 @@ Partial Public Class clsCsSharedFunctionLanguage
   ''' Returns the translated name of a communication channel. Brief uses the Letter language entry.
   ''' </summary>
   Public Function getCommunicationGroupFromEnum(enumCommunicationGroup As enumCommunicationGroup) As String
-    Dim myReturn As String = ""
     Select Case enumCommunicationGroup
       Case CSStructure.enumCommunicationGroup.Phone
         Return MeLanguage.def_CommunicationGroup_Phone
@@ -78,9 +77,9 @@ Partial Public Class clsCsSharedFunctionLanguage
       Case CSStructure.enumCommunicationGroup.Letter
         Return MeLanguage.def_CommunicationGroup_Letter
     End Select
-    ' Only groups not listed above reach this line. myReturn is never reassigned, so the result is
-    ' an empty string, unlike the "-" placeholder used by the telephony mappings.
-    Return myReturn
+    ' Only groups not listed above reach this line. The result is an empty string, unlike the "-"
+    ' placeholder used by the telephony mappings.
+    Return ""
   End Function
 
   ''' <summary>

@@ -246,7 +246,7 @@ Partial Public Class clsCsSharedFunctionLanguage
                 Return MeLanguage.des_Main_Document_Position_Character_Set_Plus
             Case CSStructure.enumPositionCharacter.SetPosition_Plus
                 Return MeLanguage.des_Main_Document_Position_Character_SetPosition_Plus
-            ' (no unset member: 009's enumPositionCharacter starts at Position = 0)
+            ' (no unset member: SharedStructure's enumPositionCharacter starts at Position = 0)
         End Select
         Return ""
     End Function
@@ -328,7 +328,7 @@ Partial Public Class clsCsSharedFunctionLanguage
     ''' <summary>
     ''' Only the three listed day types have a text. Any other value gives an empty text.
     ''' </summary>
-    Public Function getHolydayTypeFromEnum(enumHolidayType As CSStructure.enumSpecialDayType) As String
+    Public Function getHolidayTypeFromEnum(enumHolidayType As CSStructure.enumSpecialDayType) As String
         Select Case enumHolidayType
             Case CSStructure.enumSpecialDayType.Telephony
                 Return MeLanguage.lsv_itm_HolidayGroup_HolidayType_Cti
@@ -440,8 +440,8 @@ Partial Public Class clsCsSharedFunctionLanguage
     ''' Only 10, 100 and 1000 have their own unit text. Every other value, including 0, 1, negative
     ''' numbers or 50, shows the single-unit text, so this method never returns an empty text.
     ''' </summary>
-    Public Function getPriceUnitFromLong(enumPriceUnit As Long) As String
-        Select Case enumPriceUnit
+    Public Function getPriceUnitFromLong(PriceUnit As Long) As String
+        Select Case PriceUnit
             Case 10
                 Return MeLanguage.rad_PriceUnit_Tenner.Text
             Case 100
