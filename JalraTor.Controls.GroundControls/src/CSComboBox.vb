@@ -315,7 +315,7 @@ Public Class CSComboBoxStyle
     Public Shared Function Load(ByVal StylePath As String) As CSComboBoxStyle
         Try
             If System.IO.File.Exists(StylePath) Then
-                Dim myTextBoxStyle As CSComboBoxStyle
+                Dim myComboBoxStyle As CSComboBoxStyle
 
                 Try
                     Dim objFileInfo As System.IO.FileInfo = New System.IO.FileInfo(StylePath)
@@ -329,11 +329,11 @@ Public Class CSComboBoxStyle
 
                 Dim Stylebinary As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter()
                 Using Style_s As System.IO.Stream = System.IO.File.Open(StylePath, System.IO.FileMode.Open, System.IO.FileAccess.Read, System.IO.FileShare.Read)
-                    myTextBoxStyle = CType(Stylebinary.Deserialize(Style_s), CSComboBoxStyle)
+                    myComboBoxStyle = CType(Stylebinary.Deserialize(Style_s), CSComboBoxStyle)
                     Style_s.Close()
                 End Using
 
-                Return myTextBoxStyle
+                Return myComboBoxStyle
             Else
                 Return New CSComboBoxStyle
             End If

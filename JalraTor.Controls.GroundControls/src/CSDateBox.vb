@@ -763,24 +763,24 @@ Partial Public Class CSDateBox
     Private Sub picShowCalendar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
         picShowCalendar.Click
         If Not Me.ReadOnly Then
-            Dim celDateBox As New CSDateBoxPopupCalendar
+            Dim PopupCalendar As New CSDateBoxPopupCalendar
             ' The popup starts at the current date in the box, or at the present moment when the
             ' text is not a valid date.
-            celDateBox.SelectedDate = If(IsDate(Me.Text), Convert.ToDateTime(Me.Text), Now)
-            celDateBox.Location = Me.Parent.PointToScreen(Me.Location)
+            PopupCalendar.SelectedDate = If(IsDate(Me.Text), Convert.ToDateTime(Me.Text), Now)
+            PopupCalendar.Location = Me.Parent.PointToScreen(Me.Location)
             ' Opens above the box when opening below would run past the working area; otherwise it
             ' is shifted down by the box height to sit below it.
-            If celDateBox.Bottom + Me.Height > Screen.FromPoint(celDateBox.Location).WorkingArea.Bottom Then
-                celDateBox.Top -= celDateBox.Height
+            If PopupCalendar.Bottom + Me.Height > Screen.FromPoint(PopupCalendar.Location).WorkingArea.Bottom Then
+                PopupCalendar.Top -= PopupCalendar.Height
             Else
-                celDateBox.Top += Me.Height
+                PopupCalendar.Top += Me.Height
             End If
-            If celDateBox.ShowDialog = Windows.Forms.DialogResult.OK Then
+            If PopupCalendar.ShowDialog = Windows.Forms.DialogResult.OK Then
                 ' Writes two-digit day and month and a four-digit year with the culture's date
                 ' separator, so each digit lines up with its mask position.
-                Me.Text = celDateBox.SelectedDate.ToString("dd/MM/yyyy")
+                Me.Text = PopupCalendar.SelectedDate.ToString("dd/MM/yyyy")
             End If
-            celDateBox.Dispose()
+            PopupCalendar.Dispose()
         End If
     End Sub
 #End Region

@@ -43,8 +43,7 @@ Imports System.ComponentModel
 
                 Dim bfStyle As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
                 Using stStyle As System.IO.Stream = System.IO.File.Open(StylePath, IO.FileMode.Open, IO.FileAccess.Read)
-                    Dim Style As CSDateBoxStyle = bfStyle.Deserialize(stStyle)
-                    Return Style
+                    Return bfStyle.Deserialize(stStyle)
                 End Using
             Else
                 Return New CSDateBoxStyle

@@ -7,9 +7,9 @@ Imports System.Runtime.Serialization.Formatters.Binary
         Try
             If System.IO.File.Exists(StylePath) Then
                 Try
-                    Dim setting As FileInfo = New FileInfo(StylePath)
-                    If CBool(setting.Attributes And FileAttributes.ReadOnly) Then
-                        setting.Attributes = setting.Attributes Xor FileAttributes.ReadOnly
+                    Dim info As FileInfo = New FileInfo(StylePath)
+                    If CBool(info.Attributes And FileAttributes.ReadOnly) Then
+                        info.Attributes = info.Attributes Xor FileAttributes.ReadOnly
                     End If
                 Catch ex As Exception
 

@@ -86,13 +86,13 @@ Public Class CSHtmlEditor
 
   Private Sub Me_GotFocus(sender As Object, e As EventArgs) Handles MyBase.GotFocus
     'Zuerst in das HTML-Element springen
-    Dim colding As HtmlElementCollection = Me.Document.All
-    If colding.Count > 0 Then
+    Dim allElements As HtmlElementCollection = Me.Document.All
+    If allElements.Count > 0 Then
       Dim intCounter As Integer = 0
       ' Focus goes to the first element that accepts it; elements that throw are skipped.
-      For Each hte As HtmlElement In colding
+      For Each element As HtmlElement In allElements
         Try
-          hte.Focus()
+          element.Focus()
           Exit For
         Catch ex As Exception
         End Try

@@ -17,9 +17,9 @@ Imports System.IO
         Catch ex As Exception
         End Try
         'Load the File
-        Dim FileReader As New BinaryFormatter()
+        Dim Formatter As New BinaryFormatter()
         Using GroudControlFile As Stream = File.Open(StylePath, FileMode.Open, FileAccess.Read)
-          Load = CType(FileReader.Deserialize(GroudControlFile), CSHtmlEditorControlStyle)
+          Load = CType(Formatter.Deserialize(GroudControlFile), CSHtmlEditorControlStyle)
           GroudControlFile.Close()
         End Using
       Else

@@ -21,29 +21,26 @@ Public Class CSIpTextBoxStyle
                 End Try
 
 
-                Dim s As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
+                Dim formatter As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
                 Dim fs As System.IO.Stream = System.IO.File.Open(StylePath, System.IO.FileMode.Open, System.IO.FileAccess.Read)
                 Try
-                    Dim c As CSIpTextBoxStyle = CType(s.Deserialize(fs), CSIpTextBoxStyle)
-                    Return c
+                    Return CType(formatter.Deserialize(fs), CSIpTextBoxStyle)
                 Finally
                     fs.Close()
                 End Try
             Else
-                Dim c As New CSIpTextBoxStyle
-                Return c
+                Return New CSIpTextBoxStyle
             End If
         Catch ex As Exception
-            Dim c As New CSIpTextBoxStyle
-            Return c
+            Return New CSIpTextBoxStyle
         End Try
     End Function
     Public Shared Sub Save(ByVal StylePath As String, ByVal Style As CSIpTextBoxStyle)
         If System.IO.File.Exists(StylePath) Then System.IO.File.Delete(StylePath)
-        Dim s As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
+        Dim formatter As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
         Dim fs As System.IO.Stream = System.IO.File.Create(StylePath)
         Try
-            s.Serialize(fs, Style)
+            formatter.Serialize(fs, Style)
 
         Finally
             fs.Close()

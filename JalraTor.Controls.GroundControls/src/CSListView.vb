@@ -101,8 +101,7 @@ Public Class CSListView
 	Public Function Scal(ByVal Size As Rectangle) As Rectangle
 		' Each coordinate is multiplied by its axis factor. Example: (10,10,100,20) at 1.5
 		' gives (15,15,150,30).
-		Dim res As New Rectangle(CInt((Size.X * AutoScaleValue.Width)), CInt((Size.Y * AutoScaleValue.Height)), CInt((Size.Width * AutoScaleValue.Width)), CInt((Size.Height * AutoScaleValue.Height)))
-		Return res
+		Return New Rectangle(CInt((Size.X * AutoScaleValue.Width)), CInt((Size.Y * AutoScaleValue.Height)), CInt((Size.Width * AutoScaleValue.Width)), CInt((Size.Height * AutoScaleValue.Height)))
 	End Function
 
 #Region "Declare and Windows API"
@@ -146,7 +145,7 @@ Public Class CSListView
 	Private WithEvents _cmnuDeleteContext As ContextMenuStrip = New ContextMenuStrip
 	Private WithEvents _cmnuDeleteItem As ToolStripMenuItem = New ToolStripMenuItem
 
-	Private _REORDER As String = "", _ReorderDirection As Graphics = Nothing, _RectTemp As New Rectangle, _TempUp As Boolean = False, _RedrawCompleteLine As Boolean = False
+	Private _REORDER As String = "", _DropIndicatorGraphics As Graphics = Nothing, _DropIndicatorRect As New Rectangle, _DropIndicatorAtBottom As Boolean = False, _RedrawCompleteLine As Boolean = False
 	Private _Text As String, _TooltipTextText As String, _UserActiv As Boolean, _CancelMode As Boolean = False, _MemSortColumn As Integer
 	Private _NoSelect As Boolean = False
 	Private _ListViewHeader As CSListViewHeader
@@ -247,11 +246,11 @@ Public Class CSListView
 			_cmnuDeleteItem = Nothing
 		End If
 		_REORDER = Nothing
-		If _ReorderDirection IsNot Nothing Then
-			_ReorderDirection.Dispose()
-			_ReorderDirection = Nothing
+		If _DropIndicatorGraphics IsNot Nothing Then
+			_DropIndicatorGraphics.Dispose()
+			_DropIndicatorGraphics = Nothing
 		End If
-		_RectTemp = Nothing
+		_DropIndicatorRect = Nothing
 		_Text = Nothing
 		_TooltipTextText = Nothing
 		If _ListViewHeader IsNot Nothing Then
@@ -704,8 +703,8 @@ Public Class CSListView
 				_MemSortColumn = tmpColumnClick
 				NoChanges = True
 				ListViewItemSorter = New ListViewItemComparer(tmpColumnClick, SortAscending)
-				For spz As Integer = 0 To Columns.Count - 1
-					setColumnText(spz)
+				For ColumnIndex As Integer = 0 To Columns.Count - 1
+					setColumnText(ColumnIndex)
 				Next
 				NoChanges = False
 			Else
@@ -818,14 +817,14 @@ Public Class CSListView
 			End If
 			' The previous indicator line is erased by redrawing it in the background colour
 			' before the new one is drawn.
-			If _ReorderDirection IsNot Nothing Then
-				If _TempUp Then
-					_ReorderDirection.DrawRectangle(New Pen(BackColor), New Rectangle(_RectTemp.Left, _RectTemp.Bottom - 1, _RectTemp.Width, 1))
+			If _DropIndicatorGraphics IsNot Nothing Then
+				If _DropIndicatorAtBottom Then
+					_DropIndicatorGraphics.DrawRectangle(New Pen(BackColor), New Rectangle(_DropIndicatorRect.Left, _DropIndicatorRect.Bottom - 1, _DropIndicatorRect.Width, 1))
 				Else
-					_ReorderDirection.DrawRectangle(New Pen(BackColor), New Rectangle(_RectTemp.Left, _RectTemp.Top, _RectTemp.Width, 1))
+					_DropIndicatorGraphics.DrawRectangle(New Pen(BackColor), New Rectangle(_DropIndicatorRect.Left, _DropIndicatorRect.Top, _DropIndicatorRect.Width, 1))
 				End If
-				_ReorderDirection.Dispose()
-				_ReorderDirection = Nothing
+				_DropIndicatorGraphics.Dispose()
+				_DropIndicatorGraphics = Nothing
 			End If
 			' The indicator goes on the bottom edge when the first selected row is above the
 			' target and on the top edge when it is below. A row dropped on itself shows the
@@ -833,20 +832,20 @@ Public Class CSListView
 			If SelectedIndices.Count > 0 Then
 				Select Case SelectedIndices(0)
 					Case Is < item.Index 'True
-						_TempUp = True
-						_ReorderDirection = CreateGraphics()
-						_RectTemp = GetItemRect(item.Index)
-						_ReorderDirection.DrawRectangle(Pens.LightGray, New Rectangle(_RectTemp.Left, _RectTemp.Bottom - 1, _RectTemp.Width, 1))
+						_DropIndicatorAtBottom = True
+						_DropIndicatorGraphics = CreateGraphics()
+						_DropIndicatorRect = GetItemRect(item.Index)
+						_DropIndicatorGraphics.DrawRectangle(Pens.LightGray, New Rectangle(_DropIndicatorRect.Left, _DropIndicatorRect.Bottom - 1, _DropIndicatorRect.Width, 1))
 					Case Is > item.Index 'False
-						_TempUp = False
-						_ReorderDirection = CreateGraphics()
-						_RectTemp = GetItemRect(item.Index)
-						_ReorderDirection.DrawRectangle(Pens.LightGray, New Rectangle(_RectTemp.Left, _RectTemp.Top, _RectTemp.Width, 1))
+						_DropIndicatorAtBottom = False
+						_DropIndicatorGraphics = CreateGraphics()
+						_DropIndicatorRect = GetItemRect(item.Index)
+						_DropIndicatorGraphics.DrawRectangle(Pens.LightGray, New Rectangle(_DropIndicatorRect.Left, _DropIndicatorRect.Top, _DropIndicatorRect.Width, 1))
 					Case Is = item.Index And (e.KeyState = 9)
-						_TempUp = False
-						_ReorderDirection = CreateGraphics()
-						_RectTemp = GetItemRect(item.Index)
-						_ReorderDirection.DrawRectangle(Pens.LightGray, New Rectangle(_RectTemp.Left, _RectTemp.Bottom - 1, _RectTemp.Width, 1))
+						_DropIndicatorAtBottom = False
+						_DropIndicatorGraphics = CreateGraphics()
+						_DropIndicatorRect = GetItemRect(item.Index)
+						_DropIndicatorGraphics.DrawRectangle(Pens.LightGray, New Rectangle(_DropIndicatorRect.Left, _DropIndicatorRect.Bottom - 1, _DropIndicatorRect.Width, 1))
 				End Select
 			End If
 			' Dropping onto a row that is itself selected is refused unless Ctrl is held.
@@ -1128,8 +1127,8 @@ Public Class CSListView
 				Case Keys.Escape
 					' Escape clears the selection only while Shift is held.
 					If _ShiftStatus Then
-						For fcsort As Integer = 0 To Items.Count - 1
-							Items(fcsort).Selected = False
+						For ItemIndex As Integer = 0 To Items.Count - 1
+							Items(ItemIndex).Selected = False
 						Next
 					End If
 				Case Keys.Space
@@ -1231,14 +1230,14 @@ Public Class CSListView
 			' that row paints every subitem. The remaining calls for the row paint nothing.
 			If _RedrawCompleteLine Then
 				_RedrawCompleteLine = False
-				For cpt As Integer = 0 To e.Item.SubItems.Count - 1
-					If cpt < Columns.Count Then
-						Dim column = Columns(cpt)
-						Dim subItem = e.Item.SubItems(cpt)
+				For SubItemIndex As Integer = 0 To e.Item.SubItems.Count - 1
+					If SubItemIndex < Columns.Count Then
+						Dim column = Columns(SubItemIndex)
+						Dim subItem = e.Item.SubItems(SubItemIndex)
 						' When column 0 is not displayed first, subitem 0's Bounds spans the
 						' whole row, so its real cell is taken from the header item rectangle
 						' instead.
-						Dim subItemBounds = If(cpt = 0 And column.DisplayIndex > 0, GetSubItemZeroRect(e.ItemIndex), subItem.Bounds)
+						Dim subItemBounds = If(SubItemIndex = 0 And column.DisplayIndex > 0, GetSubItemZeroRect(e.ItemIndex), subItem.Bounds)
 
 						Dim sf As New StringFormat
 						Select Case column.TextAlign
@@ -1257,11 +1256,11 @@ Public Class CSListView
 							Dim StartWidth As Integer = 4 'DefMargin!
 							Dim IconStart As Integer = 4 'DefMargin!
 
-							If cpt = 0 And CheckBoxes Then
+							If SubItemIndex = 0 And CheckBoxes Then
 								Dim CheckBoxSize = CInt(14 * AutoScaleValue.Width) '(14 x 14) Standard CheckBoxSize!
-								Dim ActimeTimerRadius = CInt(14 * AutoScaleValue.Height) '(14 x 14) Standard CheckBoxSizeHeigth!
+								Dim CheckBoxSizeHeight = CInt(14 * AutoScaleValue.Height) '(14 x 14) Standard CheckBoxSizeHeigth!
 								Dim ElementSeperation As Integer = 4 '4px zwischen Icon und Text
-								Dim CheckBoxHeight As Integer = CInt((subItemBounds.Height / 2) - (ActimeTimerRadius / 2))
+								Dim CheckBoxHeight As Integer = CInt((subItemBounds.Height / 2) - (CheckBoxSizeHeight / 2))
 								If VisualStyleRenderer.IsSupported Then CheckBoxRenderer.RenderMatchingApplicationState = False
 
 								CheckBoxRenderer.DrawCheckBox(e.Graphics, New Point(subItemBounds.X + ElementSeperation, subItemBounds.Y + CheckBoxHeight), If(e.Item.Checked, CheckBoxState.CheckedNormal, CheckBoxState.UncheckedNormal))
@@ -1270,14 +1269,14 @@ Public Class CSListView
 								StartWidth += CheckBoxSize + ElementSeperation
 							End If
 
-							If cpt = 0 And SmallImageList IsNot Nothing And e.Item.ImageIndex > -1 Then
+							If SubItemIndex = 0 And SmallImageList IsNot Nothing And e.Item.ImageIndex > -1 Then
 								Dim IconHeight = CInt((subItemBounds.Height / 2) - (SmallImageList.ImageSize.Height / 2))
 								If subItemBounds.Width > 0 And subItemBounds.Height > 0 Then
 									e.Graphics.DrawImage(SmallImageList.Images(e.Item.ImageIndex), subItemBounds.X + IconStart, subItemBounds.Y + IconHeight, SmallImageList.ImageSize.Width, SmallImageList.ImageSize.Height)
 								End If
 
 								StartWidth += SmallImageList.ImageSize.Width
-							ElseIf cpt = 0 And SmallImageList IsNot Nothing And Not e.Item.ImageKey = "" AndAlso SmallImageList.Images(e.Item.ImageKey) IsNot Nothing Then
+							ElseIf SubItemIndex = 0 And SmallImageList IsNot Nothing And Not e.Item.ImageKey = "" AndAlso SmallImageList.Images(e.Item.ImageKey) IsNot Nothing Then
 								Dim IconHeight As Integer = CInt((subItemBounds.Height / 2) - (SmallImageList.ImageSize.Height / 2))
 								If subItemBounds.Width > 0 And subItemBounds.Height > 0 Then
 									e.Graphics.DrawImage(SmallImageList.Images(e.Item.ImageKey), subItemBounds.X + IconStart, subItemBounds.Y + IconHeight, SmallImageList.ImageSize.Width, SmallImageList.ImageSize.Height)
@@ -1345,9 +1344,9 @@ Public Class CSListView
 
 						If e.ColumnIndex = 0 And CheckBoxes Then
 							Dim CheckBoxSize = CInt(14 * AutoScaleValue.Height) '(14 x 14) Standard CheckBoxSize!
-							Dim ActimeTimerRadius = CInt(14 * AutoScaleValue.Height) '(14 x 14) Standard CheckBoxSizeHeigth!
+							Dim CheckBoxSizeHeight = CInt(14 * AutoScaleValue.Height) '(14 x 14) Standard CheckBoxSizeHeigth!
 							Dim ElementSeperation As Integer = 4 '4px zwischen Icon und Text
-							Dim CheckBoxHeight As Integer = CInt((subItemBounds.Height / 2) - (ActimeTimerRadius / 2))
+							Dim CheckBoxHeight As Integer = CInt((subItemBounds.Height / 2) - (CheckBoxSizeHeight / 2))
 							CheckBoxRenderer.DrawCheckBox(e.Graphics, New Point(subItemBounds.X + ElementSeperation, subItemBounds.Y + CheckBoxHeight), If(e.Item.Checked, CheckBoxState.CheckedNormal, CheckBoxState.UncheckedNormal))
 
 							IconStart += CheckBoxSize + ElementSeperation
@@ -1527,8 +1526,8 @@ Public Class CSListView
 					e.Cancel = True
 					' Old handlers are detached before the submenu is rebuilt, so repeated
 					' openings do not stack click handlers on discarded items.
-					For Each spz As ToolStripMenuItem In _cmnuRestoreMyHeaderSingleItem.DropDownItems
-						RemoveHandler spz.Click, AddressOf _cmnuRestoreSingleItem_Click
+					For Each ColumnItem As ToolStripMenuItem In _cmnuRestoreMyHeaderSingleItem.DropDownItems
+						RemoveHandler ColumnItem.Click, AddressOf _cmnuRestoreSingleItem_Click
 					Next
 
 					_cmnuRestoreMyHeaderSingleItem.DropDownItems.Clear()
@@ -1572,19 +1571,19 @@ Public Class CSListView
 	End Sub
 	Private Sub _cmnuReorderMyHeaderItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _cmnuRestoreMyHeaderItem.Click
 		If Columns.Count > 0 Then
-			For spz As Integer = 0 To Columns.Count - 1
-				Columns(spz).DisplayIndex = spz
-				Columns(spz).Width = 100
+			For ColumnIndex As Integer = 0 To Columns.Count - 1
+				Columns(ColumnIndex).DisplayIndex = ColumnIndex
+				Columns(ColumnIndex).Width = 100
 			Next
 		End If
 	End Sub
 
 	Private Sub _cmnuRestoreMyHeaderAutoSize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _cmnuRestoreMyHeaderAutoSize.Click
 		If Columns.Count > 0 Then
-			For spz As Integer = 0 To Columns.Count - 1
+			For ColumnIndex As Integer = 0 To Columns.Count - 1
 				' Zero-width columns stay hidden and are not auto-sized.
-				If Columns(spz).Width > 0 Then
-					AutoResizeColumn(spz, ColumnHeaderAutoResizeStyle.HeaderSize)
+				If Columns(ColumnIndex).Width > 0 Then
+					AutoResizeColumn(ColumnIndex, ColumnHeaderAutoResizeStyle.HeaderSize)
 				End If
 			Next
 			Refresh()

@@ -5,7 +5,7 @@ Partial Public Class CSMenu
   '-- Languages
   Private itmlang As JalraTor.Language.Menu = Nothing
   Private _MenuArt As CSMenu.MenuArt_Enum = CSMenu.MenuArt_Enum.NORMAL
-#If False Then ' MenuItemType is built as the auto-property of CSMenu.7.vb; this field stays out of the build.
+#If False Then ' MenuItemType is built as the auto-property of CSMenu.MenuItemType.MainReportKey.CSMenuItem.vb; this field stays out of the build.
   Private _MenuItemType As CSMenu.MenuItemType_Enum = CSMenu.MenuItemType_Enum.Unknown
 #End If
 

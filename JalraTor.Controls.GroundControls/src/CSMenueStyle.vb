@@ -23,9 +23,9 @@ Public Class CSMenueStyle
                 Using fs As System.IO.Stream = System.IO.File.Open(StylePath, IO.FileMode.Open, IO.FileAccess.Read)
                     ' If the file's root object is not a CSMenueStyle (for example a bare Font),
                     ' the conversion throws and the defaults are returned.
-                    Dim DF As CSMenueStyle = bf.Deserialize(fs)
+                    Dim Style As CSMenueStyle = bf.Deserialize(fs)
                     fs.Close()
-                    Return DF
+                    Return Style
                 End Using
             Else
                 Return New CSMenueStyle

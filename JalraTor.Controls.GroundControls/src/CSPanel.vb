@@ -310,7 +310,7 @@ Public Class CSPanel
                 Case PanelArt_Enum.Options
                     ' BorderStyle.None is 0, so a style without a border draws no frame at
                     ' all.
-                    If CSGroundControlStyles.PanelStyle.Panel_OptionNormal.BorderStyle <> 0 Then
+                    If CSGroundControlStyles.PanelStyle.Panel_OptionNormal.BorderStyle <> BorderStyle.None Then
 
                         mypen.Color = CSGroundControlStyles.PanelStyle.Panel_OptionNormal.BorderColor
 
@@ -328,7 +328,7 @@ Public Class CSPanel
                     End If
                 Case PanelArt_Enum.Functions
 
-                    If CSGroundControlStyles.PanelStyle.Panel_FunctionNormal.BorderStyle <> 0 Then
+                    If CSGroundControlStyles.PanelStyle.Panel_FunctionNormal.BorderStyle <> BorderStyle.None Then
 
                         mypen.Color = CSGroundControlStyles.PanelStyle.Panel_FunctionNormal.BorderColor
 
@@ -343,7 +343,7 @@ Public Class CSPanel
 
                 Case PanelArt_Enum.Functions_Highlighted
 
-                    If CSGroundControlStyles.PanelStyle.Panel_FunctionHighlightedNormal.BorderStyle <> 0 Then
+                    If CSGroundControlStyles.PanelStyle.Panel_FunctionHighlightedNormal.BorderStyle <> BorderStyle.None Then
 
                         mypen.Color = CSGroundControlStyles.PanelStyle.Panel_FunctionHighlightedNormal.BorderColor
 
@@ -359,7 +359,7 @@ Public Class CSPanel
                     End If
                 Case PanelArt_Enum.Background
 
-                    If CSGroundControlStyles.PanelStyle.Panel_BackGroundNormal.BorderStyle <> 0 Then
+                    If CSGroundControlStyles.PanelStyle.Panel_BackGroundNormal.BorderStyle <> BorderStyle.None Then
 
                         ' Only the normal style decides whether any frame is drawn. The active
                         ' flag then chooses the colour and inset, taken from the active style.
@@ -398,7 +398,7 @@ Public Class CSPanel
 
                 Case PanelArt_Enum.Background_Highlighted
 
-                    If CSGroundControlStyles.PanelStyle.Panel_BackGroundHighlighted.BorderStyle <> 0 Then
+                    If CSGroundControlStyles.PanelStyle.Panel_BackGroundHighlighted.BorderStyle <> BorderStyle.None Then
 
                         If _BackGroundActive = True Then
 
@@ -435,7 +435,7 @@ Public Class CSPanel
 
                 Case PanelArt_Enum.GlobalBackground
 
-                    If CSGroundControlStyles.PanelStyle.Panel_BackGroundGlobal.BorderStyle <> 0 Then
+                    If CSGroundControlStyles.PanelStyle.Panel_BackGroundGlobal.BorderStyle <> BorderStyle.None Then
 
                         mypen.Color = CSGroundControlStyles.PanelStyle.Panel_BackGroundGlobal.BorderColor
 
@@ -452,7 +452,7 @@ Public Class CSPanel
 
                 Case PanelArt_Enum.LoginBackground
 
-                    If CSGroundControlStyles.PanelStyle.Panel_BackGroundLogin.BorderStyle <> 0 Then
+                    If CSGroundControlStyles.PanelStyle.Panel_BackGroundLogin.BorderStyle <> BorderStyle.None Then
 
                         mypen.Color = CSGroundControlStyles.PanelStyle.Panel_BackGroundLogin.BorderColor
 
@@ -469,7 +469,7 @@ Public Class CSPanel
 
                 Case PanelArt_Enum.ErrorBackground
 
-                    If CSGroundControlStyles.PanelStyle.Panel_BackGroundError.BorderStyle <> 0 Then
+                    If CSGroundControlStyles.PanelStyle.Panel_BackGroundError.BorderStyle <> BorderStyle.None Then
 
                         mypen.Color = CSGroundControlStyles.PanelStyle.Panel_BackGroundError.BorderColor
 
@@ -487,7 +487,7 @@ Public Class CSPanel
                 Case PanelArt_Enum.ErrorFunctions
 
 
-                    If CSGroundControlStyles.PanelStyle.Panel_FunctionError.BorderStyle <> 0 Then
+                    If CSGroundControlStyles.PanelStyle.Panel_FunctionError.BorderStyle <> BorderStyle.None Then
 
                         mypen.Color = CSGroundControlStyles.PanelStyle.Panel_FunctionError.BorderColor
 
@@ -503,7 +503,7 @@ Public Class CSPanel
                     End If
                 Case PanelArt_Enum.MessageBoxBackground
 
-                    If CSGroundControlStyles.PanelStyle.Panel_BackGroundMessageBox.BorderStyle <> 0 Then
+                    If CSGroundControlStyles.PanelStyle.Panel_BackGroundMessageBox.BorderStyle <> BorderStyle.None Then
 
                         mypen.Color = CSGroundControlStyles.PanelStyle.Panel_BackGroundMessageBox.BorderColor
 
@@ -520,7 +520,7 @@ Public Class CSPanel
 
                 Case PanelArt_Enum.MessageBoxFunctions
 
-                    If CSGroundControlStyles.PanelStyle.Panel_FunctionMessageBox.BorderStyle <> 0 Then
+                    If CSGroundControlStyles.PanelStyle.Panel_FunctionMessageBox.BorderStyle <> BorderStyle.None Then
 
                         mypen.Color = CSGroundControlStyles.PanelStyle.Panel_FunctionMessageBox.BorderColor
 
@@ -540,7 +540,7 @@ Public Class CSPanel
                 ' style.
                 Case PanelArt_Enum.FilterBackground
 
-                    If CSGroundControlStyles.PanelStyle.Panel_FilterSelection.BorderStyle <> 0 Then
+                    If CSGroundControlStyles.PanelStyle.Panel_FilterSelection.BorderStyle <> BorderStyle.None Then
 
                         mypen.Color = CSGroundControlStyles.PanelStyle.Panel_FilterSelection.BorderColor
 

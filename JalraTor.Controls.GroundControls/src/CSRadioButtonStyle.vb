@@ -29,9 +29,9 @@ Public Class CSRadioButtonStyle
                 Dim f As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter()
                 Using s As IO.Stream = IO.File.Open(StylePath, IO.FileMode.Open, IO.FileAccess.Read)
 
-                    Dim CSStyle As CSRadioButtonStyle = CType(f.Deserialize(s), CSRadioButtonStyle)
+                    Dim Style As CSRadioButtonStyle = CType(f.Deserialize(s), CSRadioButtonStyle)
                     s.Close()
-                    Return CSStyle
+                    Return Style
                 End Using
             End If
             Return New CSRadioButtonStyle

@@ -25,9 +25,9 @@ Public Class CSRichTextBoxStyle
                     End If
                 Catch ex As Exception
                 End Try
-                Dim BinaryStream As BinaryFormatter = New BinaryFormatter
-                Using FilePath As Stream = File.Open(StylePath, FileMode.Open, FileAccess.Read)
-                    Load = BinaryStream.Deserialize(FilePath)
+                Dim Formatter As BinaryFormatter = New BinaryFormatter
+                Using StyleStream As Stream = File.Open(StylePath, FileMode.Open, FileAccess.Read)
+                    Load = Formatter.Deserialize(StyleStream)
                 End Using
             Else
                 Return New CSRichTextBoxStyle
@@ -38,14 +38,14 @@ Public Class CSRichTextBoxStyle
     End Function
 
     Public Shared Sub Save(ByVal StylePath As String, ByVal Style As CSRichTextBoxStyle)
-        Dim BinaryStream As BinaryFormatter = New BinaryFormatter
+        Dim Formatter As BinaryFormatter = New BinaryFormatter
         Dim Buffer As MemoryStream = New MemoryStream
-        BinaryStream.Serialize(Buffer, Style)
+        Formatter.Serialize(Buffer, Style)
         If File.Exists(StylePath) Then
             File.Delete(StylePath)
         End If
-        Using FilePath As Stream = File.Create(StylePath)
-            Buffer.WriteTo(FilePath)
+        Using StyleStream As Stream = File.Create(StylePath)
+            Buffer.WriteTo(StyleStream)
         End Using
     End Sub
     Public Shared Function Scale(ByVal Style As CSRichTextBoxStyle, ByVal value As Decimal) As CSRichTextBoxStyle

@@ -31,8 +31,7 @@ Imports System.Runtime.Serialization.Formatters.Binary
                 Dim bf As New BinaryFormatter
                 bf.Binder = New StyleBinder
                 Using strIn As Stream = File.Open(StylePath, FileMode.Open, FileAccess.Read)
-                    Dim S As CSSplitterStyle = bf.Deserialize(strIn)
-                    Return S
+                    Return bf.Deserialize(strIn)
                 End Using
             Else
                 Return New CSSplitterStyle

@@ -391,17 +391,17 @@ Public Class CSTabControl
                 Next t
             End If
             MyBase.OnPaint(e)
-        Catch tx As Exception
+        Catch ex As Exception
             Try
                 ' Errors are appended to a log under the startup folder and then rethrown. Logging
                 ' failures are swallowed so they never hide the original exception.
                 If Not System.IO.Directory.Exists(Application.StartupPath & "\OnPaintErr") Then
                     System.IO.Directory.CreateDirectory(Application.StartupPath & "\OnPaintErr")
                 End If
-                System.IO.File.AppendAllText(Application.StartupPath & "\OnPaintErr\CSGroundControls_CSTabControl_OnPaint.txt", DateAndTime.Now.ToString & ": " & tx.GetType.FullName & " " & tx.Message & vbNewLine)
+                System.IO.File.AppendAllText(Application.StartupPath & "\OnPaintErr\CSGroundControls_CSTabControl_OnPaint.txt", DateAndTime.Now.ToString & ": " & ex.GetType.FullName & " " & ex.Message & vbNewLine)
             Catch
             End Try
-            Throw tx
+            Throw ex
         End Try
     End Sub
 #End Region

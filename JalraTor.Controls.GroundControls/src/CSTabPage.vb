@@ -77,16 +77,16 @@ Public Class CSTabPage
                     End If
             End Select
             End Using
-        Catch tx As Exception
+        Catch ex As Exception
             ' The error is logged and then rethrown. Logging failures are swallowed.
             Try
                 If Not System.IO.Directory.Exists(Application.StartupPath & "\OnPaintErr") Then
                     System.IO.Directory.CreateDirectory(Application.StartupPath & "\OnPaintErr")
                 End If
-                System.IO.File.AppendAllText(Application.StartupPath & "\OnPaintErr\CSGroundControls_CSTabPage_MePaint.txt", DateAndTime.Now.ToString & ": " & tx.GetType.FullName & " " & tx.Message & vbNewLine)
+                System.IO.File.AppendAllText(Application.StartupPath & "\OnPaintErr\CSGroundControls_CSTabPage_MePaint.txt", DateAndTime.Now.ToString & ": " & ex.GetType.FullName & " " & ex.Message & vbNewLine)
             Catch
             End Try
-            Throw tx
+            Throw ex
         End Try
     End Sub
 

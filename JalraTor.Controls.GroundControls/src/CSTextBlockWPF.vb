@@ -8,7 +8,7 @@ Public Class CSTextBlockWPF
 
 #Region "DependencyProperty"
     Private _SetToolTipAutomatic As Boolean = True
-    Private _MaxLenght As Integer? = Nothing
+    Private _MaxLength As Integer? = Nothing
     Private _Text As String
 
 #Region "Properties"
@@ -30,11 +30,11 @@ Public Class CSTextBlockWPF
 
     Public Property MaxLength As Integer?
         Get
-            Return Me._MaxLenght
+            Return Me._MaxLength
         End Get
         Set(value As Integer?)
-            If value.Equals(Me._MaxLenght) = False Then
-                Me._MaxLenght = value
+            If value.Equals(Me._MaxLength) = False Then
+                Me._MaxLength = value
                 Me.ChangeText()
             End If
         End Set

@@ -2009,8 +2009,8 @@ Public Class CSTextBox
     ''' </summary>
     Sub setControlsRemove(ByVal pic As PictureBox)
         If Me.InvokeRequired Then
-            Dim Delegate_setControlsAdd As New DgtsetControlsRemove(AddressOf setControlsRemove)
-            Me.Invoke(Delegate_setControlsAdd, New Object() {pic})
+            Dim Delegate_setControlsRemove As New DgtsetControlsRemove(AddressOf setControlsRemove)
+            Me.Invoke(Delegate_setControlsRemove, New Object() {pic})
         Else
             Me.Controls.Remove(pic)
         End If
@@ -2022,8 +2022,8 @@ Public Class CSTextBox
     ''' </summary>
     Sub setText(ByVal value As String)
         If Me.InvokeRequired Then
-            Dim Delegate_setControlsAdd As New DgtsetText(AddressOf setText)
-            Me.Invoke(Delegate_setControlsAdd, New Object() {value})
+            Dim Delegate_setText As New DgtsetText(AddressOf setText)
+            Me.Invoke(Delegate_setText, New Object() {value})
         Else
             Me.Text = value
         End If

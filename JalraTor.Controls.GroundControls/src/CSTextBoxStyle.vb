@@ -71,18 +71,16 @@ Public Class CSTextBoxStyle
 
                 Dim myFormatter As New BinaryFormatter
                 Using myStream As Stream = File.Open(StylePath, FileMode.Open, FileAccess.Read)
-                    Dim defaultStyle As CSTextBoxStyle = CType(myFormatter.Deserialize(myStream), CSTextBoxStyle)
+                    Dim loadedStyle As CSTextBoxStyle = CType(myFormatter.Deserialize(myStream), CSTextBoxStyle)
                     myStream.Close()
 
-                    Load = defaultStyle
+                    Load = loadedStyle
                 End Using
             Else
-                Dim defaultStyle As Object = New CSTextBoxStyle
-                Load = CType(defaultStyle, CSTextBoxStyle)
+                Load = New CSTextBoxStyle
             End If
         Catch
-            Dim defaultStyle As Object = New CSTextBoxStyle
-            Load = CType(defaultStyle, CSTextBoxStyle)
+            Load = New CSTextBoxStyle
         End Try
 
     End Function

@@ -15,7 +15,7 @@ Public Class CSTimeBox
             _AutoScaleValue = If(_AutoScaleValue.IsEmpty _
                 Or (Not _AutoScaleValue.IsEmpty _
                     AndAlso _AutoScaleValue.Height = 1 _
-                    AndAlso _AutoScaleValue.Width = 1), CSForm.GetScaleValue(DirectCast(Me, Control)), _AutoScaleValue)
+                    AndAlso _AutoScaleValue.Width = 1), CSForm.GetScaleValue(Me), _AutoScaleValue)
             Return _AutoScaleValue
         End Get
     End Property
@@ -30,7 +30,7 @@ Public Class CSTimeBox
             If sender.Parent IsNot Nothing Then
                 Dim oCTL As ContainerControl = CSForm.GetContainerControlByBaseControl(DirectCast(sender, Control))
                 If oCTL IsNot Nothing Then
-                    AddHandler DirectCast(oCTL, ContainerControl).Layout, AddressOf _LayPreviewRoutine
+                    AddHandler oCTL.Layout, AddressOf ChangeLayout
                     HasParentChange = True
                 Else
                     ' No container was found yet, so the control is not on a form. Listen on the
@@ -350,17 +350,17 @@ Public Class CSTimeBox
         If Not [ReadOnly] Then
             Select Case e.KeyChar
                 ' Enter moves to the next control, and Escape empties the box.
-                Case ChrW(CInt("13"))                           'ZeilenEnde
+                Case ChrW(Keys.Return)                           'ZeilenEnde
                     SendKeys.SendWait("{TAB}")
                     e.Handled = True
-                Case ChrW(CInt("27"))                           'Escape
+                Case ChrW(Keys.Escape)                           'Escape
                     Me.Text = ""
                     e.Handled = True
                 Case Else
                     ' Ctrl+C, Ctrl+X and Ctrl+V (3, 24, 22) and Backspace (8) pass through
                     ' unchanged.
-                    If e.KeyChar <> ChrW(CInt("3")) And e.KeyChar <> ChrW(CInt("24")) And e.KeyChar <> ChrW(CInt("22")) Then
-                        If e.KeyChar <> ChrW(CInt("27")) And e.KeyChar <> ChrW(CInt("8")) Then
+                    If e.KeyChar <> ChrW(3) And e.KeyChar <> ChrW(24) And e.KeyChar <> ChrW(22) Then
+                        If e.KeyChar <> ChrW(Keys.Escape) And e.KeyChar <> ChrW(Keys.Back) Then
                             If e.KeyChar <> "0" And e.KeyChar <> "1" And e.KeyChar <> "2" And e.KeyChar <> "3" And e.KeyChar <> "4" And e.KeyChar <> "5" And e.KeyChar <> "6" And e.KeyChar <> "7" And e.KeyChar <> "8" And e.KeyChar <> "9" Then
                                 ' Any other non-digit is replaced by NUL so it is not inserted,
                                 ' and the digits-only message is shown.
@@ -507,10 +507,10 @@ Public Class CSTimeBox
     ''' Rescales the font once, on the first layout of the container. DoChangeLayout stops re-entry,
     ''' because setting Font can raise Layout again. HasChangedLayout stops any later run.
     ''' </summary>
-    Private Sub _LayPreviewRoutine()
+    Private Sub ChangeLayout()
         If Not (DoChangeLayout OrElse HasChangedLayout) Then
             DoChangeLayout = True
-            Dim newScale As SizeF = CSForm.GetScaleValue(DirectCast(Me, Control))
+            Dim newScale As SizeF = CSForm.GetScaleValue(Me)
             If newScale <> _AutoScaleValue Then Font = CSForm.GetScaleFont(Font, AutoScaleValue)
             DoChangeLayout = False
             HasChangedLayout = True

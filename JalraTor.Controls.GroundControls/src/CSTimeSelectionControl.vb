@@ -136,13 +136,13 @@ Public Class CSTimeSelectionControl
             End If
         Next
 
-        Dim mgoRect As RectangleF
+        Dim mrightRect As RectangleF
         Dim mleftRect As RectangleF
 
         If m_MouseDownPosition <> -1 Then
             If m_MouseMovePosition > m_MouseDownPosition Then
-                mgoRect = New RectangleF(m_MouseDownPosition, 0, m_MouseMovePosition - m_MouseDownPosition, highest)
-                e.Graphics.FillRectangle(_ColorSelectionAreaFocused, mgoRect)
+                mrightRect = New RectangleF(m_MouseDownPosition, 0, m_MouseMovePosition - m_MouseDownPosition, highest)
+                e.Graphics.FillRectangle(_ColorSelectionAreaFocused, mrightRect)
             ElseIf m_MouseMovePosition < m_MouseDownPosition Then
                 mleftRect = New RectangleF(m_MouseMovePosition, 0, m_MouseDownPosition - m_MouseMovePosition, highest)
                 e.Graphics.FillRectangle(_ColorSelectionAreaFocused, mleftRect)

@@ -24,7 +24,7 @@ Public Class CSTreeView
     Private Shadows ReadOnly Property AutoScaleValue() As SizeF
         Get
             If _AutoScaleValue.IsEmpty = True Or (_AutoScaleValue.IsEmpty = False AndAlso _AutoScaleValue.Height = 1 AndAlso _AutoScaleValue.Width = 1) Then
-                _AutoScaleValue = Form.CSForm.GetScaleValue(CType(Me, TreeView))
+                _AutoScaleValue = Form.CSForm.GetScaleValue(Me)
             End If
             Return _AutoScaleValue
         End Get
@@ -200,7 +200,7 @@ Public Class CSTreeView
         _TranslationNormal = strTranslationNormal
         _TranslationToolTipNormal = strTranslationToolTipNormal
 
-        MeToolTip.SetToolTip(CType(Me, TreeView), _TranslationToolTipNormal)
+        MeToolTip.SetToolTip(Me, _TranslationToolTipNormal)
     End Sub
 
 #End Region
@@ -260,7 +260,7 @@ Public Class CSTreeView
             sender.SelectedNode.BackColor = CSGroundControlStyles.TreeviewStyle.TreeViewNode_SelectedItem_BackgroundColor
         End If
         If Not MeToolTip Is Nothing Then
-            MeToolTip.SetToolTip(CType(Me, TreeView), _TranslationToolTipNormal) : MeToolTip.Hide(CType(Me, IWin32Window))
+            MeToolTip.SetToolTip(Me, _TranslationToolTipNormal) : MeToolTip.Hide(Me)
         End If
     End Sub
 

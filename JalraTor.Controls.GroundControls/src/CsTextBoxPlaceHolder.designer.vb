@@ -115,7 +115,7 @@ Partial Public Class CsTextBoxPlaceHolder
 
 	Private _TranslationNormal As String
 
-	Private strTranslationToolTipNormal_Private As Object
+	Private _TranslationToolTipNormal As Object
 
 	Private _PlaceHolderLink As clsPlaceHolderLink
 

@@ -2,7 +2,7 @@ Imports JalraTor.Language
 Imports Buttons = JalraTor.Controls.GroundControls.CSMsgBox.MsgBoxButtonsArt_Enum
 
 ''' <summary>
-''' Jobs 10, 11 and 12: CSMsgBox, CSDialog_SingelControlInput, the error forms.
+''' CSMsgBox, CSDialog_SingelControlInput, the error forms.
 ''' </summary>
 Public Class DialogTests
 

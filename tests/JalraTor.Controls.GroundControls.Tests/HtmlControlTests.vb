@@ -3,7 +3,7 @@ Imports SpiceLogic.WinHTMLEditor.WinForm
 Imports JalraTor.Controls.GroundControls.Dialog_Customization.Dialogs
 
 ''' <summary>
-''' Job 7: CSHtmlControl with the editor stand-in, its search dialog and its file dialogs.
+''' CSHtmlControl with the editor stand-in, its search dialog and its file dialogs.
 ''' </summary>
 Public Class HtmlControlTests
 

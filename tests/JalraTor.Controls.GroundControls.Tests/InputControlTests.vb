@@ -2,7 +2,7 @@ Imports JalraTor.Language
 Imports JalraTor.Shared.SharedFunctionLanguage
 
 ''' <summary>
-''' Jobs 1 and 8: CSTextBox checks and formats by its kind; CSDateBox with its calendar,
+''' CSTextBox checks and formats by its kind; CSDateBox with its calendar,
 ''' CSTimeBox, CSTimeSelectionControl.
 ''' </summary>
 Public Class InputControlTests

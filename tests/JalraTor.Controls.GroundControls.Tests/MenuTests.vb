@@ -3,7 +3,7 @@ Imports JalraTor.Shared.SharedStructure.CSStructure
 Imports MenuType = JalraTor.Controls.GroundControls.CSMenu.MenuItemType_Enum
 
 ''' <summary>
-''' Job 4: the menu model.
+''' The menu model.
 ''' </summary>
 Public Class MenuTests
 

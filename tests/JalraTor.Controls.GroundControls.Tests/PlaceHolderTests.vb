@@ -2,7 +2,7 @@ Imports JalraTor.Language
 Imports JalraTor.Shared.SharedStructure.CSStructure
 
 ''' <summary>
-''' Job 2: CsTextBoxPlaceHolder on a layout.
+''' CsTextBoxPlaceHolder on a layout.
 ''' </summary>
 Public Class PlaceHolderTests
 

@@ -2,7 +2,7 @@ Imports JalraTor.Language
 Imports JalraTor.Shared.SharedStructure.CSStructure
 
 ''' <summary>
-''' Jobs 5 and 6: CSPictureBox and SalesPlan.
+''' CSPictureBox and SalesPlan.
 ''' </summary>
 Public Class SalesPlanPictureBoxTests
 

@@ -3,7 +3,7 @@ Imports JalraTor.Language
 Imports JalraTor.Style
 
 ''' <summary>
-''' Jobs 9 and 13: the style classes and their files, CSGroundControlStyles, and the styled
+''' The style classes and their files, CSGroundControlStyles, and the styled
 ''' controls with their captions.
 ''' </summary>
 Public Class StyleTests
