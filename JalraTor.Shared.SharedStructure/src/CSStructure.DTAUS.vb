@@ -1,7 +1,7 @@
 ﻿Partial Public Class CSStructure
 
 		Partial Public Class clsDataOutputDTAUS0Data
-			' The properties of the fields declared in CSStructure.22.vb.
+			' The properties of the fields declared in CSStructure.DTAUSDataOutput.vb.
 			Public Property TextschlüsselZusatz() As String
 				Get
 					If _TextschlüsselZusatz Is Nothing Then _TextschlüsselZusatz = ""

@@ -613,8 +613,7 @@ Partial Public Class CSStructure
         End Function
 
         Public Function Clone() As Object Implements ICloneable.Clone
-            Dim tmp As clsFanvilConfig = DirectCast(MemberwiseClone(), clsFanvilConfig)
-            Return tmp
+            Return MemberwiseClone()
         End Function
 
 
@@ -662,8 +661,7 @@ Partial Public Class CSStructure
         End Function
 
         Public Function Clone() As Object Implements ICloneable.Clone
-            Dim tmp As clsXmlPhoneBookConfig = DirectCast(MemberwiseClone(), clsXmlPhoneBookConfig)
-            Return tmp
+            Return MemberwiseClone()
         End Function
 
     End Class
@@ -716,8 +714,7 @@ Partial Public Class CSStructure
         End Function
 
         Public Function Clone() As Object Implements ICloneable.Clone
-            Dim tmp As clsVPNConfigModule = DirectCast(MemberwiseClone(), clsVPNConfigModule)
-            Return tmp
+            Return MemberwiseClone()
         End Function
 
     End Class

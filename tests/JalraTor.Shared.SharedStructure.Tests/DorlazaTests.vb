@@ -2,7 +2,7 @@ Imports JalraTor.Shared.SharedStructure.Excel.Statistic.DORLAZA
 Imports JalraTor.Shared.SharedStructure.Calendar
 
 ''' <summary>
-''' Jobs of part 009: DORLAZA billing, commission split, open items, payments, column models,
+''' SharedStructure: DORLAZA billing, commission split, open items, payments, column models,
 ''' calendar texts and the interface mappings.
 ''' </summary>
 Public Class DorlazaTests

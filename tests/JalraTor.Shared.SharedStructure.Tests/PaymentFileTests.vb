@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs of part 009: amounts in the DTAUS bank transfer file.
+''' SharedStructure: amounts in the DTAUS bank transfer file.
 ''' </summary>
 Public Class PaymentFileTests
 

@@ -1,7 +1,7 @@
 Imports JalraTor.Shared.SharedStructure.Excel.Statistic.DORLAZA
 
 ''' <summary>
-''' Jobs of part 009: SQL text, copies, ordering, bank files, numbers, imports and date texts.
+''' SharedStructure: SQL text, copies, ordering, bank files, numbers, imports and date texts.
 ''' </summary>
 Public Class StructureTests
 

@@ -10,9 +10,9 @@ Namespace FastAccess
         Implements ICloneable, iTableSettings, iFastAccessConfig
 
         Private _Login_IdKey As Long
-        Private _DisplayFav As enumFastAccessDisplayType
-        Private _DisplayLastAccess As enumFastAccessDisplayType
-        Private _DisplayWidth As Double
+        Private _FavoriteDisplayType As enumFastAccessDisplayType
+        Private _LastDisplayType As enumFastAccessDisplayType
+        Private _Width As Double
         Private _dbPrimaryFieldName As String
         Private _dbTableName As String
 
@@ -46,28 +46,28 @@ Namespace FastAccess
 
         Public Property FavoriteDisplayType As enumFastAccessDisplayType Implements iFastAccessConfig.FavoriteDisplayType
             Get
-                Return _DisplayFav
+                Return _FavoriteDisplayType
             End Get
             Set(value As enumFastAccessDisplayType)
-                _DisplayFav = value
+                _FavoriteDisplayType = value
             End Set
         End Property
 
         Public Property LastDisplayType As enumFastAccessDisplayType Implements iFastAccessConfig.LastDisplayType
             Get
-                Return _DisplayLastAccess
+                Return _LastDisplayType
             End Get
             Set(value As enumFastAccessDisplayType)
-                _DisplayLastAccess = value
+                _LastDisplayType = value
             End Set
         End Property
 
         Public Property Width As Double Implements iFastAccessConfig.Width
             Get
-                Return _DisplayWidth
+                Return _Width
             End Get
             Set(value As Double)
-                _DisplayWidth = value
+                _Width = value
             End Set
         End Property
 

@@ -14,10 +14,10 @@ Partial Public Class CSStructure
         Implements ICloneable, iKanBanStep, iTableSettings, Calendar.Date.iDateRange, iKanban_Archiv
 
         Public Property IdKey As Long Implements iKanban_Archiv.IdKey
-        Public Property KanBanWorkstep_Idkey As Long = CLng(0) Implements iKanBanStep.KanBanWorkstep_Idkey 'Arbeitsschritte_IdKey
+        Public Property KanBanWorkstep_Idkey As Long = 0 Implements iKanBanStep.KanBanWorkstep_Idkey 'Arbeitsschritte_IdKey
         Public Property Matchcode As String = String.Empty
         Public Property Info As String = String.Empty Implements iKanBanStep.Info
-        Public Property Time As Integer = CInt(0) Implements iKanBanStep.Time
+        Public Property Time As Integer = 0 Implements iKanBanStep.Time
 
         Public Property StartDate As Date? = Nothing Implements Calendar.Date.iDateRange.StartDate
         Public Property EndDate As Date? = Nothing Implements Calendar.Date.iDateRange.EndDate
@@ -184,9 +184,9 @@ Partial Public Class CSStructure
                 Me.clsKanBanBoard.IdKey = value
             End Set
         End Property
-        Public Property Index As Integer = CInt(0) Implements iKanBanWorkstep.Index
-        Public Property MaxSteps As Integer = CInt(0) Implements iKanBanWorkstep.MaxSteps
-        Public Property Time As Integer = CInt(0) Implements iKanBanWorkstep.Time
+        Public Property Index As Integer = 0 Implements iKanBanWorkstep.Index
+        Public Property MaxSteps As Integer = 0 Implements iKanBanWorkstep.MaxSteps
+        Public Property Time As Integer = 0 Implements iKanBanWorkstep.Time
         Public clsSaveInfo As clsSaveInfo
         Public Property ArchiveAt As Date? = Nothing Implements iKanBanWorkstep.ArchiveAt
 

@@ -506,9 +506,8 @@ Namespace Excel.Statistic.DORLAZA
             myNew.Upseller2_Advance_Base = Upseller2_Advance_Base
 
 
-            ' CType is a no-op here because myNew already has this type. Assigning to the function
-            ' name sets the return value, and the method ends right after.
-            Clone = CType(myNew, clsAgreementInfoWithAddInfos)
+            ' Assigning to the function name sets the return value, and the method ends right after.
+            Clone = myNew
         End Function
 
 

@@ -164,8 +164,7 @@ Partial Public Class CSStructure
             Return myStringBuilder.ToString
         End Function
         Public Function Clone() As Object Implements ICloneable.Clone
-            Dim tmp As clsSipLineConfig = DirectCast(MemberwiseClone(), clsSipLineConfig)
-            Return tmp
+            Return MemberwiseClone()
         End Function
     End Class
 
@@ -219,8 +218,7 @@ Partial Public Class CSStructure
             Return myStringBuilder.ToString
         End Function
         Public Function Clone() As Object Implements ICloneable.Clone
-            Dim tmp As clsSipHotspotConfigModule = DirectCast(MemberwiseClone(), clsSipHotspotConfigModule)
-            Return tmp
+            Return MemberwiseClone()
         End Function
     End Class
 

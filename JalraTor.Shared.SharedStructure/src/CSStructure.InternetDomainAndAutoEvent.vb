@@ -200,18 +200,18 @@ Partial Public Class CSStructure
         ''' replaced a member with Nothing.
         ''' </summary>
         Public Function Clone() As Object Implements System.ICloneable.Clone
-            Dim myImternetInfo As New clsMainAgreementInternetInfo
-            myImternetInfo.MainAgreementIdKey = MainAgreementIdKey
+            Dim myInternetInfo As New clsMainAgreementInternetInfo
+            myInternetInfo.MainAgreementIdKey = MainAgreementIdKey
             ' clsDomain.Clone dereferences its own nested objects. Those must be filled before
             ' this copy is made, even though clsDomain itself is always created here.
-            myImternetInfo.clsDomain = clsDomain.Clone
-            myImternetInfo.clsEMailData = clsEMailData.Clone
-            myImternetInfo.clsSubDomainData = clsSubDomainData.Clone
-            myImternetInfo.clsSubUserData = clsSubUserData.Clone
-            myImternetInfo.clsImprint = clsImprint.Clone
-            myImternetInfo.clsPrivacy = clsPrivacy.Clone
+            myInternetInfo.clsDomain = clsDomain.Clone
+            myInternetInfo.clsEMailData = clsEMailData.Clone
+            myInternetInfo.clsSubDomainData = clsSubDomainData.Clone
+            myInternetInfo.clsSubUserData = clsSubUserData.Clone
+            myInternetInfo.clsImprint = clsImprint.Clone
+            myInternetInfo.clsPrivacy = clsPrivacy.Clone
 
-            Return myImternetInfo
+            Return myInternetInfo
         End Function
     End Class
 

@@ -201,11 +201,10 @@ Partial Class CSStructure
         ''' because .NET strings cannot be changed.
         ''' </summary>
         Public Function Clone() As Object Implements ICloneable.Clone
-            Dim func = Me
             Return New clsReminderPopupEntry_Document With {
-                .IdKey = func.IdKey,
-                .MatchCode = func.MatchCode,
-                .DocumentType = func.DocumentType
+                .IdKey = Me.IdKey,
+                .MatchCode = Me.MatchCode,
+                .DocumentType = Me.DocumentType
             }
         End Function
 
@@ -223,11 +222,10 @@ Partial Class CSStructure
         ''' because .NET strings cannot be changed.
         ''' </summary>
         Public Function Clone() As Object Implements ICloneable.Clone
-            Dim func = Me
             Return New clsReminderPopupEntry_Event With {
-                .IdKey = func.IdKey,
-                .MatchCode = func.MatchCode,
-                .EventType_MatchCode = func.EventType_MatchCode
+                .IdKey = Me.IdKey,
+                .MatchCode = Me.MatchCode,
+                .EventType_MatchCode = Me.EventType_MatchCode
             }
         End Function
 
@@ -245,11 +243,10 @@ Partial Class CSStructure
         ''' because .NET strings cannot be changed.
         ''' </summary>
         Public Function Clone() As Object Implements ICloneable.Clone
-            Dim func = Me
             Return New clsReminderPopupEntry_Ticket With {
-                .IdKey = func.IdKey,
-                .MatchCode = func.MatchCode,
-                .TicketType_MatchCode = func.TicketType_MatchCode
+                .IdKey = Me.IdKey,
+                .MatchCode = Me.MatchCode,
+                .TicketType_MatchCode = Me.TicketType_MatchCode
             }
         End Function
 
@@ -267,11 +264,10 @@ Partial Class CSStructure
         ''' because .NET strings cannot be changed.
         ''' </summary>
         Public Function Clone() As Object Implements ICloneable.Clone
-            Dim func = Me
             Return New clsReminderPopupEntry_Meeting With {
-                .IdKey = func.IdKey,
-                .MatchCode = func.MatchCode,
-                .MeetingType_MatchCode = func.MeetingType_MatchCode
+                .IdKey = Me.IdKey,
+                .MatchCode = Me.MatchCode,
+                .MeetingType_MatchCode = Me.MeetingType_MatchCode
             }
         End Function
 

@@ -139,8 +139,7 @@ Partial Public Class CSStructure
 
         Public Function Clone() As Object Implements ICloneable.Clone
             ' A field-by-field copy; lists and nested settings are copied too.
-            Dim tmp As clsFunctionKeyConfig = DirectCast(MemberwiseClone(), clsFunctionKeyConfig)
-            Return tmp
+            Return MemberwiseClone()
         End Function
     End Class
 
@@ -328,8 +327,7 @@ Partial Public Class CSStructure
 
         Public Function Clone() As Object Implements ICloneable.Clone
             ' A field-by-field copy; lists and nested settings are copied too.
-            Dim tmp As clsDot1xConfigModule = DirectCast(MemberwiseClone(), clsDot1xConfigModule)
-            Return tmp
+            Return MemberwiseClone()
         End Function
     End Class
 
@@ -358,8 +356,7 @@ Partial Public Class CSStructure
 
         Public Function Clone() As Object Implements ICloneable.Clone
             ' A field-by-field copy; lists and nested settings are copied too.
-            Dim tmp As clsDebugConfigModule = DirectCast(MemberwiseClone(), clsDebugConfigModule)
-            Return tmp
+            Return MemberwiseClone()
         End Function
     End Class
 
@@ -401,8 +398,7 @@ Partial Public Class CSStructure
 
         Public Function Clone() As Object Implements ICloneable.Clone
             ' A field-by-field copy; lists and nested settings are copied too.
-            Dim tmp As clsBWDirectoryConfig = DirectCast(MemberwiseClone(), clsBWDirectoryConfig)
-            Return tmp
+            Return MemberwiseClone()
         End Function
     End Class
 
@@ -442,8 +438,7 @@ Partial Public Class CSStructure
         End Function
         Public Function Clone() As Object Implements ICloneable.Clone
             ' A field-by-field copy; lists and nested settings are copied too.
-            Dim tmp As clsBWCallLogsConfig = DirectCast(MemberwiseClone(), clsBWCallLogsConfig)
-            Return tmp
+            Return MemberwiseClone()
         End Function
     End Class
 
@@ -555,8 +550,7 @@ Partial Public Class CSStructure
 
         Public Function Clone() As Object Implements ICloneable.Clone
             ' A field-by-field copy; lists and nested settings are copied too.
-            Dim tmp As clsAutoUpdateConfigModule = DirectCast(MemberwiseClone(), clsAutoUpdateConfigModule)
-            Return tmp
+            Return MemberwiseClone()
         End Function
     End Class
 
@@ -566,8 +560,7 @@ Partial Public Class CSStructure
 
         Public Function Clone() As Object Implements ICloneable.Clone
             ' A field-by-field copy; lists and nested settings are copied too.
-            Dim tmp As clsAlertInfoRingConfig = DirectCast(MemberwiseClone(), clsAlertInfoRingConfig)
-            Return tmp
+            Return MemberwiseClone()
         End Function
     End Class
 

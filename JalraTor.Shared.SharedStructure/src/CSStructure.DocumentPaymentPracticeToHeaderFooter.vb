@@ -220,13 +220,13 @@ Partial Public Class CSStructure
         Implements ICloneable
 
         Public Function Clone() As Object Implements ICloneable.Clone
-            Dim tmpNewclsBelegLieferConditions As New clsDocumentDeliveryCondition
-            tmpNewclsBelegLieferConditions.IdKey = Me.IdKey
+            Dim tmpNewClsDeliveryCondition As New clsDocumentDeliveryCondition
+            tmpNewClsDeliveryCondition.IdKey = Me.IdKey
             ' No null check here. The field is created with New, but if it is ever set to Nothing,
             ' Clone throws.
-            tmpNewclsBelegLieferConditions.clsDeliveryCondition = CType(Me.clsDeliveryCondition.Clone(), clsDeliveryCondition)
-            tmpNewclsBelegLieferConditions.clsSaveInfo = If(Me.clsSaveInfo IsNot Nothing, Me.clsSaveInfo.Clone, Nothing)
-            Return tmpNewclsBelegLieferConditions
+            tmpNewClsDeliveryCondition.clsDeliveryCondition = CType(Me.clsDeliveryCondition.Clone(), clsDeliveryCondition)
+            tmpNewClsDeliveryCondition.clsSaveInfo = If(Me.clsSaveInfo IsNot Nothing, Me.clsSaveInfo.Clone, Nothing)
+            Return tmpNewClsDeliveryCondition
         End Function
 
         Public IdKey As Long = -1
@@ -336,16 +336,16 @@ Partial Public Class CSStructure
 
 
         Public Function Clone() As Object Implements ICloneable.Clone
-            Dim tmpNewclsBelegSaison As New clsDocumentSaison
-            tmpNewclsBelegSaison.IdKey = Me.IdKey
+            Dim tmpNewClsSaison As New clsDocumentSaison
+            tmpNewClsSaison.IdKey = Me.IdKey
             ' The nested record is cloned, so changes to the copy's season do not reach the
             ' original. Year is a string, and sharing the reference is harmless because strings
             ' cannot be changed.
-            tmpNewclsBelegSaison.clsSaison = CType(Me.clsSaison.Clone(), clsSaison)
-            tmpNewclsBelegSaison.Year = Me.Year
-            tmpNewclsBelegSaison.clsSaveInfo = If(Me.clsSaveInfo IsNot Nothing, Me.clsSaveInfo.Clone, Nothing)
+            tmpNewClsSaison.clsSaison = CType(Me.clsSaison.Clone(), clsSaison)
+            tmpNewClsSaison.Year = Me.Year
+            tmpNewClsSaison.clsSaveInfo = If(Me.clsSaveInfo IsNot Nothing, Me.clsSaveInfo.Clone, Nothing)
 
-            Return tmpNewclsBelegSaison
+            Return tmpNewClsSaison
         End Function
 
         Public ReadOnly Property dbTableName
@@ -373,14 +373,14 @@ Partial Public Class CSStructure
 
 
         Public Function Clone() As Object Implements ICloneable.Clone
-            Dim tmpNewclsBelegObjekt As New clsDocumentObject
-            tmpNewclsBelegObjekt.IdKey = Me.IdKey
-            tmpNewclsBelegObjekt.clsMain = CType(Me.clsMain.Clone(), clsMain)
-            tmpNewclsBelegObjekt.ObjectInfo = Me.ObjectInfo
-            tmpNewclsBelegObjekt.ObjectEnd = Me.ObjectEnd
-            tmpNewclsBelegObjekt.clsSaveInfo = If(Me.clsSaveInfo IsNot Nothing, Me.clsSaveInfo.Clone, Nothing)
+            Dim tmpNewClsObject As New clsDocumentObject
+            tmpNewClsObject.IdKey = Me.IdKey
+            tmpNewClsObject.clsMain = CType(Me.clsMain.Clone(), clsMain)
+            tmpNewClsObject.ObjectInfo = Me.ObjectInfo
+            tmpNewClsObject.ObjectEnd = Me.ObjectEnd
+            tmpNewClsObject.clsSaveInfo = If(Me.clsSaveInfo IsNot Nothing, Me.clsSaveInfo.Clone, Nothing)
 
-            Return tmpNewclsBelegObjekt
+            Return tmpNewClsObject
         End Function
 
 
@@ -408,12 +408,12 @@ Partial Public Class CSStructure
 
 
         Public Function Clone() As Object Implements ICloneable.Clone
-            Dim tmpNewclsBelegProjekt As New clsDocumentProject
-            tmpNewclsBelegProjekt.IdKey = Me.IdKey
-            tmpNewclsBelegProjekt.clsProject = CType(Me.clsProject.Clone(), clsProject)
-            tmpNewclsBelegProjekt.ProjectInfo = Me.ProjectInfo
-            tmpNewclsBelegProjekt.clsSaveInfo = If(Me.clsSaveInfo IsNot Nothing, Me.clsSaveInfo.Clone, Nothing)
-            Return tmpNewclsBelegProjekt
+            Dim tmpNewClsProject As New clsDocumentProject
+            tmpNewClsProject.IdKey = Me.IdKey
+            tmpNewClsProject.clsProject = CType(Me.clsProject.Clone(), clsProject)
+            tmpNewClsProject.ProjectInfo = Me.ProjectInfo
+            tmpNewClsProject.clsSaveInfo = If(Me.clsSaveInfo IsNot Nothing, Me.clsSaveInfo.Clone, Nothing)
+            Return tmpNewClsProject
         End Function
 
         Public ReadOnly Property dbTableName
@@ -440,12 +440,12 @@ Partial Public Class CSStructure
 
 
         Public Function Clone() As Object Implements ICloneable.Clone
-            Dim tmpNewclsBelegVtr As New clsDocumentAgent
-            tmpNewclsBelegVtr.IdKey = Me.IdKey
-            tmpNewclsBelegVtr.Order = Me.Order
-            tmpNewclsBelegVtr.clsMain = CType(Me.clsMain.Clone, clsMain)
-            tmpNewclsBelegVtr.clsSaveInfo = If(Me.clsSaveInfo IsNot Nothing, Me.clsSaveInfo.Clone, Nothing)
-            Return tmpNewclsBelegVtr
+            Dim tmpNewClsAgent As New clsDocumentAgent
+            tmpNewClsAgent.IdKey = Me.IdKey
+            tmpNewClsAgent.Order = Me.Order
+            tmpNewClsAgent.clsMain = CType(Me.clsMain.Clone, clsMain)
+            tmpNewClsAgent.clsSaveInfo = If(Me.clsSaveInfo IsNot Nothing, Me.clsSaveInfo.Clone, Nothing)
+            Return tmpNewClsAgent
         End Function
 
         Public ReadOnly Property dbTableName
@@ -470,11 +470,11 @@ Partial Public Class CSStructure
         Public clsSaveInfo As clsSaveInfo
 
         Public Function Clone() As Object Implements ICloneable.Clone
-            Dim tmpNewclsBelegLfr As New clsDocumentDistributor
-            tmpNewclsBelegLfr.IdKey = Me.IdKey
-            tmpNewclsBelegLfr.clsMain = CType(Me.clsMain.Clone, clsMain)
-            tmpNewclsBelegLfr.clsSaveInfo = If(Me.clsSaveInfo IsNot Nothing, Me.clsSaveInfo.Clone, Nothing)
-            Return tmpNewclsBelegLfr
+            Dim tmpNewClsDistributor As New clsDocumentDistributor
+            tmpNewClsDistributor.IdKey = Me.IdKey
+            tmpNewClsDistributor.clsMain = CType(Me.clsMain.Clone, clsMain)
+            tmpNewClsDistributor.clsSaveInfo = If(Me.clsSaveInfo IsNot Nothing, Me.clsSaveInfo.Clone, Nothing)
+            Return tmpNewClsDistributor
         End Function
 
         Public ReadOnly Property dbTableName
@@ -498,11 +498,11 @@ Partial Public Class CSStructure
         Public clsSaveInfo As clsSaveInfo
 
         Public Function Clone() As Object Implements ICloneable.Clone
-            Dim tmpNewclsBelegHptVerband As New clsDocumentAssociation
-            tmpNewclsBelegHptVerband.IdKey = Me.IdKey
-            tmpNewclsBelegHptVerband.clsMain = CType(Me.clsMain.Clone, clsMain)
-            tmpNewclsBelegHptVerband.clsSaveInfo = If(Me.clsSaveInfo IsNot Nothing, Me.clsSaveInfo.Clone, Nothing)
-            Return tmpNewclsBelegHptVerband
+            Dim tmpNewClsAssociation As New clsDocumentAssociation
+            tmpNewClsAssociation.IdKey = Me.IdKey
+            tmpNewClsAssociation.clsMain = CType(Me.clsMain.Clone, clsMain)
+            tmpNewClsAssociation.clsSaveInfo = If(Me.clsSaveInfo IsNot Nothing, Me.clsSaveInfo.Clone, Nothing)
+            Return tmpNewClsAssociation
         End Function
 
 
@@ -527,11 +527,11 @@ Partial Public Class CSStructure
         Public clsSaveInfo As clsSaveInfo
 
         Public Function Clone() As Object Implements ICloneable.Clone
-            Dim tmpNewclsBelegMerkmaleHaupt As New clsDocumentDocumentNote
-            tmpNewclsBelegMerkmaleHaupt.IdKey = Me.IdKey
-            tmpNewclsBelegMerkmaleHaupt.clsDocumentnote = CType(Me.clsDocumentnote.Clone(), clsDocumentNote)
-            tmpNewclsBelegMerkmaleHaupt.clsSaveInfo = If(Me.clsSaveInfo IsNot Nothing, Me.clsSaveInfo.Clone, Nothing)
-            Return tmpNewclsBelegMerkmaleHaupt
+            Dim tmpNewClsDocumentNote As New clsDocumentDocumentNote
+            tmpNewClsDocumentNote.IdKey = Me.IdKey
+            tmpNewClsDocumentNote.clsDocumentnote = CType(Me.clsDocumentnote.Clone(), clsDocumentNote)
+            tmpNewClsDocumentNote.clsSaveInfo = If(Me.clsSaveInfo IsNot Nothing, Me.clsSaveInfo.Clone, Nothing)
+            Return tmpNewClsDocumentNote
         End Function
 
 
@@ -556,11 +556,11 @@ Partial Public Class CSStructure
         Public clsSaveInfo As clsSaveInfo
 
         Public Function Clone() As Object Implements ICloneable.Clone
-            Dim tmpNewclsBelegAdresse As New clsDocumentAddress
-            tmpNewclsBelegAdresse.IdKey = Me.IdKey
-            tmpNewclsBelegAdresse.clsMainAddress = CType(Me.clsMainAddress.Clone, clsMainAddress)
-            tmpNewclsBelegAdresse.clsSaveInfo = If(Me.clsSaveInfo IsNot Nothing, Me.clsSaveInfo.Clone, Nothing)
-            Return tmpNewclsBelegAdresse
+            Dim tmpNewClsAddress As New clsDocumentAddress
+            tmpNewClsAddress.IdKey = Me.IdKey
+            tmpNewClsAddress.clsMainAddress = CType(Me.clsMainAddress.Clone, clsMainAddress)
+            tmpNewClsAddress.clsSaveInfo = If(Me.clsSaveInfo IsNot Nothing, Me.clsSaveInfo.Clone, Nothing)
+            Return tmpNewClsAddress
         End Function
 
 
@@ -586,12 +586,12 @@ Partial Public Class CSStructure
         Public clsSaveInfo As clsSaveInfo
 
         Public Function Clone() As Object Implements ICloneable.Clone
-            Dim tmpNewclsBelegContainer As New clsDocumentContainer
-            tmpNewclsBelegContainer.IdKey = Me.IdKey
-            tmpNewclsBelegContainer.clsContainer = CType(Me.clsContainer.Clone(), clsContainer)
-            tmpNewclsBelegContainer.ContainerInfo = Me.ContainerInfo
-            tmpNewclsBelegContainer.clsSaveInfo = If(Me.clsSaveInfo IsNot Nothing, Me.clsSaveInfo.Clone, Nothing)
-            Return tmpNewclsBelegContainer
+            Dim tmpNewClsContainer As New clsDocumentContainer
+            tmpNewClsContainer.IdKey = Me.IdKey
+            tmpNewClsContainer.clsContainer = CType(Me.clsContainer.Clone(), clsContainer)
+            tmpNewClsContainer.ContainerInfo = Me.ContainerInfo
+            tmpNewClsContainer.clsSaveInfo = If(Me.clsSaveInfo IsNot Nothing, Me.clsSaveInfo.Clone, Nothing)
+            Return tmpNewClsContainer
         End Function
 
 
@@ -798,16 +798,16 @@ Partial Public Class CSStructure
         Public clsSaveInfo As clsSaveInfo
 
         Public Function Clone() As Object Implements ICloneable.Clone
-            Dim tmpNeuclsBelegMeldung As New clsDocumentHeaderFooter
-            tmpNeuclsBelegMeldung.IdKey = Me.IdKey
+            Dim tmpNewClsHeaderFooter As New clsDocumentHeaderFooter
+            tmpNewClsHeaderFooter.IdKey = Me.IdKey
             ' Both texts are copied as they are. Nothing in this class derives onlyText from
             ' rtfText, so whoever changes one must update the other.
-            tmpNeuclsBelegMeldung.rtfText = Me.rtfText
-            tmpNeuclsBelegMeldung.onlyText = Me.onlyText
+            tmpNewClsHeaderFooter.rtfText = Me.rtfText
+            tmpNewClsHeaderFooter.onlyText = Me.onlyText
             ' clsBoilerPlate is cloned without a null check and must not be Nothing.
-            tmpNeuclsBelegMeldung.clsBoilerPlate = CType(Me.clsBoilerPlate.Clone, clsBoilerPlate)
-            tmpNeuclsBelegMeldung.clsSaveInfo = If(Me.clsSaveInfo IsNot Nothing, Me.clsSaveInfo.Clone, Nothing)
-            Return tmpNeuclsBelegMeldung
+            tmpNewClsHeaderFooter.clsBoilerPlate = CType(Me.clsBoilerPlate.Clone, clsBoilerPlate)
+            tmpNewClsHeaderFooter.clsSaveInfo = If(Me.clsSaveInfo IsNot Nothing, Me.clsSaveInfo.Clone, Nothing)
+            Return tmpNewClsHeaderFooter
         End Function
 
 

@@ -204,11 +204,11 @@ Partial Public Class CSStructure
 #Region "Clone"
         Public Function Clone() As Object Implements System.ICloneable.Clone
 
-            Dim tmp_clsMailpsDepotAddress As New clsMailDepotAddress
-            tmp_clsMailpsDepotAddress.clsMailDepot = clsMailDepot.Clone
-            tmp_clsMailpsDepotAddress.clsMailAddressDepot = clsMailAddressDepot.Clone
+            Dim tmp_clsMailDepotAddress As New clsMailDepotAddress
+            tmp_clsMailDepotAddress.clsMailDepot = clsMailDepot.Clone
+            tmp_clsMailDepotAddress.clsMailAddressDepot = clsMailAddressDepot.Clone
 
-            Return tmp_clsMailpsDepotAddress
+            Return tmp_clsMailDepotAddress
         End Function
 
 #End Region

@@ -171,8 +171,7 @@ Partial Public Class CSStructure
 
         Public Function Clone() As Object Implements ICloneable.Clone
             ' A field-by-field copy; lists and nested settings are copied too.
-            Dim tmp As clsScreenKeyConfigModule = DirectCast(MemberwiseClone(), clsScreenKeyConfigModule)
-            Return tmp
+            Return MemberwiseClone()
         End Function
     End Class
 
@@ -205,8 +204,7 @@ Partial Public Class CSStructure
 
         Public Function Clone() As Object Implements ICloneable.Clone
             ' A field-by-field copy; lists and nested settings are copied too.
-            Dim tmp As clsRecordConfigModule = DirectCast(MemberwiseClone(), clsRecordConfigModule)
-            Return tmp
+            Return MemberwiseClone()
         End Function
     End Class
 
@@ -268,8 +266,7 @@ Partial Public Class CSStructure
 
         Public Function Clone() As Object Implements ICloneable.Clone
             ' A field-by-field copy; lists and nested settings are copied too.
-            Dim tmp As clsQOSConfigModule = DirectCast(MemberwiseClone(), clsQOSConfigModule)
-            Return tmp
+            Return MemberwiseClone()
         End Function
     End Class
 
@@ -293,8 +290,7 @@ Partial Public Class CSStructure
 
         Public Function Clone() As Object Implements ICloneable.Clone
             ' A field-by-field copy; lists and nested settings are copied too.
-            Dim tmp As clsPPPoEConfigModule = DirectCast(MemberwiseClone(), clsPPPoEConfigModule)
-            Return tmp
+            Return MemberwiseClone()
         End Function
     End Class
 

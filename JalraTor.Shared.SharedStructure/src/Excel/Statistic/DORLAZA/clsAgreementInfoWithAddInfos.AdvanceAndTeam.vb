@@ -435,7 +435,7 @@ Namespace Excel.Statistic.DORLAZA
                 End If
                 ' Vat is passed as the percentage, and the ValueWithPercentToValue mode turns the
                 ' amount that includes Vat back into the amount without it.
-                Return mdlMath.GetPercentValue(Incoming_RepeatPosition.Value, CDec(Vat), enumPercentCalculate.ValueWithPercentToValue)
+                Return mdlMath.GetPercentValue(Incoming_RepeatPosition.Value, Vat, enumPercentCalculate.ValueWithPercentToValue)
             End Get
         End Property
         ''' <summary>
@@ -448,7 +448,7 @@ Namespace Excel.Statistic.DORLAZA
                     Return Nothing
                 End If
 
-                Return mdlMath.GetPercentValue(Incoming_SingelPosition.Value, CDec(Vat), enumPercentCalculate.ValueWithPercentToValue)
+                Return mdlMath.GetPercentValue(Incoming_SingelPosition.Value, Vat, enumPercentCalculate.ValueWithPercentToValue)
             End Get
         End Property
 

@@ -234,8 +234,7 @@ Partial Public Class CSStructure
 
         Public Function Clone() As Object Implements ICloneable.Clone
             ' A field-by-field copy; lists and nested settings are copied too.
-            Dim tmp As clsMMIAccount = DirectCast(MemberwiseClone(), clsMMIAccount)
-            Return tmp
+            Return MemberwiseClone()
         End Function
     End Class
 
@@ -321,8 +320,7 @@ Partial Public Class CSStructure
 
         Public Function Clone() As Object Implements ICloneable.Clone
             ' A field-by-field copy; lists and nested settings are copied too.
-            Dim tmp As clsMCastAddressConfig = DirectCast(MemberwiseClone(), clsMCastAddressConfig)
-            Return tmp
+            Return MemberwiseClone()
         End Function
     End Class
 
@@ -423,8 +421,7 @@ Partial Public Class CSStructure
 
         Public Function Clone() As Object Implements ICloneable.Clone
             ' A field-by-field copy; lists and nested settings are copied too.
-            Dim tmp As clsLDAPConfig = DirectCast(MemberwiseClone(), clsLDAPConfig)
-            Return tmp
+            Return MemberwiseClone()
         End Function
     End Class
 
@@ -589,8 +586,7 @@ Partial Public Class CSStructure
 
         Public Function Clone() As Object Implements ICloneable.Clone
             ' A field-by-field copy; lists and nested settings are copied too.
-            Dim tmp As clsGlobalConfigModule = DirectCast(MemberwiseClone(), clsGlobalConfigModule)
-            Return tmp
+            Return MemberwiseClone()
         End Function
     End Class
 

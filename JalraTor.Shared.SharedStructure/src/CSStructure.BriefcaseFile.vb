@@ -240,23 +240,23 @@ Partial Public Class CSStructure
 
             If Not String.IsNullOrWhiteSpace(FileExtension) Then
                 Dim BaseKey As RegistryKey = Registry.ClassesRoot
-                Dim SybKey As RegistryKey = Registry.ClassesRoot
+                Dim CommandKey As RegistryKey = Registry.ClassesRoot
 
                 Try
                     ' Accepts both "xlsx" and ".xlsx"; the registry key always starts with a
                     ' dot.
                     If FileExtension.Substring(0, 1) <> "." Then FileExtension = "." & FileExtension
                     BaseKey = BaseKey.OpenSubKey(FileExtension.Trim)
-                    Dim Regname As String = CStr(BaseKey.GetValue(""))
+                    Dim ProgId As String = CStr(BaseKey.GetValue(""))
 
-                    SybKey = SybKey.OpenSubKey(Regname & "\shell\open\command")
+                    CommandKey = CommandKey.OpenSubKey(ProgId & "\shell\open\command")
 
-                    If SybKey IsNot Nothing Then
+                    If CommandKey IsNot Nothing Then
                         ' Splits the command on double quotes. For "C:\X\EXCEL.EXE" /dde the
                         ' parts are "", the path and " /dde", so the path is part 1. For an
                         ' unquoted command such as notepad.exe %1 the whole text is part 0,
                         ' and %1 is removed.
-                        Dim strOut() As String = Split(CStr(SybKey.GetValue(Nothing)), Chr(34))
+                        Dim strOut() As String = Split(CStr(CommandKey.GetValue(Nothing)), Chr(34))
 
                         If strOut(0).Trim.Length > 0 Then
                             GetAssociatedProgram = strOut(0).Replace("%1", "")
@@ -268,7 +268,7 @@ Partial Public Class CSStructure
                     GetAssociatedProgram = String.Empty
                 Finally
                     If BaseKey IsNot Nothing AndAlso BaseKey IsNot Registry.ClassesRoot Then BaseKey.Close()
-                    If SybKey IsNot Nothing AndAlso SybKey IsNot Registry.ClassesRoot Then SybKey.Close()
+                    If CommandKey IsNot Nothing AndAlso CommandKey IsNot Registry.ClassesRoot Then CommandKey.Close()
                 End Try
             End If
         End Function

@@ -304,16 +304,16 @@ Partial Public Class CSStructure
 
         Public Function GetName() As String
             ' Whitespace-only names count as missing.
-            Dim mIsNN As Boolean = Not String.IsNullOrWhiteSpace(Me.FirstName)
-            Dim mIsNL As Boolean = Not String.IsNullOrWhiteSpace(Me.LastName)
+            Dim mHasFirstName As Boolean = Not String.IsNullOrWhiteSpace(Me.FirstName)
+            Dim mHasLastName As Boolean = Not String.IsNullOrWhiteSpace(Me.LastName)
 
             ' Both names give "LastName, FirstName". With only one, that one is returned. With
             ' neither, MatchCode is returned, which can itself be Nothing.
-            If mIsNL And mIsNN Then
+            If mHasLastName And mHasFirstName Then
                 Return String.Format("{0}, {1}", Me.LastName, Me.FirstName)
-            ElseIf mIsNL Then
+            ElseIf mHasLastName Then
                 Return Me.LastName
-            ElseIf mIsNN Then
+            ElseIf mHasFirstName Then
                 Return Me.FirstName
             Else
                 Return Me.MatchCode
@@ -324,7 +324,7 @@ Partial Public Class CSStructure
             ' DateDiff with a year interval counts year boundaries crossed, not completed years. A
             ' birthday on 31 December and a target on 1 January of the next year gives 1. The week
             ' arguments have no effect for years.
-            Return DateDiff(DateInterval.Year, CDate(Me.Birthday), TargetDate, FirstDayOfWeek.Monday, FirstWeekOfYear.FirstFourDays)
+            Return DateDiff(DateInterval.Year, Me.Birthday, TargetDate, FirstDayOfWeek.Monday, FirstWeekOfYear.FirstFourDays)
         End Function
 
         ''' <summary>

@@ -49,8 +49,7 @@ Partial Public Class CSStructure
 
         Public Function Clone() As Object Implements ICloneable.Clone
             ' A field-by-field copy; lists and nested settings are copied too.
-            Dim tmp As clsAccessConfigModule = DirectCast(MemberwiseClone(), clsAccessConfigModule)
-            Return tmp
+            Return MemberwiseClone()
         End Function
     End Class
     Partial Public Class clsAAAConfigModule
@@ -77,8 +76,7 @@ Partial Public Class CSStructure
 
         Public Function Clone() As Object Implements ICloneable.Clone
             ' A field-by-field copy; lists and nested settings are copied too.
-            Dim tmp As clsAAAConfigModule = DirectCast(MemberwiseClone(), clsAAAConfigModule)
-            Return tmp
+            Return MemberwiseClone()
         End Function
     End Class
 #End Region
