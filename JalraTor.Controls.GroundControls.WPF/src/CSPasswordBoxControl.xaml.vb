@@ -13,30 +13,30 @@ Partial Public Class CsPasswordBox
     ''' Registered under the name "TextContent", this holds the clear text and binds two-way by
     ''' default.
     ''' </summary>
-    Public Shared ReadOnly Prop1Property As DependencyProperty = DependencyProperty.Register("TextContent", GetType(String), GetType(CsPasswordBox),
+    Public Shared ReadOnly TextContentProperty As DependencyProperty = DependencyProperty.Register("TextContent", GetType(String), GetType(CsPasswordBox),
                                                 New FrameworkPropertyMetadata(Nothing, FrameworkPropertyMetadataOptions.AffectsRender, New PropertyChangedCallback(AddressOf PropertyTextChanged)) With {.BindsTwoWayByDefault = True})
 
     ''' <summary>
     ''' Registered as "MaskedTextContent"; PropertyTextChanged fills it with one "●" per character
     ''' of TextContent.
     ''' </summary>
-    Public Shared ReadOnly Prop2Property As DependencyProperty = DependencyProperty.Register("MaskedTextContent", GetType(String), GetType(CsPasswordBox))
+    Public Shared ReadOnly MaskedTextContentProperty As DependencyProperty = DependencyProperty.Register("MaskedTextContent", GetType(String), GetType(CsPasswordBox))
 
     Public Property TextContent As String
         Get
-            Return Me.GetValue(Prop1Property)
+            Return Me.GetValue(TextContentProperty)
         End Get
         Set(value As String)
-            Me._SetValue(Prop1Property, value, NameOf(TextContent), Nothing)
+            Me._SetValue(TextContentProperty, value, NameOf(TextContent), Nothing)
         End Set
     End Property
 
     Public Property MaskedTextContent As String
         Get
-            Return Me.GetValue(Prop2Property)
+            Return Me.GetValue(MaskedTextContentProperty)
         End Get
         Set(value As String)
-            Me._SetValue(Prop2Property, value, NameOf(MaskedTextContent), Nothing)
+            Me._SetValue(MaskedTextContentProperty, value, NameOf(MaskedTextContent), Nothing)
         End Set
     End Property
 
@@ -130,14 +130,14 @@ Partial Public Class CsPasswordBox
     ''' empty string.
     ''' </summary>
     Private Shared Sub PropertyTextChanged(sender As DependencyObject, e As DependencyPropertyChangedEventArgs)
-        Dim Text As String = sender.GetValue(Prop1Property)
+        Dim Text As String = sender.GetValue(TextContentProperty)
         Dim Masked As String = ""
         If Text IsNot Nothing Then
             For count As Integer = 1 To Text.Length
                 Masked &= "●"
             Next
         End If
-        sender.SetValue(Prop2Property, Masked)
+        sender.SetValue(MaskedTextContentProperty, Masked)
     End Sub
 
 #End Region

@@ -12,7 +12,7 @@ Public Module CSGroundControlStyles
     ''' </summary>
     Public Property StylePath As String
         Get
-            If String.IsNullOrWhiteSpace(_StylePath) Then _StylePath = JalraTor.Style.StyleSheetOptions.getStypePath()
+            If String.IsNullOrWhiteSpace(_StylePath) Then _StylePath = JalraTor.Style.StyleSheetOptions.getStylePath()
             Return _StylePath
         End Get
         Set(value As String)

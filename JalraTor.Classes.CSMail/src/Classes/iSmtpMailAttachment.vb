@@ -7,7 +7,7 @@ Public Interface iSmtpMailAttachment
     ''' <summary>
     ''' Gets or Sets the Mimetype of the Inhalte of the Attachments. Like "TEXT/HTML", etc...
     ''' </summary>
-    Property MineType As String
+    Property MimeType As String
 
     ''' <summary>
     ''' Display Name of the Attachments. So what the Filename is when the receiver find it.
