@@ -5,7 +5,7 @@ Public Class LanguageTests
     ' Where the start finds the German language: <exe folder>\Setup\CSBin\CsLanguage\Deutsch.cslanguage.
     Private Shared ReadOnly GermanPath As String = Path.Combine(Path.GetDirectoryName(GetType(LanguageTests).Assembly.Location), "Setup", "CSBin", "CsLanguage", "Deutsch.cslanguage")
 
-    ' Job 1: both names of the program's language are one instance, whichever of them is assigned.
+    ' Both names of the program's language are one instance, whichever of them is assigned.
     <Fact>
     Public Sub BothNamesReachTheSameInstance()
         Dim before = ZenbeTixInit.ZenbeTix
@@ -22,7 +22,7 @@ Public Class LanguageTests
         End Try
     End Sub
 
-    ' Job 2: Load reads what Save wrote, for each kind of caption; a missing file gives Nothing.
+    ' Load reads what Save wrote, for each kind of caption; a missing file gives Nothing.
     <Fact>
     Public Sub LoadReadsASavedFileAndAMissingFileGivesNothing()
         Dim file = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".cslanguage")
@@ -45,7 +45,7 @@ Public Class LanguageTests
         End Try
     End Sub
 
-    ' Job 2: a file that holds something other than a language is refused while it is read, before its objects are built.
+    ' A file that holds something other than a language is refused while it is read, before its objects are built.
     <Fact>
     Public Sub LoadRefusesAFileOfAnotherType()
         Dim file = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".cslanguage")
@@ -60,7 +60,7 @@ Public Class LanguageTests
         End Try
     End Sub
 
-    ' Job 3: the shipped German file loads, and a caption read through the name other parts use is German.
+    ' The shipped German file loads, and a caption read through the name other parts use is German.
     <Fact>
     Public Sub GermanFileGivesGermanCaptions()
         Dim before = ZenbeTixInit.ZenbeTix
@@ -73,7 +73,7 @@ Public Class LanguageTests
         End Try
     End Sub
 
-    ' Job 4: the German language hands the controls of part 002 their German texts.
+    ' The German language hands the controls of GroundControls their German texts.
     <Fact>
     Public Sub GermanFileGivesControlTexts()
         Dim german = LanguageOptions.Load(GermanPath)
@@ -109,7 +109,7 @@ Public Class LanguageTests
         End Try
     End Sub
 
-    ' The default captions of LanguageOptions.216.vb: the German caption is the text, the tooltip its own.
+    ' The default captions of LanguageOptions.Workflow_User.Coloring.Query.vb: the German caption is the text, the tooltip its own.
     <Fact>
     Public Sub DefaultCaptionsLandInTextAndTooltip()
         Dim lo As New LanguageOptions

@@ -3,7 +3,7 @@ Imports System.ComponentModel
 Partial Public Class LanguageOptions
     Implements iLanguage_KanBan
 
-#If False Then ' Language is built once, in LanguageOptions.41.vb (with its File category); this copy stays out of the build.
+#If False Then ' Language is built once, in LanguageOptions.OfficeSync.Language.ControlTexts.vb (with its File category); this copy stays out of the build.
     ''' <summary>
     ''' Having no Category or Description attribute, this property appears under the property grid's
     ''' default "Misc" group, and the designer serializes it as a plain value.

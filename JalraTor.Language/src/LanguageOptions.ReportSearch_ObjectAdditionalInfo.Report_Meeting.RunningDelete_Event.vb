@@ -4,7 +4,7 @@ Imports System.ComponentModel
 Partial Public Class LanguageOptions
     Implements iLanguage_KanBan
 
-#Region "NEUE FORMULARTEXTE V24.10.1 #192"
+#Region "NEUE FORMULARTEXTE V24.10.1"
 
 #Region "Ausgabe - Filter - Objekt-Zusatzinfo. - Label Überschrift"
 

@@ -176,8 +176,7 @@ Partial Class LanguageOptions
             Dim Frmt As New BinaryFormatter
             Frmt.Binder = New LanguageBinder
             Using Strm As Stream = File.Open(LanguagePfad, FileMode.Open)
-                Dim AppOptData As LanguageOptions = DirectCast(Frmt.Deserialize(Strm), LanguageOptions)
-                Return AppOptData
+                Return DirectCast(Frmt.Deserialize(Strm), LanguageOptions)
             End Using
         End If
         Return Nothing
@@ -187,11 +186,11 @@ Partial Class LanguageOptions
         Inherits System.Runtime.Serialization.SerializationBinder
 
         Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
-            Dim T As Type = Type.GetType(typeName & ", " & assemblyName, False)
-            If T IsNot Nothing Then
-                Dim E As Type = If(T.IsArray, T.GetElementType(), T)
-                If E.Assembly Is GetType(LanguageOptions).Assembly OrElse E.IsPrimitive OrElse E Is GetType(String) Then
-                    Return T
+            Dim Resolved As Type = Type.GetType(typeName & ", " & assemblyName, False)
+            If Resolved IsNot Nothing Then
+                Dim ElementType As Type = If(Resolved.IsArray, Resolved.GetElementType(), Resolved)
+                If ElementType.Assembly Is GetType(LanguageOptions).Assembly OrElse ElementType.IsPrimitive OrElse ElementType Is GetType(String) Then
+                    Return Resolved
                 End If
             End If
             Throw New System.Runtime.Serialization.SerializationException(typeName)

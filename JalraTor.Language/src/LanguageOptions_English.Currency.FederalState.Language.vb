@@ -1,7 +1,7 @@
 Partial Public Class LanguageOptions_English
     Inherits LanguageOptions
 
-#If False Then ' Language is built once, in LanguageOptions_English.40.vb (with its File category); this copy stays out of the build.
+#If False Then ' Language is built once, in LanguageOptions_English.SalesType.MemoTemplate.Cashpoint.vb (with its File category); this copy stays out of the build.
     ''' <summary>
     ''' Carries no Category or Description attribute, so the property editor lists it in its default
     ''' Misc group with an empty description pane, apart from the areas below.

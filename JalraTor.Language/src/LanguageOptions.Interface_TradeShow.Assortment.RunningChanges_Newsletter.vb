@@ -20,10 +20,9 @@ Partial Public Class LanguageOptions
 	<DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
 	Public Overridable Property lsv_clm_Interface_TradeShow_Import_Allowance() As String
 		Get
-			' The CType is an identity conversion on a String field. The getter adds no default or
-			' fallback, so the caller gets whatever was last assigned, including Nothing or an
-			' empty string.
-			Return CType(_lsv_clm_Interface_TradeShow_Import_Allowance, String)
+			' The getter adds no default or fallback, so the caller gets whatever was last
+			' assigned, including Nothing or an empty string.
+			Return _lsv_clm_Interface_TradeShow_Import_Allowance
 		End Get
 		Set(Value As String)
 			' Any value is accepted, including Nothing and an empty string. No trimming or
@@ -37,7 +36,7 @@ Partial Public Class LanguageOptions
 	<DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
 	Public Overridable Property lsv_clm_Interface_TradeShow_Import_DeviceId() As String
 		Get
-			Return CType(_lsv_clm_Interface_TradeShow_Import_DeviceId, String)
+			Return _lsv_clm_Interface_TradeShow_Import_DeviceId
 		End Get
 		Set(Value As String)
 			_lsv_clm_Interface_TradeShow_Import_DeviceId = Value
@@ -49,7 +48,7 @@ Partial Public Class LanguageOptions
 	<DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
 	Public Overridable Property lsv_clm_Interface_TradeShow_Import_Device() As String
 		Get
-			Return CType(_lsv_clm_Interface_TradeShow_Import_Device, String)
+			Return _lsv_clm_Interface_TradeShow_Import_Device
 		End Get
 		Set(Value As String)
 			_lsv_clm_Interface_TradeShow_Import_Device = Value
@@ -66,7 +65,7 @@ Partial Public Class LanguageOptions
 	<DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
 	Public Overridable Property lsv_clm_Interface_TradeShow_Import_Position_CountPosition() As String
 		Get
-			Return CType(_lsv_clm_Interface_TradeShow_Import_Position_CountPosition, String)
+			Return _lsv_clm_Interface_TradeShow_Import_Position_CountPosition
 		End Get
 		Set(Value As String)
 			_lsv_clm_Interface_TradeShow_Import_Position_CountPosition = Value
@@ -78,7 +77,7 @@ Partial Public Class LanguageOptions
 	<DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
 	Public Overridable Property lsv_clm_Interface_TradeShow_Import_Position_CountArticle() As String
 		Get
-			Return CType(_lsv_clm_Interface_TradeShow_Import_Position_CountArticle, String)
+			Return _lsv_clm_Interface_TradeShow_Import_Position_CountArticle
 		End Get
 		Set(Value As String)
 			_lsv_clm_Interface_TradeShow_Import_Position_CountArticle = Value
@@ -90,7 +89,7 @@ Partial Public Class LanguageOptions
 	<DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
 	Public Overridable Property lsv_clm_Interface_TradeShow_Import_Position_Sum() As String
 		Get
-			Return CType(_lsv_clm_Interface_TradeShow_Import_Position_Sum, String)
+			Return _lsv_clm_Interface_TradeShow_Import_Position_Sum
 		End Get
 		Set(Value As String)
 			_lsv_clm_Interface_TradeShow_Import_Position_Sum = Value
@@ -102,7 +101,7 @@ Partial Public Class LanguageOptions
 	<DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
 	Public Overridable Property lsv_clm_Interface_TradeShow_Import_Position_AllowanceSum() As String
 		Get
-			Return CType(_lsv_clm_Interface_TradeShow_Import_Position_AllowanceSum, String)
+			Return _lsv_clm_Interface_TradeShow_Import_Position_AllowanceSum
 		End Get
 		Set(Value As String)
 			_lsv_clm_Interface_TradeShow_Import_Position_AllowanceSum = Value
@@ -114,7 +113,7 @@ Partial Public Class LanguageOptions
 	<DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
 	Public Overridable Property lsv_clm_Interface_TradeShow_Import_Position_NetSum() As String
 		Get
-			Return CType(_lsv_clm_Interface_TradeShow_Import_Position_NetSum, String)
+			Return _lsv_clm_Interface_TradeShow_Import_Position_NetSum
 		End Get
 		Set(Value As String)
 			_lsv_clm_Interface_TradeShow_Import_Position_NetSum = Value
@@ -134,7 +133,7 @@ Partial Public Class LanguageOptions
 	<System.ComponentModel.Category("Interface")>
 	Public Overridable Property des_Interface_TradeShow_Delete_Customer() As String
 		Get
-			Return CType(_des_Interface_TradeShow_Delete_Customer, String)
+			Return _des_Interface_TradeShow_Delete_Customer
 		End Get
 		Set(Value As String)
 			_des_Interface_TradeShow_Delete_Customer = Value
@@ -145,7 +144,7 @@ Partial Public Class LanguageOptions
 	<System.ComponentModel.Category("Interface")>
 	Public Overridable Property des_Interface_TradeShow_Delete_Distributor() As String
 		Get
-			Return CType(_des_Interface_TradeShow_Delete_Distributor, String)
+			Return _des_Interface_TradeShow_Delete_Distributor
 		End Get
 		Set(Value As String)
 			_des_Interface_TradeShow_Delete_Distributor = Value
@@ -156,7 +155,7 @@ Partial Public Class LanguageOptions
 	<System.ComponentModel.Category("Interface")>
 	Public Overridable Property des_Interface_TradeShow_Delete_Agent() As String
 		Get
-			Return CType(_des_Interface_TradeShow_Delete_Agent, String)
+			Return _des_Interface_TradeShow_Delete_Agent
 		End Get
 		Set(Value As String)
 			_des_Interface_TradeShow_Delete_Agent = Value
@@ -167,7 +166,7 @@ Partial Public Class LanguageOptions
 	<System.ComponentModel.Category("Interface")>
 	Public Overridable Property des_Interface_TradeShow_Delete_User() As String
 		Get
-			Return CType(_des_Interface_TradeShow_Delete_User, String)
+			Return _des_Interface_TradeShow_Delete_User
 		End Get
 		Set(Value As String)
 			_des_Interface_TradeShow_Delete_User = Value
@@ -178,7 +177,7 @@ Partial Public Class LanguageOptions
 	<System.ComponentModel.Category("Interface")>
 	Public Overridable Property des_Interface_TradeShow_Delete_Article() As String
 		Get
-			Return CType(_des_Interface_TradeShow_Delete_Article, String)
+			Return _des_Interface_TradeShow_Delete_Article
 		End Get
 		Set(Value As String)
 			_des_Interface_TradeShow_Delete_Article = Value
@@ -189,7 +188,7 @@ Partial Public Class LanguageOptions
 	<System.ComponentModel.Category("Interface")>
 	Public Overridable Property des_Interface_TradeShow_Delete_SpecialCondition() As String
 		Get
-			Return CType(_des_Interface_TradeShow_Delete_SpecialCondition, String)
+			Return _des_Interface_TradeShow_Delete_SpecialCondition
 		End Get
 		Set(Value As String)
 			_des_Interface_TradeShow_Delete_SpecialCondition = Value
@@ -200,7 +199,7 @@ Partial Public Class LanguageOptions
 	<System.ComponentModel.Category("Interface")>
 	Public Overridable Property des_Interface_TradeShow_Delete_Document() As String
 		Get
-			Return CType(_des_Interface_TradeShow_Delete_Document, String)
+			Return _des_Interface_TradeShow_Delete_Document
 		End Get
 		Set(Value As String)
 			_des_Interface_TradeShow_Delete_Document = Value
@@ -211,7 +210,7 @@ Partial Public Class LanguageOptions
 	<System.ComponentModel.Category("Interface")>
 	Public Overridable Property des_Interface_TradeShow_Delete_DocumentPosition() As String
 		Get
-			Return CType(_des_Interface_TradeShow_Delete_DocumentPosition, String)
+			Return _des_Interface_TradeShow_Delete_DocumentPosition
 		End Get
 		Set(Value As String)
 			_des_Interface_TradeShow_Delete_DocumentPosition = Value
@@ -222,7 +221,7 @@ Partial Public Class LanguageOptions
 	<System.ComponentModel.Category("Interface")>
 	Public Overridable Property des_Interface_TradeShow_Delete_DeliveryCondition() As String
 		Get
-			Return CType(_des_Interface_TradeShow_Delete_DeliveryCondition, String)
+			Return _des_Interface_TradeShow_Delete_DeliveryCondition
 		End Get
 		Set(Value As String)
 			_des_Interface_TradeShow_Delete_DeliveryCondition = Value
@@ -233,7 +232,7 @@ Partial Public Class LanguageOptions
 	<System.ComponentModel.Category("Interface")>
 	Public Overridable Property des_Interface_TradeShow_Delete_PaymentPractice() As String
 		Get
-			Return CType(_des_Interface_TradeShow_Delete_PaymentPractice, String)
+			Return _des_Interface_TradeShow_Delete_PaymentPractice
 		End Get
 		Set(Value As String)
 			_des_Interface_TradeShow_Delete_PaymentPractice = Value
@@ -251,7 +250,7 @@ Partial Public Class LanguageOptions
 	<System.ComponentModel.Category("Interface")>
 	Public Overridable Property des_Interface_TradeShow_StatusDisplayAbsolute_Info() As String
 		Get
-			Return CType(_des_Interface_TradeShow_StatusDisplayAbsolute_Info, String)
+			Return _des_Interface_TradeShow_StatusDisplayAbsolute_Info
 		End Get
 		Set(Value As String)
 			_des_Interface_TradeShow_StatusDisplayAbsolute_Info = Value
@@ -266,7 +265,7 @@ Partial Public Class LanguageOptions
 	<System.ComponentModel.Category("Interface")>
 	Public Overridable Property des_Interface_TradeShow_StatusDisplaySingle_Info_Customer() As String
 		Get
-			Return CType(_des_Interface_TradeShow_StatusDisplaySingle_Info_Customer, String)
+			Return _des_Interface_TradeShow_StatusDisplaySingle_Info_Customer
 		End Get
 		Set(Value As String)
 			_des_Interface_TradeShow_StatusDisplaySingle_Info_Customer = Value
@@ -277,7 +276,7 @@ Partial Public Class LanguageOptions
 	<System.ComponentModel.Category("Interface")>
 	Public Overridable Property des_Interface_TradeShow_StatusDisplaySingle_Info_Distributor() As String
 		Get
-			Return CType(_des_Interface_TradeShow_StatusDisplaySingle_Info_Distributor, String)
+			Return _des_Interface_TradeShow_StatusDisplaySingle_Info_Distributor
 		End Get
 		Set(Value As String)
 			_des_Interface_TradeShow_StatusDisplaySingle_Info_Distributor = Value
@@ -288,7 +287,7 @@ Partial Public Class LanguageOptions
 	<System.ComponentModel.Category("Interface")>
 	Public Overridable Property des_Interface_TradeShow_StatusDisplaySingle_Info_Agent() As String
 		Get
-			Return CType(_des_Interface_TradeShow_StatusDisplaySingle_Info_Agent, String)
+			Return _des_Interface_TradeShow_StatusDisplaySingle_Info_Agent
 		End Get
 		Set(Value As String)
 			_des_Interface_TradeShow_StatusDisplaySingle_Info_Agent = Value
@@ -299,7 +298,7 @@ Partial Public Class LanguageOptions
 	<System.ComponentModel.Category("Interface")>
 	Public Overridable Property des_Interface_TradeShow_StatusDisplaySingle_Info_User() As String
 		Get
-			Return CType(_des_Interface_TradeShow_StatusDisplaySingle_Info_User, String)
+			Return _des_Interface_TradeShow_StatusDisplaySingle_Info_User
 		End Get
 		Set(Value As String)
 			_des_Interface_TradeShow_StatusDisplaySingle_Info_User = Value
@@ -310,7 +309,7 @@ Partial Public Class LanguageOptions
 	<System.ComponentModel.Category("Interface")>
 	Public Overridable Property des_Interface_TradeShow_StatusDisplaySingle_Info_Article() As String
 		Get
-			Return CType(_des_Interface_TradeShow_StatusDisplaySingle_Info_Article, String)
+			Return _des_Interface_TradeShow_StatusDisplaySingle_Info_Article
 		End Get
 		Set(Value As String)
 			_des_Interface_TradeShow_StatusDisplaySingle_Info_Article = Value
@@ -321,7 +320,7 @@ Partial Public Class LanguageOptions
 	<System.ComponentModel.Category("Interface")>
 	Public Overridable Property des_Interface_TradeShow_StatusDisplaySingle_Info_PaymentPractice() As String
 		Get
-			Return CType(_des_Interface_TradeShow_StatusDisplaySingle_Info_PaymentPractice, String)
+			Return _des_Interface_TradeShow_StatusDisplaySingle_Info_PaymentPractice
 		End Get
 		Set(Value As String)
 			_des_Interface_TradeShow_StatusDisplaySingle_Info_PaymentPractice = Value
@@ -332,7 +331,7 @@ Partial Public Class LanguageOptions
 	<System.ComponentModel.Category("Interface")>
 	Public Overridable Property des_Interface_TradeShow_StatusDisplaySingle_Info_DeliveryCondition() As String
 		Get
-			Return CType(_des_Interface_TradeShow_StatusDisplaySingle_Info_DeliveryCondition, String)
+			Return _des_Interface_TradeShow_StatusDisplaySingle_Info_DeliveryCondition
 		End Get
 		Set(Value As String)
 			_des_Interface_TradeShow_StatusDisplaySingle_Info_DeliveryCondition = Value
@@ -343,7 +342,7 @@ Partial Public Class LanguageOptions
 	<System.ComponentModel.Category("Interface")>
 	Public Overridable Property des_Interface_TradeShow_StatusDisplaySingle_Info_SpecialCondition() As String
 		Get
-			Return CType(_des_Interface_TradeShow_StatusDisplaySingle_Info_SpecialCondition, String)
+			Return _des_Interface_TradeShow_StatusDisplaySingle_Info_SpecialCondition
 		End Get
 		Set(Value As String)
 			_des_Interface_TradeShow_StatusDisplaySingle_Info_SpecialCondition = Value
@@ -460,7 +459,7 @@ Partial Public Class LanguageOptions
 	<System.ComponentModel.Category("Assortment")>
 	Public Overridable Property ListView_Assortment_1Normal() As String
 		Get
-			Return CType(ListView_Assortment_1Normal_Private, String)
+			Return ListView_Assortment_1Normal_Private
 		End Get
 		Set(Value As String)
 			ListView_Assortment_1Normal_Private = Value
@@ -475,7 +474,7 @@ Partial Public Class LanguageOptions
 	<System.ComponentModel.Category("Assortment")>
 	Public Overridable Property ListView_Assortment_3ToolTipNormal() As String
 		Get
-			Return CType(ListView_Assortment_3ToolTipNormal_Private, String)
+			Return ListView_Assortment_3ToolTipNormal_Private
 		End Get
 		Set(Value As String)
 			ListView_Assortment_3ToolTipNormal_Private = Value
@@ -492,7 +491,7 @@ Partial Public Class LanguageOptions
 	<DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
 	Public Overridable Property lsv_clm_Assortment_Matchcode() As String
 		Get
-			Return CType(_lsv_clm_Assortment_Matchcode, String)
+			Return _lsv_clm_Assortment_Matchcode
 		End Get
 		Set(Value As String)
 			_lsv_clm_Assortment_Matchcode = Value
@@ -504,7 +503,7 @@ Partial Public Class LanguageOptions
 	<System.ComponentModel.Category("Assortment")>
 	Public Overridable Property LabelHeadline_AssortmentSelection_1Normal() As String
 		Get
-			Return CType(LabelHeadline_AssortmentSelection_1Normal_Private, String)
+			Return LabelHeadline_AssortmentSelection_1Normal_Private
 		End Get
 		Set(Value As String)
 			LabelHeadline_AssortmentSelection_1Normal_Private = Value
@@ -515,7 +514,7 @@ Partial Public Class LanguageOptions
 	<System.ComponentModel.Category("Assortment")>
 	Public Overridable Property LabelHeadline_AssortmentSelection_3ToolTipNormal() As String
 		Get
-			Return CType(LabelHeadline_AssortmentSelection_3ToolTipNormal_Private, String)
+			Return LabelHeadline_AssortmentSelection_3ToolTipNormal_Private
 		End Get
 		Set(Value As String)
 			LabelHeadline_AssortmentSelection_3ToolTipNormal_Private = Value
@@ -531,7 +530,7 @@ Partial Public Class LanguageOptions
 	<System.ComponentModel.Category("Assortment")>
 	Public Overridable Property Message_AssortmentDelete() As String
 		Get
-			Return CType(Message_AssortmentDelete_Private, String)
+			Return Message_AssortmentDelete_Private
 		End Get
 		Set(Value As String)
 			Message_AssortmentDelete_Private = Value
@@ -547,7 +546,7 @@ Partial Public Class LanguageOptions
 	<System.ComponentModel.Category("Assortment")>
 	Public Overridable Property Message_AssortmentRecordKilled() As String
 		Get
-			Return CType(Message_AssortmentRecordKilled_Private, String)
+			Return Message_AssortmentRecordKilled_Private
 		End Get
 		Set(Value As String)
 			Message_AssortmentRecordKilled_Private = Value
@@ -563,7 +562,7 @@ Partial Public Class LanguageOptions
 	<System.ComponentModel.Category("Assortment")>
 	Public Overridable Property Message_AssortmentDoubleRecord() As String
 		Get
-			Return CType(Message_AssortmentDoubleRecord_Private, String)
+			Return Message_AssortmentDoubleRecord_Private
 		End Get
 		Set(Value As String)
 			Message_AssortmentDoubleRecord_Private = Value
@@ -578,7 +577,7 @@ Partial Public Class LanguageOptions
 	<System.ComponentModel.Category("Assortment")>
 	Public Overridable Property Message_AssortmentNoStock() As String
 		Get
-			Return CType(Message_AssortmentNoStock_Private, String)
+			Return Message_AssortmentNoStock_Private
 		End Get
 		Set(Value As String)
 			Message_AssortmentNoStock_Private = Value
@@ -594,7 +593,7 @@ Partial Public Class LanguageOptions
 	<System.ComponentModel.Category("Assortment")>
 	Public Overridable Property Message_AssortmentMovementChanged() As String
 		Get
-			Return CType(Message_AssortmentMovementChanged_Private, String)
+			Return Message_AssortmentMovementChanged_Private
 		End Get
 		Set(Value As String)
 			Message_AssortmentMovementChanged_Private = Value
