@@ -1,7 +1,7 @@
 Imports JalraTor.Controls.GroundControls.WPF.GlobalClasses
 
 ''' <summary>
-''' clsCommandAction, the ICommand that part 001's view model and CSCalendar bind their buttons to.
+''' clsCommandAction, the ICommand that the e-invoice viewer's view model and CSCalendar bind their buttons to.
 ''' </summary>
 Public Class CommandActionTests
 

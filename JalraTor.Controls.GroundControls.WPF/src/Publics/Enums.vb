@@ -1,5 +1,5 @@
 ' The enums that the controls, windows and dialogs of this part name, in the namespace that
-' mdlCSLabel and XXX_CSTextBox import. Where part 002's WinForms twin has the same member, it keeps
+' mdlCSLabel and XXX_CSTextBox import. Where the WinForms twin in GroundControls has the same member, it keeps
 ' that member's number.
 Namespace Global.JalraTor.Publics
 
