@@ -22,7 +22,7 @@ Public Module mdlFunctions_Check
 			If Message IsNot Nothing Then
 				If String.IsNullOrWhiteSpace(Message.Subject) Then
 					retEx = New AggregateException("Message.Subject")
-				ElseIf Message.Addresses_To Is Nothing Or If(Message.Addresses_To IsNot Nothing, Not Message.Addresses_To.Any(), False) Then
+				ElseIf Message.Adresses_To Is Nothing Or If(Message.Adresses_To IsNot Nothing, Not Message.Adresses_To.Any(), False) Then
 					retEx = New AggregateException("Message.ToAdresses")
 				End If
 			Else

@@ -15,7 +15,7 @@ Public Module mdlFunctions_Convert
 					ret = New clsSmtpMailAttachmentByte() With {
 						.DisplayName = DisplayName,
 						.FileBytes = FileBytes,
-						.MimeType = MimeType
+						.MineType = MimeType
 					}
 				Else
 					retEx = New ArgumentException("DisplayName")
@@ -52,7 +52,7 @@ Public Module mdlFunctions_Convert
 						ret = New clsSmtpMailAttachmentFile() With {
 							.DisplayName = DisplayName,
 							.FilePath = TargetFileInfo.FullName,
-							.MimeType = MimeType
+							.MineType = MimeType
 						}
 					Else
 						retEx = New ArgumentException("FileName")
@@ -150,10 +150,10 @@ Public Module mdlFunctions_Convert
 		If Item IsNot Nothing Then
 			Dim MediaType As String = ""
 			Dim MediaSubtype As String = ""
-			If Not String.IsNullOrWhiteSpace(Item.MimeType) AndAlso Item.MimeType.Contains("/") Then
+			If Not String.IsNullOrWhiteSpace(Item.MineType) AndAlso Item.MineType.Contains("/") Then
 				' Empty pieces are dropped, so "text/" yields one part and falls back. "a/b/c"
 				' yields three parts and also falls back.
-				Dim MimeTypeParts = Item.MimeType.Split(New String() {"/"}, StringSplitOptions.RemoveEmptyEntries)
+				Dim MimeTypeParts = Item.MineType.Split(New String() {"/"}, StringSplitOptions.RemoveEmptyEntries)
 				If MimeTypeParts.Length = 2 Then
 					MediaType = MimeTypeParts(0)
 					MediaSubtype = MimeTypeParts(1)

@@ -50,7 +50,7 @@ Public Module mdlFunctions_Send
                         ' message.
                         mMsg.From.Add(GetMailboxAddress(Client.FromAddress))
 
-                        For Each Item In Message.Addresses_To
+                        For Each Item In Message.Adresses_To
                             mMsg.To.Add(GetMailboxAddress(Item))
                         Next
 
@@ -66,8 +66,8 @@ Public Module mdlFunctions_Send
                             Next
                         End If
 
-                        If Message.Addresses_ReplyToList IsNot Nothing AndAlso Message.Addresses_ReplyToList.Any Then
-                            For Each Item In Message.Addresses_ReplyToList
+                        If Message.Addresses_ReplayToList IsNot Nothing AndAlso Message.Addresses_ReplayToList.Any Then
+                            For Each Item In Message.Addresses_ReplayToList
                                 mMsg.ReplyTo.Add(GetMailboxAddress(Item))
                             Next
                         End If
@@ -323,7 +323,7 @@ Public Module mdlFunctions_Send
             End If
             If Message.ReplyToList IsNot Nothing AndAlso Message.ReplyToList.Any Then
                 For Each Item In Message.ReplyToList
-                    nMessage.Addresses_ReplyToList.Add(GetMailAddress(Item))
+                    nMessage.Addresses_ReplayToList.Add(GetMailAddress(Item))
                 Next
             End If
 

@@ -12,7 +12,7 @@ Public Module CSGroundControlStyles
     ''' </summary>
     Public Property StylePath As String
         Get
-            If String.IsNullOrWhiteSpace(_StylePath) Then _StylePath = JalraTor.Style.StyleSheetOptions.getStylePath()
+            If String.IsNullOrWhiteSpace(_StylePath) Then _StylePath = JalraTor.Style.StyleSheetOptions.getStypePath()
             Return _StylePath
         End Get
         Set(value As String)

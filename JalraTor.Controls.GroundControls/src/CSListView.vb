@@ -98,7 +98,7 @@ Public Class CSListView
 		SetHeight(Me, CInt(BaseHeight * AutoScaleValue.Height))
 	End Sub
 
-	Public Function ScaleRectangle(ByVal Size As Rectangle) As Rectangle
+	Public Function Scal(ByVal Size As Rectangle) As Rectangle
 		' Each coordinate is multiplied by its axis factor. Example: (10,10,100,20) at 1.5
 		' gives (15,15,150,30).
 		Return New Rectangle(CInt((Size.X * AutoScaleValue.Width)), CInt((Size.Y * AutoScaleValue.Height)), CInt((Size.Width * AutoScaleValue.Width)), CInt((Size.Height * AutoScaleValue.Height)))

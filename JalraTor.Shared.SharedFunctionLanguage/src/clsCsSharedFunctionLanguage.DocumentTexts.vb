@@ -328,7 +328,7 @@ Partial Public Class clsCsSharedFunctionLanguage
     ''' <summary>
     ''' Only the three listed day types have a text. Any other value gives an empty text.
     ''' </summary>
-    Public Function getHolidayTypeFromEnum(enumHolidayType As CSStructure.enumSpecialDayType) As String
+    Public Function getHolydayTypeFromEnum(enumHolidayType As CSStructure.enumSpecialDayType) As String
         Select Case enumHolidayType
             Case CSStructure.enumSpecialDayType.Telephony
                 Return MeLanguage.lsv_itm_HolidayGroup_HolidayType_Cti

@@ -504,7 +504,7 @@ Partial Public Class clsCsSharedFunctionLanguage
                 _clsSmtpMessage.Attachment.Add(New JalraTor.Classes.CSMail.Classes.clsSmtpMailAttachmentByte With {
                     .FileBytes = _SystemReportByte,
                     .DisplayName = "Fehlerbericht.txt",
-                    .MimeType = "text/plain"
+                    .MineType = "text/plain"
                 })
             Case enumSendAutoMailCharacter.Report
                 _clsSmtpServer.FromAddress = New JalraTor.Classes.CSMail.Classes.clsSmtpMailAddress("report@mailer.example", "OfficePortale.net - Report")
@@ -515,7 +515,7 @@ Partial Public Class clsCsSharedFunctionLanguage
                 _clsSmtpMessage.Attachment.Add(New JalraTor.Classes.CSMail.Classes.clsSmtpMailAttachmentByte With {
                     .FileBytes = _SystemReportByte,
                     .DisplayName = "Info.txt",
-                    .MimeType = "text/plain"
+                    .MineType = "text/plain"
                 })
                 ' For Report and Word, Body is both the mail text and the display name of the
                 ' extra attachment. The Error kind never attaches Attachment.
@@ -534,7 +534,7 @@ Partial Public Class clsCsSharedFunctionLanguage
                 _clsSmtpMessage.Attachment.Add(New JalraTor.Classes.CSMail.Classes.clsSmtpMailAttachmentByte With {
                     .FileBytes = _SystemReportByte,
                     .DisplayName = "Info.txt",
-                    .MimeType = "text/plain"
+                    .MineType = "text/plain"
                 })
                 If Not Attachment Is Nothing Then
                     _clsSmtpMessage.Attachment.Add(New JalraTor.Classes.CSMail.Classes.clsSmtpMailAttachmentByte With {
@@ -552,7 +552,7 @@ Partial Public Class clsCsSharedFunctionLanguage
             _clsSmtpMessage.Attachment.Add(New JalraTor.Classes.CSMail.Classes.clsSmtpMailAttachmentByte() With {
                                            .FileBytes = ImageToByte(ScreenShot),
                                            .DisplayName = "imgScreenshot.png",
-                                           .MimeType = "image/png"
+                                           .MineType = "image/png"
                                            })
         End If
 

@@ -22,18 +22,18 @@ Partial Public Class StyleSheetOptions
     End Property
 
     ''' <summary>
-    ''' Appends the fixed file name to whatever folder getStylePath picks, so every variant folder
+    ''' Appends the fixed file name to whatever folder getStypePath picks, so every variant folder
     ''' has to hold its own CsStyle.csstyle under exactly this name.
     ''' </summary>
     Public Shared Function LoadStyle() As StyleSheetOptions
-        Return Load(getStylePath() & "\CsStyle.csstyle")
+        Return Load(getStypePath() & "\CsStyle.csstyle")
     End Function
 
     ''' <summary>
     ''' Returns the base style folder unless a marker file names a known variant. A missing marker
     ''' file or any other content keeps the base folder, so an unknown value never fails here.
     ''' </summary>
-    Public Shared Function getStylePath() As String
+    Public Shared Function getStypePath() As String
         ' Application.StartupPath is the folder of the running executable, so this only points at
         ' the install folder when the application itself is the host process.
         Dim sPath As String = Application.StartupPath & "\Setup\CSBin\CsStyle"

@@ -44,7 +44,7 @@ Public Class SendMailTests
         Dim msg As New clsSmtpMessage("Betreff Ä", "<p>Hallo</p>", New clsSmtpMailAddress("to@test.example", "To Person"))
         msg.Addresses_CC.Add(New clsSmtpMailAddress("cc@test.example"))
         msg.Addresses_BCC.Add(New clsSmtpMailAddress("bcc@test.example"))
-        msg.Addresses_ReplyToList.Add(New clsSmtpMailAddress("reply@test.example", "Reply"))
+        msg.Addresses_ReplayToList.Add(New clsSmtpMailAddress("reply@test.example", "Reply"))
         msg.MessagePriority = enumMessagePriority.Urgent
         msg.Attachment.Add(CreateSmtpMailAttachment(New Byte() {1, 2, 3, 4}, "data.bin", "application/pdf"))
         Dim sentResponse As String = Nothing

@@ -289,7 +289,7 @@ Public Class DateTests
     Public Sub ComparesRangesRepeatsAndWeeks()
         Assert.True(SFDate.LowerEqual(#3/5/2024#, #3/20/2020#, WithOutYear:=True))
         Assert.Equal(SSDate.enumContainsInRange.Full, SFDate.Contains(Rng(#1/1/2024#, #12/31/2024#), Rng(#3/1/2024#, #3/31/2024#)))
-        Assert.Equal(New List(Of Date) From {#3/5/2023#, #3/5/2024#, #3/5/2025#}, SFDate.GetRepeatDates(#3/5/1990#, #1/1/2023#, #12/31/2025#))
+        Assert.Equal(New List(Of Date) From {#3/5/2023#, #3/5/2024#, #3/5/2025#}, SFDate.GetRepeartDates(#3/5/1990#, #1/1/2023#, #12/31/2025#))
         Dim wk = SFDate.GetWeekOfYear(#1/1/2021#)
         Assert.Equal(53, wk.Week)
         Assert.Equal(2020, wk.Year)
@@ -325,8 +325,8 @@ Public Class DateTests
         Assert.Equal(#4/1/2024#, joined.EndDate.Value)
 
         Assert.Equal(95, SFDate.GetMinuteRange(Rng(#3/1/2024 8:00:00 AM#, #3/1/2024 9:35:00 AM#)).Value)
-        Assert.Equal(#3/1/2024 9:02:30 AM#, SFDate.GetMiddleDate(Rng(#3/1/2024 9:00:00 AM#, #3/1/2024 9:05:00 AM#)).Value)
-        Assert.Null(SFDate.GetMiddleDate(Rng(#3/2/2024#, #3/1/2024#)))
+        Assert.Equal(#3/1/2024 9:02:30 AM#, SFDate.GetMiddelDate(Rng(#3/1/2024 9:00:00 AM#, #3/1/2024 9:05:00 AM#)).Value)
+        Assert.Null(SFDate.GetMiddelDate(Rng(#3/2/2024#, #3/1/2024#)))
 
         Assert.True(SFDate.IsEqual(Rng(#3/1/2024 8:00:10 AM#, Nothing), Rng(#3/1/2024 8:00:50 AM#, Nothing)))
         Assert.False(SFDate.IsEqual(Rng(#3/1/2024#, Nothing), Rng(#3/1/2024#, #3/2/2024#)))
@@ -338,10 +338,10 @@ Public Class DateTests
 
     <Fact>
     Public Sub RepeatsSkipDatesOutsideTheRange()
-        Assert.Equal(New List(Of Date) From {#3/5/2024#}, SFDate.GetRepeatDates(#3/5/1990#, #3/1/2024#, #3/31/2024#))
-        Assert.Empty(SFDate.GetRepeatDates(#3/5/1990#, #4/1/2024#, #12/31/2024#))
-        Assert.Empty(SFDate.GetRepeatDates(#3/5/1990#, #4/1/2025#, #4/1/2024#))
-        Assert.Equal(New List(Of Date) From {#6/2/2024#}, SFDate.GetRepeatDates(New clsBirthdayData With {.Birthday = #6/2/1970#}, Rng(#1/1/2024#, #12/31/2024#)))
+        Assert.Equal(New List(Of Date) From {#3/5/2024#}, SFDate.GetRepeartDates(#3/5/1990#, #3/1/2024#, #3/31/2024#))
+        Assert.Empty(SFDate.GetRepeartDates(#3/5/1990#, #4/1/2024#, #12/31/2024#))
+        Assert.Empty(SFDate.GetRepeartDates(#3/5/1990#, #4/1/2025#, #4/1/2024#))
+        Assert.Equal(New List(Of Date) From {#6/2/2024#}, SFDate.GetRepeartDates(New clsBirthdayData With {.Birthday = #6/2/1970#}, Rng(#1/1/2024#, #12/31/2024#)))
     End Sub
 
     <Fact>

@@ -83,7 +83,7 @@ Public Class SharedFunctionLanguageTests
         Lang.enum_Global_StatisticMap_DisplayType_Plz5 = New Text("PLZ 5-stellig")
         Assert.Equal("PLZ 5-stellig", Fn.getStatisticDisplayType(JalraTor.Shared.SharedStructure.Statistic.enumDisplayType.Plz5).Text)
         Lang.lsv_itm_HolidayGroup_HolidayType_Cti = "Telefonie"
-        Assert.Equal("Telefonie", Fn.getHolidayTypeFromEnum(enumSpecialDayType.Telephony))
+        Assert.Equal("Telefonie", Fn.getHolydayTypeFromEnum(enumSpecialDayType.Telephony))
     End Sub
 
     <Fact>

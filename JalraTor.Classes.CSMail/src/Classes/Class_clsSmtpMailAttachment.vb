@@ -12,7 +12,7 @@ Namespace Classes
 		''' Expected as "type/subtype", for example "image/png". Other shapes fall back to MimeKit's
 		''' default content type.
 		''' </summary>
-		Public Property MimeType As String Implements iSmtpMailAttachment.MimeType
+		Public Property MineType As String Implements iSmtpMailAttachment.MineType
 		Public Property ContentID As String Implements iSmtpMailAttachment.ContentID
 
 		Protected Sub New()

@@ -14,7 +14,7 @@ Namespace Classes
 		''' caller's sequence are not seen. Passing Nothing throws, because ToList needs a source.
 		''' Reads return the public ToAddresses list itself.
 		''' </summary>
-		Private Property __Addresses_To As IEnumerable(Of iSmtpMailAddress) Implements iSmtpMailMessage.Addresses_To, iPop3MailMessage.Addresses_To
+		Private Property __Addresses_To As IEnumerable(Of iSmtpMailAddress) Implements iSmtpMailMessage.Adresses_To, iPop3MailMessage.Adresses_To
 			Get
 				Return ToAddresses
 			End Get
@@ -69,13 +69,13 @@ Namespace Classes
 			End Set
 		End Property
 
-		Public Property Addresses_ReplyToList As New List(Of iSmtpMailAddress)
-		Private Property __Addresses_ReplyToList As IEnumerable(Of iSmtpMailAddress) Implements iSmtpMailMessage.Addresses_ReplyToList, iPop3MailMessage.Addresses_ReplyToList
+		Public Property Addresses_ReplayToList As New List(Of iSmtpMailAddress)
+		Private Property __Addresses_ReplyToList As IEnumerable(Of iSmtpMailAddress) Implements iSmtpMailMessage.Addresses_ReplayToList, iPop3MailMessage.Addresses_ReplayToList
 			Get
-				Return Addresses_ReplyToList
+				Return Addresses_ReplayToList
 			End Get
 			Set(value As IEnumerable(Of iSmtpMailAddress))
-				Addresses_ReplyToList = value.ToList()
+				Addresses_ReplayToList = value.ToList()
 			End Set
 		End Property
 

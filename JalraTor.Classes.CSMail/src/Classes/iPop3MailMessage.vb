@@ -18,7 +18,7 @@ Public Interface iPop3MailMessage
     ''' <summary>
     ''' The receivers of the Message.
     ''' </summary>
-    Property Addresses_To As IEnumerable(Of iSmtpMailAddress)
+    Property Adresses_To As IEnumerable(Of iSmtpMailAddress)
     ''' <summary>
     ''' The receivers in copy.
     ''' </summary>
@@ -26,7 +26,7 @@ Public Interface iPop3MailMessage
     ''' <summary>
     ''' The addresses to reply to.
     ''' </summary>
-    Property Addresses_ReplyToList As IEnumerable(Of iSmtpMailAddress)
+    Property Addresses_ReplayToList As IEnumerable(Of iSmtpMailAddress)
     ''' <summary>
     ''' The subject of the Message.
     ''' </summary>

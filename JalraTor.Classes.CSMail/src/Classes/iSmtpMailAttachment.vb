@@ -7,7 +7,7 @@ Public Interface iSmtpMailAttachment
     ''' <summary>
     ''' Gets or Sets the Mimetype of the Inhalte of the Attachments. Like "TEXT/HTML", etc...
     ''' </summary>
-    Property MimeType As String
+    Property MineType As String
 
     ''' <summary>
     ''' Display Name of the Attachments. So what the Filename is when the receiver find it.

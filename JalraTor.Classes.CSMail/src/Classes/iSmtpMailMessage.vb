@@ -17,7 +17,7 @@ Public Interface iSmtpMailMessage
     ''' <summary>
     ''' Die Empfänger der Nachricht.
     ''' </summary>
-    Property Addresses_To As IEnumerable(Of iSmtpMailAddress)
+    Property Adresses_To As IEnumerable(Of iSmtpMailAddress)
 
     ''' <summary>
     ''' Die Empfänger in Kopie.
@@ -32,7 +32,7 @@ Public Interface iSmtpMailMessage
     ''' <summary>
     ''' Die Adressen, an die eine Antwort gehen soll.
     ''' </summary>
-    Property Addresses_ReplyToList As IEnumerable(Of iSmtpMailAddress)
+    Property Addresses_ReplayToList As IEnumerable(Of iSmtpMailAddress)
 
     ''' <summary>
     ''' Ob der Text HTML ist.

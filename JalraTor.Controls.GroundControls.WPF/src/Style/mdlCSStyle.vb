@@ -320,7 +320,7 @@ Public Module mdlCSStyle
         End Try
     End Sub
 
-    Public Sub Scale(Settings As JalraTor.Shared.SharedStructure.CSStructure.clsWorkflowUserBehavior)
+    Public Sub Scal(Settings As JalraTor.Shared.SharedStructure.CSStructure.clsWorkflowUserBehavior)
         Try
             ButtonStyle.Scale(Convert.ToSingle(Settings.Scale_Button))
             CheckboxStyle.Scale(Convert.ToSingle(Settings.Scale_Checkbox))

@@ -174,7 +174,7 @@ Namespace Calendar.Date
         ''' <param name="rng"></param>
         ''' <returns></returns>
         ''' <remarks></remarks>
-        Public Function GetMiddleDate(ByVal rng As iDateRange) As Date?
+        Public Function GetMiddelDate(ByVal rng As iDateRange) As Date?
             Dim ret As Date? = Nothing
             If rng IsNot Nothing AndAlso rng.StartDate IsNot Nothing AndAlso rng.EndDate IsNot Nothing AndAlso rng.StartDate <= rng.EndDate Then
                 ' Half the minute count is a Double, so odd counts give half minutes: 9:00 to 9:05
@@ -520,9 +520,9 @@ Namespace Calendar.Date
         ''' <param name="Range"></param>
         ''' <returns></returns>
         ''' <remarks></remarks>
-        Public Function GetRepeatDates(ByVal BirthDay As clsBirthdayData, ByVal Range As iDateRange) As List(Of Date)
+        Public Function GetRepeartDates(ByVal BirthDay As clsBirthdayData, ByVal Range As iDateRange) As List(Of Date)
             If BirthDay IsNot Nothing Then
-                Return GetRepeatDates(BaseDate:=BirthDay.Birthday, Range:=Range)
+                Return GetRepeartDates(BaseDate:=BirthDay.Birthday, Range:=Range)
             Else
                 Return New List(Of Date)
 
@@ -535,7 +535,7 @@ Namespace Calendar.Date
         ''' <param name="Range"></param>
         ''' <returns></returns>
         ''' <remarks></remarks>
-        Public Function GetRepeatDates(ByVal BaseDate As Date, ByVal Range As iDateRange) As List(Of Date)
+        Public Function GetRepeartDates(ByVal BaseDate As Date, ByVal Range As iDateRange) As List(Of Date)
             Dim ret As New List(Of Date)
 
             ' A range with a missing bound, or with its start after its end, yields an empty list.
@@ -579,8 +579,8 @@ Namespace Calendar.Date
         ''' <param name="EndDate"></param>
         ''' <returns></returns>
         ''' <remarks></remarks>
-        Public Function GetRepeatDates(ByVal BaseDate As Date, ByVal StartDate As Date, ByVal EndDate As Date) As List(Of Date)
-            Return GetRepeatDates(BaseDate, New JalraTor.Shared.SharedStructure.Calendar.Date.SimpleDateRange(StartDate, EndDate))
+        Public Function GetRepeartDates(ByVal BaseDate As Date, ByVal StartDate As Date, ByVal EndDate As Date) As List(Of Date)
+            Return GetRepeartDates(BaseDate, New JalraTor.Shared.SharedStructure.Calendar.Date.SimpleDateRange(StartDate, EndDate))
         End Function
         Public Function GetWeekOfYear(ByVal targetDate As Date?) As JalraTor.Shared.SharedStructure.Calendar.Date.clsTargetWeek
             ' The default is four-day weeks starting Monday, the rule used for ISO 8601 week
