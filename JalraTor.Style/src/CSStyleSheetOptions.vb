@@ -254,6 +254,7 @@ Partial Public Class StyleSheetOptions
                 End Try
 
                 Dim b As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
+                b.Binder = New StyleBinder
                 Using s As System.IO.Stream = File.Open(StylePfad, FileMode.Open)
                     rtn = DirectCast(b.Deserialize(s), StyleSheetOptions)
                     s.Close()
@@ -282,6 +283,25 @@ Partial Public Class StyleSheetOptions
             s.Close()
         End Using
     End Sub
+
+    ''' <summary>Allows only the types of a style sheet file when loading</summary>
+    Private NotInheritable Class StyleBinder
+        Inherits System.Runtime.Serialization.SerializationBinder
+
+        ''' <summary>
+        ''' The types Save writes for the fields of StyleSheetOptions and its image holders. A new field of
+        ''' another type needs its type added here, or files containing it load as the default style.
+        ''' </summary>
+        Private Shared ReadOnly AllowedTypes As Type() = {GetType(StyleSheetOptions), GetType(ImageStyle), GetType(ImageImportStyle), GetType(Color), GetType(Font), GetType(FontStyle), GetType(GraphicsUnit), GetType(Bitmap), GetType(Imaging.Metafile), GetType(Icon), GetType(Size)}
+
+        Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
+            For Each allowedType As Type In AllowedTypes
+                ' Only the full type name is compared. The assembly name in the file is ignored.
+                If allowedType.FullName = typeName Then Return allowedType
+            Next
+            Throw New System.Runtime.Serialization.SerializationException(typeName)
+        End Function
+    End Class
 
 End Class
 

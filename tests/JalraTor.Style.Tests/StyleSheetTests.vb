@@ -60,6 +60,35 @@ Public Class StyleSheetTests
         End Try
     End Sub
 
+    ' A file that holds another serializable object instead of a style sheet gives the default
+    ' style without building that object.
+    <Fact>
+    Public Sub LoadOfForeignObjectGivesDefaultStyleWithoutBuildingIt()
+        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "010_" & Guid.NewGuid().ToString("N") & ".csstyle")
+        Try
+            Using s = IO.File.Create(path)
+                Dim bf As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
+                bf.Serialize(s, New ForeignData With {.Name = "not a style"})
+            End Using
+            ForeignData.Built = 0
+            Assert.Equal("CS-Style 1", StyleSheetOptions.Load(path).StyleName)
+            Assert.Equal(0, ForeignData.Built)
+        Finally
+            If IO.File.Exists(path) Then IO.File.Delete(path)
+        End Try
+    End Sub
+
+    <Serializable>
+    Public Class ForeignData
+        Public Shared Built As Integer
+        Public Name As String
+
+        <Runtime.Serialization.OnDeserialized>
+        Private Sub Deserialized(context As Runtime.Serialization.StreamingContext)
+            Built += 1
+        End Sub
+    End Class
+
     ' LoadStyle reads <StartupPath>\Setup\CSBin\CsStyle\CsStyle.csstyle, or the variant folder
     ' that StyleIndividual.ini names, and gives the default style without a file.
     <Fact>
