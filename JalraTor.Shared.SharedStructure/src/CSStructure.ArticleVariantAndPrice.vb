@@ -503,10 +503,9 @@ Partial Public Class CSStructure
             tmpArticlePrice.PriceInfo = PriceInfo
             tmpArticlePrice.clsPriceCategory = clsPriceCategory.Clone
             tmpArticlePrice.clsDocumentNote = clsDocumentNote.Clone
-            ' Array.Clone copies only the array. The clone's eleven slots point to the same
-            ' clsScale objects as the original, so a change to a tier through either price shows
-            ' in both.
-            tmpArticlePrice.clsScale = clsScale.Clone
+            ' Each tier is cloned into a new array, so a change to a tier through either price
+            ' does not show in the other. A Nothing array stays Nothing.
+            tmpArticlePrice.clsScale = If(clsScale Is Nothing, Nothing, CloneList(Of clsScale)(clsScale).ToArray)
             tmpArticlePrice.Standard = Standard
             tmpArticlePrice.clsSaveInfo = If(clsSaveInfo Is Nothing, Nothing, clsSaveInfo.Clone)
 
@@ -635,7 +634,7 @@ Partial Public Class CSStructure
         Public clsSaveInfo As clsSaveInfo
 
         Public Function Clone() As Object Implements ICloneable.Clone
-            Dim tmpArticleBundle As New clsArticleCrossSelling
+            Dim tmpArticleBundle As New clsArticleGroup
 
             tmpArticleBundle.clsArticle = clsArticle.Clone
             tmpArticleBundle.clsSaveInfo = If(clsSaveInfo Is Nothing, Nothing, clsSaveInfo.Clone)

@@ -379,7 +379,7 @@ Partial Public Class CSStructure
                                                              getSaveInfo As Boolean) As String
             Dim tmpString As New System.Text.StringBuilder
 
-            tmpString.Append("LEFT JOIN A_HauptArt As " & prefix & " On " & tmpSourceIdField & " = " & prefix & ".HptArt_IdKey And " & prefix & ".LoeschDat Is NULL ")
+            tmpString.Append("LEFT JOIN B_HauptArtUmsatzPlan As " & prefix & " On " & tmpSourceIdField & " = " & prefix & ".HptArtUPlan_HptArtIdKey And " & prefix & ".LoeschDat Is NULL ")
             If tmpCustomerIdentifier Or tmpDistributorIdentifier Or tmpAgentIdentifier Or tmpAssociationIdentifier Or tmpUserIdentifier Or tmpProducerIdentifier Or tmpObjectIdentifier Or tmpArticleIdentifier Then
                 tmpString.Append("And ( ")
                 tmpString.Append(If(tmpCustomerIdentifier, prefix & ".HptArt_KngKd = 1 Or ", ""))

@@ -255,9 +255,9 @@ Partial Public Class CSStructure
 
             tmpClone.enumProvisionSource = enumProvisionSource
 
-            ' Array.Clone copies only the array itself. The new array points at the same clsScale
-            ' objects, so changing a scale through the copy also changes it on the original.
-            tmpClone.clsScale = CType(clsScale.Clone, clsScale())
+            ' Each scale is cloned into a new array, so changing a scale through the copy leaves
+            ' the original unchanged. A Nothing array stays Nothing.
+            tmpClone.clsScale = If(clsScale Is Nothing, Nothing, CloneList(Of clsScale)(clsScale).ToArray)
 
             tmpClone.clsSaveInfo = If(Me.clsSaveInfo Is Nothing, Nothing, DirectCast(Me.clsSaveInfo.Clone, clsSaveInfo))
 
@@ -428,8 +428,8 @@ Partial Public Class CSStructure
 			tmpClone.clsDocumentNote = CType(clsDocumentNote.Clone, clsDocumentNote)
 			tmpClone.Allowance0 = Allowance0
 			
-			' As with the provision class, the copy shares its clsScale objects with the original.
-			tmpClone.clsScale = CType(clsScale.Clone, clsScale())
+			' As with the provision class, the copy gets its own clsScale objects.
+			tmpClone.clsScale = If(clsScale Is Nothing, Nothing, CloneList(Of clsScale)(clsScale).ToArray)
 			
 			tmpClone.clsSaveInfo = If(Me.clsSaveInfo Is Nothing, Nothing, DirectCast(Me.clsSaveInfo.Clone, clsSaveInfo))
 			

@@ -515,7 +515,7 @@ Partial Public Class CSStructure
 
         Public ReadOnly Property SQLStringGroup As String
             Get
-                Return getSQLSearchBoxSelectString("HptLfZ.HptLfZ_TourIdKey",
+                Return getSQLSearchBoxSelectString("HptLfZ.HptLfZ_GrpIdKey",
                                                  clsSQLSelectDefinition_Group.Select, clsSQLSelectDefinition_Group.Negative,
                                                  clsSQLSelectDefinition_Group.SelectedBlock)
             End Get
@@ -523,7 +523,7 @@ Partial Public Class CSStructure
 
         Public ReadOnly Property SQLStringTour As String
             Get
-                Return getSQLSearchBoxSelectString("HptLfZ.HptLfZ_GrpIdKey",
+                Return getSQLSearchBoxSelectString("HptLfZ.HptLfZ_TourIdKey",
                                                  clsSQLSelectDefinition_Tour.Select, clsSQLSelectDefinition_Tour.Negative,
                                                  clsSQLSelectDefinition_Tour.SelectedBlock)
             End Get

@@ -350,7 +350,7 @@ Partial Public Class CSStructure
                 .IdKey = Me.IdKey,
                 .MainDisplayKey = Me.MainDisplayKey,
                 .SearchGroup = Me.SearchGroup,
-                .Columns = Me.Columns,
+                .Columns = If(Me.Columns Is Nothing, Nothing, CloneList(Of clsColumnsDefinition)(Me.Columns).ToArray),
                 .SearchColumnSort = Me.SearchColumnSort,
                 .SearchSortAscending = Me.SearchSortAscending,
                 .SearchShowDisabledRecords = Me.SearchShowDisabledRecords,

@@ -193,6 +193,16 @@ Public Class DorlazaTests
     End Sub
 
     <Fact>
+    Public Sub Calendar_DurabilityInDaysRoundsItsFraction()
+        Dim s As New clsMeetingSeries With {.Durability = 2160}
+        Assert.Equal("1,5 Tage", s.GetDurabilityString)
+        s.Durability = 1441
+        Assert.Equal("1 Tag", s.GetDurabilityString)
+        s.Durability = 2879
+        Assert.Equal("2 Tage", s.GetDurabilityString)
+    End Sub
+
+    <Fact>
     Public Sub Calendar_HolidaysAndSpecialDays()
         Dim h As New clsHoliday With {.BY = True}
         Assert.True(h.IsOwneState("BY"))

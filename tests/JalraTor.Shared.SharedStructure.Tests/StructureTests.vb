@@ -331,6 +331,30 @@ Public Class StructureTests
     End Sub
 
     <Fact>
+    Public Sub TableSql_SupplierFilterAndSalesPlanUseTheirOwnColumns()
+        Dim f As New clsWorkflowUserSearchFilterDistributorAdditionalInfo
+        f.clsSQLSelectDefinition_Group.Select = True : f.clsSQLSelectDefinition_Group.SelectedBlock = "3;"
+        f.clsSQLSelectDefinition_Tour.Select = True : f.clsSQLSelectDefinition_Tour.SelectedBlock = "4;"
+        Assert.Equal("( HptLfZ.HptLfZ_GrpIdKey = '3'  ) ", f.SQLStringGroup)
+        Assert.Equal("( HptLfZ.HptLfZ_TourIdKey = '4'  ) ", f.SQLStringTour)
+        Assert.StartsWith("LEFT JOIN B_HauptArtUmsatzPlan As P On HptArt.HptArt_IdKey = P.HptArtUPlan_HptArtIdKey And ",
+                          clsMainType_ELTADEXSalesPlan.getSqlBlockCompleteJoinString("P", "HptArt.HptArt_IdKey", False, False, False, False, False, False, False, False, False))
+    End Sub
+
+    <Fact>
+    Public Sub Copies_ArticleGroupSearchLayoutAndScalesAreOwnCopies()
+        Assert.IsType(Of clsArticleGroup)(New clsArticleGroup().Clone)
+        Dim search As New clsWorkflowUserSearch
+        DirectCast(search.Clone, clsWorkflowUserSearch).Columns(0).Width = 120
+        Assert.Equal(50L, search.Columns(0).Width)
+        Dim price As New clsArticlePrice, provision As New clsMainTypeArticleProvision, allowance As New clsMainTypeArticleAllowance
+        DirectCast(price.Clone, clsArticlePrice).clsScale(0).Value = 9D
+        DirectCast(provision.Clone, clsMainTypeArticleProvision).clsScale(0).Value = 9D
+        DirectCast(allowance.Clone, clsMainTypeArticleAllowance).clsScale(0).Value = 9D
+        Assert.Equal(New Decimal() {0D, 0D, 0D}, {price.clsScale(0).Value, provision.clsScale(0).Value, allowance.clsScale(0).Value})
+    End Sub
+
+    <Fact>
     Public Sub Copies_AgentSettingsKeepCommissionAndWorkingHours()
         Dim info As New clsMainAgentAdditionalInfo With {.TeamLeader_CancelationPercent = 5D, .ELTADEX_Boni_Month = 50D}
         Dim copy = DirectCast(info.Clone, clsMainAgentAdditionalInfo)

@@ -57,10 +57,14 @@ Namespace Calendar
                 ' give the day fraction.
                 Dim xDaysX As Integer = Durability - xHoursRest
                 Dim xDay As Double = xDaysX / (60 * 24)
+                Dim xDayRest As Double = System.Math.Round(xHoursRest / (60 * 24), 2, MidpointRounding.AwayFromZero)
+                If xDayRest = 1 Then xDay += 1 : xDayRest = 0
 
                 ' Example: 2160 minutes is one full day plus 720 minutes, and 720/1440 = 0.5,
-                ' giving "1,5 Tage". The singular "Tag" is used only for exactly 1440 minutes.
-                xRet = CStr(xDay) & If(xHoursRest > 0, "," & System.Math.Round((xHoursRest / (60 * 24)), 2, MidpointRounding.AwayFromZero).ToString().Substring(2), "") & " Tag" & If(xDay = 1 And xHoursRest = 0, "", "e")
+                ' giving "1,5 Tage". A fraction that rounds to 0 is left out and one that rounds
+                ' to 1 counts as the next day, so 1441 minutes give "1 Tag" and 2879 "2 Tage".
+                ' The singular "Tag" is used only when the text shows exactly one day.
+                xRet = CStr(xDay) & If(xDayRest > 0, "," & xDayRest.ToString().Substring(2), "") & " Tag" & If(xDay = 1 And xDayRest = 0, "", "e")
             End If
 
             Return xRet
