@@ -1028,9 +1028,9 @@ Partial Public Class CSMenu
                 If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_DataAdministration_ddr, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_DataAdministration_ddr, MenuSettings, 17))
                 If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_DataAdministration_Msc, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_DataAdministration_Msc, MenuSettings, 18))
                 If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_DataAdministration_tbu, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_DataAdministration_tbu, MenuSettings, 19))
-                If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_DataAdministration_Msc, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_DataAdministration_Rso, MenuSettings, 18))
-                If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_DataAdministration_Msc, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_DataAdministration_DorlazaEvrevoLocationSettings, MenuSettings, 18))
-                If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_DataAdministration_Msc, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_DataAdministration_DorlazaSycnLocationLicenseSettings, MenuSettings, 18))
+                If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_DataAdministration_Rso, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_DataAdministration_Rso, MenuSettings, 18))
+                If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_DataAdministration_DorlazaEvrevoLocationSettings, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_DataAdministration_DorlazaEvrevoLocationSettings, MenuSettings, 18))
+                If CSMenu.DoAppendMenuItem(MenuItemType_Enum.System_DataAdministration_DorlazaSycnLocationLicenseSettings, MenuSettings) Then result.Add(CSMenu._GetMenuStruct(MenuItemType_Enum.System_DataAdministration_DorlazaSycnLocationLicenseSettings, MenuSettings, 18))
 
                 ' ExportCity and the sixteen ExportStreet_FederalState entries all use group 20,
                 ' making one group of seventeen entries in numeric order.

@@ -424,13 +424,14 @@ Public Class CSTimeBox
         Else
             If _CsTimeBoxType = enumTimeBoxType.Time Then
                 If Time(0).Trim <> "" And Time(1).Trim <> "" And Time(2).Trim <> "" Then
-                    ' Each pad step rebuilds Text from the parts split at the start, not from the
-                    ' Text written by the step before it.
+                    ' Each pad step also pads its part, so the steps after it keep that padding.
                     If Time(0).Trim.Length < 2 Then
                         Text = "0" & Time(0).Trim & ":" & Time(1).Trim & ":" & Time(2).Trim
+                        Time(0) = "0" & Time(0).Trim
                     End If
                     If Time(1).Trim.Length < 2 Then
                         Text = Time(0).Trim & ":" & "0" & Time(1).Trim & ":" & Time(2).Trim
+                        Time(1) = "0" & Time(1).Trim
                     End If
                     If Time(2).Trim.Length < 2 Then
                         Text = Time(0).Trim & ":" & Time(1).Trim & ":" & "0" & Time(2).Trim
@@ -438,13 +439,17 @@ Public Class CSTimeBox
                 Else
                     If Time(0).Trim <> "" And Time(0).Trim.Length < 2 Then
                         Text = "0" & Time(0).Trim & ":" & Time(1).Trim & ":" & Time(2).Trim
+                        Time(0) = "0" & Time(0).Trim
                     ElseIf Time(0).Trim = "" Then
                         Text = "00:" & Time(1).Trim & ":" & Time(2).Trim
+                        Time(0) = "00"
                     End If
                     If Time(1).Trim <> "" And Time(1).Trim.Length < 2 Then
                         Text = Time(0).Trim & ":" & "0" & Time(1).Trim & ":" & Time(2).Trim
+                        Time(1) = "0" & Time(1).Trim
                     ElseIf Time(1).Trim = "" Then
                         Text = Time(0).Trim & ":" & "00:" & Time(2).Trim
+                        Time(1) = "00"
                     End If
                     If Time(2).Trim <> "" And Time(2).Trim.Length < 2 Then
                         Text = Time(0).Trim & ":" & Time(1).Trim & ":" & "0" & Time(2).Trim
@@ -461,6 +466,7 @@ Public Class CSTimeBox
                     Else
                         If Time(0).Trim.Length < 2 Then
                             Text = "0" & Time(0).Trim & ":" & Time(1).Trim
+                            Time(0) = "0" & Time(0).Trim
                         End If
                         If Time(1).Trim.Length < 2 Then
                             Text = Time(0).Trim & ":" & "0" & Time(1).Trim

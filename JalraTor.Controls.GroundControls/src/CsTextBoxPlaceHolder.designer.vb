@@ -84,9 +84,10 @@ Partial Public Class CsTextBoxPlaceHolder
 
 		If tmpPicStatus IsNot Nothing Then tmpPicStatus.Dispose() : tmpPicStatus = Nothing
 
-		If _PicEnabled IsNot Nothing Then _PicEnabled.Dispose() : _PicEnabled = Nothing
-		If _PicDisabled IsNot Nothing Then _PicDisabled.Dispose() : _PicDisabled = Nothing
-		If _PicActive IsNot Nothing Then _PicActive.Dispose() : _PicActive = Nothing
+		' The link images belong to the shared TextBoxPlaceHolderStyle, so they are only let go.
+		_PicEnabled = Nothing
+		_PicDisabled = Nothing
+		_PicActive = Nothing
 
 		If _rtf IsNot Nothing Then _rtf.Dispose() : _rtf = Nothing
 

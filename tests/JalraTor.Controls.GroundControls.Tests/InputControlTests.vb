@@ -136,6 +136,24 @@ Public Class InputControlTests
     End Sub
 
     <Fact>
+    Public Sub TimeBox_PadsEverySingleDigitPartWhenLeft()
+        Using oForm = TestEnv.NewForm()
+            Dim oBox As New CSTimeBox()
+            Dim oSpan As New CSTimeBox With {.CSTimeBoxType = CSTimeBox.enumTimeBoxType.Time}
+            Dim oNext As New TextBox()
+            oForm.Controls.AddRange(New Control() {oBox, oSpan, oNext})
+            ' As typed: single-digit parts leave the mask's blanks in the text.
+            For Each oCase In {(oBox, "1 :5", "01:05"), (oSpan, "1 :2 :3", "01:02:03"), (oSpan, "1 :  :3", "01:00:03")}
+                oCase.Item1.Focus()
+                oCase.Item1.Text = oCase.Item2
+                oNext.Focus()
+                Application.DoEvents()
+                Assert.Equal(oCase.Item3, oCase.Item1.Text)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TimeSelection_DraggingAddsAQuarterHourSpanAndDeleteRemovesIt()
         Using oForm = TestEnv.NewForm()
             Dim oBar As New MouseTimeSelection With {.Width = 24 * 4 * 10, .Height = 30}

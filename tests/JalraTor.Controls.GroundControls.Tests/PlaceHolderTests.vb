@@ -126,4 +126,25 @@ Public Class PlaceHolderTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub PlaceHolder_ClosedFieldLeavesTheStyleImagesToTheNextField()
+        Using oForm = TestEnv.NewForm()
+            CSGroundControlStyles.TextBoxPlaceHolderStyle = New CSTextBoxPlaceHolderStyle()
+            Try
+                For Each eKind In {enumPlaceHolderCharacter.CustomerDunningStatus_Visual, enumPlaceHolderCharacter.LinkLastContact}
+                    Dim oClosed As New CsTextBoxPlaceHolder()
+                    oForm.Controls.Add(oClosed)
+                    oClosed.PlaceHolderCharacter = eKind
+                    oClosed.Dispose()
+                    Dim oField As New CsTextBoxPlaceHolder()
+                    oForm.Controls.Add(oField)
+                    oField.PlaceHolderCharacter = enumPlaceHolderCharacter.LinkLastContact
+                    Assert.Equal(16, oField.Controls.OfType(Of PictureBox)().Single().Image.Width)
+                Next
+            Finally
+                CSGroundControlStyles.TextBoxPlaceHolderStyle = Nothing
+            End Try
+        End Using
+    End Sub
+
 End Class

@@ -123,6 +123,32 @@ Public Class StyleTests
         Assert.Equal(fRead(oStyle), fRead(oLoad.Invoke(Nothing, {sFile})))
     End Sub
 
+    ''' <summary>
+    ''' A serializable object of a type no style file holds; counts the loads that rebuilt one.
+    ''' </summary>
+    <Serializable>
+    Private Class Foreign
+        Implements Runtime.Serialization.IDeserializationCallback
+        Public Shared Rebuilt As Integer
+        Public Sub OnDeserialization(Sender As Object) Implements Runtime.Serialization.IDeserializationCallback.OnDeserialization
+            Rebuilt += 1
+        End Sub
+    End Class
+
+    <Theory>
+    <MemberData(NameOf(StyleClasses))>
+    Public Sub StyleClass_FileOfAForeignTypeGivesTheDefaultsWithoutRebuildingIt(TypeName As String)
+        TestEnv.Init()
+        Dim oType = PartTypes().Single(Function(t) t.Name = TypeName)
+        Dim sFile = Path.Combine(TestEnv.Folder, TypeName & ".fremd.csstyle")
+        Using oStream = File.Create(sFile)
+            Call New Runtime.Serialization.Formatters.Binary.BinaryFormatter().Serialize(oStream, New Hashtable From {{"Stil", New Foreign()}})
+        End Using
+        Foreign.Rebuilt = 0
+        Assert.IsType(oType, oType.GetMethod("Load", BindingFlags.Public Or BindingFlags.Static, Nothing, {GetType(String)}, Nothing).Invoke(Nothing, {sFile}))
+        Assert.Equal(0, Foreign.Rebuilt)
+    End Sub
+
     <Fact>
     Public Sub StyleClass_DefaultFontsKeepTheirSizeUnderAnEnglishCulture()
         TestEnv.Init()
