@@ -80,7 +80,7 @@ Public Class CSButtonStyle
         Catch ex As Exception
         End Try
         Dim formatter As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
-        formatter.Binder = New StyleBinder
+        formatter.Binder = New StyleFileBinder(GetType(CSButtonStyle), GetType(JalraTor.Style.ButtonStyle), GetType(Color), GetType(Font), GetType(FontStyle), GetType(GraphicsUnit), GetType(ContentAlignment), GetType(FlatStyle))
         Using s As IO.Stream = IO.File.Open(StylePath, IO.FileMode.Open, IO.FileAccess.Read)
           Dim Return_ As CSButtonStyle = DirectCast(formatter.Deserialize(s), CSButtonStyle)
           s.Close()
@@ -107,25 +107,6 @@ Public Class CSButtonStyle
       s.Close()
     End Using
   End Sub
-
-  ''' <summary>
-  ''' Lässt beim Laden nur die Typen zu, die Save für diesen Style schreibt. Jeder andere
-  ''' Typ wirft eine SerializationException, und Load gibt dann die Standardwerte zurück.
-  ''' </summary>
-  Private NotInheritable Class StyleBinder
-    Inherits System.Runtime.Serialization.SerializationBinder
-
-    Private Shared ReadOnly AllowedTypes As Type() = {GetType(CSButtonStyle), GetType(JalraTor.Style.ButtonStyle), GetType(Color), GetType(Font), GetType(FontStyle), GetType(GraphicsUnit), GetType(ContentAlignment), GetType(FlatStyle)}
-
-    Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
-      ' Nur der volle Typname wird verglichen, der Assemblyname in der Datei nicht.
-      For Each allowedType As Type In AllowedTypes
-        If allowedType.FullName = typeName Then Return allowedType
-      Next
-      Throw New System.Runtime.Serialization.SerializationException(typeName)
-    End Function
-  End Class
-
   Public Shared Function Scale(Style As CSButtonStyle, value As Decimal) As CSButtonStyle
 
     If value <> 0 And value <> 1 Then

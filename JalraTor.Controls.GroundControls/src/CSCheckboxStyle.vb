@@ -61,7 +61,7 @@ Public Class CSCheckboxStyle
                 Catch ex As Exception
                 End Try
                 Dim formatter As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter()
-                formatter.Binder = New StyleBinder
+                formatter.Binder = New StyleFileBinder(GetType(CSCheckboxStyle), GetType(JalraTor.Style.TextStyle), GetType(Color), GetType(Font), GetType(FontStyle), GetType(GraphicsUnit), GetType(BorderStyle))
                 Using stream As System.IO.Stream = System.IO.File.Open(StylePath, System.IO.FileMode.Open, System.IO.FileAccess.Read)
                     Dim obj As CSCheckboxStyle = CType(formatter.Deserialize(stream), CSCheckboxStyle)
                     stream.Close()
@@ -84,24 +84,6 @@ Public Class CSCheckboxStyle
             formatter.Serialize(stream, Style)
         End Using
     End Sub
-
-    ''' <summary>
-    ''' Lässt beim Laden nur die Typen zu, die Save für diesen Style schreibt. Jeder andere
-    ''' Typ wirft eine SerializationException, und Load gibt dann die Standardwerte zurück.
-    ''' </summary>
-    Private NotInheritable Class StyleBinder
-        Inherits System.Runtime.Serialization.SerializationBinder
-
-        Private Shared ReadOnly AllowedTypes As Type() = {GetType(CSCheckboxStyle), GetType(JalraTor.Style.TextStyle), GetType(Color), GetType(Font), GetType(FontStyle), GetType(GraphicsUnit), GetType(BorderStyle)}
-
-        Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
-            ' Nur der volle Typname wird verglichen, der Assemblyname in der Datei nicht.
-            For Each allowedType As Type In AllowedTypes
-                If allowedType.FullName = typeName Then Return allowedType
-            Next
-            Throw New System.Runtime.Serialization.SerializationException(typeName)
-        End Function
-    End Class
 
     Public Shared Function Scale(ByVal Style As CSCheckboxStyle, ByVal value As Decimal) As CSCheckboxStyle
         If value <> 0 And value <> 1 Then

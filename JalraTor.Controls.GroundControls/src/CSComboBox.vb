@@ -328,7 +328,7 @@ Public Class CSComboBoxStyle
                 End Try
 
                 Dim Stylebinary As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter()
-                Stylebinary.Binder = New StyleBinder
+                Stylebinary.Binder = New StyleFileBinder(GetType(CSComboBoxStyle), GetType(JalraTor.Style.ComboStyle), GetType(Color), GetType(Font), GetType(FontStyle), GetType(GraphicsUnit), GetType(FlatStyle))
                 Using Style_s As System.IO.Stream = System.IO.File.Open(StylePath, System.IO.FileMode.Open, System.IO.FileAccess.Read, System.IO.FileShare.Read)
                     myComboBoxStyle = CType(Stylebinary.Deserialize(Style_s), CSComboBoxStyle)
                     Style_s.Close()
@@ -362,24 +362,6 @@ Public Class CSComboBoxStyle
             Style_s.Close()
         End Using
     End Sub
-
-    ''' <summary>
-    ''' Lässt beim Laden nur die Typen zu, die Save für diesen Style schreibt. Jeder andere
-    ''' Typ wirft eine SerializationException, und Load gibt dann die Standardwerte zurück.
-    ''' </summary>
-    Private NotInheritable Class StyleBinder
-        Inherits System.Runtime.Serialization.SerializationBinder
-
-        Private Shared ReadOnly AllowedTypes As Type() = {GetType(CSComboBoxStyle), GetType(JalraTor.Style.ComboStyle), GetType(Color), GetType(Font), GetType(FontStyle), GetType(GraphicsUnit), GetType(FlatStyle)}
-
-        Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
-            ' Nur der volle Typname wird verglichen, der Assemblyname in der Datei nicht.
-            For Each allowedType As Type In AllowedTypes
-                If allowedType.FullName = typeName Then Return allowedType
-            Next
-            Throw New System.Runtime.Serialization.SerializationException(typeName)
-        End Function
-    End Class
 
     <ComponentModel.Category("Combo"),
     ComponentModel.Description("Hiermit wählen Sie den Style der Beschriftungsfelder für Kategorie: Beschriftung-Normal aus.")>

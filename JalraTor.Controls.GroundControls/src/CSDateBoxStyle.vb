@@ -42,7 +42,7 @@ Imports System.ComponentModel
                 End Try
 
                 Dim bfStyle As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
-                bfStyle.Binder = New StyleBinder
+                bfStyle.Binder = New StyleFileBinder(GetType(CSDateBoxStyle), GetType(JalraTor.Style.TextStyle), GetType(Bitmap), GetType(System.Drawing.Imaging.Metafile), GetType(Color), GetType(Font), GetType(FontStyle), GetType(GraphicsUnit), GetType(BorderStyle))
                 Using stStyle As System.IO.Stream = System.IO.File.Open(StylePath, IO.FileMode.Open, IO.FileAccess.Read)
                     Return bfStyle.Deserialize(stStyle)
                 End Using
@@ -63,24 +63,6 @@ Imports System.ComponentModel
             bfStyle.Serialize(stStyle, Style)
         End Using
     End Sub
-
-    ''' <summary>
-    ''' Lässt beim Laden nur die Typen zu, die Save für diesen Style schreibt. Jeder andere
-    ''' Typ wirft eine SerializationException, und Load gibt dann die Standardwerte zurück.
-    ''' </summary>
-    Private NotInheritable Class StyleBinder
-        Inherits System.Runtime.Serialization.SerializationBinder
-
-        Private Shared ReadOnly AllowedTypes As Type() = {GetType(CSDateBoxStyle), GetType(JalraTor.Style.TextStyle), GetType(Bitmap), GetType(System.Drawing.Imaging.Metafile), GetType(Color), GetType(Font), GetType(FontStyle), GetType(GraphicsUnit), GetType(BorderStyle)}
-
-        Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
-            ' Nur der volle Typname wird verglichen, der Assemblyname in der Datei nicht.
-            For Each allowedType As Type In AllowedTypes
-                If allowedType.FullName = typeName Then Return allowedType
-            Next
-            Throw New System.Runtime.Serialization.SerializationException(typeName)
-        End Function
-    End Class
 
     Public Shared Function Scale(Style As CSDateBoxStyle, ByVal value As Decimal) As CSDateBoxStyle
         If value <> 0 And value <> 1 Then

@@ -17,7 +17,7 @@ Imports System.Runtime.Serialization.Formatters.Binary
 
                 ' Zu deserialisierendes Objekt deklarieren
                 Dim formatter As New BinaryFormatter
-                formatter.Binder = New StyleBinder
+                formatter.Binder = New StyleFileBinder(GetType(CSHtmlControlStyle), GetType(Bitmap), GetType(System.Drawing.Imaging.Metafile))
 
                 ' Dateistream erzeugen
                 Using stream As Stream = File.Open(StylePath, FileMode.Open, FileAccess.Read)
@@ -52,24 +52,6 @@ Imports System.Runtime.Serialization.Formatters.Binary
             stream.Close() 'schließt die Datei
         End Using
     End Sub
-
-    ''' <summary>
-    ''' Lässt beim Laden nur die Typen zu, die Save für diesen Style schreibt. Jeder andere
-    ''' Typ wirft eine SerializationException, und Load gibt dann die Standardwerte zurück.
-    ''' </summary>
-    Private NotInheritable Class StyleBinder
-        Inherits System.Runtime.Serialization.SerializationBinder
-
-        Private Shared ReadOnly AllowedTypes As Type() = {GetType(CSHtmlControlStyle), GetType(Bitmap), GetType(System.Drawing.Imaging.Metafile)}
-
-        Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
-            ' Nur der volle Typname wird verglichen, der Assemblyname in der Datei nicht.
-            For Each allowedType As Type In AllowedTypes
-                If allowedType.FullName = typeName Then Return allowedType
-            Next
-            Throw New System.Runtime.Serialization.SerializationException(typeName)
-        End Function
-    End Class
 
     <System.ComponentModel.Category("TextProperty"),
     System.ComponentModel.Description("Bitte wählen Sie ein Bild mit der Größe von 16x16 Pixel für 'Fettschrift' aus.")>

@@ -18,7 +18,7 @@ Imports System.IO
         End Try
         'Load the File
         Dim Formatter As New BinaryFormatter()
-        Formatter.Binder = New StyleBinder
+        Formatter.Binder = New StyleFileBinder(GetType(CSHtmlEditorControlStyle), GetType(JalraTor.Style.TextStyle), GetType(JalraTor.Style.PanelStyle), GetType(JalraTor.Style.ButtonStyle), GetType(Bitmap), GetType(System.Drawing.Imaging.Metafile), GetType(Color), GetType(Font), GetType(FontStyle), GetType(GraphicsUnit), GetType(ContentAlignment), GetType(BorderStyle), GetType(FlatStyle))
         Using GroudControlFile As Stream = File.Open(StylePath, FileMode.Open, FileAccess.Read)
           Load = CType(Formatter.Deserialize(GroudControlFile), CSHtmlEditorControlStyle)
           GroudControlFile.Close()
@@ -41,24 +41,6 @@ Imports System.IO
       FormatterGroudControlFile.Serialize(FileGroudControlFile, Style)
     End Using
   End Sub
-
-  ''' <summary>
-  ''' Lässt beim Laden nur die Typen zu, die Save für diesen Style schreibt. Jeder andere
-  ''' Typ wirft eine SerializationException, und Load gibt dann die Standardwerte zurück.
-  ''' </summary>
-  Private NotInheritable Class StyleBinder
-    Inherits System.Runtime.Serialization.SerializationBinder
-
-    Private Shared ReadOnly AllowedTypes As Type() = {GetType(CSHtmlEditorControlStyle), GetType(JalraTor.Style.TextStyle), GetType(JalraTor.Style.PanelStyle), GetType(JalraTor.Style.ButtonStyle), GetType(Bitmap), GetType(System.Drawing.Imaging.Metafile), GetType(Color), GetType(Font), GetType(FontStyle), GetType(GraphicsUnit), GetType(ContentAlignment), GetType(BorderStyle), GetType(FlatStyle)}
-
-    Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
-      ' Nur der volle Typname wird verglichen, der Assemblyname in der Datei nicht.
-      For Each allowedType As Type In AllowedTypes
-        If allowedType.FullName = typeName Then Return allowedType
-      Next
-      Throw New System.Runtime.Serialization.SerializationException(typeName)
-    End Function
-  End Class
 #End Region
 #Region "Button"
   <System.ComponentModel.Category("Button")>

@@ -22,7 +22,7 @@ Public Class CSIpTextBoxStyle
 
 
                 Dim formatter As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
-                formatter.Binder = New StyleBinder
+                formatter.Binder = New StyleFileBinder(GetType(CSIpTextBoxStyle), GetType(JalraTor.Style.TextStyle), GetType(Color), GetType(Font), GetType(FontStyle), GetType(GraphicsUnit), GetType(BorderStyle))
                 Dim fs As System.IO.Stream = System.IO.File.Open(StylePath, System.IO.FileMode.Open, System.IO.FileAccess.Read)
                 Try
                     Return CType(formatter.Deserialize(fs), CSIpTextBoxStyle)
@@ -47,24 +47,6 @@ Public Class CSIpTextBoxStyle
             fs.Close()
         End Try
     End Sub
-
-    ''' <summary>
-    ''' Lässt beim Laden nur die Typen zu, die Save für diesen Style schreibt. Jeder andere
-    ''' Typ wirft eine SerializationException, und Load gibt dann die Standardwerte zurück.
-    ''' </summary>
-    Private NotInheritable Class StyleBinder
-        Inherits System.Runtime.Serialization.SerializationBinder
-
-        Private Shared ReadOnly AllowedTypes As Type() = {GetType(CSIpTextBoxStyle), GetType(JalraTor.Style.TextStyle), GetType(Color), GetType(Font), GetType(FontStyle), GetType(GraphicsUnit), GetType(BorderStyle)}
-
-        Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
-            ' Nur der volle Typname wird verglichen, der Assemblyname in der Datei nicht.
-            For Each allowedType As Type In AllowedTypes
-                If allowedType.FullName = typeName Then Return allowedType
-            Next
-            Throw New System.Runtime.Serialization.SerializationException(typeName)
-        End Function
-    End Class
 
     <System.ComponentModel.Category("TextBox")> _
     <System.ComponentModel.Description("Hiermit wählen Sie den Style der Textbox für Kategorie: Textbox-Aktiv aus.")> _

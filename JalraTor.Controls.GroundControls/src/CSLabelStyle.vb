@@ -20,7 +20,7 @@ Public Class CSLabelStyle
 
                 Dim myCSLabelStyle As CSLabelStyle
                 Dim myFormatter As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
-                myFormatter.Binder = New StyleBinder
+                myFormatter.Binder = New StyleFileBinder(GetType(CSLabelStyle), GetType(JalraTor.Style.TextStyle), GetType(Color), GetType(Font), GetType(FontStyle), GetType(GraphicsUnit), GetType(BorderStyle))
                 Dim myStream As IO.Stream = IO.File.Open(StylePath, IO.FileMode.Open, IO.FileAccess.Read)
                 Try
                     myCSLabelStyle = myFormatter.Deserialize(myStream)
@@ -46,24 +46,6 @@ Public Class CSLabelStyle
             myFormatter.Serialize(myStream, Style)
         End Using
     End Sub
-
-    ''' <summary>
-    ''' Lässt beim Laden nur die Typen zu, die Save für diesen Style schreibt. Jeder andere
-    ''' Typ wirft eine SerializationException, und Load gibt dann die Standardwerte zurück.
-    ''' </summary>
-    Private NotInheritable Class StyleBinder
-        Inherits System.Runtime.Serialization.SerializationBinder
-
-        Private Shared ReadOnly AllowedTypes As Type() = {GetType(CSLabelStyle), GetType(JalraTor.Style.TextStyle), GetType(Color), GetType(Font), GetType(FontStyle), GetType(GraphicsUnit), GetType(BorderStyle)}
-
-        Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
-            ' Nur der volle Typname wird verglichen, der Assemblyname in der Datei nicht.
-            For Each allowedType As Type In AllowedTypes
-                If allowedType.FullName = typeName Then Return allowedType
-            Next
-            Throw New System.Runtime.Serialization.SerializationException(typeName)
-        End Function
-    End Class
 
     Public Shared Function Scale(Style As CSLabelStyle, value As Decimal) As CSLabelStyle
         If value <> 0 And value <> 1 Then

@@ -428,7 +428,7 @@ Public Class CSListViewStyle
 				Catch ex As Exception
 				End Try
 				Dim binSerial As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
-				binSerial.Binder = New StyleBinder
+				binSerial.Binder = New StyleFileBinder(GetType(CSListViewStyle), GetType(JalraTor.Style.TextStyle), GetType(JalraTor.Style.ItemStyle), GetType(Bitmap), GetType(System.Drawing.Imaging.Metafile), GetType(Color), GetType(Font), GetType(FontStyle), GetType(GraphicsUnit), GetType(BorderStyle))
 				Using fstream As IO.Stream = System.IO.File.Open(StylePath, IO.FileMode.Open, IO.FileAccess.Read)
 					Dim Style As CSListViewStyle = CType(binSerial.Deserialize(fstream), CSListViewStyle)
 					fstream.Close()
@@ -453,24 +453,6 @@ Public Class CSListViewStyle
 			fstream.Close()
 		End Using
 	End Sub
-
-	''' <summary>
-	''' Lässt beim Laden nur die Typen zu, die Save für diesen Style schreibt. Jeder andere
-	''' Typ wirft eine SerializationException, und Load gibt dann die Standardwerte zurück.
-	''' </summary>
-	Private NotInheritable Class StyleBinder
-		Inherits System.Runtime.Serialization.SerializationBinder
-
-		Private Shared ReadOnly AllowedTypes As Type() = {GetType(CSListViewStyle), GetType(JalraTor.Style.TextStyle), GetType(JalraTor.Style.ItemStyle), GetType(Bitmap), GetType(System.Drawing.Imaging.Metafile), GetType(Color), GetType(Font), GetType(FontStyle), GetType(GraphicsUnit), GetType(BorderStyle)}
-
-		Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
-			' Nur der volle Typname wird verglichen, der Assemblyname in der Datei nicht.
-			For Each allowedType As Type In AllowedTypes
-				If allowedType.FullName = typeName Then Return allowedType
-			Next
-			Throw New System.Runtime.Serialization.SerializationException(typeName)
-		End Function
-	End Class
 
 
 

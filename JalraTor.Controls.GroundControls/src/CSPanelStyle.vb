@@ -24,7 +24,7 @@ Public Class CSPanelStyle
                 End Try
 
                 Dim Formatter = New BinaryFormatter()
-                Formatter.Binder = New StyleBinder
+                Formatter.Binder = New StyleFileBinder(GetType(CSPanelStyle), GetType(JalraTor.Style.PanelStyle), GetType(Color), GetType(BorderStyle))
                 Using Stream = File.Open(StylePath, FileMode.Open, FileAccess.Read)
                     Load = CType(Formatter.Deserialize(Stream), CSPanelStyle)
                 End Using
@@ -52,24 +52,6 @@ Public Class CSPanelStyle
         End Using
 
     End Sub
-
-    ''' <summary>
-    ''' Lässt beim Laden nur die Typen zu, die Save für diesen Style schreibt. Jeder andere
-    ''' Typ wirft eine SerializationException, und Load gibt dann die Standardwerte zurück.
-    ''' </summary>
-    Private NotInheritable Class StyleBinder
-        Inherits System.Runtime.Serialization.SerializationBinder
-
-        Private Shared ReadOnly AllowedTypes As Type() = {GetType(CSPanelStyle), GetType(JalraTor.Style.PanelStyle), GetType(Color), GetType(BorderStyle)}
-
-        Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
-            ' Nur der volle Typname wird verglichen, der Assemblyname in der Datei nicht.
-            For Each allowedType As Type In AllowedTypes
-                If allowedType.FullName = typeName Then Return allowedType
-            Next
-            Throw New System.Runtime.Serialization.SerializationException(typeName)
-        End Function
-    End Class
 
 #End Region
 

@@ -21,7 +21,7 @@ Public Class CSPictureBoxStyle
                 End Try
 
                 Dim _Formatter As New BinaryFormatter()
-                _Formatter.Binder = New StyleBinder
+                _Formatter.Binder = New StyleFileBinder(GetType(CSPictureBoxStyle), GetType(JalraTor.Style.ImageStyle), GetType(Bitmap), GetType(System.Drawing.Imaging.Metafile))
                 Using _Stream As Stream = File.Open(StylePath, FileMode.Open, FileAccess.Read)
                     Dim _pictureStyle As CSPictureBoxStyle = DirectCast(_Formatter.Deserialize(_Stream), CSPictureBoxStyle)
                     _Stream.Close()
@@ -48,24 +48,6 @@ Public Class CSPictureBoxStyle
             End Using
         End Using
     End Sub
-
-    ''' <summary>
-    ''' Lässt beim Laden nur die Typen zu, die Save für diesen Style schreibt. Jeder andere
-    ''' Typ wirft eine SerializationException, und Load gibt dann die Standardwerte zurück.
-    ''' </summary>
-    Private NotInheritable Class StyleBinder
-        Inherits System.Runtime.Serialization.SerializationBinder
-
-        Private Shared ReadOnly AllowedTypes As Type() = {GetType(CSPictureBoxStyle), GetType(JalraTor.Style.ImageStyle), GetType(Bitmap), GetType(System.Drawing.Imaging.Metafile)}
-
-        Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
-            ' Nur der volle Typname wird verglichen, der Assemblyname in der Datei nicht.
-            For Each allowedType As Type In AllowedTypes
-                If allowedType.FullName = typeName Then Return allowedType
-            Next
-            Throw New System.Runtime.Serialization.SerializationException(typeName)
-        End Function
-    End Class
 
     Public Sub New()
         img_Event = New ImageStyle With {.Clicked = New Bitmap(32, 32), .Disabled = New Bitmap(32, 32), .Enabled = New Bitmap(32, 32)}

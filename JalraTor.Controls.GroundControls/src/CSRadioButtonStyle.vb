@@ -27,7 +27,7 @@ Public Class CSRadioButtonStyle
                 End Try
 
                 Dim f As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter()
-                f.Binder = New StyleBinder
+                f.Binder = New StyleFileBinder(GetType(CSRadioButtonStyle), GetType(JalraTor.Style.TextStyle), GetType(Color), GetType(Font), GetType(FontStyle), GetType(GraphicsUnit), GetType(BorderStyle))
                 Using s As IO.Stream = IO.File.Open(StylePath, IO.FileMode.Open, IO.FileAccess.Read)
 
                     Dim Style As CSRadioButtonStyle = CType(f.Deserialize(s), CSRadioButtonStyle)
@@ -49,24 +49,6 @@ Public Class CSRadioButtonStyle
             s.Close()
         End Using
     End Sub
-
-    ''' <summary>
-    ''' Lässt beim Laden nur die Typen zu, die Save für diesen Style schreibt. Jeder andere
-    ''' Typ wirft eine SerializationException, und Load gibt dann die Standardwerte zurück.
-    ''' </summary>
-    Private NotInheritable Class StyleBinder
-        Inherits System.Runtime.Serialization.SerializationBinder
-
-        Private Shared ReadOnly AllowedTypes As Type() = {GetType(CSRadioButtonStyle), GetType(JalraTor.Style.TextStyle), GetType(Color), GetType(Font), GetType(FontStyle), GetType(GraphicsUnit), GetType(BorderStyle)}
-
-        Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
-            ' Nur der volle Typname wird verglichen, der Assemblyname in der Datei nicht.
-            For Each allowedType As Type In AllowedTypes
-                If allowedType.FullName = typeName Then Return allowedType
-            Next
-            Throw New System.Runtime.Serialization.SerializationException(typeName)
-        End Function
-    End Class
 
     Public Shared Function Scale(Style As CSRadioButtonStyle, value As Decimal) As CSRadioButtonStyle
         If value <> 0 And value <> 1 Then

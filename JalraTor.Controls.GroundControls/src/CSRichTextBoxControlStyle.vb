@@ -16,7 +16,7 @@ Imports System.IO
                 Catch ex As Exception
                 End Try
                 Dim formatter As New BinaryFormatter()
-                formatter.Binder = New StyleBinder
+                formatter.Binder = New StyleFileBinder(GetType(CSRichTextBoxControlStyle), GetType(JalraTor.Style.TextStyle), GetType(JalraTor.Style.PanelStyle), GetType(JalraTor.Style.ButtonStyle), GetType(Bitmap), GetType(System.Drawing.Imaging.Metafile), GetType(Color), GetType(Font), GetType(FontStyle), GetType(GraphicsUnit), GetType(ContentAlignment), GetType(BorderStyle), GetType(FlatStyle))
                 Using stream As Stream = File.Open(StylePath, FileMode.Open, FileAccess.Read)
                     Dim S As CSRichTextBoxControlStyle = DirectCast(formatter.Deserialize(stream), CSRichTextBoxControlStyle)
                     stream.Close()
@@ -39,24 +39,6 @@ Imports System.IO
             formatter.Serialize(stream, Style)
         End Using
     End Sub
-
-    ''' <summary>
-    ''' Lässt beim Laden nur die Typen zu, die Save für diesen Style schreibt. Jeder andere
-    ''' Typ wirft eine SerializationException, und Load gibt dann die Standardwerte zurück.
-    ''' </summary>
-    Private NotInheritable Class StyleBinder
-        Inherits System.Runtime.Serialization.SerializationBinder
-
-        Private Shared ReadOnly AllowedTypes As Type() = {GetType(CSRichTextBoxControlStyle), GetType(JalraTor.Style.TextStyle), GetType(JalraTor.Style.PanelStyle), GetType(JalraTor.Style.ButtonStyle), GetType(Bitmap), GetType(System.Drawing.Imaging.Metafile), GetType(Color), GetType(Font), GetType(FontStyle), GetType(GraphicsUnit), GetType(ContentAlignment), GetType(BorderStyle), GetType(FlatStyle)}
-
-        Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
-            ' Nur der volle Typname wird verglichen, der Assemblyname in der Datei nicht.
-            For Each allowedType As Type In AllowedTypes
-                If allowedType.FullName = typeName Then Return allowedType
-            Next
-            Throw New System.Runtime.Serialization.SerializationException(typeName)
-        End Function
-    End Class
 
     Public Shared Function Scale(ByVal Style As CSRichTextBoxControlStyle, ByVal lblvalue As Decimal, ByVal txtvalue As Decimal) As CSRichTextBoxControlStyle
         'ANZEIGE

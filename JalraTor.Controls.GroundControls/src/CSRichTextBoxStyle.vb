@@ -26,7 +26,7 @@ Public Class CSRichTextBoxStyle
                 Catch ex As Exception
                 End Try
                 Dim Formatter As BinaryFormatter = New BinaryFormatter
-                Formatter.Binder = New StyleBinder
+                Formatter.Binder = New StyleFileBinder(GetType(CSRichTextBoxStyle), GetType(JalraTor.Style.TextStyle), GetType(Color), GetType(Font), GetType(FontStyle), GetType(GraphicsUnit), GetType(BorderStyle))
                 Using StyleStream As Stream = File.Open(StylePath, FileMode.Open, FileAccess.Read)
                     Load = Formatter.Deserialize(StyleStream)
                 End Using
@@ -49,25 +49,6 @@ Public Class CSRichTextBoxStyle
             Buffer.WriteTo(StyleStream)
         End Using
     End Sub
-
-    ''' <summary>
-    ''' Lässt beim Laden nur die Typen zu, die Save für diesen Style schreibt. Jeder andere
-    ''' Typ wirft eine SerializationException, und Load gibt dann die Standardwerte zurück.
-    ''' </summary>
-    Private NotInheritable Class StyleBinder
-        Inherits System.Runtime.Serialization.SerializationBinder
-
-        Private Shared ReadOnly AllowedTypes As Type() = {GetType(CSRichTextBoxStyle), GetType(JalraTor.Style.TextStyle), GetType(Color), GetType(Font), GetType(FontStyle), GetType(GraphicsUnit), GetType(BorderStyle)}
-
-        Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
-            ' Nur der volle Typname wird verglichen, der Assemblyname in der Datei nicht.
-            For Each allowedType As Type In AllowedTypes
-                If allowedType.FullName = typeName Then Return allowedType
-            Next
-            Throw New System.Runtime.Serialization.SerializationException(typeName)
-        End Function
-    End Class
-
     Public Shared Function Scale(ByVal Style As CSRichTextBoxStyle, ByVal value As Decimal) As CSRichTextBoxStyle
         If value <> 0 And value <> 1 Then
             Dim fntScaled As Font

@@ -25,7 +25,7 @@ Public Class CSTextBoxPlaceHolderStyle
                 Catch ex As Exception
                 End Try
                 Formatter = New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter()
-                Formatter.Binder = New StyleBinder
+                Formatter.Binder = New StyleFileBinder(GetType(CSTextBoxPlaceHolderStyle), GetType(JalraTor.Style.ImageStyle), GetType(Bitmap), GetType(System.Drawing.Imaging.Metafile), GetType(Color))
                 StyleStream = System.IO.File.Open(StylePath, System.IO.FileMode.Open, System.IO.FileAccess.Read, System.IO.FileShare.Read)
                 Try
                     Result = CType(Formatter.Deserialize(StyleStream), CSTextBoxPlaceHolderStyle)
@@ -50,24 +50,6 @@ Public Class CSTextBoxPlaceHolderStyle
             StyleStream.Close()
         End Try
     End Sub
-
-    ''' <summary>
-    ''' Lässt beim Laden nur die Typen zu, die Save für diesen Style schreibt. Jeder andere
-    ''' Typ wirft eine SerializationException, und Load gibt dann die Standardwerte zurück.
-    ''' </summary>
-    Private NotInheritable Class StyleBinder
-        Inherits System.Runtime.Serialization.SerializationBinder
-
-        Private Shared ReadOnly AllowedTypes As Type() = {GetType(CSTextBoxPlaceHolderStyle), GetType(JalraTor.Style.ImageStyle), GetType(Bitmap), GetType(System.Drawing.Imaging.Metafile), GetType(Color)}
-
-        Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
-            ' Nur der volle Typname wird verglichen, der Assemblyname in der Datei nicht.
-            For Each allowedType As Type In AllowedTypes
-                If allowedType.FullName = typeName Then Return allowedType
-            Next
-            Throw New System.Runtime.Serialization.SerializationException(typeName)
-        End Function
-    End Class
 
 #Region "TextBox-PlaceHolder"
     <System.ComponentModel.Category("PlaceHolder")>

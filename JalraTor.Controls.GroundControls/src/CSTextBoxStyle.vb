@@ -70,7 +70,7 @@ Public Class CSTextBoxStyle
                 End Try
 
                 Dim myFormatter As New BinaryFormatter
-                myFormatter.Binder = New StyleBinder
+                myFormatter.Binder = New StyleFileBinder(GetType(CSTextBoxStyle), GetType(JalraTor.Style.TextStyle), GetType(JalraTor.Style.ImageStyle), GetType(Bitmap), GetType(System.Drawing.Imaging.Metafile), GetType(Color), GetType(Font), GetType(FontStyle), GetType(GraphicsUnit), GetType(BorderStyle))
                 Using myStream As Stream = File.Open(StylePath, FileMode.Open, FileAccess.Read)
                     Dim loadedStyle As CSTextBoxStyle = CType(myFormatter.Deserialize(myStream), CSTextBoxStyle)
                     myStream.Close()
@@ -98,25 +98,6 @@ Public Class CSTextBoxStyle
         End Using
 
     End Sub
-
-    ''' <summary>
-    ''' Lässt beim Laden nur die Typen zu, die Save für diesen Style schreibt. Jeder andere
-    ''' Typ wirft eine SerializationException, und Load gibt dann die Standardwerte zurück.
-    ''' </summary>
-    Private NotInheritable Class StyleBinder
-        Inherits System.Runtime.Serialization.SerializationBinder
-
-        Private Shared ReadOnly AllowedTypes As Type() = {GetType(CSTextBoxStyle), GetType(JalraTor.Style.TextStyle), GetType(JalraTor.Style.ImageStyle), GetType(Bitmap), GetType(System.Drawing.Imaging.Metafile), GetType(Color), GetType(Font), GetType(FontStyle), GetType(GraphicsUnit), GetType(BorderStyle)}
-
-        Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
-            ' Nur der volle Typname wird verglichen, der Assemblyname in der Datei nicht.
-            For Each allowedType As Type In AllowedTypes
-                If allowedType.FullName = typeName Then Return allowedType
-            Next
-            Throw New System.Runtime.Serialization.SerializationException(typeName)
-        End Function
-    End Class
-
     Shared Function Scale(Style As CSTextBoxStyle, value As Decimal) As CSTextBoxStyle
 
         If value <> 0 And value <> 1 Then

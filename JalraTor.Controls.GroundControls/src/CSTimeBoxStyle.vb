@@ -45,7 +45,7 @@ Public Class CSTimeBoxStyle
                 End Try
 
                 Dim formatter As New BinaryFormatter
-                formatter.Binder = New StyleBinder
+                formatter.Binder = New StyleFileBinder(GetType(CSTimeBoxStyle), GetType(JalraTor.Style.TextStyle), GetType(Color), GetType(Font), GetType(FontStyle), GetType(GraphicsUnit), GetType(BorderStyle))
                 Using stream As Stream = File.Open(StylePath, FileMode.Open, FileAccess.Read)
                     NewStyle = CType(formatter.Deserialize(stream), CSTimeBoxStyle)
                     stream.Close()
@@ -75,24 +75,6 @@ Public Class CSTimeBoxStyle
 
 
     End Sub
-
-    ''' <summary>
-    ''' Lässt beim Laden nur die Typen zu, die Save für diesen Style schreibt. Jeder andere
-    ''' Typ wirft eine SerializationException, und Load gibt dann die Standardwerte zurück.
-    ''' </summary>
-    Private NotInheritable Class StyleBinder
-        Inherits System.Runtime.Serialization.SerializationBinder
-
-        Private Shared ReadOnly AllowedTypes As Type() = {GetType(CSTimeBoxStyle), GetType(JalraTor.Style.TextStyle), GetType(Color), GetType(Font), GetType(FontStyle), GetType(GraphicsUnit), GetType(BorderStyle)}
-
-        Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
-            ' Nur der volle Typname wird verglichen, der Assemblyname in der Datei nicht.
-            For Each allowedType As Type In AllowedTypes
-                If allowedType.FullName = typeName Then Return allowedType
-            Next
-            Throw New System.Runtime.Serialization.SerializationException(typeName)
-        End Function
-    End Class
 
     Public Shared Function Scale(ByVal Style As CSTimeBoxStyle, ByVal value As Decimal) As CSTimeBoxStyle
         If value <> 0 And value <> 1 Then
