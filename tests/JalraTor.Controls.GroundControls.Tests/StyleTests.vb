@@ -118,6 +118,13 @@ Public Class StyleTests
         oType.GetMethod("Save", BindingFlags.Public Or BindingFlags.Static, Nothing, {GetType(String), oType}, Nothing).Invoke(Nothing, {sGood, oStyle})
         File.WriteAllText(sFile, "kein Stil")
         Assert.NotEqual(fRead(oStyle), fRead(oLoad.Invoke(Nothing, {sFile})))
+        ' So does a file of a foreign type, without rebuilding its object.
+        Using oStream = File.Create(sFile)
+            Call New Runtime.Serialization.Formatters.Binary.BinaryFormatter().Serialize(oStream, New Hashtable From {{"Stil", New Foreign()}})
+        End Using
+        Foreign.Rebuilt = 0
+        Assert.NotEqual(fRead(oStyle), fRead(oLoad.Invoke(Nothing, {sFile})))
+        Assert.Equal(0, Foreign.Rebuilt)
         ' The file is not held open: a good copy replaces it and is loaded.
         File.Copy(sGood, sFile, True)
         Assert.Equal(fRead(oStyle), fRead(oLoad.Invoke(Nothing, {sFile})))
@@ -134,20 +141,6 @@ Public Class StyleTests
             Rebuilt += 1
         End Sub
     End Class
-
-    <Theory>
-    <MemberData(NameOf(StyleClasses))>
-    Public Sub StyleClass_FileOfAForeignTypeGivesTheDefaultsWithoutRebuildingIt(TypeName As String)
-        TestEnv.Init()
-        Dim oType = PartTypes().Single(Function(t) t.Name = TypeName)
-        Dim sFile = Path.Combine(TestEnv.Folder, TypeName & ".fremd.csstyle")
-        Using oStream = File.Create(sFile)
-            Call New Runtime.Serialization.Formatters.Binary.BinaryFormatter().Serialize(oStream, New Hashtable From {{"Stil", New Foreign()}})
-        End Using
-        Foreign.Rebuilt = 0
-        Assert.IsType(oType, oType.GetMethod("Load", BindingFlags.Public Or BindingFlags.Static, Nothing, {GetType(String)}, Nothing).Invoke(Nothing, {sFile}))
-        Assert.Equal(0, Foreign.Rebuilt)
-    End Sub
 
     <Fact>
     Public Sub StyleClass_DefaultFontsKeepTheirSizeUnderAnEnglishCulture()
