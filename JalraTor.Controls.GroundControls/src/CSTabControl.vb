@@ -278,11 +278,12 @@ Public Class CSTabControl
         sf.LineAlignment = StringAlignment.Center
         sf.Trimming = StringTrimming.EllipsisCharacter
         Dim textBrush As Brush
-        ' For unselected tabs the text colour depends only on whether the page is enabled.
+        ' An unselected tab's text takes the style's inactive text colour, or AliceBlue on a
+        ' disabled page.
         If Me.TabPages(index).Enabled = False Then
             textBrush = Brushes.AliceBlue
         Else
-            textBrush = Brushes.Beige
+            textBrush = New SolidBrush(Me._InactiveCaptionTextColor)
         End If
         Dim font As Font = Me._InactiveCaptionTextFont
         If index = Me.SelectedIndex Then
@@ -295,7 +296,7 @@ Public Class CSTabControl
         End If
         graph.DrawString(text, font, textBrush, paintboundRect, sf)
         sf.Dispose()
-        If index = Me.SelectedIndex Then textBrush.Dispose()
+        If index = Me.SelectedIndex OrElse Me.TabPages(index).Enabled Then textBrush.Dispose()
     End Sub
 
     ''' <summary>

@@ -99,16 +99,15 @@ Partial Public Class CSStructure
         Public Shared Function FromCsv(ByVal ItemRow As String, Optional ByRef exc As Exception = Nothing) As clsMagentoItem
             Dim ret As New clsMagentoItem
             Try
-                Dim fields() As String = ItemRow.Split(","c)
+                Dim fields() As String = New FileIO.TextFieldParser(New IO.StringReader(ItemRow)) With {.Delimiters = {","}, .HasFieldsEnclosedInQuotes = True, .TrimWhiteSpace = False}.ReadFields
 
-                ' Plain comma split with no quote handling, so a product name containing a comma
-                ' shifts every later field by one.
+                ' The parser takes a comma inside a quoted field, such as a product name, as part
+                ' of the field, and strips the quotes.
                 If Not String.IsNullOrEmpty(fields(0).Trim) Then
                     ret.OrderId = fields(0).Trim(ControlChars.Quote)
                 End If
                 If Not String.IsNullOrEmpty(fields(1).Trim) Then
-                    ' Long.Parse allows surrounding spaces but not quotes, so this column must be
-                    ' unquoted.
+                    ' Long.Parse allows surrounding spaces; the parser has removed any quotes.
                     ret.LineId = Long.Parse(fields(1))
                 End If
                 If Not String.IsNullOrEmpty(fields(2).Trim) Then
@@ -122,8 +121,7 @@ Partial Public Class CSStructure
                 End If
                 If Not String.IsNullOrEmpty(fields(5).Trim) Then
                     ' en-US with NumberStyles.Float accepts "1.5", a sign and an exponent, but no
-                    ' thousands separator. The field is not stripped of quotes, so a quoted number
-                    ' fails.
+                    ' thousands separator.
                     Dim NumStyles = Globalization.NumberStyles.Float
                     Dim CultureInfo = New Globalization.CultureInfo("en-US")
                     ret.Quantity = Decimal.Parse(fields(5), NumStyles, CultureInfo)
@@ -224,10 +222,9 @@ Partial Public Class CSStructure
             ' elsewhere.
             Dim ret As New clsMagentoOrderDetails
             Try
-                ' Fields are split on every comma with no quote handling, so a quoted value that
-                ' contains a comma shifts all later columns. Fewer than 42 fields throws an index
-                ' error, which the catch below turns into NoOrderTrigger.
-                Dim fields() As String = OrderLine.Split(","c)
+                ' A comma inside a quoted value stays in that value. Fewer than 42 fields throws
+                ' an index error, which the catch below turns into NoOrderTrigger.
+                Dim fields() As String = New FileIO.TextFieldParser(New IO.StringReader(OrderLine)) With {.Delimiters = {","}, .HasFieldsEnclosedInQuotes = True, .TrimWhiteSpace = False}.ReadFields
                 ' The order date must have at least three slash-separated parts, or the index
                 ' access throws and the whole row is rejected.
                 Dim OrderDateStr As String() = fields(1).Replace(ControlChars.Quote, "").Split("/"c)
@@ -371,11 +368,11 @@ Partial Public Class CSStructure
         Public Property Invoice_pdf As String
 
         Public Function Clone() As Object Implements ICloneable.Clone
-            ' ItemList is shared with the clone, not copied.
+            ' ItemList is copied item by item.
             Return New clsMagentoShippedOrder() With {.BelIdKey = Me.BelIdKey,
                 .CaptureAmount = Me.CaptureAmount,
                 .Invoice_pdf = Me.Invoice_pdf,
-                .ItemList = Me.ItemList,
+                .ItemList = Me.ItemList.CloneListOrNull,
                 .Method = Me.Method,
                 .OrderId = Me.OrderId,
                 .TrackingNumber = Me.TrackingNumber
@@ -384,8 +381,8 @@ Partial Public Class CSStructure
 
         ''' <summary>
         ''' Produces "OrderId,Tracking,Method,Capture,codes,Invoice", with codes such as
-        ''' "A::2;B::1.5" for two items. ItemList must not be Nothing. Decimals are written in the
-        ''' current culture, so a comma decimal separator adds an extra column.
+        ''' "A::2;B::1.5" for two items. ItemList must not be Nothing. Decimals are written with a
+        ''' decimal point in every culture, as FromCsv reads them.
         ''' </summary>
         Public Overrides Function ToString() As String
             Dim ProductCodes As New System.Text.StringBuilder
@@ -393,14 +390,14 @@ Partial Public Class CSStructure
             For Each currItem In Me.ItemList
                 If FirstItem Then
                     FirstItem = False
-                    ProductCodes.Append(currItem.ProductCode & "::" & currItem.Quantity)
+                    ProductCodes.Append(currItem.ProductCode & "::" & currItem.Quantity.ToString(Globalization.CultureInfo.InvariantCulture))
                 Else
-                    ProductCodes.Append(";" & currItem.ProductCode & "::" & currItem.Quantity)
+                    ProductCodes.Append(";" & currItem.ProductCode & "::" & currItem.Quantity.ToString(Globalization.CultureInfo.InvariantCulture))
                 End If
             Next
 
             ' Text fields are not quoted, so a comma inside any of them also shifts the columns.
-            Return Me.OrderId & "," & Me.TrackingNumber & "," & Me.Method & "," & Me.CaptureAmount & "," & ProductCodes.ToString & "," & Me.Invoice_pdf
+            Return Me.OrderId & "," & Me.TrackingNumber & "," & Me.Method & "," & Me.CaptureAmount.ToString(Globalization.CultureInfo.InvariantCulture) & "," & ProductCodes.ToString & "," & Me.Invoice_pdf
         End Function
     End Class
     Public Class clsMagentoItemStock
@@ -413,9 +410,9 @@ Partial Public Class CSStructure
         End Function
 
         Public Overrides Function ToString() As String
-            ' For sku ABC and qty 3 this gives "ABC",3. qty uses the current culture's decimal
-            ' separator.
-            Return """" & Me.sku & """," & Me.qty
+            ' For sku ABC and qty 3 this gives "ABC",3. qty is written with a decimal point in
+            ' every culture.
+            Return """" & Me.sku & """," & Me.qty.ToString(Globalization.CultureInfo.InvariantCulture)
         End Function
     End Class
     Public Class clsArticleFastInput

@@ -294,15 +294,14 @@ Partial Public Class CSStructure
 
         Public ReadOnly Property Input As Boolean
             Get
-                ' Reads Count with no null check, and the list starts as Nothing. Assign the
-                ' list before reading this property; an empty list gives False.
-                Input = lstClsArticleMaterialGroup.Count > 0
+                ' The list starts as Nothing; no list and an empty list both give False.
+                Input = lstClsArticleMaterialGroup IsNot Nothing AndAlso lstClsArticleMaterialGroup.Count > 0
             End Get
         End Property
 
         ''' <summary>
-        ''' Copies the node and its group deeply, but copies the article list only shallowly
-        ''' (see the loop below). A list that is Nothing stays Nothing in the copy.
+        ''' Copies the node, its group and its article entries. A list that is Nothing stays
+        ''' Nothing in the copy.
         ''' </summary>
         Public Function Clone() As Object Implements ICloneable.Clone
 
@@ -333,12 +332,13 @@ Partial Public Class CSStructure
                 tmpNewNewlstArticleMaterialGroup = New List(Of clsArticleMaterialGroup)
 
                 For Each tmpClsArticleMaterialGroup As clsArticleMaterialGroup In lstClsArticleMaterialGroup
-                    ' The article entries are not copied. The new list holds the same objects,
-                    ' and each one's back reference is set to the copy. Afterwards the
-                    ' original's list holds those same entries, but they point at the copy, so
-                    ' the original and the copy share and change the same entries.
-                    tmpClsArticleMaterialGroup.clsMaterialGroupSubMaterialGroup = tmpNewOrMaterialGroupSubMaterialGroup
-                    tmpNewNewlstArticleMaterialGroup.Add(tmpClsArticleMaterialGroup)
+                    ' Each entry is copied here, not by its Clone, which would clone this node
+                    ' again. The copy's back reference is the new node; the original's entries
+                    ' stay as they are.
+                    tmpNewNewlstArticleMaterialGroup.Add(New clsArticleMaterialGroup With {.IdKey = tmpClsArticleMaterialGroup.IdKey, .ArticleIdkey = tmpClsArticleMaterialGroup.ArticleIdkey,
+                        .clsMaterialGroupSubMaterialGroup = tmpNewOrMaterialGroupSubMaterialGroup, .HierarchyShow = tmpClsArticleMaterialGroup.HierarchyShow,
+                        .HierarchyId = tmpClsArticleMaterialGroup.HierarchyId, .Standard = tmpClsArticleMaterialGroup.Standard,
+                        .clsSaveInfo = If(tmpClsArticleMaterialGroup.clsSaveInfo Is Nothing, Nothing, tmpClsArticleMaterialGroup.clsSaveInfo.Clone)})
                 Next
             End If
 

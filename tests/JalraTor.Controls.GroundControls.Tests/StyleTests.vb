@@ -234,6 +234,20 @@ Public Class StyleTests
             Dim oTab = oTabs.GetTabRect(1)
             oTabs.LeftClick(New Point(oTab.X + oTab.Width \ 2, oTab.Y + oTab.Height \ 2))
             Assert.Same(oTabs.TabPages(1), oTabs.SelectedTab)
+
+            ' The unselected first tab writes its caption in the style's inactive text colour.
+            Dim oldColor = CSGroundControlStyles.TabControlStyle.TabControl_DisabledForeColor
+            Try
+                CSGroundControlStyles.TabControlStyle.TabControl_DisabledForeColor = Color.Red
+                oTabs.SetCsStyle()
+                Using oBitmap As New Bitmap(oTabs.Width, oTabs.Height)
+                    oTabs.DrawToBitmap(oBitmap, New Rectangle(Point.Empty, oTabs.Size))
+                    oTab = oTabs.GetTabRect(0)
+                    Assert.Contains(Color.Red.ToArgb, From x In Enumerable.Range(oTab.X, oTab.Width) From y In Enumerable.Range(oTab.Y, oTab.Height) Select oBitmap.GetPixel(x, y).ToArgb)
+                End Using
+            Finally
+                CSGroundControlStyles.TabControlStyle.TabControl_DisabledForeColor = oldColor
+            End Try
         End Using
     End Sub
 

@@ -202,6 +202,7 @@ Public Class ConvertTests
     Public Sub OfficeAndArchiveTypes()
         Assert.Equal("application/mspowerpoint", CsFunction_Convert.ConvertExtensionToContentType(".ppt"))
         Assert.Equal("application/vnd.ms-cab-compressed", CsFunction_Convert.ConvertExtensionToContentType("cab"))
+        Assert.Equal("text/html", CsFunction_Convert.ConvertExtensionToContentType(".html"))
     End Sub
 
     <Fact>

@@ -168,6 +168,9 @@ Public Class StructureTests
         Assert.Equal("100", item.OrderId)
         Assert.Equal(2L, item.LineId)
         Assert.Equal(1.5D, item.Quantity)
+        item = clsMagentoItem.FromCsv("""100"",2,""P1"",""C1"",""Schraube, verzinkt"",1.5,9.99,33", ex)
+        Assert.Equal("Schraube, verzinkt", item.ProductName)
+        Assert.Equal(33L, item.ItemId)
 
         Dim s As New clsStarfaceSettingsElement With {.URL = "http://127.0.0.1", .User = "u", .Pass = "p", .AddressBook = "a", .SelectedHome = 1, .SelectedOffice = 2, .SelectedMobile = 3}
         Assert.True(s.Valid(ex))
@@ -180,7 +183,7 @@ Public Class StructureTests
     <Fact>
     Public Sub Import_MagentoOrderLine()
         Dim fields = Enumerable.Repeat("""""", 42).ToArray
-        fields(0) = """500""" : fields(1) = """7/3/2024""" : fields(2) = "1709900000" : fields(3) = """Anna Muster"""
+        fields(0) = """500""" : fields(1) = """7/3/2024""" : fields(2) = "1709900000" : fields(3) = """Muster, Anna"""
         fields(19) = """anna@example.org""" : fields(25) = """1/12/2027""" : fields(27) = "12.50" : fields(28) = "2.5" : fields(41) = """Muster GmbH"""
         Dim trigger As Boolean = False
         Dim ex As Exception = Nothing
@@ -192,13 +195,46 @@ Public Class StructureTests
         Assert.Equal(#2027-01-12#, order.CardExpiry)
         Assert.Equal(12.5D, order.Total)
         Assert.Equal(2.5D, order.DiscountAmount)
-        Assert.Equal("Anna Muster", order.ShipName)
+        Assert.Equal("Muster, Anna", order.ShipName)
         Assert.Equal("Muster GmbH", order.BillCompany)
 
         ' A short line is no order: the flag and the error tell the caller.
         clsMagentoOrderDetails.FromCsv("""501"",""7/3/2024""", trigger, ex)
         Assert.True(trigger)
         Assert.IsType(Of IndexOutOfRangeException)(ex)
+    End Sub
+
+    <Fact>
+    Public Sub Export_MagentoShippedOrderAndStockWriteDecimalPoints()
+        Dim shipped As New clsMagentoShippedOrder With {.OrderId = "500", .TrackingNumber = "T1", .Method = "dhl", .CaptureAmount = 12.5D, .Invoice_pdf = "r.pdf",
+            .ItemList = New List(Of clsMagentoItem) From {New clsMagentoItem With {.ProductCode = "A", .Quantity = 1.5D}}}
+        Assert.Equal("500,T1,dhl,12.5,A::1.5,r.pdf", shipped.ToString)
+        Assert.Equal("""ABC"",2.5", New clsMagentoItemStock With {.sku = "ABC", .qty = 2.5D}.ToString)
+        DirectCast(shipped.Clone, clsMagentoShippedOrder).ItemList(0).Quantity = 3D
+        Assert.Equal(1.5D, shipped.ItemList(0).Quantity)
+    End Sub
+
+    <Fact>
+    Public Sub Export_WolfCustomerDataWritesVisitAnswersAndImages()
+        Dim customer As New CSInterface.Wolf.CustomerData With {.Name1 = "Muster",
+            .LastVisit_Protocol = New List(Of CSInterface.Wolf.ProtocolEntry) From {New CSInterface.Wolf.ProtocolEntry With {.Title = "Regal voll?"}},
+            .LastVisit_Images = New List(Of CSInterface.Wolf.ImageEntry) From {New CSInterface.Wolf.ImageEntry With {.ImagePath = "b1.jpg"}}}
+        Dim writer As New IO.StringWriter
+        Call New Xml.Serialization.XmlSerializer(GetType(CSInterface.Wolf.CustomerData)).Serialize(writer, customer)
+        Assert.Contains("<Frage>Regal voll?</Frage>", writer.ToString)
+        Assert.Contains("<BinaryUrl>b1.jpg</BinaryUrl>", writer.ToString)
+    End Sub
+
+    <Fact>
+    Public Sub Copies_GroupNodeCopiesItsArticleEntries()
+        Dim node As New clsMaterialGroupSubMaterialGroup
+        Assert.False(node.Input)
+        node.lstClsArticleMaterialGroup = New List(Of clsArticleMaterialGroup) From {New clsArticleMaterialGroup With {.clsMaterialGroupSubMaterialGroup = node}}
+        Dim copy = DirectCast(node.Clone, clsMaterialGroupSubMaterialGroup)
+        copy.lstClsArticleMaterialGroup(0).Standard = True
+        Assert.Same(copy, copy.lstClsArticleMaterialGroup(0).clsMaterialGroupSubMaterialGroup)
+        Assert.Same(node, node.lstClsArticleMaterialGroup(0).clsMaterialGroupSubMaterialGroup)
+        Assert.False(node.lstClsArticleMaterialGroup(0).Standard)
     End Sub
 
     <Fact>

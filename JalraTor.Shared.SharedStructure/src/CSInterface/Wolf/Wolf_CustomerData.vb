@@ -185,11 +185,11 @@ Namespace CSInterface.Wolf
         Public Property LastVisit_Note As String
 
         <XmlElement(ElementName:="Besuchsfragen")>
-        Public Property LastVisit_Protocol As IEnumerable(Of ProtocolEntry)
+        Public Property LastVisit_Protocol As List(Of ProtocolEntry)
 
 
         <XmlElement(ElementName:="Bilder")>
-        Public Property LastVisit_Images As IEnumerable(Of ImageEntry)
+        Public Property LastVisit_Images As List(Of ImageEntry)
 
 
     End Class
